@@ -1,0 +1,55 @@
+Partial Class FClimat
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents Donnee_logicielDataSet As donnee_logicielDataSet
+    Friend WithEvents ConditionClimatiqueTableAdapter As donnee_logicielDataSetTableAdapters.ConditionClimatiqueTableAdapter
+    Friend WithEvents TabControlTemperature As TabControl
+    Friend WithEvents TabPageManuel As TabPage
+    Friend WithEvents LabelTemperatureDegres2 As Label
+    Friend WithEvents LabelTemperatureDegres As Label
+    Friend WithEvents LabelSaisonJour As Label
+    Friend WithEvents TextBoxTEteEnr As TextBox
+    Friend WithEvents TextBoxTFPrintempsEnr As TextBox
+    Friend WithEvents TextBoxTDPrintempsEnr As TextBox
+    Friend WithEvents TextBoxTHiversEnr As TextBox
+    Friend WithEvents TextBoxTEte As TextBox
+    Friend WithEvents TextBoxTFPrintemps As TextBox
+    Friend WithEvents TextBoxTDPrintemps As TextBox
+    Friend WithEvents TextBoxTHivers As TextBox
+    Friend WithEvents TextBoxTAutomne As TextBox
+    Friend WithEvents RadioButtonAir As RadioButton
+    Friend WithEvents RadioButtonRevetement As RadioButton
+    Friend WithEvents LabelSaison As Label
+    Friend WithEvents LabelTemperature As Label
+    Friend WithEvents LabelTotal As Label
+    Friend WithEvents TextBoxTotal As TextBox
+    Friend WithEvents NumericUpDownEte As NumericUpDown
+    Friend WithEvents NumericUpDownFinPrintemps As NumericUpDown
+    Friend WithEvents NumericUpDownDebutPrintemps As NumericUpDown
+    Friend WithEvents NumericUpDownHivers As NumericUpDown
+    Friend WithEvents NumericUpDownAutomne As NumericUpDown
+    Friend WithEvents LabelDureeSaison As Label
+    Friend WithEvents LabelEte As Label
+    Friend WithEvents LabelFinDuPrintemps As Label
+    Friend WithEvents LabelDebutPrintemps As Label
+    Friend WithEvents LabelHivers As Label
+    Friend WithEvents LabelAutomne As Label
+    Friend WithEvents Label1 As Label
+    Friend WithEvents Label2 As Label
+    Friend WithEvents Label3 As Label
+    Friend WithEvents TextBoxTEteEnrTab2 As TextBox
+    Friend WithEvents TextBoxTPrintemps2EnrTab2 As TextBox
+    Friend WithEvents TextBoxTPrintemps1EnrTab2 As TextBox
+    Friend WithEvents TextBoxTHiversEnrTab2 As TextBox
+    Friend WithEvents TextBoxTAutomneEnrTab2 As TextBox
+    Friend WithEvents TextBoxTEteAirTab2 As TextBox
+    Friend WithEvents TextBoxTPrintemps2AirTab2 As TextBox
+    Friend WithEvents TextBoxTPrintemps1AirTab2 As TextBox
+    Friend WithEvents TextBoxTHiversAirTab2 As TextBox
+    Friend WithEvents TextBoxTAutomneAirTab2 As TextBox
+    Friend WithEvents RadioButtonAirTab2 As RadioButton
+    Friend WithEvents RadioButtonRevetementTab2 As RadioButton
+    Friend WithEvents Label4 As Label
+    Friend WithEvents Label5 As Label
+    Friend WithEvents Label6 As Label
+End Class

@@ -1,0 +1,55 @@
+Partial Class FGel
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents NumericUpDownKu6 As NumericUpDownNoArrow
+    Friend WithEvents NumericUpDownKu7 As NumericUpDownNoArrow
+    Friend WithEvents NumericUpDownKu8 As NumericUpDownNoArrow
+    Friend WithEvents NumericUpDownKu9 As NumericUpDownNoArrow
+    Friend WithEvents NumericUpDownKu10 As NumericUpDownNoArrow
+    Friend WithEvents NumericUpDownKu2 As NumericUpDownNoArrow
+    Friend WithEvents NumericUpDownKu1 As NumericUpDownNoArrow
+    Friend WithEvents NumericUpDownLf3 As NumericUpDownNoArrow
+    Friend WithEvents NumericUpDownLf4 As NumericUpDownNoArrow
+    Friend WithEvents NumericUpDownLf5 As NumericUpDownNoArrow
+    Friend WithEvents NumericUpDownLf6 As NumericUpDownNoArrow
+    Friend WithEvents NumericUpDownLf7 As NumericUpDownNoArrow
+    Friend WithEvents NumericUpDownLf8 As NumericUpDownNoArrow
+    Friend WithEvents NumericUpDownLf9 As NumericUpDownNoArrow
+    Friend WithEvents NumericUpDownLf10 As NumericUpDownNoArrow
+    Friend WithEvents NumericUpDownLf2 As NumericUpDownNoArrow
+    Friend WithEvents NumericUpDownLf1 As NumericUpDownNoArrow
+    Friend WithEvents NumericUpDownSr3 As NumericUpDownNoArrow
+    Friend WithEvents NumericUpDownSr4 As NumericUpDownNoArrow
+    Friend WithEvents NumericUpDownSr5 As NumericUpDownNoArrow
+    Friend WithEvents NumericUpDownSr6 As NumericUpDownNoArrow
+    Friend WithEvents NumericUpDownSr7 As NumericUpDownNoArrow
+    Friend WithEvents NumericUpDownSr8 As NumericUpDownNoArrow
+    Friend WithEvents NumericUpDownSr9 As NumericUpDownNoArrow
+    Friend WithEvents NumericUpDownSr10 As NumericUpDownNoArrow
+    Friend WithEvents NumericUpDownSr2 As NumericUpDownNoArrow
+    Friend WithEvents NumericUpDownSr1 As NumericUpDownNoArrow
+    Friend WithEvents MenuStrip1 As System.Windows.Forms.MenuStrip
+    Friend WithEvents OutilsToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents AideToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ChoixDeLaMéthodeDeCalculDeKuKfToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents MéthodeDeCotéKonrad2009ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents MéthodeDeKerstenToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents GuideUtilisateurToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents NumericUpDownIGnMethode1 As NumericUpDownNoArrow
+    Friend WithEvents NumericUpDownCoefficientN As NumericUpDownNoArrow
+    Friend WithEvents NumericUpDownTma As NumericUpDownNoArrow
+    Friend WithEvents ChartSoulevement As System.Windows.Forms.DataVisualization.Charting.Chart
+    Friend WithEvents LabelResultatSoulevementAdmissible As System.Windows.Forms.Label
+    Friend WithEvents LabelSoulevementGelAdmissible As System.Windows.Forms.Label
+    Friend WithEvents LabelMethodeDeterminationIG As System.Windows.Forms.Label
+    Friend WithEvents RadioButtonIGEstimation As System.Windows.Forms.RadioButton
+    Friend WithEvents RadioButtonIGProbabiliste As System.Windows.Forms.RadioButton
+    Friend WithEvents NumericUpDownPeriodeRecurenceIG As System.Windows.Forms.NumericUpDown
+    Friend WithEvents LabelPeriodeRecurenceIG As System.Windows.Forms.Label
+    Friend WithEvents NumericUpDownEcartTypeIG As NumericUpDownNoArrow
+    Friend WithEvents LabelEcartTypeIG As System.Windows.Forms.Label
+    Friend WithEvents LabelThéoriqueMethode1 As System.Windows.Forms.Label
+    Friend WithEvents ChartGraphique As System.Windows.Forms.DataVisualization.Charting.Chart
+    Friend WithEvents BoutonValider As System.Windows.Forms.Button
+    Friend WithEvents TextBoxEpaisseur1 As System.Windows.Forms.NumericUpDown
+End Class

@@ -1,0 +1,25 @@
+Partial Public Class FGel
+    Inherits System.Windows.Forms.Form
+
+    Private Sub ButtonExport_Click(sender As Object, e As EventArgs) Handles ButtonExport.Click
+        Clipboard.Clear()
+
+        ' Set before GetClipboardContent so the copied text includes column headers.
+        DataGridView1.ClipboardCopyMode = DataGridViewClipboardCopyMode.EnableAlwaysIncludeHeaderText
+        DataGridView1.SelectAll()
+        Clipboard.SetDataObject(DataGridView1.GetClipboardContent())
+
+        Dim get_temp_path = My.Computer.FileSystem.SpecialDirectories.Temp
+        ' Fixed name, so each export overwrites the previous file.
+        Dim strFilePath As String = get_temp_path & "\SSR.txt"
+        Dim oFileStream As System.IO.FileStream
+        oFileStream = System.IO.File.Create(strFilePath)
+        Dim myEncoder As New System.Text.UTF8Encoding(True)
+        ' The file text comes back from the clipboard, so this must follow SetDataObject.
+        Dim GetEncodedDataChar() As Byte = _
+        myEncoder.GetBytes(Clipboard.GetText())
+        oFileStream.Write(GetEncodedDataChar, 0, GetEncodedDataChar.Length)
+        oFileStream.Close()
+        Process.Start(strFilePath)
+    End Sub
+End Class

@@ -1,0 +1,57 @@
+Partial Class FStructure
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents LabelNiveau2LettreA2HSTab4 As Label
+    Friend WithEvents LabelNiveau2Chiffre1HSTab4 As Label
+    Friend WithEvents LabelNiveau2LettreA1HSTab4 As Label
+    Friend WithEvents LabelNiveau2oHSTab4 As Label
+    Friend WithEvents LabelNiveau2TauHSTab4 As Label
+    Friend WithEvents LabelNiveau2hHSTab4 As Label
+    Friend WithEvents LabelNiveau2kHSTab4 As Label
+    Friend WithEvents LabelNiveau2DeltaHSTab4 As Label
+    Friend WithEvents LabelNiveau2EoHSTab4 As Label
+    Friend WithEvents Label2Niveau3Tab4 As Label
+    Friend WithEvents Label1Niveau3Tab4 As Label
+    Friend WithEvents ComboBoxNiveau2NomEnrobeTab4 As ComboBox
+    Friend WithEvents LabelAucuneDonneeWitNiveau2Tab4 As Label
+    Friend WithEvents LabelAucuneDonneeHSNiveau2Tab4 As Label
+    Friend WithEvents LabelInfoMateriauFixeTab4 As Label
+    Friend WithEvents LabelInfoMateriauTab4 As Label
+    Friend WithEvents LabelWarningNumericTab4 As Label
+    Friend WithEvents GroupBoxPropriétéTab5 As GroupBox
+    Friend WithEvents GroupBoxCommentaireTab5 As GroupBox
+    Friend WithEvents LabelNiveau2NomEnrobeTab5 As Label
+    Friend WithEvents LabelNomTab5 As Label
+    Friend WithEvents GroupBoxProprieteMecaniqueEnrobeTab5 As GroupBox
+    Friend WithEvents ComboBoxBitumeTab5 As ComboBox
+    Friend WithEvents LabelTypeBitumeTab5 As Label
+    Friend WithEvents LabelTypeEnrobéTab5 As Label
+    Friend WithEvents ComboBoxEnrobéTab5 As ComboBox
+    Friend WithEvents TextBoxCategorieTab5 As TextBox
+    Friend WithEvents LabelCategorieTab5 As Label
+    Friend WithEvents TextBoxNomTab5 As TextBox
+    Friend WithEvents CheckBoxNiveau1Tab5 As CheckBox
+    Friend WithEvents CheckBoxNiveau3Tab5 As CheckBox
+    Friend WithEvents CheckBoxNiveau2Tab5 As CheckBox
+    Friend WithEvents CheckBoxPoissonTab5 As CheckBox
+    Friend WithEvents LabelNiveau1DeltaTab5 As Label
+    Friend WithEvents RadioButtonNiveau1HSTab5 As RadioButton
+    Friend WithEvents RadioButtonNiveau1WitTab5 As RadioButton
+    Friend WithEvents LabelNiveau1GammaTab5 As Label
+    Friend WithEvents LabelNiveau1BetaTab5 As Label
+    Friend WithEvents LabelNiveau1AlphaTab5 As Label
+    Friend WithEvents LabelNiveau1LettreATab5 As Label
+    Friend WithEvents TextBoxNiveau1Coeffa2Tab5 As TextBox
+    Friend WithEvents TextBoxNiveau1Coeffa1Tab5 As TextBox
+    Friend WithEvents TextBoxNiveau1GammaTab5 As TextBox
+    Friend WithEvents TextBoxNiveau1BetaTab5 As TextBox
+    Friend WithEvents TextBoxNiveau1AlphaTab5 As TextBox
+    Friend WithEvents TextBoxNiveau1DeltaTab5 As TextBox
+    Friend WithEvents LabelNiveau1Chiffre2Tab5 As Label
+    Friend WithEvents LabelNiveau1LettreA2Tab5 As Label
+    Friend WithEvents LabelNiveau1Chiffre1Tab5 As Label
+    Friend WithEvents TextBoxNiveau2Coeffa2Tab5 As TextBox
+    Friend WithEvents TextBoxNiveau2Coeffa1Tab5 As TextBox
+    Friend WithEvents TextBoxNiveau2GammaTab5 As TextBox
+    Friend WithEvents TextBoxNiveau2BetaTab5 As TextBox
+End Class

@@ -1,0 +1,56 @@
+Partial Class FStructure
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents LabelAucuneDonneeHSNiveau2Tab5 As Label
+    Friend WithEvents LabelInfoMateriauFixeTab5 As Label
+    Friend WithEvents LabelInfoMateriauTab5 As Label
+    Friend WithEvents LabelWarningNumericTab5 As Label
+    Friend WithEvents GroupBoxPropriétéTab6 As GroupBox
+    Friend WithEvents GroupBoxCommentaireTab6 As GroupBox
+    Friend WithEvents LabelNiveau2NomEnrobeTab6 As Label
+    Friend WithEvents LabelNomTab6 As Label
+    Friend WithEvents GroupBoxProprieteMecaniqueEnrobeTab6 As GroupBox
+    Friend WithEvents ComboBoxBitumeTab6 As ComboBox
+    Friend WithEvents LabelTypeBitumeTab6 As Label
+    Friend WithEvents LabelTypeEnrobéTab6 As Label
+    Friend WithEvents ComboBoxEnrobéTab6 As ComboBox
+    Friend WithEvents TextBoxCategorieTab6 As TextBox
+    Friend WithEvents LabelCategorieTab6 As Label
+    Friend WithEvents TextBoxNomTab6 As TextBox
+    Friend WithEvents CheckBoxNiveau1Tab6 As CheckBox
+    Friend WithEvents CheckBoxNiveau3Tab6 As CheckBox
+    Friend WithEvents CheckBoxNiveau2Tab6 As CheckBox
+    Friend WithEvents CheckBoxPoissonTab6 As CheckBox
+    Friend WithEvents LabelNiveau1DeltaTab6 As Label
+    Friend WithEvents RadioButtonNiveau1HSTab6 As RadioButton
+    Friend WithEvents RadioButtonNiveau1WitTab6 As RadioButton
+    Friend WithEvents LabelNiveau1GammaTab6 As Label
+    Friend WithEvents LabelNiveau1BetaTab6 As Label
+    Friend WithEvents LabelNiveau1AlphaTab6 As Label
+    Friend WithEvents LabelNiveau1LettreATab6 As Label
+    Friend WithEvents TextBoxNiveau1Coeffa2Tab6 As TextBox
+    Friend WithEvents TextBoxNiveau1Coeffa1Tab6 As TextBox
+    Friend WithEvents TextBoxNiveau1GammaTab6 As TextBox
+    Friend WithEvents TextBoxNiveau1BetaTab6 As TextBox
+    Friend WithEvents TextBoxNiveau1AlphaTab6 As TextBox
+    Friend WithEvents TextBoxNiveau1DeltaTab6 As TextBox
+    Friend WithEvents LabelNiveau1Chiffre2Tab6 As Label
+    Friend WithEvents LabelNiveau1LettreA2Tab6 As Label
+    Friend WithEvents LabelNiveau1Chiffre1Tab6 As Label
+    Friend WithEvents TextBoxNiveau2Coeffa2Tab6 As TextBox
+    Friend WithEvents TextBoxNiveau2Coeffa1Tab6 As TextBox
+    Friend WithEvents TextBoxNiveau2GammaTab6 As TextBox
+    Friend WithEvents TextBoxNiveau2BetaTab6 As TextBox
+    Friend WithEvents TextBoxNiveau2AlphaTab6 As TextBox
+    Friend WithEvents TextBoxNiveau2DeltaTab6 As TextBox
+    Friend WithEvents LabelNiveau2Chiffre2Tab6 As Label
+    Friend WithEvents LabelNiveau2LettreA2Tab6 As Label
+    Friend WithEvents LabelNiveau2Chiffre1Tab6 As Label
+    Friend WithEvents LabelNiveau2LettreATab6 As Label
+    Friend WithEvents LabelNiveau2GammaTab6 As Label
+    Friend WithEvents LabelNiveau2BetaTab6 As Label
+    Friend WithEvents LabelNiveau2AlphaTab6 As Label
+    Friend WithEvents LabelNiveau2DeltaTab6 As Label
+    Friend WithEvents RadioButtonNiveau2HSTab6 As RadioButton
+    Friend WithEvents RadioButtonNiveau2WitTab6 As RadioButton
+End Class

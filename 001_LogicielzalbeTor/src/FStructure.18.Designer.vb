@@ -1,0 +1,57 @@
+Partial Class FStructure
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents TextBoxNiveau1BetaTab9 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBoxNiveau1AlphaTab9 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBoxNiveau1DeltaTab9 As System.Windows.Forms.TextBox
+    Friend WithEvents LabelNiveau1Chiffre2Tab9 As System.Windows.Forms.Label
+    Friend WithEvents LabelNiveau1LettreA2Tab9 As System.Windows.Forms.Label
+    Friend WithEvents LabelNiveau1Chiffre1Tab9 As System.Windows.Forms.Label
+    Friend WithEvents TextBoxNiveau2Coeffa2Tab9 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBoxNiveau2Coeffa1Tab9 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBoxNiveau2GammaTab9 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBoxNiveau2BetaTab9 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBoxNiveau2AlphaTab9 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBoxNiveau2DeltaTab9 As System.Windows.Forms.TextBox
+    Friend WithEvents LabelNiveau2Chiffre2Tab9 As System.Windows.Forms.Label
+    Friend WithEvents LabelNiveau2LettreA2Tab9 As System.Windows.Forms.Label
+    Friend WithEvents LabelNiveau2Chiffre1Tab9 As System.Windows.Forms.Label
+    Friend WithEvents LabelNiveau2LettreATab9 As System.Windows.Forms.Label
+    Friend WithEvents LabelNiveau2GammaTab9 As System.Windows.Forms.Label
+    Friend WithEvents LabelNiveau2BetaTab9 As System.Windows.Forms.Label
+    Friend WithEvents LabelNiveau2AlphaTab9 As System.Windows.Forms.Label
+    Friend WithEvents LabelNiveau2DeltaTab9 As System.Windows.Forms.Label
+    Friend WithEvents RadioButtonNiveau2HSTab9 As System.Windows.Forms.RadioButton
+    Friend WithEvents RadioButtonNiveau2WitTab9 As System.Windows.Forms.RadioButton
+    Friend WithEvents LabelNiveau1InifiniHSTab9 As System.Windows.Forms.Label
+    Friend WithEvents TextBoxNiveau1EoHSTab9 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBoxNiveau1EinfHSTab9 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBoxNiveau1DeltaHSTab9 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBoxNiveau1kHSTab9 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBoxNiveau1hHSTab9 As System.Windows.Forms.TextBox
+    Friend WithEvents LabelNiveau1EHSTab9 As System.Windows.Forms.Label
+    Friend WithEvents TextBoxNiveau1TauHSTab9 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBoxNiveau1Coeffa2HSTab9 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBoxNiveau1Coeffa1HSTab9 As System.Windows.Forms.TextBox
+    Friend WithEvents LabelNiveau1Chiffre2HSTab9 As System.Windows.Forms.Label
+    Friend WithEvents LabelNiveau1LettreA2HSTab9 As System.Windows.Forms.Label
+    Friend WithEvents LabelNiveau1Chiffre1HSTab9 As System.Windows.Forms.Label
+    Friend WithEvents LabelNiveau1LettreA1HSTab9 As System.Windows.Forms.Label
+    Friend WithEvents LabelNiveau1oHSTab9 As System.Windows.Forms.Label
+    Friend WithEvents LabelNiveau1TauHSTab9 As System.Windows.Forms.Label
+    Friend WithEvents LabelNiveau1hHSTab9 As System.Windows.Forms.Label
+    Friend WithEvents LabelNiveau1kHSTab9 As System.Windows.Forms.Label
+    Friend WithEvents LabelNiveau1DeltaHSTab9 As System.Windows.Forms.Label
+    Friend WithEvents LabelNiveau1EoHSTab9 As System.Windows.Forms.Label
+    Friend WithEvents TextBoxNiveau2EoHSTab9 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBoxNiveau2EinfHSTab9 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBoxNiveau2DeltaHSTab9 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBoxNiveau2kHSTab9 As System.Windows.Forms.TextBox
+    Friend WithEvents LabelNiveau2InifiniHSTab9 As System.Windows.Forms.Label
+    Friend WithEvents TextBoxNiveau2hHSTab9 As System.Windows.Forms.TextBox
+    Friend WithEvents LabelNiveau2EHSTab9 As System.Windows.Forms.Label
+    Friend WithEvents TextBoxNiveau2TauHSTab9 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBoxNiveau2Coeffa2HSTab9 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBoxNiveau2Coeffa1HSTab9 As System.Windows.Forms.TextBox
+    Friend WithEvents LabelNiveau2Chiffre2HSTab9 As System.Windows.Forms.Label
+End Class

@@ -1,0 +1,53 @@
+Partial Class FStructure
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents GroupBoxMateriau As GroupBox
+    Friend WithEvents LabelCouche1 As Label
+    Friend WithEvents ComboBoxCouche10 As ComboBox
+    Friend WithEvents ComboBoxCouche9 As ComboBox
+    Friend WithEvents ComboBoxCouche8 As ComboBox
+    Friend WithEvents ComboBoxCouche7 As ComboBox
+    Friend WithEvents ComboBoxCouche6 As ComboBox
+    Friend WithEvents ComboBoxCouche5 As ComboBox
+    Friend WithEvents ComboBoxCouche4 As ComboBox
+    Friend WithEvents LabelCouche10 As Label
+    Friend WithEvents LabelCouche9 As Label
+    Friend WithEvents LabelCouche8 As Label
+    Friend WithEvents LabelCouche7 As Label
+    Friend WithEvents LabelCouche6 As Label
+    Friend WithEvents LabelCouche5 As Label
+    Friend WithEvents LabelCouche4 As Label
+    Friend WithEvents LabelCouche3 As Label
+    Friend WithEvents LabelCouche2 As Label
+    Friend WithEvents LabelMateriau As Label
+    Friend WithEvents LabelPoisson As Label
+    Friend WithEvents LabelEpaisseur As Label
+    Friend WithEvents LabelInterface As Label
+    Friend WithEvents ComboBoxCouche1 As ComboBox
+    Friend WithEvents ComboBoxCouche2 As ComboBox
+    Private WithEvents ComboBoxCouche3 As ComboBox
+    Friend WithEvents Donnee_logicielDataSet1 As donnee_logicielDataSet
+    Friend WithEvents EnrobeTableAdapter As donnee_logicielDataSetTableAdapters.EnrobeTableAdapter
+    Friend WithEvents TableAdapterManager As donnee_logicielDataSetTableAdapters.TableAdapterManager
+    Friend WithEvents MateriauxGranulaireTableAdapter As donnee_logicielDataSetTableAdapters.MateriauxGranulaireTableAdapter
+    Friend WithEvents MateriauxSolTableAdapter As donnee_logicielDataSetTableAdapters.MateriauxSolTableAdapter
+    Friend WithEvents FacteurSaisonnierTableAdapter As donnee_logicielDataSetTableAdapters.FacteurSaisonnierTableAdapter
+    Friend WithEvents TabCouche As TabControl
+    Friend WithEvents Donnee_logicielDataSet2 As donnee_logicielDataSet
+    Friend WithEvents Donnee_logicielDataSet3 As donnee_logicielDataSet
+    Friend WithEvents Donnee_logicielDataSet4 As donnee_logicielDataSet
+    Friend WithEvents Donnee_logicielDataSet5 As donnee_logicielDataSet
+    Friend WithEvents Donnee_logicielDataSet6 As donnee_logicielDataSet
+    Friend WithEvents Donnee_logicielDataSet7 As donnee_logicielDataSet
+    Friend WithEvents Donnee_logicielDataSet8 As donnee_logicielDataSet
+    Friend WithEvents Donnee_logicielDataSet9 As donnee_logicielDataSet
+    Friend WithEvents Donnee_logicielDataSet10 As donnee_logicielDataSet
+    Friend WithEvents Donnee_logicielDataSetGEL As donnee_logicielDataSet
+    Friend WithEvents Donnee_logicielDataSetFAS As donnee_logicielDataSet
+    Friend WithEvents Tab1 As TabPage
+    Friend WithEvents Tab2 As TabPage
+    Friend WithEvents Tab3 As TabPage
+    Friend WithEvents Tab4 As TabPage
+    Friend WithEvents Tab5 As TabPage
+    Friend WithEvents Tab6 As TabPage
+End Class

@@ -1,0 +1,50 @@
+Partial Class FStructure
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents TextBoxNiveau2GranulaireFineTab1 As TextBox
+    Friend WithEvents TextBoxNiveau2GranulaireDensiteSecheTab1 As TextBox
+    Friend WithEvents TextBoxNiveau2GranulaireDensiteTab1 As TextBox
+    Friend WithEvents TextBoxNiveau2GranulaireCBRTab1 As TextBox
+    Friend WithEvents LabelNiveau2GranulaireCBRTab1 As Label
+    Friend WithEvents NumericUpDownNiveau3GranulaireTab1 As NumericUpDown
+    Friend WithEvents LabelNiveau3GranulaireModuleTab1 As Label
+    Friend WithEvents LabelNiveau2GranulaireDonneeTab1 As Label
+    Friend WithEvents ComboBoxNiveau2GranulaireDonneeTab1 As ComboBox
+    Friend WithEvents TextBoxNiveau2GranulaireAbsTab1 As TextBox
+    Friend WithEvents LabelNiveau2GranulaireAbsTab1 As Label
+    Friend WithEvents LabelNiveau1GranulaireK22LabTab2 As Label
+    Friend WithEvents LabelNiveau1GranulaireK2LabTab2 As Label
+    Friend WithEvents LabelNiveau1GranulaireK33LabTab2 As Label
+    Friend WithEvents LabelNiveau1GranulaireK3LabTab2 As Label
+    Friend WithEvents LabelNiveau1GranulaireK33DonneeTab2 As Label
+    Friend WithEvents LabelNiveau1GranulaireK3DonneeTab2 As Label
+    Friend WithEvents LabelNiveau1GranulaireK22DonneeTab2 As Label
+    Friend WithEvents LabelNiveau1GranulaireK2DonneeTab2 As Label
+    Friend WithEvents LabelNiveau1GranulaireK11DonneeTab2 As Label
+    Friend WithEvents LabelNiveau1GranulaireK1DonneeTab2 As Label
+    Friend WithEvents TextBoxNiveau1GranulaireK3DonneeTab2 As TextBox
+    Friend WithEvents TextBoxNiveau1GranulaireK2DonneeTab2 As TextBox
+    Friend WithEvents GroupBoxPropriétéGranulaireTab2 As GroupBox
+    Friend WithEvents LabelTypeGranulaireTab2 As Label
+    Friend WithEvents ComboBoxGranulaireTab2 As ComboBox
+    Friend WithEvents GroupBoxProprieteMecaniqueGranulaireTab2 As GroupBox
+    Friend WithEvents CheckBoxNiveau3GranulaireTab2 As CheckBox
+    Friend WithEvents CheckBoxNiveau2GranulaireTab2 As CheckBox
+    Friend WithEvents CheckBoxNiveau1GranulaireTab2 As CheckBox
+    Friend WithEvents TextBoxNiveau1GranulaireK1LabTab2 As TextBox
+    Friend WithEvents LabelNiveau1GranulaireK11LabTab2 As Label
+    Friend WithEvents LabelNiveau1GranulaireK1LabTab2 As Label
+    Friend WithEvents RadioButtonNiveau1DonneeGranulaireTab2 As RadioButton
+    Friend WithEvents RadioButtonNiveau1LabGranulaireTab2 As RadioButton
+    Friend WithEvents TextBoxNiveau1GranulaireK3LabTab2 As TextBox
+    Friend WithEvents TextBoxNiveau1GranulaireK2LabTab2 As TextBox
+    Friend WithEvents LabelNiveau2GranulaireWoptTab2 As Label
+    Friend WithEvents LabelNiveau2GranulaireSatTab2 As Label
+    Friend WithEvents LabelNiveau2GranulaireDensite7Tab2 As Label
+    Friend WithEvents LabelNiveau2GranulaireFineTab2 As Label
+    Friend WithEvents LabelNiveau2GranulaireCuTab2 As Label
+    Friend WithEvents RadioButtonNiveau2CBRGranulaireTab2 As RadioButton
+    Friend WithEvents RadioButtonNiveau2MellizoGranulaireTab2 As RadioButton
+    Friend WithEvents TextBoxNiveau1GranulaireK1DonneeTab2 As TextBox
+    Friend WithEvents ComboBoxNiveau1GranulaireTab2 As ComboBox
+End Class

@@ -1,0 +1,48 @@
+Partial Class FStructure
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents LabelNiveau1GranulaireK22DonneeTab5 As System.Windows.Forms.Label
+    Friend WithEvents LabelNiveau1GranulaireK2DonneeTab5 As System.Windows.Forms.Label
+    Friend WithEvents LabelNiveau1GranulaireK11DonneeTab5 As System.Windows.Forms.Label
+    Friend WithEvents LabelNiveau1GranulaireK1DonneeTab5 As System.Windows.Forms.Label
+    Friend WithEvents TextBoxNiveau1GranulaireK3DonneeTab5 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBoxNiveau1GranulaireK2DonneeTab5 As System.Windows.Forms.TextBox
+    Friend WithEvents GroupBoxPropriétéGranulaireTab5 As System.Windows.Forms.GroupBox
+    Friend WithEvents LabelTypeGranulaireTab5 As System.Windows.Forms.Label
+    Friend WithEvents ComboBoxGranulaireTab5 As System.Windows.Forms.ComboBox
+    Friend WithEvents GroupBoxProprieteMecaniqueGranulaireTab5 As System.Windows.Forms.GroupBox
+    Friend WithEvents CheckBoxNiveau3GranulaireTab5 As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBoxNiveau2GranulaireTab5 As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBoxNiveau1GranulaireTab5 As System.Windows.Forms.CheckBox
+    Friend WithEvents TextBoxNiveau1GranulaireK1LabTab5 As System.Windows.Forms.TextBox
+    Friend WithEvents LabelNiveau1GranulaireK11LabTab5 As System.Windows.Forms.Label
+    Friend WithEvents LabelNiveau1GranulaireK1LabTab5 As System.Windows.Forms.Label
+    Friend WithEvents RadioButtonNiveau1DonneeGranulaireTab5 As System.Windows.Forms.RadioButton
+    Friend WithEvents RadioButtonNiveau1LabGranulaireTab5 As System.Windows.Forms.RadioButton
+    Friend WithEvents TextBoxNiveau1GranulaireK3LabTab5 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBoxNiveau1GranulaireK2LabTab5 As System.Windows.Forms.TextBox
+    Friend WithEvents LabelNiveau2GranulaireWoptTab5 As System.Windows.Forms.Label
+    Friend WithEvents LabelNiveau2GranulaireSatTab5 As System.Windows.Forms.Label
+    Friend WithEvents LabelNiveau2GranulaireDensite7Tab5 As System.Windows.Forms.Label
+    Friend WithEvents LabelNiveau2GranulaireFineTab5 As System.Windows.Forms.Label
+    Friend WithEvents LabelNiveau2GranulaireCuTab5 As System.Windows.Forms.Label
+    Friend WithEvents RadioButtonNiveau2CBRGranulaireTab5 As System.Windows.Forms.RadioButton
+    Friend WithEvents RadioButtonNiveau2MellizoGranulaireTab5 As System.Windows.Forms.RadioButton
+    Friend WithEvents TextBoxNiveau1GranulaireK1DonneeTab5 As System.Windows.Forms.TextBox
+    Friend WithEvents ComboBoxNiveau1GranulaireTab5 As System.Windows.Forms.ComboBox
+    Friend WithEvents LabelNiveau2GranulaireDensite1Tab5 As System.Windows.Forms.Label
+    Friend WithEvents LabelNiveau2GranulaireDensite4Tab5 As System.Windows.Forms.Label
+    Friend WithEvents TextBoxNiveau2GranulaireDensiteGrainTab5 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBoxNiveau2GranulaireWTab5 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBoxNiveau2GranulaireWoptTab5 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBoxNiveau2GranulaireSatTab5 As System.Windows.Forms.TextBox
+    Friend WithEvents LabelNiveau2GranulaireWTab5 As System.Windows.Forms.Label
+    Friend WithEvents TextBoxNiveau2GranulaireCuTab5 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBoxNiveau2GranulaireFineTab5 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBoxNiveau2GranulaireDensiteSecheTab5 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBoxNiveau2GranulaireDensiteTab5 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBoxNiveau2GranulaireCBRTab5 As System.Windows.Forms.TextBox
+    Friend WithEvents LabelNiveau2GranulaireCBRTab5 As System.Windows.Forms.Label
+    Friend WithEvents NumericUpDownNiveau3GranulaireTab5 As System.Windows.Forms.NumericUpDown
+
+End Class

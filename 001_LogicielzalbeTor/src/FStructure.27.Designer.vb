@@ -1,0 +1,50 @@
+Partial Class FStructure
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents LabelNiveau3GranulaireModuleTab5 As Label
+    Friend WithEvents LabelNiveau2GranulaireDonneeTab5 As Label
+    Friend WithEvents ComboBoxNiveau2GranulaireDonneeTab5 As ComboBox
+    Friend WithEvents TextBoxNiveau2GranulaireAbsTab5 As TextBox
+    Friend WithEvents LabelNiveau2GranulaireAbsTab5 As Label
+    Friend WithEvents LabelNiveau1GranulaireK22LabTab6 As Label
+    Friend WithEvents LabelNiveau1GranulaireK2LabTab6 As Label
+    Friend WithEvents LabelNiveau1GranulaireK33LabTab6 As Label
+    Friend WithEvents LabelNiveau1GranulaireK3LabTab6 As Label
+    Friend WithEvents LabelNiveau1GranulaireK33DonneeTab6 As Label
+    Friend WithEvents LabelNiveau1GranulaireK3DonneeTab6 As Label
+    Friend WithEvents LabelNiveau1GranulaireK22DonneeTab6 As Label
+    Friend WithEvents LabelNiveau1GranulaireK2DonneeTab6 As Label
+    Friend WithEvents LabelNiveau1GranulaireK11DonneeTab6 As Label
+    Friend WithEvents LabelNiveau1GranulaireK1DonneeTab6 As Label
+    Friend WithEvents TextBoxNiveau1GranulaireK3DonneeTab6 As TextBox
+    Friend WithEvents TextBoxNiveau1GranulaireK2DonneeTab6 As TextBox
+    Friend WithEvents GroupBoxPropriétéGranulaireTab6 As GroupBox
+    Friend WithEvents LabelTypeGranulaireTab6 As Label
+    Friend WithEvents ComboBoxGranulaireTab6 As ComboBox
+    Friend WithEvents GroupBoxProprieteMecaniqueGranulaireTab6 As GroupBox
+    Friend WithEvents CheckBoxNiveau3GranulaireTab6 As CheckBox
+    Friend WithEvents CheckBoxNiveau2GranulaireTab6 As CheckBox
+    Friend WithEvents CheckBoxNiveau1GranulaireTab6 As CheckBox
+    Friend WithEvents TextBoxNiveau1GranulaireK1LabTab6 As TextBox
+    Friend WithEvents LabelNiveau1GranulaireK11LabTab6 As Label
+    Friend WithEvents LabelNiveau1GranulaireK1LabTab6 As Label
+    Friend WithEvents RadioButtonNiveau1DonneeGranulaireTab6 As RadioButton
+    Friend WithEvents RadioButtonNiveau1LabGranulaireTab6 As RadioButton
+    Friend WithEvents TextBoxNiveau1GranulaireK3LabTab6 As TextBox
+    Friend WithEvents TextBoxNiveau1GranulaireK2LabTab6 As TextBox
+    Friend WithEvents LabelNiveau2GranulaireWoptTab6 As Label
+    Friend WithEvents LabelNiveau2GranulaireSatTab6 As Label
+    Friend WithEvents LabelNiveau2GranulaireDensite7Tab6 As Label
+    Friend WithEvents LabelNiveau2GranulaireFineTab6 As Label
+    Friend WithEvents LabelNiveau2GranulaireCuTab6 As Label
+    Friend WithEvents RadioButtonNiveau2CBRGranulaireTab6 As RadioButton
+    Friend WithEvents RadioButtonNiveau2MellizoGranulaireTab6 As RadioButton
+    Friend WithEvents TextBoxNiveau1GranulaireK1DonneeTab6 As TextBox
+    Friend WithEvents ComboBoxNiveau1GranulaireTab6 As ComboBox
+    Friend WithEvents LabelNiveau2GranulaireDensite1Tab6 As Label
+    Friend WithEvents LabelNiveau2GranulaireDensite4Tab6 As Label
+    Friend WithEvents TextBoxNiveau2GranulaireDensiteGrainTab6 As TextBox
+    Friend WithEvents TextBoxNiveau2GranulaireWTab6 As TextBox
+    Friend WithEvents TextBoxNiveau2GranulaireWoptTab6 As TextBox
+    Friend WithEvents TextBoxNiveau2GranulaireSatTab6 As TextBox
+End Class

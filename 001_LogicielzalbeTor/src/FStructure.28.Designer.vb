@@ -1,0 +1,50 @@
+Partial Class FStructure
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents LabelNiveau2GranulaireWTab6 As System.Windows.Forms.Label
+    Friend WithEvents TextBoxNiveau2GranulaireCuTab6 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBoxNiveau2GranulaireFineTab6 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBoxNiveau2GranulaireDensiteSecheTab6 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBoxNiveau2GranulaireDensiteTab6 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBoxNiveau2GranulaireCBRTab6 As System.Windows.Forms.TextBox
+    Friend WithEvents LabelNiveau2GranulaireCBRTab6 As System.Windows.Forms.Label
+    Friend WithEvents NumericUpDownNiveau3GranulaireTab6 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents LabelNiveau3GranulaireModuleTab6 As System.Windows.Forms.Label
+    Friend WithEvents LabelNiveau2GranulaireDonneeTab6 As System.Windows.Forms.Label
+    Friend WithEvents ComboBoxNiveau2GranulaireDonneeTab6 As System.Windows.Forms.ComboBox
+    Friend WithEvents TextBoxNiveau2GranulaireAbsTab6 As System.Windows.Forms.TextBox
+    Friend WithEvents LabelNiveau2GranulaireAbsTab6 As System.Windows.Forms.Label
+    Friend WithEvents LabelNiveau1GranulaireK22LabTab7 As System.Windows.Forms.Label
+    Friend WithEvents LabelNiveau1GranulaireK2LabTab7 As System.Windows.Forms.Label
+    Friend WithEvents LabelNiveau1GranulaireK33LabTab7 As System.Windows.Forms.Label
+    Friend WithEvents LabelNiveau1GranulaireK3LabTab7 As System.Windows.Forms.Label
+    Friend WithEvents LabelNiveau1GranulaireK33DonneeTab7 As System.Windows.Forms.Label
+    Friend WithEvents LabelNiveau1GranulaireK3DonneeTab7 As System.Windows.Forms.Label
+    Friend WithEvents LabelNiveau1GranulaireK22DonneeTab7 As System.Windows.Forms.Label
+    Friend WithEvents LabelNiveau1GranulaireK2DonneeTab7 As System.Windows.Forms.Label
+    Friend WithEvents LabelNiveau1GranulaireK11DonneeTab7 As System.Windows.Forms.Label
+    Friend WithEvents LabelNiveau1GranulaireK1DonneeTab7 As System.Windows.Forms.Label
+    Friend WithEvents TextBoxNiveau1GranulaireK3DonneeTab7 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBoxNiveau1GranulaireK2DonneeTab7 As System.Windows.Forms.TextBox
+    Friend WithEvents GroupBoxPropriétéGranulaireTab7 As System.Windows.Forms.GroupBox
+    Friend WithEvents LabelTypeGranulaireTab7 As System.Windows.Forms.Label
+    Friend WithEvents ComboBoxGranulaireTab7 As System.Windows.Forms.ComboBox
+    Friend WithEvents GroupBoxProprieteMecaniqueGranulaireTab7 As System.Windows.Forms.GroupBox
+    Friend WithEvents CheckBoxNiveau3GranulaireTab7 As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBoxNiveau2GranulaireTab7 As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBoxNiveau1GranulaireTab7 As System.Windows.Forms.CheckBox
+    Friend WithEvents TextBoxNiveau1GranulaireK1LabTab7 As System.Windows.Forms.TextBox
+    Friend WithEvents LabelNiveau1GranulaireK11LabTab7 As System.Windows.Forms.Label
+    Friend WithEvents LabelNiveau1GranulaireK1LabTab7 As System.Windows.Forms.Label
+    Friend WithEvents RadioButtonNiveau1DonneeGranulaireTab7 As System.Windows.Forms.RadioButton
+    Friend WithEvents RadioButtonNiveau1LabGranulaireTab7 As System.Windows.Forms.RadioButton
+    Friend WithEvents TextBoxNiveau1GranulaireK3LabTab7 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBoxNiveau1GranulaireK2LabTab7 As System.Windows.Forms.TextBox
+    Friend WithEvents LabelNiveau2GranulaireWoptTab7 As System.Windows.Forms.Label
+    Friend WithEvents LabelNiveau2GranulaireSatTab7 As System.Windows.Forms.Label
+    Friend WithEvents LabelNiveau2GranulaireDensite7Tab7 As System.Windows.Forms.Label
+    Friend WithEvents LabelNiveau2GranulaireFineTab7 As System.Windows.Forms.Label
+    Friend WithEvents LabelNiveau2GranulaireCuTab7 As System.Windows.Forms.Label
+    Friend WithEvents RadioButtonNiveau2CBRGranulaireTab7 As System.Windows.Forms.RadioButton
+    Friend WithEvents RadioButtonNiveau2MellizoGranulaireTab7 As System.Windows.Forms.RadioButton
+End Class

@@ -1,0 +1,49 @@
+Partial Class FStructure
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents TextBoxNiveau1GranulaireK1DonneeTab7 As TextBox
+    Friend WithEvents ComboBoxNiveau1GranulaireTab7 As ComboBox
+    Friend WithEvents LabelNiveau2GranulaireDensite1Tab7 As Label
+    Friend WithEvents LabelNiveau2GranulaireDensite4Tab7 As Label
+    Friend WithEvents TextBoxNiveau2GranulaireDensiteGrainTab7 As TextBox
+    Friend WithEvents TextBoxNiveau2GranulaireWTab7 As TextBox
+    Friend WithEvents TextBoxNiveau2GranulaireWoptTab7 As TextBox
+    Friend WithEvents TextBoxNiveau2GranulaireSatTab7 As TextBox
+    Friend WithEvents LabelNiveau2GranulaireWTab7 As Label
+    Friend WithEvents TextBoxNiveau2GranulaireCuTab7 As TextBox
+    Friend WithEvents TextBoxNiveau2GranulaireFineTab7 As TextBox
+    Friend WithEvents TextBoxNiveau2GranulaireDensiteSecheTab7 As TextBox
+    Friend WithEvents TextBoxNiveau2GranulaireDensiteTab7 As TextBox
+    Friend WithEvents TextBoxNiveau2GranulaireCBRTab7 As TextBox
+    Friend WithEvents LabelNiveau2GranulaireCBRTab7 As Label
+    Friend WithEvents NumericUpDownNiveau3GranulaireTab7 As NumericUpDown
+    Friend WithEvents LabelNiveau3GranulaireModuleTab7 As Label
+    Friend WithEvents LabelNiveau2GranulaireDonneeTab7 As Label
+    Friend WithEvents ComboBoxNiveau2GranulaireDonneeTab7 As ComboBox
+    Friend WithEvents TextBoxNiveau2GranulaireAbsTab7 As TextBox
+    Friend WithEvents LabelNiveau2GranulaireAbsTab7 As Label
+    Friend WithEvents LabelNiveau1GranulaireK22LabTab8 As Label
+    Friend WithEvents LabelNiveau1GranulaireK2LabTab8 As Label
+    Friend WithEvents LabelNiveau1GranulaireK33LabTab8 As Label
+    Friend WithEvents LabelNiveau1GranulaireK3LabTab8 As Label
+    Friend WithEvents LabelNiveau1GranulaireK33DonneeTab8 As Label
+    Friend WithEvents LabelNiveau1GranulaireK3DonneeTab8 As Label
+    Friend WithEvents LabelNiveau1GranulaireK22DonneeTab8 As Label
+    Friend WithEvents LabelNiveau1GranulaireK2DonneeTab8 As Label
+    Friend WithEvents LabelNiveau1GranulaireK11DonneeTab8 As Label
+    Friend WithEvents LabelNiveau1GranulaireK1DonneeTab8 As Label
+    Friend WithEvents TextBoxNiveau1GranulaireK3DonneeTab8 As TextBox
+    Friend WithEvents TextBoxNiveau1GranulaireK2DonneeTab8 As TextBox
+    Friend WithEvents GroupBoxPropriétéGranulaireTab8 As GroupBox
+    Friend WithEvents LabelTypeGranulaireTab8 As Label
+    Friend WithEvents ComboBoxGranulaireTab8 As ComboBox
+    Friend WithEvents GroupBoxProprieteMecaniqueGranulaireTab8 As GroupBox
+    Friend WithEvents CheckBoxNiveau3GranulaireTab8 As CheckBox
+    Friend WithEvents CheckBoxNiveau2GranulaireTab8 As CheckBox
+    Friend WithEvents CheckBoxNiveau1GranulaireTab8 As CheckBox
+    Friend WithEvents TextBoxNiveau1GranulaireK1LabTab8 As TextBox
+    Friend WithEvents LabelNiveau1GranulaireK11LabTab8 As Label
+    Friend WithEvents LabelNiveau1GranulaireK1LabTab8 As Label
+    Friend WithEvents RadioButtonNiveau1DonneeGranulaireTab8 As RadioButton
+    Friend WithEvents RadioButtonNiveau1LabGranulaireTab8 As RadioButton
+End Class

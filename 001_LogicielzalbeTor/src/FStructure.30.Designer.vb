@@ -1,0 +1,50 @@
+Partial Class FStructure
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents TextBoxNiveau1GranulaireK3LabTab8 As TextBox
+    Friend WithEvents TextBoxNiveau1GranulaireK2LabTab8 As TextBox
+    Friend WithEvents LabelNiveau2GranulaireWoptTab8 As Label
+    Friend WithEvents LabelNiveau2GranulaireSatTab8 As Label
+    Friend WithEvents LabelNiveau2GranulaireDensite7Tab8 As Label
+    Friend WithEvents LabelNiveau2GranulaireFineTab8 As Label
+    Friend WithEvents LabelNiveau2GranulaireCuTab8 As Label
+    Friend WithEvents RadioButtonNiveau2CBRGranulaireTab8 As RadioButton
+    Friend WithEvents RadioButtonNiveau2MellizoGranulaireTab8 As RadioButton
+    Friend WithEvents TextBoxNiveau1GranulaireK1DonneeTab8 As TextBox
+    Friend WithEvents ComboBoxNiveau1GranulaireTab8 As ComboBox
+    Friend WithEvents LabelNiveau2GranulaireDensite1Tab8 As Label
+    Friend WithEvents LabelNiveau2GranulaireDensite4Tab8 As Label
+    Friend WithEvents TextBoxNiveau2GranulaireDensiteGrainTab8 As TextBox
+    Friend WithEvents TextBoxNiveau2GranulaireWTab8 As TextBox
+    Friend WithEvents TextBoxNiveau2GranulaireWoptTab8 As TextBox
+    Friend WithEvents TextBoxNiveau2GranulaireSatTab8 As TextBox
+    Friend WithEvents LabelNiveau2GranulaireWTab8 As Label
+    Friend WithEvents TextBoxNiveau2GranulaireCuTab8 As TextBox
+    Friend WithEvents TextBoxNiveau2GranulaireFineTab8 As TextBox
+    Friend WithEvents TextBoxNiveau2GranulaireDensiteSecheTab8 As TextBox
+    Friend WithEvents TextBoxNiveau2GranulaireDensiteTab8 As TextBox
+    Friend WithEvents TextBoxNiveau2GranulaireCBRTab8 As TextBox
+    Friend WithEvents LabelNiveau2GranulaireCBRTab8 As Label
+    Friend WithEvents NumericUpDownNiveau3GranulaireTab8 As NumericUpDown
+    Friend WithEvents LabelNiveau3GranulaireModuleTab8 As Label
+    Friend WithEvents LabelNiveau2GranulaireDonneeTab8 As Label
+    Friend WithEvents ComboBoxNiveau2GranulaireDonneeTab8 As ComboBox
+    Friend WithEvents TextBoxNiveau2GranulaireAbsTab8 As TextBox
+    Friend WithEvents LabelNiveau2GranulaireAbsTab8 As Label
+    Friend WithEvents LabelNiveau1GranulaireK22LabTab9 As Label
+    Friend WithEvents LabelNiveau1GranulaireK2LabTab9 As Label
+    Friend WithEvents LabelNiveau1GranulaireK33LabTab9 As Label
+    Friend WithEvents LabelNiveau1GranulaireK3LabTab9 As Label
+    Friend WithEvents LabelNiveau1GranulaireK33DonneeTab9 As Label
+    Friend WithEvents LabelNiveau1GranulaireK3DonneeTab9 As Label
+    Friend WithEvents LabelNiveau1GranulaireK22DonneeTab9 As Label
+    Friend WithEvents LabelNiveau1GranulaireK2DonneeTab9 As Label
+    Friend WithEvents LabelNiveau1GranulaireK11DonneeTab9 As Label
+    Friend WithEvents LabelNiveau1GranulaireK1DonneeTab9 As Label
+    Friend WithEvents TextBoxNiveau1GranulaireK3DonneeTab9 As TextBox
+    Friend WithEvents TextBoxNiveau1GranulaireK2DonneeTab9 As TextBox
+    Friend WithEvents GroupBoxPropriétéGranulaireTab9 As GroupBox
+    Friend WithEvents LabelTypeGranulaireTab9 As Label
+    Friend WithEvents ComboBoxGranulaireTab9 As ComboBox
+    Friend WithEvents GroupBoxProprieteMecaniqueGranulaireTab9 As GroupBox
+End Class

@@ -1,0 +1,51 @@
+Partial Class FStructure
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents LabelNiveau2SolWGeorgeTab5 As Label
+    Friend WithEvents LabelNiveau2SolRhodGeorgeTab5 As Label
+    Friend WithEvents LabelNiveau2SolRhodmaxGeorgeTab5 As Label
+    Friend WithEvents LabelNiveau2SolWoptGeorgeTab5 As Label
+    Friend WithEvents LabelNiveau2SolILGeorgeTab5 As Label
+    Friend WithEvents LabelNiveau2SolFineGeorgeTab5 As Label
+    Friend WithEvents LabelNiveau2SolCuGeorgeTab5 As Label
+    Friend WithEvents ButtonNiveau2SolbSotoTab5 As Button
+    Friend WithEvents LabelNiveau2SolbSotoTab5 As Label
+    Friend WithEvents TextBoxNiveau2SolModuleSotoTab5 As TextBox
+    Friend WithEvents TextBoxNiveau2SolSatSotoTab5 As TextBox
+    Friend WithEvents LabelNiveau2SolSatSotoTab5 As Label
+    Friend WithEvents TextBoxNiveau2SolFineSotoTab5 As TextBox
+    Friend WithEvents LabelNiveau2SolFineSotoTab5 As Label
+    Friend WithEvents LabelNiveau2SolModuleSotoTab5 As Label
+    Friend WithEvents RadioButtonNiveau2SotoSolTab5 As RadioButton
+    Friend WithEvents LabelNiveau2SolGeorgeTab5 As Label
+    Friend WithEvents ComboBoxNiveau2SolGeorgeTab5 As ComboBox
+    Friend WithEvents LabelNiveau1SolTerrainDonneeTab5 As Label
+    Friend WithEvents ComboBoxNiveau1SolTerrainDonneeTab5 As ComboBox
+    Friend WithEvents LabelNiveau1SolLabTab5 As Label
+    Friend WithEvents ComboBoxNiveau1SolLabTab5 As ComboBox
+    Friend WithEvents LabelNiveau2SolParametreBSotoTab5 As Label
+    Friend WithEvents TextBoNiveau2SolParametreBSotoTab5 As TextBox
+    Friend WithEvents TextBoxNiveau1SolK3LabTab5 As TextBox
+    Friend WithEvents LabelNiveau1SolK3LabTab5 As Label
+    Friend WithEvents LabelNiveau1SolK33LabTab5 As Label
+    Friend WithEvents GroupBoxProprieteMecaniqueSolTab6 As GroupBox
+    Friend WithEvents CheckBoxNiveau3SolTab6 As CheckBox
+    Friend WithEvents CheckBoxNiveau2SolTab6 As CheckBox
+    Friend WithEvents CheckBoxNiveau1SolTab6 As CheckBox
+    Friend WithEvents GroupBoxPropriétéSolTab6 As GroupBox
+    Friend WithEvents ComboBoxSolTab6 As ComboBox
+    Friend WithEvents LabelTypeSolTab6 As Label
+    Friend WithEvents LabelNiveau1SolK22LabTab6 As Label
+    Friend WithEvents LabelNiveau1SolK11LabTab6 As Label
+    Friend WithEvents TextBoxNiveau1SolTerrainTab6 As TextBox
+    Friend WithEvents LabelNiveau1SolTerrainTab6 As Label
+    Friend WithEvents RadioButtonNiveau1TerrainSolTab6 As RadioButton
+    Friend WithEvents RadioButtonNiveau1LabSolTab6 As RadioButton
+    Friend WithEvents TextBoxNiveau1SolK2LabTab6 As TextBox
+    Friend WithEvents LabelNiveau1SolK2LabTab6 As Label
+    Friend WithEvents TextBoxNiveau1SolK1LabTab6 As TextBox
+    Friend WithEvents LabelNiveau1SolK1LabTab6 As Label
+    Friend WithEvents NumericUpDownNiveau3SolModuleTab6 As NumericUpDown
+    Friend WithEvents LabelNiveau3SolModuleTab6 As Label
+    Friend WithEvents TextBoxNiveau2SolCBRTab6 As TextBox
+End Class

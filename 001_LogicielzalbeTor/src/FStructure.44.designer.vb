@@ -1,0 +1,49 @@
+Partial Class FStructure
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents TextBoxNiveau2SolCuGeorgeTab9 As TextBox
+    Friend WithEvents TextBoxNiveau2SolFineGeorgeTab9 As TextBox
+    Friend WithEvents TextBoxNiveau2SolWGeorgeTab9 As TextBox
+    Friend WithEvents TextBoxNiveau2SolWoptGeorgeTab9 As TextBox
+    Friend WithEvents TextBoxNiveau2SolILGeorgeTab9 As TextBox
+    Friend WithEvents LabelNiveau2SolWGeorgeTab9 As Label
+    Friend WithEvents LabelNiveau2SolRhodGeorgeTab9 As Label
+    Friend WithEvents LabelNiveau2SolRhodmaxGeorgeTab9 As Label
+    Friend WithEvents LabelNiveau2SolWoptGeorgeTab9 As Label
+    Friend WithEvents LabelNiveau2SolILGeorgeTab9 As Label
+    Friend WithEvents LabelNiveau2SolFineGeorgeTab9 As Label
+    Friend WithEvents LabelNiveau2SolCuGeorgeTab9 As Label
+    Friend WithEvents ButtonNiveau2SolbSotoTab9 As Button
+    Friend WithEvents LabelNiveau2SolbSotoTab9 As Label
+    Friend WithEvents TextBoxNiveau2SolModuleSotoTab9 As TextBox
+    Friend WithEvents TextBoxNiveau2SolSatSotoTab9 As TextBox
+    Friend WithEvents LabelNiveau2SolSatSotoTab9 As Label
+    Friend WithEvents TextBoxNiveau2SolFineSotoTab9 As TextBox
+    Friend WithEvents LabelNiveau2SolFineSotoTab9 As Label
+    Friend WithEvents LabelNiveau2SolModuleSotoTab9 As Label
+    Friend WithEvents RadioButtonNiveau2SotoSolTab9 As RadioButton
+    Friend WithEvents LabelNiveau2SolGeorgeTab9 As Label
+    Friend WithEvents ComboBoxNiveau2SolGeorgeTab9 As ComboBox
+    Friend WithEvents LabelNiveau1SolTerrainDonneeTab9 As Label
+    Friend WithEvents ComboBoxNiveau1SolTerrainDonneeTab9 As ComboBox
+    Friend WithEvents LabelNiveau1SolLabTab9 As Label
+    Friend WithEvents ComboBoxNiveau1SolLabTab9 As ComboBox
+    Friend WithEvents LabelNiveau2SolParametreBSotoTab9 As Label
+    Friend WithEvents TextBoNiveau2SolParametreBSotoTab9 As TextBox
+    Friend WithEvents TextBoxNiveau1SolK3LabTab9 As TextBox
+    Friend WithEvents LabelNiveau1SolK3LabTab9 As Label
+    Friend WithEvents LabelNiveau1SolK33LabTab9 As Label
+    Friend WithEvents GroupBoxProprieteMecaniqueSolTab10 As GroupBox
+    Friend WithEvents CheckBoxNiveau3SolTab10 As CheckBox
+    Friend WithEvents CheckBoxNiveau2SolTab10 As CheckBox
+    Friend WithEvents CheckBoxNiveau1SolTab10 As CheckBox
+    Friend WithEvents GroupBoxPropriétéSolTab10 As GroupBox
+    Friend WithEvents ComboBoxSolTab10 As ComboBox
+    Friend WithEvents LabelTypeSolTab10 As Label
+    Friend WithEvents LabelNiveau1SolK22LabTab10 As Label
+    Friend WithEvents LabelNiveau1SolK11LabTab10 As Label
+    Friend WithEvents TextBoxNiveau1SolTerrainTab10 As TextBox
+    Friend WithEvents LabelNiveau1SolTerrainTab10 As Label
+    Friend WithEvents RadioButtonNiveau1TerrainSolTab10 As RadioButton
+    Friend WithEvents RadioButtonNiveau1LabSolTab10 As RadioButton
+End Class

@@ -1,0 +1,56 @@
+Partial Class FStructure
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents Text_SRref_AutTab10 As NumericUpDown
+    Friend WithEvents Text_SRdef_FPTab10 As TextBox
+    Friend WithEvents Text_SRdef_EteTab10 As TextBox
+    Friend WithEvents Text_SRdef_AutTab10 As TextBox
+    Friend WithEvents Text_Gain_FPTab10 As TextBox
+    Friend WithEvents Text_Gain_EteTab10 As TextBox
+    Friend WithEvents Text_Gain_AutTab10 As TextBox
+    Friend WithEvents Text_FactorS_sdr_FPTab10 As TextBox
+    Friend WithEvents Text_FactorS_sdr_EteTab10 As TextBox
+    Friend WithEvents Text_FactorS_sdr_AutTab10 As TextBox
+    Friend WithEvents Text_FactorS_dr_FPTab10 As TextBox
+    Friend WithEvents Text_FactorS_dr_EteTab10 As TextBox
+    Friend WithEvents Text_FactorS_dr_AutTab10 As TextBox
+    Friend WithEvents TextBoxVa As TextBox
+    Friend WithEvents TextBoxVb As TextBox
+    Friend WithEvents TextBoxHmin As TextBox
+    Friend WithEvents TextBoxHmax As TextBox
+    Friend WithEvents MenuStrip1 As MenuStrip
+    Friend WithEvents AideToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents AproposdeToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents FichierToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents NouveauToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents OuvrirToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents toolStripSeparator As ToolStripSeparator
+    Friend WithEvents EnregistrerToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents EnregistrersousToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents toolStripSeparator1 As ToolStripSeparator
+    Friend WithEvents QuitterToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents ParamètreSaisonnierToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents FacteurSaisonnierToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents LabelEpaisseurRecommandation As Label
+    Friend WithEvents AutreMateriauTableAdapter As donnee_logicielDataSetTableAdapters.AutreMateriauTableAdapter
+    Friend WithEvents BoutonValiderStructure As Button
+    Friend WithEvents Remove10 As Button
+    Friend WithEvents Add10 As Button
+    Friend WithEvents Remove9 As Button
+    Friend WithEvents Add9 As Button
+    Friend WithEvents Remove8 As Button
+    Friend WithEvents Add8 As Button
+    Friend WithEvents Remove7 As Button
+    Friend WithEvents Add7 As Button
+    Friend WithEvents Remove6 As Button
+    Friend WithEvents Add6 As Button
+    Friend WithEvents Remove5 As Button
+    Friend WithEvents Add5 As Button
+    Friend WithEvents Remove4 As Button
+    Friend WithEvents Add4 As Button
+    Friend WithEvents Remove3 As Button
+    Friend WithEvents Add3 As Button
+    Friend WithEvents Remove2 As Button
+    Friend WithEvents Add2 As Button
+    Friend WithEvents Remove1 As Button
+End Class

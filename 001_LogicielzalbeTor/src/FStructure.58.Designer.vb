@@ -1,0 +1,4 @@
+Partial Class FStructure
+    Inherits System.Windows.Forms.Form
+
+End Class

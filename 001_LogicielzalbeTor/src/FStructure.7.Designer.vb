@@ -1,0 +1,54 @@
+Partial Class FStructure
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents RadioButtonNiveau1HSTab3 As RadioButton
+    Friend WithEvents RadioButtonNiveau1WitTab3 As RadioButton
+    Friend WithEvents LabelNiveau1GammaTab3 As Label
+    Friend WithEvents LabelNiveau1BetaTab3 As Label
+    Friend WithEvents LabelNiveau1AlphaTab3 As Label
+    Friend WithEvents LabelNiveau1LettreATab3 As Label
+    Friend WithEvents TextBoxNiveau1Coeffa2Tab3 As TextBox
+    Friend WithEvents TextBoxNiveau1Coeffa1Tab3 As TextBox
+    Friend WithEvents TextBoxNiveau1GammaTab3 As TextBox
+    Friend WithEvents TextBoxNiveau1BetaTab3 As TextBox
+    Friend WithEvents TextBoxNiveau1AlphaTab3 As TextBox
+    Friend WithEvents TextBoxNiveau1DeltaTab3 As TextBox
+    Friend WithEvents LabelNiveau1Chiffre2Tab3 As Label
+    Friend WithEvents LabelNiveau1LettreA2Tab3 As Label
+    Friend WithEvents LabelNiveau1Chiffre1Tab3 As Label
+    Friend WithEvents TextBoxNiveau2Coeffa2Tab3 As TextBox
+    Friend WithEvents TextBoxNiveau2Coeffa1Tab3 As TextBox
+    Friend WithEvents TextBoxNiveau2GammaTab3 As TextBox
+    Friend WithEvents TextBoxNiveau2BetaTab3 As TextBox
+    Friend WithEvents TextBoxNiveau2AlphaTab3 As TextBox
+    Friend WithEvents TextBoxNiveau2DeltaTab3 As TextBox
+    Friend WithEvents LabelNiveau2Chiffre2Tab3 As Label
+    Friend WithEvents LabelNiveau2LettreA2Tab3 As Label
+    Friend WithEvents LabelNiveau2Chiffre1Tab3 As Label
+    Friend WithEvents LabelNiveau2LettreATab3 As Label
+    Friend WithEvents LabelNiveau2GammaTab3 As Label
+    Friend WithEvents LabelNiveau2BetaTab3 As Label
+    Friend WithEvents LabelNiveau2AlphaTab3 As Label
+    Friend WithEvents LabelNiveau2DeltaTab3 As Label
+    Friend WithEvents RadioButtonNiveau2HSTab3 As RadioButton
+    Friend WithEvents RadioButtonNiveau2WitTab3 As RadioButton
+    Friend WithEvents LabelNiveau1InifiniHSTab3 As Label
+    Friend WithEvents TextBoxNiveau1EoHSTab3 As TextBox
+    Friend WithEvents TextBoxNiveau1EinfHSTab3 As TextBox
+    Friend WithEvents TextBoxNiveau1DeltaHSTab3 As TextBox
+    Friend WithEvents TextBoxNiveau1kHSTab3 As TextBox
+    Friend WithEvents TextBoxNiveau1hHSTab3 As TextBox
+    Friend WithEvents LabelNiveau1EHSTab3 As Label
+    Friend WithEvents TextBoxNiveau1TauHSTab3 As TextBox
+    Friend WithEvents TextBoxNiveau1Coeffa2HSTab3 As TextBox
+    Friend WithEvents TextBoxNiveau1Coeffa1HSTab3 As TextBox
+    Friend WithEvents LabelNiveau1Chiffre2HSTab3 As Label
+    Friend WithEvents LabelNiveau1LettreA2HSTab3 As Label
+    Friend WithEvents LabelNiveau1Chiffre1HSTab3 As Label
+    Friend WithEvents LabelNiveau1LettreA1HSTab3 As Label
+    Friend WithEvents LabelNiveau1oHSTab3 As Label
+    Friend WithEvents LabelNiveau1TauHSTab3 As Label
+    Friend WithEvents LabelNiveau1hHSTab3 As Label
+    Friend WithEvents LabelNiveau1kHSTab3 As Label
+    Friend WithEvents LabelNiveau1DeltaHSTab3 As Label
+End Class

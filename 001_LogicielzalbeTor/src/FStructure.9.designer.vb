@@ -1,0 +1,57 @@
+Partial Class FStructure
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents TextBoxNiveau1BetaTab4 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBoxNiveau1AlphaTab4 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBoxNiveau1DeltaTab4 As System.Windows.Forms.TextBox
+    Friend WithEvents LabelNiveau1Chiffre2Tab4 As System.Windows.Forms.Label
+    Friend WithEvents LabelNiveau1LettreA2Tab4 As System.Windows.Forms.Label
+    Friend WithEvents LabelNiveau1Chiffre1Tab4 As System.Windows.Forms.Label
+    Friend WithEvents TextBoxNiveau2Coeffa2Tab4 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBoxNiveau2Coeffa1Tab4 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBoxNiveau2GammaTab4 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBoxNiveau2BetaTab4 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBoxNiveau2AlphaTab4 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBoxNiveau2DeltaTab4 As System.Windows.Forms.TextBox
+    Friend WithEvents LabelNiveau2Chiffre2Tab4 As System.Windows.Forms.Label
+    Friend WithEvents LabelNiveau2LettreA2Tab4 As System.Windows.Forms.Label
+    Friend WithEvents LabelNiveau2Chiffre1Tab4 As System.Windows.Forms.Label
+    Friend WithEvents LabelNiveau2LettreATab4 As System.Windows.Forms.Label
+    Friend WithEvents LabelNiveau2GammaTab4 As System.Windows.Forms.Label
+    Friend WithEvents LabelNiveau2BetaTab4 As System.Windows.Forms.Label
+    Friend WithEvents LabelNiveau2AlphaTab4 As System.Windows.Forms.Label
+    Friend WithEvents LabelNiveau2DeltaTab4 As System.Windows.Forms.Label
+    Friend WithEvents RadioButtonNiveau2HSTab4 As System.Windows.Forms.RadioButton
+    Friend WithEvents RadioButtonNiveau2WitTab4 As System.Windows.Forms.RadioButton
+    Friend WithEvents LabelNiveau1InifiniHSTab4 As System.Windows.Forms.Label
+    Friend WithEvents TextBoxNiveau1EoHSTab4 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBoxNiveau1EinfHSTab4 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBoxNiveau1DeltaHSTab4 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBoxNiveau1kHSTab4 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBoxNiveau1hHSTab4 As System.Windows.Forms.TextBox
+    Friend WithEvents LabelNiveau1EHSTab4 As System.Windows.Forms.Label
+    Friend WithEvents TextBoxNiveau1TauHSTab4 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBoxNiveau1Coeffa2HSTab4 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBoxNiveau1Coeffa1HSTab4 As System.Windows.Forms.TextBox
+    Friend WithEvents LabelNiveau1Chiffre2HSTab4 As System.Windows.Forms.Label
+    Friend WithEvents LabelNiveau1LettreA2HSTab4 As System.Windows.Forms.Label
+    Friend WithEvents LabelNiveau1Chiffre1HSTab4 As System.Windows.Forms.Label
+    Friend WithEvents LabelNiveau1LettreA1HSTab4 As System.Windows.Forms.Label
+    Friend WithEvents LabelNiveau1oHSTab4 As System.Windows.Forms.Label
+    Friend WithEvents LabelNiveau1TauHSTab4 As System.Windows.Forms.Label
+    Friend WithEvents LabelNiveau1hHSTab4 As System.Windows.Forms.Label
+    Friend WithEvents LabelNiveau1kHSTab4 As System.Windows.Forms.Label
+    Friend WithEvents LabelNiveau1DeltaHSTab4 As System.Windows.Forms.Label
+    Friend WithEvents LabelNiveau1EoHSTab4 As System.Windows.Forms.Label
+    Friend WithEvents TextBoxNiveau2EoHSTab4 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBoxNiveau2EinfHSTab4 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBoxNiveau2DeltaHSTab4 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBoxNiveau2kHSTab4 As System.Windows.Forms.TextBox
+    Friend WithEvents LabelNiveau2InifiniHSTab4 As System.Windows.Forms.Label
+    Friend WithEvents TextBoxNiveau2hHSTab4 As System.Windows.Forms.TextBox
+    Friend WithEvents LabelNiveau2EHSTab4 As System.Windows.Forms.Label
+    Friend WithEvents TextBoxNiveau2TauHSTab4 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBoxNiveau2Coeffa2HSTab4 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBoxNiveau2Coeffa1HSTab4 As System.Windows.Forms.TextBox
+    Friend WithEvents LabelNiveau2Chiffre2HSTab4 As System.Windows.Forms.Label
+End Class

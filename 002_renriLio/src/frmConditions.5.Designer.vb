@@ -1,0 +1,4 @@
+Partial Class frmConditions
+    Inherits System.Windows.Forms.Form
+
+End Class

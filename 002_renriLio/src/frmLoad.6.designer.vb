@@ -1,0 +1,56 @@
+Partial Class frmLoad
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents axleLoad11 As System.Windows.Forms.MaskedTextBox
+    Friend WithEvents TireType13 As System.Windows.Forms.ComboBox
+    Friend WithEvents axleLoad2 As System.Windows.Forms.MaskedTextBox
+    Friend WithEvents axleLoad20 As System.Windows.Forms.MaskedTextBox
+    Friend WithEvents axleLoad16 As System.Windows.Forms.MaskedTextBox
+    Friend WithEvents axleLoad8 As System.Windows.Forms.MaskedTextBox
+    Friend WithEvents TireSurface23 As System.Windows.Forms.Label
+    Friend WithEvents axleLoad4 As System.Windows.Forms.MaskedTextBox
+    Friend WithEvents axleLoad22 As System.Windows.Forms.MaskedTextBox
+    Friend WithEvents TireSurface11 As System.Windows.Forms.Label
+    Friend WithEvents axleLoad18 As System.Windows.Forms.MaskedTextBox
+    Friend WithEvents axleLoad10 As System.Windows.Forms.MaskedTextBox
+    Friend WithEvents TireSurface17 As System.Windows.Forms.Label
+    Friend WithEvents axleLoad6 As System.Windows.Forms.MaskedTextBox
+    Friend WithEvents axleLoad24 As System.Windows.Forms.MaskedTextBox
+    Friend WithEvents TireSurface5 As System.Windows.Forms.Label
+    Friend WithEvents TireType14 As System.Windows.Forms.ComboBox
+    Friend WithEvents axleLoad12 As System.Windows.Forms.MaskedTextBox
+    Friend WithEvents TireSurface21 As System.Windows.Forms.Label
+    Friend WithEvents TireType2 As System.Windows.Forms.ComboBox
+    Friend WithEvents TireType20 As System.Windows.Forms.ComboBox
+    Friend WithEvents TireSurface9 As System.Windows.Forms.Label
+    Friend WithEvents TireType16 As System.Windows.Forms.ComboBox
+    Friend WithEvents TireType8 As System.Windows.Forms.ComboBox
+    Friend WithEvents TireSurface15 As System.Windows.Forms.Label
+    Friend WithEvents TireType4 As System.Windows.Forms.ComboBox
+    Friend WithEvents TireType22 As System.Windows.Forms.ComboBox
+    Friend WithEvents TireSurface3 As System.Windows.Forms.Label
+    Friend WithEvents TireType18 As System.Windows.Forms.ComboBox
+    Friend WithEvents TireType10 As System.Windows.Forms.ComboBox
+    Friend WithEvents TireSurface19 As System.Windows.Forms.Label
+    Friend WithEvents TireType6 As System.Windows.Forms.ComboBox
+    Friend WithEvents TireType24 As System.Windows.Forms.ComboBox
+    Friend WithEvents TireSurface7 As System.Windows.Forms.Label
+    Friend WithEvents TireSurface13 As System.Windows.Forms.Label
+    Friend WithEvents TireType12 As System.Windows.Forms.ComboBox
+    Friend WithEvents Label6 As System.Windows.Forms.Label
+    Friend WithEvents LabelNtires As System.Windows.Forms.Label
+    Friend WithEvents LabelDistAxle As System.Windows.Forms.Label
+    Friend WithEvents LabelLoadPerAxle As System.Windows.Forms.Label
+    Friend WithEvents LabelSurfContact As System.Windows.Forms.Label
+    Friend WithEvents LabelLoadTire As System.Windows.Forms.Label
+    Friend WithEvents CheckBoxPresion As System.Windows.Forms.CheckBox
+    Friend WithEvents btnValidate As System.Windows.Forms.Button
+    Friend WithEvents AxleDist24 As System.Windows.Forms.MaskedTextBox
+    Friend WithEvents FileToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents OpenToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents SaveToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents toolStripSeparator1 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents toolStripSeparator2 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents ExitToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents HelpToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+End Class

@@ -1,0 +1,4 @@
+Partial Class frmResults
+    Inherits System.Windows.Forms.Form
+
+End Class

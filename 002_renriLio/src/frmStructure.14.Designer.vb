@@ -1,0 +1,52 @@
+Partial Class frmStructure
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents CheckBoxNiveau2Tab7 As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBoxPoissonTab7 As System.Windows.Forms.CheckBox
+    Friend WithEvents LabelNiveau1DeltaTab7 As System.Windows.Forms.Label
+    Friend WithEvents RadioButtonNiveau1HSTab7 As System.Windows.Forms.RadioButton
+    Friend WithEvents RadioButtonNiveau1WitTab7 As System.Windows.Forms.RadioButton
+    Friend WithEvents LabelNiveau1GammaTab7 As System.Windows.Forms.Label
+    Friend WithEvents LabelNiveau1BetaTab7 As System.Windows.Forms.Label
+    Friend WithEvents LabelNiveau1AlphaTab7 As System.Windows.Forms.Label
+    Friend WithEvents LabelNiveau1LettreATab7 As System.Windows.Forms.Label
+    Friend WithEvents TextBoxNiveau1Coeffa2Tab7 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBoxNiveau1Coeffa1Tab7 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBoxNiveau1GammaTab7 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBoxNiveau1BetaTab7 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBoxNiveau1AlphaTab7 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBoxNiveau1DeltaTab7 As System.Windows.Forms.TextBox
+    Friend WithEvents LabelNiveau1Chiffre2Tab7 As System.Windows.Forms.Label
+    Friend WithEvents LabelNiveau1LettreA2Tab7 As System.Windows.Forms.Label
+    Friend WithEvents LabelNiveau1Chiffre1Tab7 As System.Windows.Forms.Label
+    Friend WithEvents TextBoxNiveau2Coeffa2Tab7 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBoxNiveau2Coeffa1Tab7 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBoxNiveau2GammaTab7 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBoxNiveau2BetaTab7 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBoxNiveau2AlphaTab7 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBoxNiveau2DeltaTab7 As System.Windows.Forms.TextBox
+    Friend WithEvents LabelNiveau2Chiffre2Tab7 As System.Windows.Forms.Label
+    Friend WithEvents LabelNiveau2LettreA2Tab7 As System.Windows.Forms.Label
+    Friend WithEvents LabelNiveau2Chiffre1Tab7 As System.Windows.Forms.Label
+    Friend WithEvents LabelNiveau2LettreATab7 As System.Windows.Forms.Label
+    Friend WithEvents LabelNiveau2GammaTab7 As System.Windows.Forms.Label
+    Friend WithEvents LabelNiveau2BetaTab7 As System.Windows.Forms.Label
+    Friend WithEvents LabelNiveau2AlphaTab7 As System.Windows.Forms.Label
+    Friend WithEvents LabelNiveau2DeltaTab7 As System.Windows.Forms.Label
+    Friend WithEvents RadioButtonNiveau2HSTab7 As System.Windows.Forms.RadioButton
+    Friend WithEvents RadioButtonNiveau2WitTab7 As System.Windows.Forms.RadioButton
+    Friend WithEvents LabelNiveau1InifiniHSTab7 As System.Windows.Forms.Label
+    Friend WithEvents TextBoxNiveau1EoHSTab7 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBoxNiveau1EinfHSTab7 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBoxNiveau1DeltaHSTab7 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBoxNiveau1kHSTab7 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBoxNiveau1hHSTab7 As System.Windows.Forms.TextBox
+    Friend WithEvents LabelNiveau1EHSTab7 As System.Windows.Forms.Label
+    Friend WithEvents TextBoxNiveau1TauHSTab7 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBoxNiveau1Coeffa2HSTab7 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBoxNiveau1Coeffa1HSTab7 As System.Windows.Forms.TextBox
+    Friend WithEvents LabelNiveau1Chiffre2HSTab7 As System.Windows.Forms.Label
+    Friend WithEvents LabelNiveau1LettreA2HSTab7 As System.Windows.Forms.Label
+    Friend WithEvents LabelNiveau1Chiffre1HSTab7 As System.Windows.Forms.Label
+    Friend WithEvents LabelNiveau1LettreA1HSTab7 As System.Windows.Forms.Label
+End Class

@@ -1,0 +1,55 @@
+Partial Class frmStructure
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents TextBoxNiveau1Coeffa2Tab8 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBoxNiveau1Coeffa1Tab8 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBoxNiveau1GammaTab8 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBoxNiveau1BetaTab8 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBoxNiveau1AlphaTab8 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBoxNiveau1DeltaTab8 As System.Windows.Forms.TextBox
+    Friend WithEvents LabelNiveau1Chiffre2Tab8 As System.Windows.Forms.Label
+    Friend WithEvents LabelNiveau1LettreA2Tab8 As System.Windows.Forms.Label
+    Friend WithEvents LabelNiveau1Chiffre1Tab8 As System.Windows.Forms.Label
+    Friend WithEvents TextBoxNiveau2Coeffa2Tab8 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBoxNiveau2Coeffa1Tab8 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBoxNiveau2GammaTab8 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBoxNiveau2BetaTab8 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBoxNiveau2AlphaTab8 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBoxNiveau2DeltaTab8 As System.Windows.Forms.TextBox
+    Friend WithEvents LabelNiveau2Chiffre2Tab8 As System.Windows.Forms.Label
+    Friend WithEvents LabelNiveau2LettreA2Tab8 As System.Windows.Forms.Label
+    Friend WithEvents LabelNiveau2Chiffre1Tab8 As System.Windows.Forms.Label
+    Friend WithEvents LabelNiveau2LettreATab8 As System.Windows.Forms.Label
+    Friend WithEvents LabelNiveau2GammaTab8 As System.Windows.Forms.Label
+    Friend WithEvents LabelNiveau2BetaTab8 As System.Windows.Forms.Label
+    Friend WithEvents LabelNiveau2AlphaTab8 As System.Windows.Forms.Label
+    Friend WithEvents LabelNiveau2DeltaTab8 As System.Windows.Forms.Label
+    Friend WithEvents RadioButtonNiveau2HSTab8 As System.Windows.Forms.RadioButton
+    Friend WithEvents RadioButtonNiveau2WitTab8 As System.Windows.Forms.RadioButton
+    Friend WithEvents LabelNiveau1InifiniHSTab8 As System.Windows.Forms.Label
+    Friend WithEvents TextBoxNiveau1EoHSTab8 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBoxNiveau1EinfHSTab8 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBoxNiveau1DeltaHSTab8 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBoxNiveau1kHSTab8 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBoxNiveau1hHSTab8 As System.Windows.Forms.TextBox
+    Friend WithEvents LabelNiveau1EHSTab8 As System.Windows.Forms.Label
+    Friend WithEvents TextBoxNiveau1TauHSTab8 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBoxNiveau1Coeffa2HSTab8 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBoxNiveau1Coeffa1HSTab8 As System.Windows.Forms.TextBox
+    Friend WithEvents LabelNiveau1Chiffre2HSTab8 As System.Windows.Forms.Label
+    Friend WithEvents LabelNiveau1LettreA2HSTab8 As System.Windows.Forms.Label
+    Friend WithEvents LabelNiveau1Chiffre1HSTab8 As System.Windows.Forms.Label
+    Friend WithEvents LabelNiveau1LettreA1HSTab8 As System.Windows.Forms.Label
+    Friend WithEvents LabelNiveau1oHSTab8 As System.Windows.Forms.Label
+    Friend WithEvents LabelNiveau1TauHSTab8 As System.Windows.Forms.Label
+    Friend WithEvents LabelNiveau1hHSTab8 As System.Windows.Forms.Label
+    Friend WithEvents LabelNiveau1kHSTab8 As System.Windows.Forms.Label
+    Friend WithEvents LabelNiveau1DeltaHSTab8 As System.Windows.Forms.Label
+    Friend WithEvents LabelNiveau1EoHSTab8 As System.Windows.Forms.Label
+    Friend WithEvents TextBoxNiveau2EoHSTab8 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBoxNiveau2EinfHSTab8 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBoxNiveau2DeltaHSTab8 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBoxNiveau2kHSTab8 As System.Windows.Forms.TextBox
+    Friend WithEvents LabelNiveau2InifiniHSTab8 As System.Windows.Forms.Label
+    Friend WithEvents TextBoxNiveau2hHSTab8 As System.Windows.Forms.TextBox
+End Class

@@ -1,0 +1,57 @@
+Partial Class frmStructure
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents LabelNiveau2EHSTab8 As System.Windows.Forms.Label
+    Friend WithEvents TextBoxNiveau2TauHSTab8 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBoxNiveau2Coeffa2HSTab8 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBoxNiveau2Coeffa1HSTab8 As System.Windows.Forms.TextBox
+    Friend WithEvents LabelNiveau2Chiffre2HSTab8 As System.Windows.Forms.Label
+    Friend WithEvents LabelNiveau2LettreA2HSTab8 As System.Windows.Forms.Label
+    Friend WithEvents LabelNiveau2Chiffre1HSTab8 As System.Windows.Forms.Label
+    Friend WithEvents LabelNiveau2LettreA1HSTab8 As System.Windows.Forms.Label
+    Friend WithEvents LabelNiveau2oHSTab8 As System.Windows.Forms.Label
+    Friend WithEvents LabelNiveau2TauHSTab8 As System.Windows.Forms.Label
+    Friend WithEvents LabelNiveau2hHSTab8 As System.Windows.Forms.Label
+    Friend WithEvents LabelNiveau2kHSTab8 As System.Windows.Forms.Label
+    Friend WithEvents LabelNiveau2DeltaHSTab8 As System.Windows.Forms.Label
+    Friend WithEvents LabelNiveau2EoHSTab8 As System.Windows.Forms.Label
+    Friend WithEvents Label2Niveau3Tab8 As System.Windows.Forms.Label
+    Friend WithEvents Label1Niveau3Tab8 As System.Windows.Forms.Label
+    Friend WithEvents ComboBoxNiveau2NomEnrobeTab8 As System.Windows.Forms.ComboBox
+    Friend WithEvents LabelAucuneDonneeWitNiveau2Tab8 As System.Windows.Forms.Label
+    Friend WithEvents LabelAucuneDonneeHSNiveau2Tab8 As System.Windows.Forms.Label
+    Friend WithEvents LabelInfoMateriauFixeTab8 As System.Windows.Forms.Label
+    Friend WithEvents LabelInfoMateriauTab8 As System.Windows.Forms.Label
+    Friend WithEvents LabelWarningNumericTab8 As System.Windows.Forms.Label
+    Friend WithEvents GroupBoxPropriétéTab9 As System.Windows.Forms.GroupBox
+    Friend WithEvents GroupBoxCommentaireTab9 As System.Windows.Forms.GroupBox
+    Friend WithEvents LabelNiveau2NomEnrobeTab9 As System.Windows.Forms.Label
+    Friend WithEvents LabelNomTab9 As System.Windows.Forms.Label
+    Friend WithEvents GroupBoxProprieteMecaniqueEnrobeTab9 As System.Windows.Forms.GroupBox
+    Friend WithEvents ComboBoxBitumeTab9 As System.Windows.Forms.ComboBox
+    Friend WithEvents LabelTypeBitumeTab9 As System.Windows.Forms.Label
+    Friend WithEvents LabelTypeEnrobéTab9 As System.Windows.Forms.Label
+    Friend WithEvents ComboBoxEnrobéTab9 As System.Windows.Forms.ComboBox
+    Friend WithEvents TextBoxCategorieTab9 As System.Windows.Forms.TextBox
+    Friend WithEvents LabelCategorieTab9 As System.Windows.Forms.Label
+    Friend WithEvents TextBoxNomTab9 As System.Windows.Forms.TextBox
+    Friend WithEvents CheckBoxNiveau1Tab9 As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBoxNiveau3Tab9 As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBoxNiveau2Tab9 As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBoxPoissonTab9 As System.Windows.Forms.CheckBox
+    Friend WithEvents LabelNiveau1DeltaTab9 As System.Windows.Forms.Label
+    Friend WithEvents RadioButtonNiveau1HSTab9 As System.Windows.Forms.RadioButton
+    Friend WithEvents RadioButtonNiveau1WitTab9 As System.Windows.Forms.RadioButton
+    Friend WithEvents LabelNiveau1GammaTab9 As System.Windows.Forms.Label
+    Friend WithEvents LabelNiveau1BetaTab9 As System.Windows.Forms.Label
+    Friend WithEvents LabelNiveau1AlphaTab9 As System.Windows.Forms.Label
+    Friend WithEvents LabelNiveau1LettreATab9 As System.Windows.Forms.Label
+    Friend WithEvents TextBoxNiveau1Coeffa2Tab9 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBoxNiveau1Coeffa1Tab9 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBoxNiveau1GammaTab9 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBoxNiveau1BetaTab9 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBoxNiveau1AlphaTab9 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBoxNiveau1DeltaTab9 As System.Windows.Forms.TextBox
+    Friend WithEvents LabelNiveau1Chiffre2Tab9 As System.Windows.Forms.Label
+    Friend WithEvents LabelNiveau1LettreA2Tab9 As System.Windows.Forms.Label
+End Class

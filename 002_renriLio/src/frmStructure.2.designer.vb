@@ -1,0 +1,52 @@
+Partial Class frmStructure
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents GroupBoxMateriau As System.Windows.Forms.GroupBox
+    Friend WithEvents ComboBoxCouche10 As System.Windows.Forms.ComboBox
+    Friend WithEvents ComboBoxCouche9 As System.Windows.Forms.ComboBox
+    Friend WithEvents ComboBoxCouche8 As System.Windows.Forms.ComboBox
+    Friend WithEvents ComboBoxCouche7 As System.Windows.Forms.ComboBox
+    Friend WithEvents ComboBoxCouche6 As System.Windows.Forms.ComboBox
+    Friend WithEvents ComboBoxCouche5 As System.Windows.Forms.ComboBox
+    Friend WithEvents ComboBoxCouche4 As System.Windows.Forms.ComboBox
+    Friend WithEvents LabelMateriau As System.Windows.Forms.Label
+    Friend WithEvents LabelPoisson As System.Windows.Forms.Label
+    Friend WithEvents LabelEpaisseur As System.Windows.Forms.Label
+    Friend WithEvents LabelInterface As System.Windows.Forms.Label
+    Friend WithEvents ComboBoxCouche1 As System.Windows.Forms.ComboBox
+    Friend WithEvents ComboBoxCouche2 As System.Windows.Forms.ComboBox
+    Private WithEvents ComboBoxCouche3 As System.Windows.Forms.ComboBox
+    Friend WithEvents BD_renriLioDataSet1 As renriLio.BD_renriLioDataSet
+    Friend WithEvents EnrobeTableAdapter As renriLio.BD_renriLioDataSetTableAdapters.EnrobeTableAdapter
+    Friend WithEvents TableAdapterManager As renriLio.BD_renriLioDataSetTableAdapters.TableAdapterManager
+    Friend WithEvents MateriauxGranulaireTableAdapter As renriLio.BD_renriLioDataSetTableAdapters.MateriauxGranulaireTableAdapter
+    Friend WithEvents MateriauxSolTableAdapter As renriLio.BD_renriLioDataSetTableAdapters.MateriauxSolTableAdapter
+    Friend WithEvents FacteurSaisonnierTableAdapter As renriLio.BD_renriLioDataSetTableAdapters.FacteurSaisonnierTableAdapter
+    Friend WithEvents TabCouche As System.Windows.Forms.TabControl
+    Friend WithEvents BD_renriLioDataSet2 As renriLio.BD_renriLioDataSet
+    Friend WithEvents BD_renriLioDataSet3 As renriLio.BD_renriLioDataSet
+    Friend WithEvents BD_renriLioDataSet4 As renriLio.BD_renriLioDataSet
+    Friend WithEvents BD_renriLioDataSet5 As renriLio.BD_renriLioDataSet
+    Friend WithEvents BD_renriLioDataSet6 As renriLio.BD_renriLioDataSet
+    Friend WithEvents BD_renriLioDataSet7 As renriLio.BD_renriLioDataSet
+    Friend WithEvents BD_renriLioDataSet8 As renriLio.BD_renriLioDataSet
+    Friend WithEvents BD_renriLioDataSet9 As renriLio.BD_renriLioDataSet
+    Friend WithEvents BD_renriLioDataSet10 As renriLio.BD_renriLioDataSet
+    Friend WithEvents BD_renriLioDataSetGEL As renriLio.BD_renriLioDataSet
+    Friend WithEvents BD_renriLioDataSetFAS As renriLio.BD_renriLioDataSet
+    Friend WithEvents Tab1 As System.Windows.Forms.TabPage
+    Friend WithEvents Tab2 As System.Windows.Forms.TabPage
+    Friend WithEvents Tab3 As System.Windows.Forms.TabPage
+    Friend WithEvents Tab4 As System.Windows.Forms.TabPage
+    Friend WithEvents Tab5 As System.Windows.Forms.TabPage
+    Friend WithEvents Tab6 As System.Windows.Forms.TabPage
+    Friend WithEvents Tab7 As System.Windows.Forms.TabPage
+    Friend WithEvents Tab8 As System.Windows.Forms.TabPage
+    Friend WithEvents Tab9 As System.Windows.Forms.TabPage
+    Friend WithEvents Tab10 As System.Windows.Forms.TabPage
+    Friend WithEvents GroupBoxPropriétéTab1 As System.Windows.Forms.GroupBox
+    Friend WithEvents GroupBoxCommentaireTab1 As System.Windows.Forms.GroupBox
+    Friend WithEvents LabelNiveau2NomEnrobeTab1 As System.Windows.Forms.Label
+    Friend WithEvents LabelNomTab1 As System.Windows.Forms.Label
+    Friend WithEvents GroupBoxProprieteMecaniqueEnrobeTab1 As System.Windows.Forms.GroupBox
+End Class

@@ -1,0 +1,60 @@
+Partial Class frmStructure
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents LabelNiveau2DeltaTab10 As System.Windows.Forms.Label
+    Friend WithEvents RadioButtonNiveau2HSTab10 As System.Windows.Forms.RadioButton
+    Friend WithEvents RadioButtonNiveau2WitTab10 As System.Windows.Forms.RadioButton
+    Friend WithEvents LabelNiveau1InifiniHSTab10 As System.Windows.Forms.Label
+    Friend WithEvents TextBoxNiveau1EoHSTab10 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBoxNiveau1EinfHSTab10 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBoxNiveau1DeltaHSTab10 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBoxNiveau1kHSTab10 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBoxNiveau1hHSTab10 As System.Windows.Forms.TextBox
+    Friend WithEvents LabelNiveau1EHSTab10 As System.Windows.Forms.Label
+    Friend WithEvents TextBoxNiveau1TauHSTab10 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBoxNiveau1Coeffa2HSTab10 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBoxNiveau1Coeffa1HSTab10 As System.Windows.Forms.TextBox
+    Friend WithEvents LabelNiveau1Chiffre2HSTab10 As System.Windows.Forms.Label
+    Friend WithEvents LabelNiveau1LettreA2HSTab10 As System.Windows.Forms.Label
+    Friend WithEvents LabelNiveau1Chiffre1HSTab10 As System.Windows.Forms.Label
+    Friend WithEvents LabelNiveau1LettreA1HSTab10 As System.Windows.Forms.Label
+    Friend WithEvents LabelNiveau1oHSTab10 As System.Windows.Forms.Label
+    Friend WithEvents LabelNiveau1TauHSTab10 As System.Windows.Forms.Label
+    Friend WithEvents LabelNiveau1hHSTab10 As System.Windows.Forms.Label
+    Friend WithEvents LabelNiveau1kHSTab10 As System.Windows.Forms.Label
+    Friend WithEvents LabelNiveau1DeltaHSTab10 As System.Windows.Forms.Label
+    Friend WithEvents LabelNiveau1EoHSTab10 As System.Windows.Forms.Label
+    Friend WithEvents TextBoxNiveau2EoHSTab10 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBoxNiveau2EinfHSTab10 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBoxNiveau2DeltaHSTab10 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBoxNiveau2kHSTab10 As System.Windows.Forms.TextBox
+    Friend WithEvents LabelNiveau2InifiniHSTab10 As System.Windows.Forms.Label
+    Friend WithEvents TextBoxNiveau2hHSTab10 As System.Windows.Forms.TextBox
+    Friend WithEvents LabelNiveau2EHSTab10 As System.Windows.Forms.Label
+    Friend WithEvents TextBoxNiveau2TauHSTab10 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBoxNiveau2Coeffa2HSTab10 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBoxNiveau2Coeffa1HSTab10 As System.Windows.Forms.TextBox
+    Friend WithEvents LabelNiveau2Chiffre2HSTab10 As System.Windows.Forms.Label
+    Friend WithEvents LabelNiveau2LettreA2HSTab10 As System.Windows.Forms.Label
+    Friend WithEvents LabelNiveau2Chiffre1HSTab10 As System.Windows.Forms.Label
+    Friend WithEvents LabelNiveau2LettreA1HSTab10 As System.Windows.Forms.Label
+    Friend WithEvents LabelNiveau2oHSTab10 As System.Windows.Forms.Label
+    Friend WithEvents LabelNiveau2TauHSTab10 As System.Windows.Forms.Label
+    Friend WithEvents LabelNiveau2hHSTab10 As System.Windows.Forms.Label
+    Friend WithEvents LabelNiveau2kHSTab10 As System.Windows.Forms.Label
+    Friend WithEvents LabelNiveau2DeltaHSTab10 As System.Windows.Forms.Label
+    Friend WithEvents LabelNiveau2EoHSTab10 As System.Windows.Forms.Label
+    Friend WithEvents Label2Niveau3Tab10 As System.Windows.Forms.Label
+    Friend WithEvents Label1Niveau3Tab10 As System.Windows.Forms.Label
+    Friend WithEvents ComboBoxNiveau2NomEnrobeTab10 As System.Windows.Forms.ComboBox
+    Friend WithEvents LabelAucuneDonneeWitNiveau2Tab10 As System.Windows.Forms.Label
+    Friend WithEvents LabelAucuneDonneeHSNiveau2Tab10 As System.Windows.Forms.Label
+    Friend WithEvents LabelInfoMateriauFixeTab10 As System.Windows.Forms.Label
+    Friend WithEvents LabelInfoMateriauTab10 As System.Windows.Forms.Label
+    Friend WithEvents LabelWarningNumericTab10 As System.Windows.Forms.Label
+    Friend WithEvents LabelNiveau1GranulaireK22LabTab1 As System.Windows.Forms.Label
+    Friend WithEvents LabelNiveau1GranulaireK2LabTab1 As System.Windows.Forms.Label
+    Friend WithEvents LabelNiveau1GranulaireK33LabTab1 As System.Windows.Forms.Label
+    Friend WithEvents LabelNiveau1GranulaireK3LabTab1 As System.Windows.Forms.Label
+
+End Class

@@ -1,0 +1,51 @@
+Partial Class frmStructure
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents LabelNiveau2GranulaireCBRTab6 As Label
+    Friend WithEvents NumericUpDownNiveau3GranulaireTab6 As NumericUpDown
+    Friend WithEvents LabelNiveau3GranulaireModuleTab6 As Label
+    Friend WithEvents LabelNiveau2GranulaireDonneeTab6 As Label
+    Friend WithEvents ComboBoxNiveau2GranulaireDonneeTab6 As ComboBox
+    Friend WithEvents TextBoxNiveau2GranulaireAbsTab6 As TextBox
+    Friend WithEvents LabelNiveau2GranulaireAbsTab6 As Label
+    Friend WithEvents LabelNiveau1GranulaireK22LabTab7 As Label
+    Friend WithEvents LabelNiveau1GranulaireK2LabTab7 As Label
+    Friend WithEvents LabelNiveau1GranulaireK33LabTab7 As Label
+    Friend WithEvents LabelNiveau1GranulaireK3LabTab7 As Label
+    Friend WithEvents LabelNiveau1GranulaireK33DonneeTab7 As Label
+    Friend WithEvents LabelNiveau1GranulaireK3DonneeTab7 As Label
+    Friend WithEvents LabelNiveau1GranulaireK22DonneeTab7 As Label
+    Friend WithEvents LabelNiveau1GranulaireK2DonneeTab7 As Label
+    Friend WithEvents LabelNiveau1GranulaireK11DonneeTab7 As Label
+    Friend WithEvents LabelNiveau1GranulaireK1DonneeTab7 As Label
+    Friend WithEvents TextBoxNiveau1GranulaireK3DonneeTab7 As TextBox
+    Friend WithEvents TextBoxNiveau1GranulaireK2DonneeTab7 As TextBox
+    Friend WithEvents GroupBoxPropriétéGranulaireTab7 As GroupBox
+    Friend WithEvents LabelTypeGranulaireTab7 As Label
+    Friend WithEvents ComboBoxGranulaireTab7 As ComboBox
+    Friend WithEvents GroupBoxProprieteMecaniqueGranulaireTab7 As GroupBox
+    Friend WithEvents CheckBoxNiveau3GranulaireTab7 As CheckBox
+    Friend WithEvents CheckBoxNiveau2GranulaireTab7 As CheckBox
+    Friend WithEvents CheckBoxNiveau1GranulaireTab7 As CheckBox
+    Friend WithEvents TextBoxNiveau1GranulaireK1LabTab7 As TextBox
+    Friend WithEvents LabelNiveau1GranulaireK11LabTab7 As Label
+    Friend WithEvents LabelNiveau1GranulaireK1LabTab7 As Label
+    Friend WithEvents RadioButtonNiveau1DonneeGranulaireTab7 As RadioButton
+    Friend WithEvents RadioButtonNiveau1LabGranulaireTab7 As RadioButton
+    Friend WithEvents TextBoxNiveau1GranulaireK3LabTab7 As TextBox
+    Friend WithEvents TextBoxNiveau1GranulaireK2LabTab7 As TextBox
+    Friend WithEvents LabelNiveau2GranulaireWoptTab7 As Label
+    Friend WithEvents LabelNiveau2GranulaireSatTab7 As Label
+    Friend WithEvents LabelNiveau2GranulaireDensite7Tab7 As Label
+    Friend WithEvents LabelNiveau2GranulaireFineTab7 As Label
+    Friend WithEvents LabelNiveau2GranulaireCuTab7 As Label
+    Friend WithEvents RadioButtonNiveau2CBRGranulaireTab7 As RadioButton
+    Friend WithEvents RadioButtonNiveau2MellizoGranulaireTab7 As RadioButton
+    Friend WithEvents TextBoxNiveau1GranulaireK1DonneeTab7 As TextBox
+    Friend WithEvents ComboBoxNiveau1GranulaireTab7 As ComboBox
+    Friend WithEvents LabelNiveau2GranulaireDensite1Tab7 As Label
+    Friend WithEvents LabelNiveau2GranulaireDensite4Tab7 As Label
+    Friend WithEvents TextBoxNiveau2GranulaireDensiteGrainTab7 As TextBox
+    Friend WithEvents TextBoxNiveau2GranulaireWTab7 As TextBox
+    Friend WithEvents TextBoxNiveau2GranulaireWoptTab7 As TextBox
+End Class

@@ -1,0 +1,50 @@
+Partial Class frmStructure
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents TextBoxNiveau2GranulaireSatTab7 As System.Windows.Forms.TextBox
+    Friend WithEvents LabelNiveau2GranulaireWTab7 As System.Windows.Forms.Label
+    Friend WithEvents TextBoxNiveau2GranulaireCuTab7 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBoxNiveau2GranulaireFineTab7 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBoxNiveau2GranulaireDensiteSecheTab7 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBoxNiveau2GranulaireDensiteTab7 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBoxNiveau2GranulaireCBRTab7 As System.Windows.Forms.TextBox
+    Friend WithEvents LabelNiveau2GranulaireCBRTab7 As System.Windows.Forms.Label
+    Friend WithEvents NumericUpDownNiveau3GranulaireTab7 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents LabelNiveau3GranulaireModuleTab7 As System.Windows.Forms.Label
+    Friend WithEvents LabelNiveau2GranulaireDonneeTab7 As System.Windows.Forms.Label
+    Friend WithEvents ComboBoxNiveau2GranulaireDonneeTab7 As System.Windows.Forms.ComboBox
+    Friend WithEvents TextBoxNiveau2GranulaireAbsTab7 As System.Windows.Forms.TextBox
+    Friend WithEvents LabelNiveau2GranulaireAbsTab7 As System.Windows.Forms.Label
+    Friend WithEvents LabelNiveau1GranulaireK22LabTab8 As System.Windows.Forms.Label
+    Friend WithEvents LabelNiveau1GranulaireK2LabTab8 As System.Windows.Forms.Label
+    Friend WithEvents LabelNiveau1GranulaireK33LabTab8 As System.Windows.Forms.Label
+    Friend WithEvents LabelNiveau1GranulaireK3LabTab8 As System.Windows.Forms.Label
+    Friend WithEvents LabelNiveau1GranulaireK33DonneeTab8 As System.Windows.Forms.Label
+    Friend WithEvents LabelNiveau1GranulaireK3DonneeTab8 As System.Windows.Forms.Label
+    Friend WithEvents LabelNiveau1GranulaireK22DonneeTab8 As System.Windows.Forms.Label
+    Friend WithEvents LabelNiveau1GranulaireK2DonneeTab8 As System.Windows.Forms.Label
+    Friend WithEvents LabelNiveau1GranulaireK11DonneeTab8 As System.Windows.Forms.Label
+    Friend WithEvents LabelNiveau1GranulaireK1DonneeTab8 As System.Windows.Forms.Label
+    Friend WithEvents TextBoxNiveau1GranulaireK3DonneeTab8 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBoxNiveau1GranulaireK2DonneeTab8 As System.Windows.Forms.TextBox
+    Friend WithEvents GroupBoxPropriétéGranulaireTab8 As System.Windows.Forms.GroupBox
+    Friend WithEvents LabelTypeGranulaireTab8 As System.Windows.Forms.Label
+    Friend WithEvents ComboBoxGranulaireTab8 As System.Windows.Forms.ComboBox
+    Friend WithEvents GroupBoxProprieteMecaniqueGranulaireTab8 As System.Windows.Forms.GroupBox
+    Friend WithEvents CheckBoxNiveau3GranulaireTab8 As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBoxNiveau2GranulaireTab8 As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBoxNiveau1GranulaireTab8 As System.Windows.Forms.CheckBox
+    Friend WithEvents TextBoxNiveau1GranulaireK1LabTab8 As System.Windows.Forms.TextBox
+    Friend WithEvents LabelNiveau1GranulaireK11LabTab8 As System.Windows.Forms.Label
+    Friend WithEvents LabelNiveau1GranulaireK1LabTab8 As System.Windows.Forms.Label
+    Friend WithEvents RadioButtonNiveau1DonneeGranulaireTab8 As System.Windows.Forms.RadioButton
+    Friend WithEvents RadioButtonNiveau1LabGranulaireTab8 As System.Windows.Forms.RadioButton
+    Friend WithEvents TextBoxNiveau1GranulaireK3LabTab8 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBoxNiveau1GranulaireK2LabTab8 As System.Windows.Forms.TextBox
+    Friend WithEvents LabelNiveau2GranulaireWoptTab8 As System.Windows.Forms.Label
+    Friend WithEvents LabelNiveau2GranulaireSatTab8 As System.Windows.Forms.Label
+    Friend WithEvents LabelNiveau2GranulaireDensite7Tab8 As System.Windows.Forms.Label
+    Friend WithEvents LabelNiveau2GranulaireFineTab8 As System.Windows.Forms.Label
+    Friend WithEvents LabelNiveau2GranulaireCuTab8 As System.Windows.Forms.Label
+    Friend WithEvents RadioButtonNiveau2CBRGranulaireTab8 As System.Windows.Forms.RadioButton
+End Class

@@ -1,0 +1,49 @@
+Partial Class frmStructure
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents RadioButtonNiveau2MellizoGranulaireTab8 As System.Windows.Forms.RadioButton
+    Friend WithEvents TextBoxNiveau1GranulaireK1DonneeTab8 As System.Windows.Forms.TextBox
+    Friend WithEvents ComboBoxNiveau1GranulaireTab8 As System.Windows.Forms.ComboBox
+    Friend WithEvents LabelNiveau2GranulaireDensite1Tab8 As System.Windows.Forms.Label
+    Friend WithEvents LabelNiveau2GranulaireDensite4Tab8 As System.Windows.Forms.Label
+    Friend WithEvents TextBoxNiveau2GranulaireDensiteGrainTab8 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBoxNiveau2GranulaireWTab8 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBoxNiveau2GranulaireWoptTab8 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBoxNiveau2GranulaireSatTab8 As System.Windows.Forms.TextBox
+    Friend WithEvents LabelNiveau2GranulaireWTab8 As System.Windows.Forms.Label
+    Friend WithEvents TextBoxNiveau2GranulaireCuTab8 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBoxNiveau2GranulaireFineTab8 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBoxNiveau2GranulaireDensiteSecheTab8 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBoxNiveau2GranulaireDensiteTab8 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBoxNiveau2GranulaireCBRTab8 As System.Windows.Forms.TextBox
+    Friend WithEvents LabelNiveau2GranulaireCBRTab8 As System.Windows.Forms.Label
+    Friend WithEvents NumericUpDownNiveau3GranulaireTab8 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents LabelNiveau3GranulaireModuleTab8 As System.Windows.Forms.Label
+    Friend WithEvents LabelNiveau2GranulaireDonneeTab8 As System.Windows.Forms.Label
+    Friend WithEvents ComboBoxNiveau2GranulaireDonneeTab8 As System.Windows.Forms.ComboBox
+    Friend WithEvents TextBoxNiveau2GranulaireAbsTab8 As System.Windows.Forms.TextBox
+    Friend WithEvents LabelNiveau2GranulaireAbsTab8 As System.Windows.Forms.Label
+    Friend WithEvents LabelNiveau1GranulaireK22LabTab9 As System.Windows.Forms.Label
+    Friend WithEvents LabelNiveau1GranulaireK2LabTab9 As System.Windows.Forms.Label
+    Friend WithEvents LabelNiveau1GranulaireK33LabTab9 As System.Windows.Forms.Label
+    Friend WithEvents LabelNiveau1GranulaireK3LabTab9 As System.Windows.Forms.Label
+    Friend WithEvents LabelNiveau1GranulaireK33DonneeTab9 As System.Windows.Forms.Label
+    Friend WithEvents LabelNiveau1GranulaireK3DonneeTab9 As System.Windows.Forms.Label
+    Friend WithEvents LabelNiveau1GranulaireK22DonneeTab9 As System.Windows.Forms.Label
+    Friend WithEvents LabelNiveau1GranulaireK2DonneeTab9 As System.Windows.Forms.Label
+    Friend WithEvents LabelNiveau1GranulaireK11DonneeTab9 As System.Windows.Forms.Label
+    Friend WithEvents LabelNiveau1GranulaireK1DonneeTab9 As System.Windows.Forms.Label
+    Friend WithEvents TextBoxNiveau1GranulaireK3DonneeTab9 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBoxNiveau1GranulaireK2DonneeTab9 As System.Windows.Forms.TextBox
+    Friend WithEvents GroupBoxPropriétéGranulaireTab9 As System.Windows.Forms.GroupBox
+    Friend WithEvents LabelTypeGranulaireTab9 As System.Windows.Forms.Label
+    Friend WithEvents ComboBoxGranulaireTab9 As System.Windows.Forms.ComboBox
+    Friend WithEvents GroupBoxProprieteMecaniqueGranulaireTab9 As System.Windows.Forms.GroupBox
+    Friend WithEvents CheckBoxNiveau3GranulaireTab9 As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBoxNiveau2GranulaireTab9 As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBoxNiveau1GranulaireTab9 As System.Windows.Forms.CheckBox
+    Friend WithEvents TextBoxNiveau1GranulaireK1LabTab9 As System.Windows.Forms.TextBox
+    Friend WithEvents LabelNiveau1GranulaireK11LabTab9 As System.Windows.Forms.Label
+    Friend WithEvents LabelNiveau1GranulaireK1LabTab9 As System.Windows.Forms.Label
+    Friend WithEvents RadioButtonNiveau1DonneeGranulaireTab9 As System.Windows.Forms.RadioButton
+End Class

@@ -1,0 +1,50 @@
+Partial Class frmStructure
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents RadioButtonNiveau1LabGranulaireTab9 As System.Windows.Forms.RadioButton
+    Friend WithEvents TextBoxNiveau1GranulaireK3LabTab9 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBoxNiveau1GranulaireK2LabTab9 As System.Windows.Forms.TextBox
+    Friend WithEvents LabelNiveau2GranulaireWoptTab9 As System.Windows.Forms.Label
+    Friend WithEvents LabelNiveau2GranulaireSatTab9 As System.Windows.Forms.Label
+    Friend WithEvents LabelNiveau2GranulaireDensite7Tab9 As System.Windows.Forms.Label
+    Friend WithEvents LabelNiveau2GranulaireFineTab9 As System.Windows.Forms.Label
+    Friend WithEvents LabelNiveau2GranulaireCuTab9 As System.Windows.Forms.Label
+    Friend WithEvents RadioButtonNiveau2CBRGranulaireTab9 As System.Windows.Forms.RadioButton
+    Friend WithEvents RadioButtonNiveau2MellizoGranulaireTab9 As System.Windows.Forms.RadioButton
+    Friend WithEvents TextBoxNiveau1GranulaireK1DonneeTab9 As System.Windows.Forms.TextBox
+    Friend WithEvents ComboBoxNiveau1GranulaireTab9 As System.Windows.Forms.ComboBox
+    Friend WithEvents LabelNiveau2GranulaireDensite1Tab9 As System.Windows.Forms.Label
+    Friend WithEvents LabelNiveau2GranulaireDensite4Tab9 As System.Windows.Forms.Label
+    Friend WithEvents TextBoxNiveau2GranulaireDensiteGrainTab9 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBoxNiveau2GranulaireWTab9 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBoxNiveau2GranulaireWoptTab9 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBoxNiveau2GranulaireSatTab9 As System.Windows.Forms.TextBox
+    Friend WithEvents LabelNiveau2GranulaireWTab9 As System.Windows.Forms.Label
+    Friend WithEvents TextBoxNiveau2GranulaireCuTab9 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBoxNiveau2GranulaireFineTab9 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBoxNiveau2GranulaireDensiteSecheTab9 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBoxNiveau2GranulaireDensiteTab9 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBoxNiveau2GranulaireCBRTab9 As System.Windows.Forms.TextBox
+    Friend WithEvents LabelNiveau2GranulaireCBRTab9 As System.Windows.Forms.Label
+    Friend WithEvents NumericUpDownNiveau3GranulaireTab9 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents LabelNiveau3GranulaireModuleTab9 As System.Windows.Forms.Label
+    Friend WithEvents LabelNiveau2GranulaireDonneeTab9 As System.Windows.Forms.Label
+    Friend WithEvents ComboBoxNiveau2GranulaireDonneeTab9 As System.Windows.Forms.ComboBox
+    Friend WithEvents TextBoxNiveau2GranulaireAbsTab9 As System.Windows.Forms.TextBox
+    Friend WithEvents LabelNiveau2GranulaireAbsTab9 As System.Windows.Forms.Label
+    Friend WithEvents LabelNiveau1GranulaireK22LabTab10 As System.Windows.Forms.Label
+    Friend WithEvents LabelNiveau1GranulaireK2LabTab10 As System.Windows.Forms.Label
+    Friend WithEvents LabelNiveau1GranulaireK33LabTab10 As System.Windows.Forms.Label
+    Friend WithEvents LabelNiveau1GranulaireK3LabTab10 As System.Windows.Forms.Label
+    Friend WithEvents LabelNiveau1GranulaireK33DonneeTab10 As System.Windows.Forms.Label
+    Friend WithEvents LabelNiveau1GranulaireK3DonneeTab10 As System.Windows.Forms.Label
+    Friend WithEvents LabelNiveau1GranulaireK22DonneeTab10 As System.Windows.Forms.Label
+    Friend WithEvents LabelNiveau1GranulaireK2DonneeTab10 As System.Windows.Forms.Label
+    Friend WithEvents LabelNiveau1GranulaireK11DonneeTab10 As System.Windows.Forms.Label
+    Friend WithEvents LabelNiveau1GranulaireK1DonneeTab10 As System.Windows.Forms.Label
+    Friend WithEvents TextBoxNiveau1GranulaireK3DonneeTab10 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBoxNiveau1GranulaireK2DonneeTab10 As System.Windows.Forms.TextBox
+    Friend WithEvents GroupBoxPropriétéGranulaireTab10 As System.Windows.Forms.GroupBox
+    Friend WithEvents LabelTypeGranulaireTab10 As System.Windows.Forms.Label
+    Friend WithEvents ComboBoxGranulaireTab10 As System.Windows.Forms.ComboBox
+End Class

@@ -1,0 +1,50 @@
+Partial Class frmStructure
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents LabelNiveau2SolRhodmaxGeorgeTab2 As System.Windows.Forms.Label
+    Friend WithEvents LabelNiveau2SolWoptGeorgeTab2 As System.Windows.Forms.Label
+    Friend WithEvents LabelNiveau2SolILGeorgeTab2 As System.Windows.Forms.Label
+    Friend WithEvents LabelNiveau2SolFineGeorgeTab2 As System.Windows.Forms.Label
+    Friend WithEvents LabelNiveau2SolCuGeorgeTab2 As System.Windows.Forms.Label
+    Friend WithEvents ButtonNiveau2SolbSotoTab2 As System.Windows.Forms.Button
+    Friend WithEvents LabelNiveau2SolbSotoTab2 As System.Windows.Forms.Label
+    Friend WithEvents TextBoxNiveau2SolModuleSotoTab2 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBoxNiveau2SolSatSotoTab2 As System.Windows.Forms.TextBox
+    Friend WithEvents LabelNiveau2SolSatSotoTab2 As System.Windows.Forms.Label
+    Friend WithEvents TextBoxNiveau2SolFineSotoTab2 As System.Windows.Forms.TextBox
+    Friend WithEvents LabelNiveau2SolFineSotoTab2 As System.Windows.Forms.Label
+    Friend WithEvents LabelNiveau2SolModuleSotoTab2 As System.Windows.Forms.Label
+    Friend WithEvents RadioButtonNiveau2SotoSolTab2 As System.Windows.Forms.RadioButton
+    Friend WithEvents LabelNiveau2SolGeorgeTab2 As System.Windows.Forms.Label
+    Friend WithEvents ComboBoxNiveau2SolGeorgeTab2 As System.Windows.Forms.ComboBox
+    Friend WithEvents LabelNiveau1SolTerrainDonneeTab2 As System.Windows.Forms.Label
+    Friend WithEvents ComboBoxNiveau1SolTerrainDonneeTab2 As System.Windows.Forms.ComboBox
+    Friend WithEvents LabelNiveau1SolLabTab2 As System.Windows.Forms.Label
+    Friend WithEvents ComboBoxNiveau1SolLabTab2 As System.Windows.Forms.ComboBox
+    Friend WithEvents LabelNiveau2SolParametreBSotoTab2 As System.Windows.Forms.Label
+    Friend WithEvents TextBoNiveau2SolParametreBSotoTab2 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBoxNiveau1SolK3LabTab2 As System.Windows.Forms.TextBox
+    Friend WithEvents LabelNiveau1SolK3LabTab2 As System.Windows.Forms.Label
+    Friend WithEvents LabelNiveau1SolK33LabTab2 As System.Windows.Forms.Label
+    Friend WithEvents GroupBoxProprieteMecaniqueSolTab3 As System.Windows.Forms.GroupBox
+    Friend WithEvents CheckBoxNiveau3SolTab3 As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBoxNiveau2SolTab3 As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBoxNiveau1SolTab3 As System.Windows.Forms.CheckBox
+    Friend WithEvents GroupBoxPropriétéSolTab3 As System.Windows.Forms.GroupBox
+    Friend WithEvents ComboBoxSolTab3 As System.Windows.Forms.ComboBox
+    Friend WithEvents LabelTypeSolTab3 As System.Windows.Forms.Label
+    Friend WithEvents LabelNiveau1SolK22LabTab3 As System.Windows.Forms.Label
+    Friend WithEvents LabelNiveau1SolK11LabTab3 As System.Windows.Forms.Label
+    Friend WithEvents TextBoxNiveau1SolTerrainTab3 As System.Windows.Forms.TextBox
+    Friend WithEvents LabelNiveau1SolTerrainTab3 As System.Windows.Forms.Label
+    Friend WithEvents RadioButtonNiveau1TerrainSolTab3 As System.Windows.Forms.RadioButton
+    Friend WithEvents RadioButtonNiveau1LabSolTab3 As System.Windows.Forms.RadioButton
+    Friend WithEvents TextBoxNiveau1SolK2LabTab3 As System.Windows.Forms.TextBox
+    Friend WithEvents LabelNiveau1SolK2LabTab3 As System.Windows.Forms.Label
+    Friend WithEvents TextBoxNiveau1SolK1LabTab3 As System.Windows.Forms.TextBox
+    Friend WithEvents LabelNiveau1SolK1LabTab3 As System.Windows.Forms.Label
+    Friend WithEvents NumericUpDownNiveau3SolModuleTab3 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents LabelNiveau3SolModuleTab3 As System.Windows.Forms.Label
+    Friend WithEvents TextBoxNiveau2SolCBRTab3 As System.Windows.Forms.TextBox
+    Friend WithEvents LabelNiveau2SolCBRTab3 As System.Windows.Forms.Label
+End Class

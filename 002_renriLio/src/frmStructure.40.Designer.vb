@@ -1,0 +1,49 @@
+Partial Class frmStructure
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents TextBoxNiveau2SolCuGeorgeTab6 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBoxNiveau2SolFineGeorgeTab6 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBoxNiveau2SolWGeorgeTab6 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBoxNiveau2SolWoptGeorgeTab6 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBoxNiveau2SolILGeorgeTab6 As System.Windows.Forms.TextBox
+    Friend WithEvents LabelNiveau2SolWGeorgeTab6 As System.Windows.Forms.Label
+    Friend WithEvents LabelNiveau2SolRhodGeorgeTab6 As System.Windows.Forms.Label
+    Friend WithEvents LabelNiveau2SolRhodmaxGeorgeTab6 As System.Windows.Forms.Label
+    Friend WithEvents LabelNiveau2SolWoptGeorgeTab6 As System.Windows.Forms.Label
+    Friend WithEvents LabelNiveau2SolILGeorgeTab6 As System.Windows.Forms.Label
+    Friend WithEvents LabelNiveau2SolFineGeorgeTab6 As System.Windows.Forms.Label
+    Friend WithEvents LabelNiveau2SolCuGeorgeTab6 As System.Windows.Forms.Label
+    Friend WithEvents ButtonNiveau2SolbSotoTab6 As System.Windows.Forms.Button
+    Friend WithEvents LabelNiveau2SolbSotoTab6 As System.Windows.Forms.Label
+    Friend WithEvents TextBoxNiveau2SolModuleSotoTab6 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBoxNiveau2SolSatSotoTab6 As System.Windows.Forms.TextBox
+    Friend WithEvents LabelNiveau2SolSatSotoTab6 As System.Windows.Forms.Label
+    Friend WithEvents TextBoxNiveau2SolFineSotoTab6 As System.Windows.Forms.TextBox
+    Friend WithEvents LabelNiveau2SolFineSotoTab6 As System.Windows.Forms.Label
+    Friend WithEvents LabelNiveau2SolModuleSotoTab6 As System.Windows.Forms.Label
+    Friend WithEvents RadioButtonNiveau2SotoSolTab6 As System.Windows.Forms.RadioButton
+    Friend WithEvents LabelNiveau2SolGeorgeTab6 As System.Windows.Forms.Label
+    Friend WithEvents ComboBoxNiveau2SolGeorgeTab6 As System.Windows.Forms.ComboBox
+    Friend WithEvents LabelNiveau1SolTerrainDonneeTab6 As System.Windows.Forms.Label
+    Friend WithEvents ComboBoxNiveau1SolTerrainDonneeTab6 As System.Windows.Forms.ComboBox
+    Friend WithEvents LabelNiveau1SolLabTab6 As System.Windows.Forms.Label
+    Friend WithEvents ComboBoxNiveau1SolLabTab6 As System.Windows.Forms.ComboBox
+    Friend WithEvents LabelNiveau2SolParametreBSotoTab6 As System.Windows.Forms.Label
+    Friend WithEvents TextBoNiveau2SolParametreBSotoTab6 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBoxNiveau1SolK3LabTab6 As System.Windows.Forms.TextBox
+    Friend WithEvents LabelNiveau1SolK3LabTab6 As System.Windows.Forms.Label
+    Friend WithEvents LabelNiveau1SolK33LabTab6 As System.Windows.Forms.Label
+    Friend WithEvents GroupBoxProprieteMecaniqueSolTab7 As System.Windows.Forms.GroupBox
+    Friend WithEvents CheckBoxNiveau3SolTab7 As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBoxNiveau2SolTab7 As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBoxNiveau1SolTab7 As System.Windows.Forms.CheckBox
+    Friend WithEvents GroupBoxPropriétéSolTab7 As System.Windows.Forms.GroupBox
+    Friend WithEvents ComboBoxSolTab7 As System.Windows.Forms.ComboBox
+    Friend WithEvents LabelTypeSolTab7 As System.Windows.Forms.Label
+    Friend WithEvents LabelNiveau1SolK22LabTab7 As System.Windows.Forms.Label
+    Friend WithEvents LabelNiveau1SolK11LabTab7 As System.Windows.Forms.Label
+    Friend WithEvents TextBoxNiveau1SolTerrainTab7 As System.Windows.Forms.TextBox
+    Friend WithEvents LabelNiveau1SolTerrainTab7 As System.Windows.Forms.Label
+    Friend WithEvents RadioButtonNiveau1TerrainSolTab7 As System.Windows.Forms.RadioButton
+    Friend WithEvents RadioButtonNiveau1LabSolTab7 As System.Windows.Forms.RadioButton
+End Class

@@ -1,0 +1,51 @@
+Partial Class frmStructure
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents LabelNiveau2SolWGeorgeTab9 As System.Windows.Forms.Label
+    Friend WithEvents LabelNiveau2SolRhodGeorgeTab9 As System.Windows.Forms.Label
+    Friend WithEvents LabelNiveau2SolRhodmaxGeorgeTab9 As System.Windows.Forms.Label
+    Friend WithEvents LabelNiveau2SolWoptGeorgeTab9 As System.Windows.Forms.Label
+    Friend WithEvents LabelNiveau2SolILGeorgeTab9 As System.Windows.Forms.Label
+    Friend WithEvents LabelNiveau2SolFineGeorgeTab9 As System.Windows.Forms.Label
+    Friend WithEvents LabelNiveau2SolCuGeorgeTab9 As System.Windows.Forms.Label
+    Friend WithEvents ButtonNiveau2SolbSotoTab9 As System.Windows.Forms.Button
+    Friend WithEvents LabelNiveau2SolbSotoTab9 As System.Windows.Forms.Label
+    Friend WithEvents TextBoxNiveau2SolModuleSotoTab9 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBoxNiveau2SolSatSotoTab9 As System.Windows.Forms.TextBox
+    Friend WithEvents LabelNiveau2SolSatSotoTab9 As System.Windows.Forms.Label
+    Friend WithEvents TextBoxNiveau2SolFineSotoTab9 As System.Windows.Forms.TextBox
+    Friend WithEvents LabelNiveau2SolFineSotoTab9 As System.Windows.Forms.Label
+    Friend WithEvents LabelNiveau2SolModuleSotoTab9 As System.Windows.Forms.Label
+    Friend WithEvents RadioButtonNiveau2SotoSolTab9 As System.Windows.Forms.RadioButton
+    Friend WithEvents LabelNiveau2SolGeorgeTab9 As System.Windows.Forms.Label
+    Friend WithEvents ComboBoxNiveau2SolGeorgeTab9 As System.Windows.Forms.ComboBox
+    Friend WithEvents LabelNiveau1SolTerrainDonneeTab9 As System.Windows.Forms.Label
+    Friend WithEvents ComboBoxNiveau1SolTerrainDonneeTab9 As System.Windows.Forms.ComboBox
+    Friend WithEvents LabelNiveau1SolLabTab9 As System.Windows.Forms.Label
+    Friend WithEvents ComboBoxNiveau1SolLabTab9 As System.Windows.Forms.ComboBox
+    Friend WithEvents LabelNiveau2SolParametreBSotoTab9 As System.Windows.Forms.Label
+    Friend WithEvents TextBoNiveau2SolParametreBSotoTab9 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBoxNiveau1SolK3LabTab9 As System.Windows.Forms.TextBox
+    Friend WithEvents LabelNiveau1SolK3LabTab9 As System.Windows.Forms.Label
+    Friend WithEvents LabelNiveau1SolK33LabTab9 As System.Windows.Forms.Label
+    Friend WithEvents GroupBoxProprieteMecaniqueSolTab10 As System.Windows.Forms.GroupBox
+    Friend WithEvents CheckBoxNiveau3SolTab10 As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBoxNiveau2SolTab10 As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBoxNiveau1SolTab10 As System.Windows.Forms.CheckBox
+    Friend WithEvents GroupBoxPropriétéSolTab10 As System.Windows.Forms.GroupBox
+    Friend WithEvents ComboBoxSolTab10 As System.Windows.Forms.ComboBox
+    Friend WithEvents LabelTypeSolTab10 As System.Windows.Forms.Label
+    Friend WithEvents LabelNiveau1SolK22LabTab10 As System.Windows.Forms.Label
+    Friend WithEvents LabelNiveau1SolK11LabTab10 As System.Windows.Forms.Label
+    Friend WithEvents TextBoxNiveau1SolTerrainTab10 As System.Windows.Forms.TextBox
+    Friend WithEvents LabelNiveau1SolTerrainTab10 As System.Windows.Forms.Label
+    Friend WithEvents RadioButtonNiveau1TerrainSolTab10 As System.Windows.Forms.RadioButton
+    Friend WithEvents RadioButtonNiveau1LabSolTab10 As System.Windows.Forms.RadioButton
+    Friend WithEvents TextBoxNiveau1SolK2LabTab10 As System.Windows.Forms.TextBox
+    Friend WithEvents LabelNiveau1SolK2LabTab10 As System.Windows.Forms.Label
+    Friend WithEvents TextBoxNiveau1SolK1LabTab10 As System.Windows.Forms.TextBox
+    Friend WithEvents LabelNiveau1SolK1LabTab10 As System.Windows.Forms.Label
+    Friend WithEvents NumericUpDownNiveau3SolModuleTab10 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents LabelNiveau3SolModuleTab10 As System.Windows.Forms.Label
+    Friend WithEvents TextBoxNiveau2SolCBRTab10 As System.Windows.Forms.TextBox
+End Class

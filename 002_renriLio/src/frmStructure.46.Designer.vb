@@ -1,0 +1,59 @@
+Partial Class frmStructure
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents NumericUpDownPoisson10 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents NumericUpDownPoisson9 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents NumericUpDownPoisson8 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents NumericUpDownPoisson7 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents NumericUpDownPoisson6 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents NumericUpDownPoisson5 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents NumericUpDownPoisson4 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents NumericUpDownPoisson3 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents NumericUpDownPoisson2 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents NumericUpDownPoisson1 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents NumericUpDownInterface10 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents NumericUpDownInterface9 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents NumericUpDownInterface8 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents NumericUpDownInterface7 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents NumericUpDownInterface6 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents NumericUpDownInterface3 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents NumericUpDownInterface2 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents NumericUpDownInterface1 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents NumericUpDownEpaisseur10 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents NumericUpDownEpaisseur9 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents NumericUpDownEpaisseur8 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents NumericUpDownEpaisseur7 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents NumericUpDownEpaisseur6 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents NumericUpDownEpaisseur5 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents NumericUpDownEpaisseur4 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents NumericUpDownEpaisseur3 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents NumericUpDownEpaisseur2 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents NumericUpDownEpaisseur1 As System.Windows.Forms.NumericUpDown
+
+    Friend WithEvents NumericUpDownInterface5 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents NumericUpDownInterface4 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents GroupBoxTypeCoucheAutreTab1 As System.Windows.Forms.GroupBox
+    Friend WithEvents GroupBoxProprieteCoucheAutreTab1 As System.Windows.Forms.GroupBox
+    Friend WithEvents LabelAVenirTab1 As System.Windows.Forms.Label
+    Friend WithEvents PictureBoxAVenirTab1 As System.Windows.Forms.PictureBox
+    Friend WithEvents RadioButtonCoucheRenforcementTab1 As System.Windows.Forms.RadioButton
+    Friend WithEvents RadioButtonCoucheDrainanteTab1 As System.Windows.Forms.RadioButton
+    Friend WithEvents RadioButtonCoucheIsolanteTab1 As System.Windows.Forms.RadioButton
+    Friend WithEvents ComboBoxAutreMateriauTab1 As System.Windows.Forms.ComboBox
+    Friend WithEvents LabelAutreCoucheSelectionTab1 As System.Windows.Forms.Label
+    Friend WithEvents GroupBoxInformationTab1 As System.Windows.Forms.GroupBox
+    Friend WithEvents LabelInformationLigne1Tab1 As System.Windows.Forms.Label
+    Friend WithEvents LabelInformationDrenajeLigne1Tab1 As System.Windows.Forms.Label
+    Friend WithEvents TextBoxKfTab1 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBoxResistanceCTab1 As System.Windows.Forms.TextBox
+    Friend WithEvents LabelKfTab1 As System.Windows.Forms.Label
+    Friend WithEvents LabelResistanceCTab1 As System.Windows.Forms.Label
+    Friend WithEvents TextBoxKuTab1 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBoxModuleCTab1 As System.Windows.Forms.TextBox
+    Friend WithEvents LabelKuTab1 As System.Windows.Forms.Label
+    Friend WithEvents LabelModuleCTab1 As System.Windows.Forms.Label
+    Friend WithEvents LabelInformationLigne2Tab1 As System.Windows.Forms.Label
+    Friend WithEvents NumericUpDownEpaisseurIsolantTab1 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents LabelEpaisseurIsolantTab1 As System.Windows.Forms.Label
+    Friend WithEvents LabelMethodeProtectionTab1 As System.Windows.Forms.Label
+End Class

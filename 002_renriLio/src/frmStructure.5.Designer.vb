@@ -1,0 +1,52 @@
+Partial Class frmStructure
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents CheckBoxNiveau2Tab2 As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBoxPoissonTab2 As System.Windows.Forms.CheckBox
+    Friend WithEvents LabelNiveau1DeltaTab2 As System.Windows.Forms.Label
+    Friend WithEvents RadioButtonNiveau1HSTab2 As System.Windows.Forms.RadioButton
+    Friend WithEvents RadioButtonNiveau1WitTab2 As System.Windows.Forms.RadioButton
+    Friend WithEvents LabelNiveau1GammaTab2 As System.Windows.Forms.Label
+    Friend WithEvents LabelNiveau1BetaTab2 As System.Windows.Forms.Label
+    Friend WithEvents LabelNiveau1AlphaTab2 As System.Windows.Forms.Label
+    Friend WithEvents LabelNiveau1LettreATab2 As System.Windows.Forms.Label
+    Friend WithEvents TextBoxNiveau1Coeffa2Tab2 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBoxNiveau1Coeffa1Tab2 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBoxNiveau1GammaTab2 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBoxNiveau1BetaTab2 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBoxNiveau1AlphaTab2 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBoxNiveau1DeltaTab2 As System.Windows.Forms.TextBox
+    Friend WithEvents LabelNiveau1Chiffre2Tab2 As System.Windows.Forms.Label
+    Friend WithEvents LabelNiveau1LettreA2Tab2 As System.Windows.Forms.Label
+    Friend WithEvents LabelNiveau1Chiffre1Tab2 As System.Windows.Forms.Label
+    Friend WithEvents TextBoxNiveau2Coeffa2Tab2 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBoxNiveau2Coeffa1Tab2 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBoxNiveau2GammaTab2 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBoxNiveau2BetaTab2 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBoxNiveau2AlphaTab2 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBoxNiveau2DeltaTab2 As System.Windows.Forms.TextBox
+    Friend WithEvents LabelNiveau2Chiffre2Tab2 As System.Windows.Forms.Label
+    Friend WithEvents LabelNiveau2LettreA2Tab2 As System.Windows.Forms.Label
+    Friend WithEvents LabelNiveau2Chiffre1Tab2 As System.Windows.Forms.Label
+    Friend WithEvents LabelNiveau2LettreATab2 As System.Windows.Forms.Label
+    Friend WithEvents LabelNiveau2GammaTab2 As System.Windows.Forms.Label
+    Friend WithEvents LabelNiveau2BetaTab2 As System.Windows.Forms.Label
+    Friend WithEvents LabelNiveau2AlphaTab2 As System.Windows.Forms.Label
+    Friend WithEvents LabelNiveau2DeltaTab2 As System.Windows.Forms.Label
+    Friend WithEvents RadioButtonNiveau2HSTab2 As System.Windows.Forms.RadioButton
+    Friend WithEvents RadioButtonNiveau2WitTab2 As System.Windows.Forms.RadioButton
+    Friend WithEvents LabelNiveau1InifiniHSTab2 As System.Windows.Forms.Label
+    Friend WithEvents TextBoxNiveau1EoHSTab2 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBoxNiveau1EinfHSTab2 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBoxNiveau1DeltaHSTab2 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBoxNiveau1kHSTab2 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBoxNiveau1hHSTab2 As System.Windows.Forms.TextBox
+    Friend WithEvents LabelNiveau1EHSTab2 As System.Windows.Forms.Label
+    Friend WithEvents TextBoxNiveau1TauHSTab2 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBoxNiveau1Coeffa2HSTab2 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBoxNiveau1Coeffa1HSTab2 As System.Windows.Forms.TextBox
+    Friend WithEvents LabelNiveau1Chiffre2HSTab2 As System.Windows.Forms.Label
+    Friend WithEvents LabelNiveau1LettreA2HSTab2 As System.Windows.Forms.Label
+    Friend WithEvents LabelNiveau1Chiffre1HSTab2 As System.Windows.Forms.Label
+    Friend WithEvents LabelNiveau1LettreA1HSTab2 As System.Windows.Forms.Label
+End Class

@@ -1,0 +1,62 @@
+Partial Class frmStructure
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents LabelResistanceCTab4 As System.Windows.Forms.Label
+    Friend WithEvents TextBoxKuTab4 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBoxModuleCTab4 As System.Windows.Forms.TextBox
+    Friend WithEvents LabelKuTab4 As System.Windows.Forms.Label
+    Friend WithEvents LabelModuleCTab4 As System.Windows.Forms.Label
+
+    Friend WithEvents LabelInformationLigne2Tab4 As System.Windows.Forms.Label
+    Friend WithEvents NumericUpDownEpaisseurIsolantTab4 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents LabelEpaisseurIsolantTab4 As System.Windows.Forms.Label
+    Friend WithEvents LabelMethodeProtectionTab4 As System.Windows.Forms.Label
+    Friend WithEvents RadioButtonMethode2Tab4 As System.Windows.Forms.RadioButton
+    Friend WithEvents RadioButtonMethode1Tab4 As System.Windows.Forms.RadioButton
+    Friend WithEvents TextBoxWTab4 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBoxMasseVolumiqueTab4 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBoxFineTab4 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBoxSp0Tab4 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBoxKsTab4 As System.Windows.Forms.TextBox
+    Friend WithEvents LabelAvgSR_SRrefTab4 As System.Windows.Forms.Label
+    Friend WithEvents TextAvgSR_SRrefTab4 As System.Windows.Forms.TextBox
+    Friend WithEvents Label_FPTab4 As System.Windows.Forms.Label
+    Friend WithEvents Label_EteTab4 As System.Windows.Forms.Label
+    Friend WithEvents Label_AutTab4 As System.Windows.Forms.Label
+    Friend WithEvents Label_TempsTab4 As System.Windows.Forms.Label
+    Friend WithEvents Label_SRrefTab4 As System.Windows.Forms.Label
+    Friend WithEvents Label_SRdefTab4 As System.Windows.Forms.Label
+    Friend WithEvents Label_GainTab4 As System.Windows.Forms.Label
+    Friend WithEvents Label_FactorS_sdrTab4 As System.Windows.Forms.Label
+    Friend WithEvents Label_FactorS_drTab4 As System.Windows.Forms.Label
+    Friend WithEvents Text_Temps_FPTab4 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents Text_Temps_EteTab4 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents Text_Temps_AutTab4 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents Text_SRref_FPTab4 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents Text_SRref_EteTab4 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents Text_SRref_AutTab4 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents Text_SRdef_FPTab4 As System.Windows.Forms.TextBox
+    Friend WithEvents Text_SRdef_EteTab4 As System.Windows.Forms.TextBox
+    Friend WithEvents Text_SRdef_AutTab4 As System.Windows.Forms.TextBox
+    Friend WithEvents Text_Gain_FPTab4 As System.Windows.Forms.TextBox
+    Friend WithEvents Text_Gain_EteTab4 As System.Windows.Forms.TextBox
+    Friend WithEvents Text_Gain_AutTab4 As System.Windows.Forms.TextBox
+    Friend WithEvents Text_FactorS_sdr_FPTab4 As System.Windows.Forms.TextBox
+    Friend WithEvents Text_FactorS_sdr_EteTab4 As System.Windows.Forms.TextBox
+    Friend WithEvents Text_FactorS_sdr_AutTab4 As System.Windows.Forms.TextBox
+    Friend WithEvents Text_FactorS_dr_FPTab4 As System.Windows.Forms.TextBox
+    Friend WithEvents Text_FactorS_dr_EteTab4 As System.Windows.Forms.TextBox
+    Friend WithEvents Text_FactorS_dr_AutTab4 As System.Windows.Forms.TextBox
+    Friend WithEvents GroupBoxTypeCoucheAutreTab5 As System.Windows.Forms.GroupBox
+    Friend WithEvents GroupBoxProprieteCoucheAutreTab5 As System.Windows.Forms.GroupBox
+    Friend WithEvents LabelAVenirTab5 As System.Windows.Forms.Label
+    Friend WithEvents PictureBoxAVenirTab5 As System.Windows.Forms.PictureBox
+    Friend WithEvents RadioButtonCoucheRenforcementTab5 As System.Windows.Forms.RadioButton
+    Friend WithEvents RadioButtonCoucheDrainanteTab5 As System.Windows.Forms.RadioButton
+    Friend WithEvents RadioButtonCoucheIsolanteTab5 As System.Windows.Forms.RadioButton
+    Friend WithEvents ComboBoxAutreMateriauTab5 As System.Windows.Forms.ComboBox
+    Friend WithEvents LabelAutreCoucheSelectionTab5 As System.Windows.Forms.Label
+    Friend WithEvents GroupBoxInformationTab5 As System.Windows.Forms.GroupBox
+    Friend WithEvents LabelInformationLigne1Tab5 As System.Windows.Forms.Label
+    Friend WithEvents LabelInformationDrenajeLigne1Tab5 As System.Windows.Forms.Label
+End Class

@@ -1,0 +1,57 @@
+Partial Class frmStructure
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents LabelNiveau2EHSTab3 As Label
+    Friend WithEvents TextBoxNiveau2TauHSTab3 As TextBox
+    Friend WithEvents TextBoxNiveau2Coeffa2HSTab3 As TextBox
+    Friend WithEvents TextBoxNiveau2Coeffa1HSTab3 As TextBox
+    Friend WithEvents LabelNiveau2Chiffre2HSTab3 As Label
+    Friend WithEvents LabelNiveau2LettreA2HSTab3 As Label
+    Friend WithEvents LabelNiveau2Chiffre1HSTab3 As Label
+    Friend WithEvents LabelNiveau2LettreA1HSTab3 As Label
+    Friend WithEvents LabelNiveau2oHSTab3 As Label
+    Friend WithEvents LabelNiveau2TauHSTab3 As Label
+    Friend WithEvents LabelNiveau2hHSTab3 As Label
+    Friend WithEvents LabelNiveau2kHSTab3 As Label
+    Friend WithEvents LabelNiveau2DeltaHSTab3 As Label
+    Friend WithEvents LabelNiveau2EoHSTab3 As Label
+    Friend WithEvents Label2Niveau3Tab3 As Label
+    Friend WithEvents Label1Niveau3Tab3 As Label
+    Friend WithEvents ComboBoxNiveau2NomEnrobeTab3 As ComboBox
+    Friend WithEvents LabelAucuneDonneeWitNiveau2Tab3 As Label
+    Friend WithEvents LabelAucuneDonneeHSNiveau2Tab3 As Label
+    Friend WithEvents LabelInfoMateriauFixeTab3 As Label
+    Friend WithEvents LabelInfoMateriauTab3 As Label
+    Friend WithEvents LabelWarningNumericTab3 As Label
+    Friend WithEvents GroupBoxPropriétéTab4 As GroupBox
+    Friend WithEvents GroupBoxCommentaireTab4 As GroupBox
+    Friend WithEvents LabelNiveau2NomEnrobeTab4 As Label
+    Friend WithEvents LabelNomTab4 As Label
+    Friend WithEvents GroupBoxProprieteMecaniqueEnrobeTab4 As GroupBox
+    Friend WithEvents ComboBoxBitumeTab4 As ComboBox
+    Friend WithEvents LabelTypeBitumeTab4 As Label
+    Friend WithEvents LabelTypeEnrobéTab4 As Label
+    Friend WithEvents ComboBoxEnrobéTab4 As ComboBox
+    Friend WithEvents TextBoxCategorieTab4 As TextBox
+    Friend WithEvents LabelCategorieTab4 As Label
+    Friend WithEvents TextBoxNomTab4 As TextBox
+    Friend WithEvents CheckBoxNiveau1Tab4 As CheckBox
+    Friend WithEvents CheckBoxNiveau3Tab4 As CheckBox
+    Friend WithEvents CheckBoxNiveau2Tab4 As CheckBox
+    Friend WithEvents CheckBoxPoissonTab4 As CheckBox
+    Friend WithEvents LabelNiveau1DeltaTab4 As Label
+    Friend WithEvents RadioButtonNiveau1HSTab4 As RadioButton
+    Friend WithEvents RadioButtonNiveau1WitTab4 As RadioButton
+    Friend WithEvents LabelNiveau1GammaTab4 As Label
+    Friend WithEvents LabelNiveau1BetaTab4 As Label
+    Friend WithEvents LabelNiveau1AlphaTab4 As Label
+    Friend WithEvents LabelNiveau1LettreATab4 As Label
+    Friend WithEvents TextBoxNiveau1Coeffa2Tab4 As TextBox
+    Friend WithEvents TextBoxNiveau1Coeffa1Tab4 As TextBox
+    Friend WithEvents TextBoxNiveau1GammaTab4 As TextBox
+    Friend WithEvents TextBoxNiveau1BetaTab4 As TextBox
+    Friend WithEvents TextBoxNiveau1AlphaTab4 As TextBox
+    Friend WithEvents TextBoxNiveau1DeltaTab4 As TextBox
+    Friend WithEvents LabelNiveau1Chiffre2Tab4 As Label
+    Friend WithEvents LabelNiveau1LettreA2Tab4 As Label
+End Class
