@@ -47,8 +47,7 @@ Namespace My
         <Global.System.Configuration.ApplicationScopedSettingAttribute(),
          Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),
          Global.System.Configuration.SpecialSettingAttribute(Global.System.Configuration.SpecialSetting.ConnectionString),
-         Global.System.Configuration.DefaultSettingValueAttribute("Provider=Microsoft.Jet.OLEDB.4.0;Data Source=|DataDirectory|\donnee_logicie" &
-            "l.mdb")>
+         Global.System.Configuration.DefaultSettingValueAttribute("Data Source=|DataDirectory|/donnee_logiciel.mdb;Version=3;FailIfMissing=True")>
         Public ReadOnly Property donnee_logicielConnectionString() As String
             Get
                 Return CType(Me("donnee_logicielConnectionString"), String)
