@@ -366,15 +366,15 @@ INSERT INTO [ClassesVehicule] ([Nom du véhicule], [ECAS], [Nombre de groupe d'e
 ('Train double 8 essieux', 4.9, 4, 'Simple', 5500, 'Tandem', 17000, 'Tandem', 17000, 'Tandem', 17000, NULL, NULL);
 
 INSERT INTO [LoiEndommagement] ([N°], [NomLoi], [Categorie], [C], [KF1], [KF2], [KF3], [CR], [KR1], [KR2]) VALUES
-(1, 'Asphalt Institute', 'Fatigue', 18.4, 0.00432, 3.291, 0.854, NULL, NULL, NULL),
-(2, 'ILLI-Pave', 'Fatigue', 1, 5e-06, 3, 0, NULL, NULL, NULL),
-(3, 'AASHTO MEPDG 2002', 'Fatigue', 1, 0.00432, 3.9492, 1.281, NULL, NULL, NULL),
-(4, 'NCAT 2005', 'Fatigue', 1, 0.4801, 3.5, 1.6, NULL, NULL, NULL),
-(5, 'Norwegian fatigue criteria', 'Fatigue', 1, 0, 4, 1, NULL, NULL, NULL),
-(6, 'Sweden PMS Objekt', 'Fatigue', 1, 0, 4, 1, NULL, NULL, NULL),
-(7, 'Asphalt Institute', 'Ornierage', NULL, NULL, NULL, NULL, 1, 1.365e-09, 4.477),
-(8, 'Shell', 'Ornierage', NULL, NULL, NULL, NULL, 1, 6.15e-07, 4),
-(9, 'Unpaved (CR-KR)', 'Unpaved', NULL, NULL, NULL, NULL, 1, 1e-07, 4);
+(1, 'Asphalt Institute', 'Fatigue', 18.4, 0.00432, 3.291, 0.854, 0, 0, 0),
+(2, 'ILLI-Pave', 'Fatigue', 1, 5e-06, 3, 0, 0, 0, 0),
+(3, 'AASHTO MEPDG 2002', 'Fatigue', 1, 0.00432, 3.9492, 1.281, 0, 0, 0),
+(4, 'NCAT 2005', 'Fatigue', 1, 0.4801, 3.5, 1.6, 0, 0, 0),
+(5, 'Norwegian fatigue criteria', 'Fatigue', 1, 0, 4, 1, 0, 0, 0),
+(6, 'Sweden PMS Objekt', 'Fatigue', 1, 0, 4, 1, 0, 0, 0),
+(7, 'Asphalt Institute', 'Ornierage', 0, 0, 0, 0, 1, 1.365e-09, 4.477),
+(8, 'Shell', 'Ornierage', 0, 0, 0, 0, 1, 6.15e-07, 4),
+(9, 'Unpaved (CR-KR)', 'Unpaved', 0, 0, 0, 0, 1, 1e-07, 4);
 
 INSERT INTO [FacteurSaisonnier] ([ClasseMateriau], [FASAutomne], [FASHiver], [FASDebutDegel], [FASFinDegel], [FASEte]) VALUES
 ('Defaut Granulaire', 1.17, 2.52, 0.35, 0.82, 1),

@@ -9,13 +9,13 @@ Namespace BD_renriLioDataSetTableAdapters
     Public Class MateriauxGranulaireTableAdapter
         Inherits System.ComponentModel.Component
         
-        Private WithEvents _adapter As System.Data.OleDb.OleDbDataAdapter
+        Private WithEvents _adapter As Mono.Data.Sqlite.SqliteDataAdapter
         
-        Private _connection As System.Data.OleDb.OleDbConnection
+        Private _connection As Mono.Data.Sqlite.SqliteConnection
         
-        Private _transaction As System.Data.OleDb.OleDbTransaction
+        Private _transaction As Mono.Data.Sqlite.SqliteTransaction
         
-        Private _commandCollection() As System.Data.OleDb.OleDbCommand
+        Private _commandCollection() As Mono.Data.Sqlite.SqliteCommand
         
         Private _clearBeforeFill As Boolean
         
@@ -28,7 +28,7 @@ Namespace BD_renriLioDataSetTableAdapters
         
         <System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "15.0.0.0")>  _
-        Protected Friend ReadOnly Property Adapter() As System.Data.OleDb.OleDbDataAdapter
+        Protected Friend ReadOnly Property Adapter() As Mono.Data.Sqlite.SqliteDataAdapter
             Get
                 If (Me._adapter Is Nothing) Then
                     Me.InitAdapter
@@ -39,7 +39,7 @@ Namespace BD_renriLioDataSetTableAdapters
         
         <System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "15.0.0.0")>  _
-        Friend Property Connection() As System.Data.OleDb.OleDbConnection
+        Friend Property Connection() As Mono.Data.Sqlite.SqliteConnection
             Get
                 If (Me._connection Is Nothing) Then
                     Me.InitConnection
@@ -60,7 +60,7 @@ Namespace BD_renriLioDataSetTableAdapters
                 Dim i As Integer = 0
                 Do While (i < Me.CommandCollection.Length)
                     If (Not (Me.CommandCollection(i)) Is Nothing) Then
-                        CType(Me.CommandCollection(i),System.Data.OleDb.OleDbCommand).Connection = value
+                        CType(Me.CommandCollection(i),Mono.Data.Sqlite.SqliteCommand).Connection = value
                     End If
                     i = (i + 1)
                 Loop
@@ -69,7 +69,7 @@ Namespace BD_renriLioDataSetTableAdapters
         
         <System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "15.0.0.0")>  _
-        Friend Property Transaction() As System.Data.OleDb.OleDbTransaction
+        Friend Property Transaction() As Mono.Data.Sqlite.SqliteTransaction
             Get
                 Return Me._transaction
             End Get
@@ -97,7 +97,7 @@ Namespace BD_renriLioDataSetTableAdapters
         
         <System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "15.0.0.0")>  _
-        Protected ReadOnly Property CommandCollection() As System.Data.OleDb.OleDbCommand()
+        Protected ReadOnly Property CommandCollection() As Mono.Data.Sqlite.SqliteCommand()
             Get
                 If (Me._commandCollection Is Nothing) Then
                     Me.InitCommandCollection
@@ -120,7 +120,7 @@ Namespace BD_renriLioDataSetTableAdapters
         <System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "15.0.0.0")>  _
         Private Sub InitAdapter()
-            Me._adapter = New System.Data.OleDb.OleDbDataAdapter()
+            Me._adapter = New Mono.Data.Sqlite.SqliteDataAdapter()
             Dim tableMapping As System.Data.Common.DataTableMapping = New System.Data.Common.DataTableMapping()
             tableMapping.SourceTable = "Table"
             tableMapping.DataSetTable = "MateriauxGranulaire"
@@ -160,7 +160,7 @@ Namespace BD_renriLioDataSetTableAdapters
             tableMapping.ColumnMappings.Add("Hmax", "Hmax")
             tableMapping.ColumnMappings.Add("DefautGel", "DefautGel")
             Me._adapter.TableMappings.Add(tableMapping)
-            Me._adapter.InsertCommand = New System.Data.OleDb.OleDbCommand()
+            Me._adapter.InsertCommand = New Mono.Data.Sqlite.SqliteCommand()
             Me._adapter.InsertCommand.Connection = Me.Connection
             Me._adapter.InsertCommand.CommandText = "INSERT INTO `MateriauxGranulaire` (`Cle`, `Classe`, `NomMateriau`, `Type`, `Desc"& _ 
                 "ription`, `Niveau 1`, `k1`, `k2`, `k3`, `Niveau 2`, `Fine`, `Cu`, `wopt`, `w`, `"& _ 
@@ -169,80 +169,80 @@ Namespace BD_renriLioDataSetTableAdapters
                 "Kf`, `H`, `Hmin`, `Hmax`, `DefautGel`) VALUES (?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, "& _ 
                 "?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?)"
             Me._adapter.InsertCommand.CommandType = System.Data.CommandType.Text
-            Me._adapter.InsertCommand.Parameters.Add(New System.Data.OleDb.OleDbParameter("Cle", System.Data.OleDb.OleDbType.[Integer], 0, System.Data.ParameterDirection.Input, CType(0,Byte), CType(0,Byte), "Cle", System.Data.DataRowVersion.Current, false, Nothing))
-            Me._adapter.InsertCommand.Parameters.Add(New System.Data.OleDb.OleDbParameter("Classe", System.Data.OleDb.OleDbType.VarWChar, 0, System.Data.ParameterDirection.Input, CType(0,Byte), CType(0,Byte), "Classe", System.Data.DataRowVersion.Current, false, Nothing))
-            Me._adapter.InsertCommand.Parameters.Add(New System.Data.OleDb.OleDbParameter("NomMateriau", System.Data.OleDb.OleDbType.VarWChar, 0, System.Data.ParameterDirection.Input, CType(0,Byte), CType(0,Byte), "NomMateriau", System.Data.DataRowVersion.Current, false, Nothing))
-            Me._adapter.InsertCommand.Parameters.Add(New System.Data.OleDb.OleDbParameter("Type", System.Data.OleDb.OleDbType.VarWChar, 0, System.Data.ParameterDirection.Input, CType(0,Byte), CType(0,Byte), "Type", System.Data.DataRowVersion.Current, false, Nothing))
-            Me._adapter.InsertCommand.Parameters.Add(New System.Data.OleDb.OleDbParameter("Description", System.Data.OleDb.OleDbType.VarWChar, 0, System.Data.ParameterDirection.Input, CType(0,Byte), CType(0,Byte), "Description", System.Data.DataRowVersion.Current, false, Nothing))
-            Me._adapter.InsertCommand.Parameters.Add(New System.Data.OleDb.OleDbParameter("Niveau_1", System.Data.OleDb.OleDbType.[Integer], 0, System.Data.ParameterDirection.Input, CType(0,Byte), CType(0,Byte), "Niveau 1", System.Data.DataRowVersion.Current, false, Nothing))
-            Me._adapter.InsertCommand.Parameters.Add(New System.Data.OleDb.OleDbParameter("k1", System.Data.OleDb.OleDbType.[Single], 0, System.Data.ParameterDirection.Input, CType(0,Byte), CType(0,Byte), "k1", System.Data.DataRowVersion.Current, false, Nothing))
-            Me._adapter.InsertCommand.Parameters.Add(New System.Data.OleDb.OleDbParameter("k2", System.Data.OleDb.OleDbType.[Single], 0, System.Data.ParameterDirection.Input, CType(0,Byte), CType(0,Byte), "k2", System.Data.DataRowVersion.Current, false, Nothing))
-            Me._adapter.InsertCommand.Parameters.Add(New System.Data.OleDb.OleDbParameter("k3", System.Data.OleDb.OleDbType.[Single], 0, System.Data.ParameterDirection.Input, CType(0,Byte), CType(0,Byte), "k3", System.Data.DataRowVersion.Current, false, Nothing))
-            Me._adapter.InsertCommand.Parameters.Add(New System.Data.OleDb.OleDbParameter("Niveau_2", System.Data.OleDb.OleDbType.[Integer], 0, System.Data.ParameterDirection.Input, CType(0,Byte), CType(0,Byte), "Niveau 2", System.Data.DataRowVersion.Current, false, Nothing))
-            Me._adapter.InsertCommand.Parameters.Add(New System.Data.OleDb.OleDbParameter("Fine", System.Data.OleDb.OleDbType.[Single], 0, System.Data.ParameterDirection.Input, CType(0,Byte), CType(0,Byte), "Fine", System.Data.DataRowVersion.Current, false, Nothing))
-            Me._adapter.InsertCommand.Parameters.Add(New System.Data.OleDb.OleDbParameter("Cu", System.Data.OleDb.OleDbType.[Single], 0, System.Data.ParameterDirection.Input, CType(0,Byte), CType(0,Byte), "Cu", System.Data.DataRowVersion.Current, false, Nothing))
-            Me._adapter.InsertCommand.Parameters.Add(New System.Data.OleDb.OleDbParameter("wopt", System.Data.OleDb.OleDbType.[Single], 0, System.Data.ParameterDirection.Input, CType(0,Byte), CType(0,Byte), "wopt", System.Data.DataRowVersion.Current, false, Nothing))
-            Me._adapter.InsertCommand.Parameters.Add(New System.Data.OleDb.OleDbParameter("w", System.Data.OleDb.OleDbType.[Single], 0, System.Data.ParameterDirection.Input, CType(0,Byte), CType(0,Byte), "w", System.Data.DataRowVersion.Current, false, Nothing))
-            Me._adapter.InsertCommand.Parameters.Add(New System.Data.OleDb.OleDbParameter("DegreSat", System.Data.OleDb.OleDbType.[Single], 0, System.Data.ParameterDirection.Input, CType(0,Byte), CType(0,Byte), "DegreSat", System.Data.DataRowVersion.Current, false, Nothing))
-            Me._adapter.InsertCommand.Parameters.Add(New System.Data.OleDb.OleDbParameter("Rhodmax", System.Data.OleDb.OleDbType.[Single], 0, System.Data.ParameterDirection.Input, CType(0,Byte), CType(0,Byte), "Rhodmax", System.Data.DataRowVersion.Current, false, Nothing))
-            Me._adapter.InsertCommand.Parameters.Add(New System.Data.OleDb.OleDbParameter("Rhod", System.Data.OleDb.OleDbType.[Single], 0, System.Data.ParameterDirection.Input, CType(0,Byte), CType(0,Byte), "Rhod", System.Data.DataRowVersion.Current, false, Nothing))
-            Me._adapter.InsertCommand.Parameters.Add(New System.Data.OleDb.OleDbParameter("RhoS", System.Data.OleDb.OleDbType.[Single], 0, System.Data.ParameterDirection.Input, CType(0,Byte), CType(0,Byte), "RhoS", System.Data.DataRowVersion.Current, false, Nothing))
-            Me._adapter.InsertCommand.Parameters.Add(New System.Data.OleDb.OleDbParameter("Abs", System.Data.OleDb.OleDbType.[Single], 0, System.Data.ParameterDirection.Input, CType(0,Byte), CType(0,Byte), "Abs", System.Data.DataRowVersion.Current, false, Nothing))
-            Me._adapter.InsertCommand.Parameters.Add(New System.Data.OleDb.OleDbParameter("GelMvSeche", System.Data.OleDb.OleDbType.[Single], 0, System.Data.ParameterDirection.Input, CType(0,Byte), CType(0,Byte), "GelMvSeche", System.Data.DataRowVersion.Current, false, Nothing))
-            Me._adapter.InsertCommand.Parameters.Add(New System.Data.OleDb.OleDbParameter("GelMvSolide", System.Data.OleDb.OleDbType.[Single], 0, System.Data.ParameterDirection.Input, CType(0,Byte), CType(0,Byte), "GelMvSolide", System.Data.DataRowVersion.Current, false, Nothing))
-            Me._adapter.InsertCommand.Parameters.Add(New System.Data.OleDb.OleDbParameter("Gelw", System.Data.OleDb.OleDbType.[Single], 0, System.Data.ParameterDirection.Input, CType(0,Byte), CType(0,Byte), "Gelw", System.Data.DataRowVersion.Current, false, Nothing))
-            Me._adapter.InsertCommand.Parameters.Add(New System.Data.OleDb.OleDbParameter("GelFines", System.Data.OleDb.OleDbType.[Single], 0, System.Data.ParameterDirection.Input, CType(0,Byte), CType(0,Byte), "GelFines", System.Data.DataRowVersion.Current, false, Nothing))
-            Me._adapter.InsertCommand.Parameters.Add(New System.Data.OleDb.OleDbParameter("GelaSP", System.Data.OleDb.OleDbType.[Single], 0, System.Data.ParameterDirection.Input, CType(0,Byte), CType(0,Byte), "GelaSP", System.Data.DataRowVersion.Current, false, Nothing))
-            Me._adapter.InsertCommand.Parameters.Add(New System.Data.OleDb.OleDbParameter("GelSPo", System.Data.OleDb.OleDbType.[Single], 0, System.Data.ParameterDirection.Input, CType(0,Byte), CType(0,Byte), "GelSPo", System.Data.DataRowVersion.Current, false, Nothing))
-            Me._adapter.InsertCommand.Parameters.Add(New System.Data.OleDb.OleDbParameter("Ks", System.Data.OleDb.OleDbType.[Single], 0, System.Data.ParameterDirection.Input, CType(0,Byte), CType(0,Byte), "Ks", System.Data.DataRowVersion.Current, false, Nothing))
-            Me._adapter.InsertCommand.Parameters.Add(New System.Data.OleDb.OleDbParameter("SSSol", System.Data.OleDb.OleDbType.[Single], 0, System.Data.ParameterDirection.Input, CType(0,Byte), CType(0,Byte), "SSSol", System.Data.DataRowVersion.Current, false, Nothing))
-            Me._adapter.InsertCommand.Parameters.Add(New System.Data.OleDb.OleDbParameter("Chi", System.Data.OleDb.OleDbType.[Single], 0, System.Data.ParameterDirection.Input, CType(0,Byte), CType(0,Byte), "Chi", System.Data.DataRowVersion.Current, false, Nothing))
-            Me._adapter.InsertCommand.Parameters.Add(New System.Data.OleDb.OleDbParameter("Eta", System.Data.OleDb.OleDbType.[Single], 0, System.Data.ParameterDirection.Input, CType(0,Byte), CType(0,Byte), "Eta", System.Data.DataRowVersion.Current, false, Nothing))
-            Me._adapter.InsertCommand.Parameters.Add(New System.Data.OleDb.OleDbParameter("KappaKu", System.Data.OleDb.OleDbType.[Single], 0, System.Data.ParameterDirection.Input, CType(0,Byte), CType(0,Byte), "KappaKu", System.Data.DataRowVersion.Current, false, Nothing))
-            Me._adapter.InsertCommand.Parameters.Add(New System.Data.OleDb.OleDbParameter("KappaKf", System.Data.OleDb.OleDbType.[Single], 0, System.Data.ParameterDirection.Input, CType(0,Byte), CType(0,Byte), "KappaKf", System.Data.DataRowVersion.Current, false, Nothing))
-            Me._adapter.InsertCommand.Parameters.Add(New System.Data.OleDb.OleDbParameter("H", System.Data.OleDb.OleDbType.SmallInt, 0, System.Data.ParameterDirection.Input, CType(0,Byte), CType(0,Byte), "H", System.Data.DataRowVersion.Current, false, Nothing))
-            Me._adapter.InsertCommand.Parameters.Add(New System.Data.OleDb.OleDbParameter("Hmin", System.Data.OleDb.OleDbType.SmallInt, 0, System.Data.ParameterDirection.Input, CType(0,Byte), CType(0,Byte), "Hmin", System.Data.DataRowVersion.Current, false, Nothing))
-            Me._adapter.InsertCommand.Parameters.Add(New System.Data.OleDb.OleDbParameter("Hmax", System.Data.OleDb.OleDbType.SmallInt, 0, System.Data.ParameterDirection.Input, CType(0,Byte), CType(0,Byte), "Hmax", System.Data.DataRowVersion.Current, false, Nothing))
-            Me._adapter.InsertCommand.Parameters.Add(New System.Data.OleDb.OleDbParameter("DefautGel", System.Data.OleDb.OleDbType.[Integer], 0, System.Data.ParameterDirection.Input, CType(0,Byte), CType(0,Byte), "DefautGel", System.Data.DataRowVersion.Current, false, Nothing))
+            Me._adapter.InsertCommand.Parameters.Add(New Mono.Data.Sqlite.SqliteParameter("Cle", System.Data.DbType.Int32, 0, System.Data.ParameterDirection.Input, CType(0,Byte), CType(0,Byte), "Cle", System.Data.DataRowVersion.Current, false, Nothing))
+            Me._adapter.InsertCommand.Parameters.Add(New Mono.Data.Sqlite.SqliteParameter("Classe", System.Data.DbType.String, 0, System.Data.ParameterDirection.Input, CType(0,Byte), CType(0,Byte), "Classe", System.Data.DataRowVersion.Current, false, Nothing))
+            Me._adapter.InsertCommand.Parameters.Add(New Mono.Data.Sqlite.SqliteParameter("NomMateriau", System.Data.DbType.String, 0, System.Data.ParameterDirection.Input, CType(0,Byte), CType(0,Byte), "NomMateriau", System.Data.DataRowVersion.Current, false, Nothing))
+            Me._adapter.InsertCommand.Parameters.Add(New Mono.Data.Sqlite.SqliteParameter("Type", System.Data.DbType.String, 0, System.Data.ParameterDirection.Input, CType(0,Byte), CType(0,Byte), "Type", System.Data.DataRowVersion.Current, false, Nothing))
+            Me._adapter.InsertCommand.Parameters.Add(New Mono.Data.Sqlite.SqliteParameter("Description", System.Data.DbType.String, 0, System.Data.ParameterDirection.Input, CType(0,Byte), CType(0,Byte), "Description", System.Data.DataRowVersion.Current, false, Nothing))
+            Me._adapter.InsertCommand.Parameters.Add(New Mono.Data.Sqlite.SqliteParameter("Niveau_1", System.Data.DbType.Int32, 0, System.Data.ParameterDirection.Input, CType(0,Byte), CType(0,Byte), "Niveau 1", System.Data.DataRowVersion.Current, false, Nothing))
+            Me._adapter.InsertCommand.Parameters.Add(New Mono.Data.Sqlite.SqliteParameter("k1", System.Data.DbType.[Single], 0, System.Data.ParameterDirection.Input, CType(0,Byte), CType(0,Byte), "k1", System.Data.DataRowVersion.Current, false, Nothing))
+            Me._adapter.InsertCommand.Parameters.Add(New Mono.Data.Sqlite.SqliteParameter("k2", System.Data.DbType.[Single], 0, System.Data.ParameterDirection.Input, CType(0,Byte), CType(0,Byte), "k2", System.Data.DataRowVersion.Current, false, Nothing))
+            Me._adapter.InsertCommand.Parameters.Add(New Mono.Data.Sqlite.SqliteParameter("k3", System.Data.DbType.[Single], 0, System.Data.ParameterDirection.Input, CType(0,Byte), CType(0,Byte), "k3", System.Data.DataRowVersion.Current, false, Nothing))
+            Me._adapter.InsertCommand.Parameters.Add(New Mono.Data.Sqlite.SqliteParameter("Niveau_2", System.Data.DbType.Int32, 0, System.Data.ParameterDirection.Input, CType(0,Byte), CType(0,Byte), "Niveau 2", System.Data.DataRowVersion.Current, false, Nothing))
+            Me._adapter.InsertCommand.Parameters.Add(New Mono.Data.Sqlite.SqliteParameter("Fine", System.Data.DbType.[Single], 0, System.Data.ParameterDirection.Input, CType(0,Byte), CType(0,Byte), "Fine", System.Data.DataRowVersion.Current, false, Nothing))
+            Me._adapter.InsertCommand.Parameters.Add(New Mono.Data.Sqlite.SqliteParameter("Cu", System.Data.DbType.[Single], 0, System.Data.ParameterDirection.Input, CType(0,Byte), CType(0,Byte), "Cu", System.Data.DataRowVersion.Current, false, Nothing))
+            Me._adapter.InsertCommand.Parameters.Add(New Mono.Data.Sqlite.SqliteParameter("wopt", System.Data.DbType.[Single], 0, System.Data.ParameterDirection.Input, CType(0,Byte), CType(0,Byte), "wopt", System.Data.DataRowVersion.Current, false, Nothing))
+            Me._adapter.InsertCommand.Parameters.Add(New Mono.Data.Sqlite.SqliteParameter("w", System.Data.DbType.[Single], 0, System.Data.ParameterDirection.Input, CType(0,Byte), CType(0,Byte), "w", System.Data.DataRowVersion.Current, false, Nothing))
+            Me._adapter.InsertCommand.Parameters.Add(New Mono.Data.Sqlite.SqliteParameter("DegreSat", System.Data.DbType.[Single], 0, System.Data.ParameterDirection.Input, CType(0,Byte), CType(0,Byte), "DegreSat", System.Data.DataRowVersion.Current, false, Nothing))
+            Me._adapter.InsertCommand.Parameters.Add(New Mono.Data.Sqlite.SqliteParameter("Rhodmax", System.Data.DbType.[Single], 0, System.Data.ParameterDirection.Input, CType(0,Byte), CType(0,Byte), "Rhodmax", System.Data.DataRowVersion.Current, false, Nothing))
+            Me._adapter.InsertCommand.Parameters.Add(New Mono.Data.Sqlite.SqliteParameter("Rhod", System.Data.DbType.[Single], 0, System.Data.ParameterDirection.Input, CType(0,Byte), CType(0,Byte), "Rhod", System.Data.DataRowVersion.Current, false, Nothing))
+            Me._adapter.InsertCommand.Parameters.Add(New Mono.Data.Sqlite.SqliteParameter("RhoS", System.Data.DbType.[Single], 0, System.Data.ParameterDirection.Input, CType(0,Byte), CType(0,Byte), "RhoS", System.Data.DataRowVersion.Current, false, Nothing))
+            Me._adapter.InsertCommand.Parameters.Add(New Mono.Data.Sqlite.SqliteParameter("Abs", System.Data.DbType.[Single], 0, System.Data.ParameterDirection.Input, CType(0,Byte), CType(0,Byte), "Abs", System.Data.DataRowVersion.Current, false, Nothing))
+            Me._adapter.InsertCommand.Parameters.Add(New Mono.Data.Sqlite.SqliteParameter("GelMvSeche", System.Data.DbType.[Single], 0, System.Data.ParameterDirection.Input, CType(0,Byte), CType(0,Byte), "GelMvSeche", System.Data.DataRowVersion.Current, false, Nothing))
+            Me._adapter.InsertCommand.Parameters.Add(New Mono.Data.Sqlite.SqliteParameter("GelMvSolide", System.Data.DbType.[Single], 0, System.Data.ParameterDirection.Input, CType(0,Byte), CType(0,Byte), "GelMvSolide", System.Data.DataRowVersion.Current, false, Nothing))
+            Me._adapter.InsertCommand.Parameters.Add(New Mono.Data.Sqlite.SqliteParameter("Gelw", System.Data.DbType.[Single], 0, System.Data.ParameterDirection.Input, CType(0,Byte), CType(0,Byte), "Gelw", System.Data.DataRowVersion.Current, false, Nothing))
+            Me._adapter.InsertCommand.Parameters.Add(New Mono.Data.Sqlite.SqliteParameter("GelFines", System.Data.DbType.[Single], 0, System.Data.ParameterDirection.Input, CType(0,Byte), CType(0,Byte), "GelFines", System.Data.DataRowVersion.Current, false, Nothing))
+            Me._adapter.InsertCommand.Parameters.Add(New Mono.Data.Sqlite.SqliteParameter("GelaSP", System.Data.DbType.[Single], 0, System.Data.ParameterDirection.Input, CType(0,Byte), CType(0,Byte), "GelaSP", System.Data.DataRowVersion.Current, false, Nothing))
+            Me._adapter.InsertCommand.Parameters.Add(New Mono.Data.Sqlite.SqliteParameter("GelSPo", System.Data.DbType.[Single], 0, System.Data.ParameterDirection.Input, CType(0,Byte), CType(0,Byte), "GelSPo", System.Data.DataRowVersion.Current, false, Nothing))
+            Me._adapter.InsertCommand.Parameters.Add(New Mono.Data.Sqlite.SqliteParameter("Ks", System.Data.DbType.[Single], 0, System.Data.ParameterDirection.Input, CType(0,Byte), CType(0,Byte), "Ks", System.Data.DataRowVersion.Current, false, Nothing))
+            Me._adapter.InsertCommand.Parameters.Add(New Mono.Data.Sqlite.SqliteParameter("SSSol", System.Data.DbType.[Single], 0, System.Data.ParameterDirection.Input, CType(0,Byte), CType(0,Byte), "SSSol", System.Data.DataRowVersion.Current, false, Nothing))
+            Me._adapter.InsertCommand.Parameters.Add(New Mono.Data.Sqlite.SqliteParameter("Chi", System.Data.DbType.[Single], 0, System.Data.ParameterDirection.Input, CType(0,Byte), CType(0,Byte), "Chi", System.Data.DataRowVersion.Current, false, Nothing))
+            Me._adapter.InsertCommand.Parameters.Add(New Mono.Data.Sqlite.SqliteParameter("Eta", System.Data.DbType.[Single], 0, System.Data.ParameterDirection.Input, CType(0,Byte), CType(0,Byte), "Eta", System.Data.DataRowVersion.Current, false, Nothing))
+            Me._adapter.InsertCommand.Parameters.Add(New Mono.Data.Sqlite.SqliteParameter("KappaKu", System.Data.DbType.[Single], 0, System.Data.ParameterDirection.Input, CType(0,Byte), CType(0,Byte), "KappaKu", System.Data.DataRowVersion.Current, false, Nothing))
+            Me._adapter.InsertCommand.Parameters.Add(New Mono.Data.Sqlite.SqliteParameter("KappaKf", System.Data.DbType.[Single], 0, System.Data.ParameterDirection.Input, CType(0,Byte), CType(0,Byte), "KappaKf", System.Data.DataRowVersion.Current, false, Nothing))
+            Me._adapter.InsertCommand.Parameters.Add(New Mono.Data.Sqlite.SqliteParameter("H", System.Data.DbType.Int16, 0, System.Data.ParameterDirection.Input, CType(0,Byte), CType(0,Byte), "H", System.Data.DataRowVersion.Current, false, Nothing))
+            Me._adapter.InsertCommand.Parameters.Add(New Mono.Data.Sqlite.SqliteParameter("Hmin", System.Data.DbType.Int16, 0, System.Data.ParameterDirection.Input, CType(0,Byte), CType(0,Byte), "Hmin", System.Data.DataRowVersion.Current, false, Nothing))
+            Me._adapter.InsertCommand.Parameters.Add(New Mono.Data.Sqlite.SqliteParameter("Hmax", System.Data.DbType.Int16, 0, System.Data.ParameterDirection.Input, CType(0,Byte), CType(0,Byte), "Hmax", System.Data.DataRowVersion.Current, false, Nothing))
+            Me._adapter.InsertCommand.Parameters.Add(New Mono.Data.Sqlite.SqliteParameter("DefautGel", System.Data.DbType.Int32, 0, System.Data.ParameterDirection.Input, CType(0,Byte), CType(0,Byte), "DefautGel", System.Data.DataRowVersion.Current, false, Nothing))
         End Sub
         
         <System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "15.0.0.0")>  _
         Private Sub InitConnection()
-            Me._connection = New System.Data.OleDb.OleDbConnection()
+            Me._connection = New Mono.Data.Sqlite.SqliteConnection()
             Me._connection.ConnectionString = My.MySettings.Default.BD_renriLioConnectionString
         End Sub
         
         <System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "15.0.0.0")>  _
         Private Sub InitCommandCollection()
-            Me._commandCollection = New System.Data.OleDb.OleDbCommand(5) {}
-            Me._commandCollection(0) = New System.Data.OleDb.OleDbCommand()
+            Me._commandCollection = New Mono.Data.Sqlite.SqliteCommand(5) {}
+            Me._commandCollection(0) = New Mono.Data.Sqlite.SqliteCommand()
             Me._commandCollection(0).Connection = Me.Connection
             Me._commandCollection(0).CommandText = "SELECT Cle, Classe, NomMateriau, Type, Description, [Niveau 1], k1, k2, k3, [Nivea"& _ 
                 "u 2], Fine, Cu, wopt, w, DegreSat, Rhodmax, Rhod, RhoS, Abs, GelMvSeche, GelMvSo"& _ 
                 "lide, Gelw, GelFines, GelaSP, GelSPo, Ks, SSSol, Chi, Eta, KappaKu, KappaKf, H, "& _ 
                 "Hmin, Hmax, DefautGel FROM MateriauxGranulaire"
             Me._commandCollection(0).CommandType = System.Data.CommandType.Text
-            Me._commandCollection(1) = New System.Data.OleDb.OleDbCommand()
+            Me._commandCollection(1) = New Mono.Data.Sqlite.SqliteCommand()
             Me._commandCollection(1).Connection = Me.Connection
             Me._commandCollection(1).CommandText = "SELECT     Classe, GelMvSeche, Gelw, GelSPo, Ks, Chi, Eta, GelMvSolide, KappaKf, Ka"& _ 
                 "ppaKu, SSSol, GelaSP, DefautGel"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"FROM        MateriauxGranulaire"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"WHERE     (DefautG"& _ 
                 "el = ?) AND (Classe = ?)"
             Me._commandCollection(1).CommandType = System.Data.CommandType.Text
-            Me._commandCollection(1).Parameters.Add(New System.Data.OleDb.OleDbParameter("DefautGel", System.Data.OleDb.OleDbType.[Integer], 0, System.Data.ParameterDirection.Input, CType(0,Byte), CType(0,Byte), "DefautGel", System.Data.DataRowVersion.Current, false, Nothing))
-            Me._commandCollection(1).Parameters.Add(New System.Data.OleDb.OleDbParameter("Classe", System.Data.OleDb.OleDbType.WChar, 50, System.Data.ParameterDirection.Input, CType(0,Byte), CType(0,Byte), "Classe", System.Data.DataRowVersion.Current, false, Nothing))
-            Me._commandCollection(2) = New System.Data.OleDb.OleDbCommand()
+            Me._commandCollection(1).Parameters.Add(New Mono.Data.Sqlite.SqliteParameter("DefautGel", System.Data.DbType.Int32, 0, System.Data.ParameterDirection.Input, CType(0,Byte), CType(0,Byte), "DefautGel", System.Data.DataRowVersion.Current, false, Nothing))
+            Me._commandCollection(1).Parameters.Add(New Mono.Data.Sqlite.SqliteParameter("Classe", System.Data.DbType.String, 50, System.Data.ParameterDirection.Input, CType(0,Byte), CType(0,Byte), "Classe", System.Data.DataRowVersion.Current, false, Nothing))
+            Me._commandCollection(2) = New Mono.Data.Sqlite.SqliteCommand()
             Me._commandCollection(2).Connection = Me.Connection
             Me._commandCollection(2).CommandText = "SELECT DISTINCT Classe"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"FROM        MateriauxGranulaire"
             Me._commandCollection(2).CommandType = System.Data.CommandType.Text
-            Me._commandCollection(3) = New System.Data.OleDb.OleDbCommand()
+            Me._commandCollection(3) = New Mono.Data.Sqlite.SqliteCommand()
             Me._commandCollection(3).Connection = Me.Connection
             Me._commandCollection(3).CommandText = "SELECT DISTINCT NomMateriau, Type, Classe, Description, Cle, H, Hmin, Hmax"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"FROM            "& _ 
                 "MateriauxGranulaire"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"WHERE        (Classe = ?)"
             Me._commandCollection(3).CommandType = System.Data.CommandType.Text
-            Me._commandCollection(3).Parameters.Add(New System.Data.OleDb.OleDbParameter("Classe", System.Data.OleDb.OleDbType.WChar, 50, System.Data.ParameterDirection.Input, CType(0,Byte), CType(0,Byte), "Classe", System.Data.DataRowVersion.Current, false, Nothing))
-            Me._commandCollection(4) = New System.Data.OleDb.OleDbCommand()
+            Me._commandCollection(3).Parameters.Add(New Mono.Data.Sqlite.SqliteParameter("Classe", System.Data.DbType.String, 50, System.Data.ParameterDirection.Input, CType(0,Byte), CType(0,Byte), "Classe", System.Data.DataRowVersion.Current, false, Nothing))
+            Me._commandCollection(4) = New Mono.Data.Sqlite.SqliteCommand()
             Me._commandCollection(4).Connection = Me.Connection
             Me._commandCollection(4).CommandText = "SELECT     Abs, Classe, Cle, Cu, DegreSat, Description, Fine, GelFines, GelMvSeche, "& _ 
                 "GelSPo, Gelw, [Niveau 1], [Niveau 2], NomMateriau, RhoS, Rhod, Rhodmax, Type, k1"& _ 
@@ -250,8 +250,8 @@ Namespace BD_renriLioDataSetTableAdapters
                 " KappaKu, SSSol, "&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"                  GelaSP"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"FROM        MateriauxGranulaire"& _ 
                 Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"WHERE     ([Niveau 1] = 1) AND (Classe = ?)"
             Me._commandCollection(4).CommandType = System.Data.CommandType.Text
-            Me._commandCollection(4).Parameters.Add(New System.Data.OleDb.OleDbParameter("Classe", System.Data.OleDb.OleDbType.WChar, 50, System.Data.ParameterDirection.Input, CType(0,Byte), CType(0,Byte), "Classe", System.Data.DataRowVersion.Current, false, Nothing))
-            Me._commandCollection(5) = New System.Data.OleDb.OleDbCommand()
+            Me._commandCollection(4).Parameters.Add(New Mono.Data.Sqlite.SqliteParameter("Classe", System.Data.DbType.String, 50, System.Data.ParameterDirection.Input, CType(0,Byte), CType(0,Byte), "Classe", System.Data.DataRowVersion.Current, false, Nothing))
+            Me._commandCollection(5) = New Mono.Data.Sqlite.SqliteCommand()
             Me._commandCollection(5).Connection = Me.Connection
             Me._commandCollection(5).CommandText = "SELECT        Abs, Classe, Cle, Cu, DegreSat, Description, Fine, GelFines, GelMvSeche, "& _ 
                 "GelSPo, Gelw, [Niveau 1], [Niveau 2], NomMateriau, RhoS, Rhod, Rhodmax, Type, k1,"& _ 
@@ -259,7 +259,7 @@ Namespace BD_renriLioDataSetTableAdapters
                 " KappaKu, SSSol, GelaSP"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"FROM            MateriauxGranulaire"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"WHERE        ([N"& _ 
                 "iveau 2] = 1) AND (Classe = ?)"
             Me._commandCollection(5).CommandType = System.Data.CommandType.Text
-            Me._commandCollection(5).Parameters.Add(New System.Data.OleDb.OleDbParameter("Classe", System.Data.OleDb.OleDbType.WChar, 50, System.Data.ParameterDirection.Input, CType(0,Byte), CType(0,Byte), "Classe", System.Data.DataRowVersion.Current, false, Nothing))
+            Me._commandCollection(5).Parameters.Add(New Mono.Data.Sqlite.SqliteParameter("Classe", System.Data.DbType.String, 50, System.Data.ParameterDirection.Input, CType(0,Byte), CType(0,Byte), "Classe", System.Data.DataRowVersion.Current, false, Nothing))
         End Sub
         
         <System.Diagnostics.DebuggerNonUserCodeAttribute(),  _

@@ -29,9 +29,9 @@ CREATE TABLE [Unpaved] (
 
 -- Laws only 002 offers.
 INSERT INTO [LoiEndommagement] ([N°], [NomLoi], [Categorie], [C], [KF1], [KF2], [KF3], [CR], [KR1], [KR2]) VALUES
-(10, 'Homsi et al. (2012)', 'Fatigue', 0.9, 3.8, 0.6, 0, 0, NULL, NULL),
-(11, 'Pérez-Bilodeau-Doré model', 'Ornierage', NULL, NULL, NULL, NULL, 1, 1e-09, 4.5),
-(12, 'Asphalt Institute', 'ruttingAC', NULL, 1, 1, 1, 1, 1e-05, 4);
+(10, 'Homsi et al. (2012)', 'Fatigue', 0.9, 3.8, 0.6, 0, 0, 0, 0),
+(11, 'Pérez-Bilodeau-Doré model', 'Ornierage', 0, 0, 0, 0, 1, 1e-09, 4.5),
+(12, 'Asphalt Institute', 'ruttingAC', 0, 1, 1, 1, 1, 1e-05, 4);
 
 INSERT INTO [PerezBilodeauDore] ([Material], [Defaut], [NomLoi], [b1_PC], [c1_PC], [b2_PC], [b1_SS], [c1_SS], [b2_SS]) VALUES
 ('Default', 1, 'Pérez-Bilodeau-Doré model', 5e-05, 0.3, 0.4, 5e-05, 0.3, 0.4),
