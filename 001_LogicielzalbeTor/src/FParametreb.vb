@@ -1128,13 +1128,18 @@ Public Class FParametreb
     End Sub
 
     ''' <summary>
-    ''' Sets the translated captions from the check state of ChangeToFrancais on FHome. Labela,
+    ''' Sets the translated captions from the check state of ChangeToFrancais on FHome (in
+    ''' renriLio, which also compiles this file, from General.French, as frmStructure does). Labela,
     ''' Labelb and LabelEquation keep their designer text in both languages. Within this class it
     ''' runs only from Load, which fires once per instance, so a window that is hidden and shown
     ''' again keeps its first language.
     ''' </summary>
     Public Function language()
+#If RENRILIO Then
+        If General.French = True Then
+#Else
         If FHome.ChangeToFrancais.Checked = True Then
+#End If
             Me.Text = "Détermination du paramètre b"
             Label1.Text = "Entrez au minimum 3 points obtenus par l'essai Contrainte-Déflexion"
             GroupBoxDonnee.Text = "Données expérimentales"
@@ -1158,7 +1163,8 @@ Public Class FParametreb
 
 
     ''' <summary>
-    ''' Copies the fitted intercept into the selected layer on FStructure. Controls there are found
+    ''' Copies the fitted intercept into the selected layer on FStructure (frmStructure in renriLio,
+    ''' joined by an Import alias). Controls there are found
     ''' by name: the selected tab's Name is the suffix, the group box must be a direct child of the
     ''' tab page, and the text box and label must be direct children of the group box. A name that
     ''' does not match gives Nothing, and the next member access throws NullReferenceException.
