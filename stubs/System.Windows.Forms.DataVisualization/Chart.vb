@@ -285,7 +285,7 @@ Public Class Chart
         ' Grid and tick labels.
         Using far As New StringFormat() With {.Alignment = StringAlignment.Far, .LineAlignment = StringAlignment.Center},
               mid As New StringFormat() With {.Alignment = StringAlignment.Center}
-            For Each v As Double In Ticks(xr)
+            For Each v As Double In Ticks(xr, If(hasBars, 1.0, 0.0))
                 Dim x As Single = px(v)
                 If area.AxisX.MajorGrid.Enabled Then
                     Using p As New Pen(area.AxisX.MajorGrid.LineColor) : g.DrawLine(p, x, plot.Top, x, plot.Bottom) : End Using
@@ -299,7 +299,7 @@ Public Class Chart
             End If
             For k As Integer = 0 To If(hasY2, 1, 0)
                 Dim ax As Axis = If(k = 1, area.AxisY2, area.AxisY)
-                For Each v As Double In Ticks(If(k = 1, y2r, yr))
+                For Each v As Double In Ticks(If(k = 1, y2r, yr), 0)
                     Dim y As Single = py(v, k)
                     If ax.MajorGrid.Enabled Then
                         Using p As New Pen(ax.MajorGrid.LineColor) : g.DrawLine(p, plot.Left, y, plot.Right, y) : End Using
@@ -378,9 +378,9 @@ Public Class Chart
         g.Clip = clip
     End Sub
 
-    Private Shared Function Ticks(range As Double()) As List(Of Double)
+    Private Shared Function Ticks(range As Double(), minStep As Double) As List(Of Double)
         Dim list As New List(Of Double)
-        Dim st As Double = NiceStep(range(1) - range(0))
+        Dim st As Double = Math.Max(minStep, NiceStep(range(1) - range(0)))
         Dim v As Double = Math.Ceiling(range(0) / st - 0.000001) * st
         While v <= range(1) + st * 0.000001 AndAlso list.Count < 50
             list.Add(v)
