@@ -450,7 +450,7 @@ Partial Public Class FHome
         ' Without the frost option, the list and IRI chart are cleared and hidden so that results
         ' from an earlier run are not shown.
         If calculoGel = 1 Then
-            Call CalculoIRI_Zalreno()
+            Call CalculoIRI_Erdrick()
         Else
             FFeuilleResultat.ListBox1.Items.Clear()
             FFeuilleResultat.Chart_IRI.Visible = False

@@ -188,7 +188,7 @@ Partial Public Class FNbEcas
         CalculNecas()
     End Sub
     Private Sub ComboBoxClasseRoute_SelectedIndexChanged(sender As Object, e As EventArgs) Handles ComboBoxClasseRoute.SelectedIndexChanged
-        YearDesign_NORREREX()
+        YearDesign_MTQ()
         If ComboBoxClasseRoute.Text = "" Then
             LabelCalculCA.Text = "CA"
         Else
