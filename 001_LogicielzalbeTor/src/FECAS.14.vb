@@ -433,7 +433,7 @@ fin:
 
     End Sub
 
-    Private Sub FECAS_Closed(eventSender As System.Object, eventArgs As System.Windows.Forms.FormClosingEventArgs)
+    Private Sub FECAS_Closed(eventSender As System.Object, eventArgs As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
 
         ' Unless a new project is under way or ModifierVehicule is set, closing is cancelled and
         ' the form is hidden. The form instance and its entries therefore survive, and

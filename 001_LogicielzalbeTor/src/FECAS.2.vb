@@ -7,8 +7,9 @@ Partial Public Class FECAS
     ''' Runs the startup steps in order: vehicle lists first, then the input rows, then the window
     ''' size.
     ''' </summary>
-    Private Sub FECAS_Load(sender As Object, e As EventArgs)
+    Private Sub FECAS_Load(sender As Object, e As EventArgs) Handles MyBase.Load
 
+        language()
         initialisation = 1 'Pour éviter que lespopups des bateries ne s'affiche au lancement
 
 

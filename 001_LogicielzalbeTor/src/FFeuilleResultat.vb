@@ -4,7 +4,7 @@ Partial Public Class FFeuilleResultat
     Inherits System.Windows.Forms.Form
 
 #Region "Partie exécutive du formulaire"
-    Private Sub FFeuilleResultat_Load(sender As Object, e As EventArgs)
+    Private Sub FFeuilleResultat_Load(sender As Object, e As EventArgs) Handles MyBase.Load
 
         ' SelectTab by index throws ArgumentOutOfRangeException if the control has fewer than ten
         ' pages, so reordering or removing tab pages in the designer changes which page opens
@@ -77,48 +77,7 @@ Partial Public Class FFeuilleResultat
 
             'Ajoute les valeurs à la fin du fichier existant
 
-            ligsauv = ligsauv & TextBoxResultatInformation.Text & vbNewLine & vbNewLine
-            ligsauv = ligsauv & TextBoxConditionClimatique.Text & vbNewLine & vbNewLine
-            ligsauv = ligsauv & TextBoxConditionCharge.Text & vbNewLine & vbNewLine
-            ligsauv = ligsauv & TextBoxCaracteristiqueStructure.Text & vbNewLine & vbNewLine
-
-            ' The five season blocks follow tab order: fall, winter, early spring, late spring,
-            ' summer. Each block is the season text box, then the fatigue life line and the
-            ' rutting life line.
-            ligsauv = ligsauv & TextBoxSaison1.Text & vbNewLine
-            ' Each exported line is a caption label followed by its value label. The captions come
-            ' from language(), so the file is written in the language of the interface.
-            ligsauv = ligsauv & LabelDureeVieFatigueSaison1.Text & LabeltexteVieFatigueSaison1.Text & vbNewLine
-            ligsauv = ligsauv & LabelDureeVieOrniereSaison1.Text & LabeltexteVieOrniereSaison1.Text & vbNewLine & vbNewLine
-
-            ligsauv = ligsauv & TextBoxSaison2.Text & vbNewLine
-            ligsauv = ligsauv & LabelDureeVieFatigueSaison2.Text & LabeltexteVieFatigueSaison2.Text & vbNewLine
-            ligsauv = ligsauv & LabelDureeVieOrniereSaison2.Text & LabeltexteVieOrniereSaison2.Text & vbNewLine & vbNewLine
-
-            ligsauv = ligsauv & TextBoxSaison3.Text & vbNewLine
-            ligsauv = ligsauv & LabelDureeVieFatigueSaison3.Text & LabeltexteVieFatigueSaison3.Text & vbNewLine
-            ligsauv = ligsauv & LabelDureeVieOrniereSaison3.Text & LabeltexteVieOrniereSaison3.Text & vbNewLine & vbNewLine
-
-            ligsauv = ligsauv & TextBoxSaison4.Text & vbNewLine
-            ligsauv = ligsauv & LabelDureeVieFatigueSaison4.Text & LabeltexteVieFatigueSaison4.Text & vbNewLine
-            ligsauv = ligsauv & LabelDureeVieOrniereSaison4.Text & LabeltexteVieOrniereSaison4.Text & vbNewLine & vbNewLine
-
-            ligsauv = ligsauv & TextBoxSaison5.Text & vbNewLine
-            ligsauv = ligsauv & LabelDureeVieFatigueSaison5.Text & LabeltexteVieFatigueSaison5.Text & vbNewLine
-            ligsauv = ligsauv & LabelDureeVieOrniereSaison5.Text & LabeltexteVieOrniereSaison5.Text & vbNewLine & vbNewLine
-
-            ' The summary lines repeat the design objective and the admissible fatigue and rutting
-            ' passes shown on the results tab.
-            ligsauv = ligsauv & LabelObjectifText.Text & LabelEcasDimensionnement.Text & vbNewLine & vbNewLine
-            ligsauv = ligsauv & LabelEcasFatigueText.Text & LabelEcasFatigue.Text & vbNewLine & vbNewLine
-            ligsauv = ligsauv & LabelEcasOrniereText.Text & LabelEcasOrniere.Text & vbNewLine & vbNewLine
-
-            ' The frost lines pair penetration, heave, road type and admissible heave, in that
-            ' order.
-            ligsauv = ligsauv & LabelPenetrationGel.Text & LabelResultatPenetration.Text & vbNewLine & vbNewLine
-            ligsauv = ligsauv & LabelSoulevementtext.Text & LabelResultatSoulevement.Text & vbNewLine & vbNewLine
-            ligsauv = ligsauv & LabeltypeRoute.Text & LabelResultatTypeDeRoute.Text & vbNewLine & vbNewLine
-            ligsauv = ligsauv & LabelSoulevementAdmissible.Text & LabelResultatSoulevementAdmissible.Text & vbNewLine & vbNewLine
+            ligsauv = TexteResultats()
 
             'Essaye d'effacer les donnés précédentes
             Try
@@ -139,6 +98,66 @@ Partial Public Class FFeuilleResultat
         End If
 
 
+    End Sub
+
+    ''' <summary>
+    ''' Text of the results sheet, as exported to a file and shown as the report.
+    ''' </summary>
+    Private Function TexteResultats() As String
+        Dim ligsauv As String = ""
+        ligsauv = ligsauv & TextBoxResultatInformation.Text & vbNewLine & vbNewLine
+        ligsauv = ligsauv & TextBoxConditionClimatique.Text & vbNewLine & vbNewLine
+        ligsauv = ligsauv & TextBoxConditionCharge.Text & vbNewLine & vbNewLine
+        ligsauv = ligsauv & TextBoxCaracteristiqueStructure.Text & vbNewLine & vbNewLine
+
+        ' The five season blocks follow tab order: fall, winter, early spring, late spring,
+        ' summer. Each block is the season text box, then the fatigue life line and the
+        ' rutting life line.
+        ligsauv = ligsauv & TextBoxSaison1.Text & vbNewLine
+        ' Each exported line is a caption label followed by its value label. The captions come
+        ' from language(), so the file is written in the language of the interface.
+        ligsauv = ligsauv & LabelDureeVieFatigueSaison1.Text & LabeltexteVieFatigueSaison1.Text & vbNewLine
+        ligsauv = ligsauv & LabelDureeVieOrniereSaison1.Text & LabeltexteVieOrniereSaison1.Text & vbNewLine & vbNewLine
+
+        ligsauv = ligsauv & TextBoxSaison2.Text & vbNewLine
+        ligsauv = ligsauv & LabelDureeVieFatigueSaison2.Text & LabeltexteVieFatigueSaison2.Text & vbNewLine
+        ligsauv = ligsauv & LabelDureeVieOrniereSaison2.Text & LabeltexteVieOrniereSaison2.Text & vbNewLine & vbNewLine
+
+        ligsauv = ligsauv & TextBoxSaison3.Text & vbNewLine
+        ligsauv = ligsauv & LabelDureeVieFatigueSaison3.Text & LabeltexteVieFatigueSaison3.Text & vbNewLine
+        ligsauv = ligsauv & LabelDureeVieOrniereSaison3.Text & LabeltexteVieOrniereSaison3.Text & vbNewLine & vbNewLine
+
+        ligsauv = ligsauv & TextBoxSaison4.Text & vbNewLine
+        ligsauv = ligsauv & LabelDureeVieFatigueSaison4.Text & LabeltexteVieFatigueSaison4.Text & vbNewLine
+        ligsauv = ligsauv & LabelDureeVieOrniereSaison4.Text & LabeltexteVieOrniereSaison4.Text & vbNewLine & vbNewLine
+
+        ligsauv = ligsauv & TextBoxSaison5.Text & vbNewLine
+        ligsauv = ligsauv & LabelDureeVieFatigueSaison5.Text & LabeltexteVieFatigueSaison5.Text & vbNewLine
+        ligsauv = ligsauv & LabelDureeVieOrniereSaison5.Text & LabeltexteVieOrniereSaison5.Text & vbNewLine & vbNewLine
+
+        ' The summary lines repeat the design objective and the admissible fatigue and rutting
+        ' passes shown on the results tab.
+        ligsauv = ligsauv & LabelObjectifText.Text & LabelEcasDimensionnement.Text & vbNewLine & vbNewLine
+        ligsauv = ligsauv & LabelEcasFatigueText.Text & LabelEcasFatigue.Text & vbNewLine & vbNewLine
+        ligsauv = ligsauv & LabelEcasOrniereText.Text & LabelEcasOrniere.Text & vbNewLine & vbNewLine
+
+        ' The frost lines pair penetration, heave, road type and admissible heave, in that
+        ' order.
+        ligsauv = ligsauv & LabelPenetrationGel.Text & LabelResultatPenetration.Text & vbNewLine & vbNewLine
+        ligsauv = ligsauv & LabelSoulevementtext.Text & LabelResultatSoulevement.Text & vbNewLine & vbNewLine
+        ligsauv = ligsauv & LabeltypeRoute.Text & LabelResultatTypeDeRoute.Text & vbNewLine & vbNewLine
+        ligsauv = ligsauv & LabelSoulevementAdmissible.Text & LabelResultatSoulevementAdmissible.Text & vbNewLine & vbNewLine
+        Return ligsauv
+    End Function
+
+    ''' <summary>
+    ''' The report is the exported text, written to the temporary folder and opened in the default
+    ''' text viewer. The fixed name means each report replaces the previous one.
+    ''' </summary>
+    Private Sub ButtonReport_Click(sender As Object, e As EventArgs) Handles ButtonReport.Click
+        Dim fichier As String = Path.Combine(Path.GetTempPath(), "Rapport.txt")
+        File.WriteAllText(fichier, TexteResultats(), New System.Text.UTF8Encoding(True))
+        Process.Start(fichier)
     End Sub
 
 #End Region
