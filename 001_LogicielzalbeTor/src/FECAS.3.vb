@@ -9,9 +9,10 @@ Partial Public Class FECAS
     Private Sub ActiverComboxEtTextBox(ByVal ComboxEntree As ComboBox, ByVal DatasourceEntree As donnee_logicielDataSet, ByVal textboxEntree As TextBox)
         ComboxEntree.Enabled = True
         ' Each list gets its own dataset, so each has its own current row. Lists sharing one
-        ' dataset would all move together, along with every text box bound to it.
-        ComboxEntree.DataSource = DatasourceEntree
-        ComboxEntree.DisplayMember = "ClassesVehicule.Nom du véhicule"
+        ' dataset would all move together, along with every text box bound to it. The list is
+        ' bound to the table itself, as Mono lists no rows through a "Table.Column" member.
+        ComboxEntree.DataSource = DatasourceEntree.ClassesVehicule
+        ComboxEntree.DisplayMember = "Nom du véhicule"
         ' Binding a data source selects the first row. Setting -1 clears it, so no vehicle is
         ' chosen until the user picks one. This raises SelectedIndexChanged, which the handlers
         ' guard against.
@@ -24,10 +25,10 @@ Partial Public Class FECAS
         ' A control cannot hold two bindings on Text, so the old one is removed first. Adding
         ' without Clear would throw on the second selection.
         textboxEntree.DataBindings.Clear()
-        ' This uses the same dataset and "ClassesVehicule" path as the list, so the text box
+        ' This uses the same ClassesVehicule table as the list, so the text box
         ' follows the row selected in that list. True turns on formatting, so DBNull shows as an
         ' empty box.
-        textboxEntree.DataBindings.Add(New Binding("Text", DatasourceEntree, "ClassesVehicule.ECAS", True))
+        textboxEntree.DataBindings.Add(New Binding("Text", DatasourceEntree.ClassesVehicule, "ECAS", True))
     End Sub
 
     Private Sub ActiverTextBoxTab(ByVal ComboboxEntree As ComboBox, ByVal DatasourceEntree As donnee_logicielDataSet, ByVal textboxEssieu1 As TextBox, ByVal textboxEssieu2 As TextBox, ByVal textboxEssieu3 As TextBox, ByVal textboxEssieu4 As TextBox, ByVal textboxEssieu5 As TextBox, ByVal textboxPoids1 As TextBox, ByVal textboxPoids2 As TextBox, ByVal textboxPoids3 As TextBox, ByVal textboxPoids4 As TextBox, ByVal textboxPoids5 As TextBox, ByVal textboxnom As TextBox, ByVal textboxECAS As TextBox)
@@ -46,18 +47,18 @@ Partial Public Class FECAS
         textboxPoids5.DataBindings.Clear()
         textboxnom.DataBindings.Clear()
         textboxECAS.DataBindings.Clear()
-        textboxEssieu1.DataBindings.Add(New Binding("Text", DatasourceEntree, "ClassesVehicule.Type essieu 1", True))
-        textboxEssieu2.DataBindings.Add(New Binding("Text", DatasourceEntree, "ClassesVehicule.Type essieu 2", True))
-        textboxEssieu3.DataBindings.Add(New Binding("Text", DatasourceEntree, "ClassesVehicule.Type essieu 3", True))
-        textboxEssieu4.DataBindings.Add(New Binding("Text", DatasourceEntree, "ClassesVehicule.Type essieu 4", True))
-        textboxEssieu5.DataBindings.Add(New Binding("Text", DatasourceEntree, "ClassesVehicule.Type essieu 5", True))
-        textboxPoids1.DataBindings.Add(New Binding("Text", DatasourceEntree, "ClassesVehicule.Charge essieu 1", True))
-        textboxPoids2.DataBindings.Add(New Binding("Text", DatasourceEntree, "ClassesVehicule.Charge essieu 2", True))
-        textboxPoids3.DataBindings.Add(New Binding("Text", DatasourceEntree, "ClassesVehicule.Charge essieu 3", True))
-        textboxPoids4.DataBindings.Add(New Binding("Text", DatasourceEntree, "ClassesVehicule.Charge essieu 4", True))
-        textboxPoids5.DataBindings.Add(New Binding("Text", DatasourceEntree, "ClassesVehicule.Charge essieu 5", True))
-        textboxnom.DataBindings.Add(New Binding("Text", DatasourceEntree, "ClassesVehicule.Nom du véhicule", True))
-        textboxECAS.DataBindings.Add(New Binding("Text", DatasourceEntree, "ClassesVehicule.Ecas", True))
+        textboxEssieu1.DataBindings.Add(New Binding("Text", DatasourceEntree.ClassesVehicule, "Type essieu 1", True))
+        textboxEssieu2.DataBindings.Add(New Binding("Text", DatasourceEntree.ClassesVehicule, "Type essieu 2", True))
+        textboxEssieu3.DataBindings.Add(New Binding("Text", DatasourceEntree.ClassesVehicule, "Type essieu 3", True))
+        textboxEssieu4.DataBindings.Add(New Binding("Text", DatasourceEntree.ClassesVehicule, "Type essieu 4", True))
+        textboxEssieu5.DataBindings.Add(New Binding("Text", DatasourceEntree.ClassesVehicule, "Type essieu 5", True))
+        textboxPoids1.DataBindings.Add(New Binding("Text", DatasourceEntree.ClassesVehicule, "Charge essieu 1", True))
+        textboxPoids2.DataBindings.Add(New Binding("Text", DatasourceEntree.ClassesVehicule, "Charge essieu 2", True))
+        textboxPoids3.DataBindings.Add(New Binding("Text", DatasourceEntree.ClassesVehicule, "Charge essieu 3", True))
+        textboxPoids4.DataBindings.Add(New Binding("Text", DatasourceEntree.ClassesVehicule, "Charge essieu 4", True))
+        textboxPoids5.DataBindings.Add(New Binding("Text", DatasourceEntree.ClassesVehicule, "Charge essieu 5", True))
+        textboxnom.DataBindings.Add(New Binding("Text", DatasourceEntree.ClassesVehicule, "Nom du véhicule", True))
+        textboxECAS.DataBindings.Add(New Binding("Text", DatasourceEntree.ClassesVehicule, "Ecas", True))
     End Sub
 
 

@@ -41,7 +41,7 @@ Partial Class FMessageTemporaire
         '
         'TimerFermeture
         '
-        Me.TimerFermeture.Interval = 3000
+        Me.TimerFermeture.Interval = 4000
         '
         'FMessageTemporaire
         '
