@@ -279,14 +279,14 @@ Partial Class FECAS
         Me.LabelSelectionCamion.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.LabelSelectionCamion.Location = New System.Drawing.Point(38, 20)
         Me.LabelSelectionCamion.Name = "LabelSelectionCamion"
-        Me.LabelSelectionCamion.Size = New System.Drawing.Size(190, 40)
+        Me.LabelSelectionCamion.Size = New System.Drawing.Size(176, 40)
         Me.LabelSelectionCamion.TabIndex = 0
         Me.LabelSelectionCamion.Text = "Selectionner les types de véhicules" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "parmi la base de donnée"
         '
         'Labelquantité
         '
         Me.Labelquantité.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Labelquantité.Location = New System.Drawing.Point(240, 20)
+        Me.Labelquantité.Location = New System.Drawing.Point(222, 20)
         Me.Labelquantité.Name = "Labelquantité"
         Me.Labelquantité.Size = New System.Drawing.Size(70, 40)
         Me.Labelquantité.TabIndex = 1
@@ -294,19 +294,19 @@ Partial Class FECAS
         '
         'Label21
         '
-        Me.Label21.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Label21.Location = New System.Drawing.Point(330, 14)
+        Me.Label21.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Label21.Location = New System.Drawing.Point(294, 12)
         Me.Label21.Name = "Label21"
-        Me.Label21.Size = New System.Drawing.Size(85, 50)
+        Me.Label21.Size = New System.Drawing.Size(102, 54)
         Me.Label21.TabIndex = 2
         Me.Label21.Text = "Coefficient " & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "d'agressivité " & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "moyen"
         '
         'Label22
         '
-        Me.Label22.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Label22.Location = New System.Drawing.Point(420, 14)
+        Me.Label22.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Label22.Location = New System.Drawing.Point(398, 12)
         Me.Label22.Name = "Label22"
-        Me.Label22.Size = New System.Drawing.Size(85, 50)
+        Me.Label22.Size = New System.Drawing.Size(108, 54)
         Me.Label22.TabIndex = 3
         Me.Label22.Text = "Coefficient " & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "d'agressivité " & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "total"
         '
@@ -327,14 +327,14 @@ Partial Class FECAS
         Me.ComboBox1.FormattingEnabled = True
         Me.ComboBox1.Location = New System.Drawing.Point(38, 70)
         Me.ComboBox1.Name = "ComboBox1"
-        Me.ComboBox1.Size = New System.Drawing.Size(190, 21)
+        Me.ComboBox1.Size = New System.Drawing.Size(176, 21)
         Me.ComboBox1.TabIndex = 5
         '
         'TextBoxQ1
         '
-        Me.TextBoxQ1.Location = New System.Drawing.Point(240, 70)
+        Me.TextBoxQ1.Location = New System.Drawing.Point(222, 70)
         Me.TextBoxQ1.Name = "TextBoxQ1"
-        Me.TextBoxQ1.Size = New System.Drawing.Size(70, 20)
+        Me.TextBoxQ1.Size = New System.Drawing.Size(64, 20)
         Me.TextBoxQ1.TabIndex = 6
         Me.TextBoxQ1.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
         '
@@ -342,7 +342,7 @@ Partial Class FECAS
         '
         Me.Label11.AutoSize = True
         Me.Label11.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Label11.Location = New System.Drawing.Point(314, 73)
+        Me.Label11.Location = New System.Drawing.Point(292, 73)
         Me.Label11.Name = "Label11"
         Me.Label11.Size = New System.Drawing.Size(14, 13)
         Me.Label11.TabIndex = 7
@@ -351,7 +351,7 @@ Partial Class FECAS
         'TextBoxCAM1
         '
         Me.TextBoxCAM1.BackColor = System.Drawing.SystemColors.Control
-        Me.TextBoxCAM1.Location = New System.Drawing.Point(330, 70)
+        Me.TextBoxCAM1.Location = New System.Drawing.Point(308, 70)
         Me.TextBoxCAM1.Name = "TextBoxCAM1"
         Me.TextBoxCAM1.Size = New System.Drawing.Size(75, 20)
         Me.TextBoxCAM1.TabIndex = 8
@@ -362,7 +362,7 @@ Partial Class FECAS
         'TextBoxCAT1
         '
         Me.TextBoxCAT1.BackColor = System.Drawing.SystemColors.Control
-        Me.TextBoxCAT1.Location = New System.Drawing.Point(420, 70)
+        Me.TextBoxCAT1.Location = New System.Drawing.Point(402, 70)
         Me.TextBoxCAT1.Name = "TextBoxCAT1"
         Me.TextBoxCAT1.Size = New System.Drawing.Size(75, 20)
         Me.TextBoxCAT1.TabIndex = 9
@@ -387,15 +387,15 @@ Partial Class FECAS
         Me.ComboBox2.FormattingEnabled = True
         Me.ComboBox2.Location = New System.Drawing.Point(38, 104)
         Me.ComboBox2.Name = "ComboBox2"
-        Me.ComboBox2.Size = New System.Drawing.Size(190, 21)
+        Me.ComboBox2.Size = New System.Drawing.Size(176, 21)
         Me.ComboBox2.TabIndex = 11
         '
         'TextBoxQ2
         '
         Me.TextBoxQ2.Enabled = False
-        Me.TextBoxQ2.Location = New System.Drawing.Point(240, 104)
+        Me.TextBoxQ2.Location = New System.Drawing.Point(222, 104)
         Me.TextBoxQ2.Name = "TextBoxQ2"
-        Me.TextBoxQ2.Size = New System.Drawing.Size(70, 20)
+        Me.TextBoxQ2.Size = New System.Drawing.Size(64, 20)
         Me.TextBoxQ2.TabIndex = 12
         Me.TextBoxQ2.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
         '
@@ -403,7 +403,7 @@ Partial Class FECAS
         '
         Me.Label12.AutoSize = True
         Me.Label12.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Label12.Location = New System.Drawing.Point(314, 107)
+        Me.Label12.Location = New System.Drawing.Point(292, 107)
         Me.Label12.Name = "Label12"
         Me.Label12.Size = New System.Drawing.Size(14, 13)
         Me.Label12.TabIndex = 13
@@ -412,7 +412,7 @@ Partial Class FECAS
         'TextBoxCAM2
         '
         Me.TextBoxCAM2.BackColor = System.Drawing.SystemColors.Control
-        Me.TextBoxCAM2.Location = New System.Drawing.Point(330, 104)
+        Me.TextBoxCAM2.Location = New System.Drawing.Point(308, 104)
         Me.TextBoxCAM2.Name = "TextBoxCAM2"
         Me.TextBoxCAM2.Size = New System.Drawing.Size(75, 20)
         Me.TextBoxCAM2.TabIndex = 14
@@ -423,7 +423,7 @@ Partial Class FECAS
         'TextBoxCAT2
         '
         Me.TextBoxCAT2.BackColor = System.Drawing.SystemColors.Control
-        Me.TextBoxCAT2.Location = New System.Drawing.Point(420, 104)
+        Me.TextBoxCAT2.Location = New System.Drawing.Point(402, 104)
         Me.TextBoxCAT2.Name = "TextBoxCAT2"
         Me.TextBoxCAT2.Size = New System.Drawing.Size(75, 20)
         Me.TextBoxCAT2.TabIndex = 15
@@ -448,15 +448,15 @@ Partial Class FECAS
         Me.ComboBox3.FormattingEnabled = True
         Me.ComboBox3.Location = New System.Drawing.Point(38, 138)
         Me.ComboBox3.Name = "ComboBox3"
-        Me.ComboBox3.Size = New System.Drawing.Size(190, 21)
+        Me.ComboBox3.Size = New System.Drawing.Size(176, 21)
         Me.ComboBox3.TabIndex = 17
         '
         'TextBoxQ3
         '
         Me.TextBoxQ3.Enabled = False
-        Me.TextBoxQ3.Location = New System.Drawing.Point(240, 138)
+        Me.TextBoxQ3.Location = New System.Drawing.Point(222, 138)
         Me.TextBoxQ3.Name = "TextBoxQ3"
-        Me.TextBoxQ3.Size = New System.Drawing.Size(70, 20)
+        Me.TextBoxQ3.Size = New System.Drawing.Size(64, 20)
         Me.TextBoxQ3.TabIndex = 18
         Me.TextBoxQ3.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
         '
@@ -464,7 +464,7 @@ Partial Class FECAS
         '
         Me.Label13.AutoSize = True
         Me.Label13.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Label13.Location = New System.Drawing.Point(314, 141)
+        Me.Label13.Location = New System.Drawing.Point(292, 141)
         Me.Label13.Name = "Label13"
         Me.Label13.Size = New System.Drawing.Size(14, 13)
         Me.Label13.TabIndex = 19
@@ -473,7 +473,7 @@ Partial Class FECAS
         'TextBoxCAM3
         '
         Me.TextBoxCAM3.BackColor = System.Drawing.SystemColors.Control
-        Me.TextBoxCAM3.Location = New System.Drawing.Point(330, 138)
+        Me.TextBoxCAM3.Location = New System.Drawing.Point(308, 138)
         Me.TextBoxCAM3.Name = "TextBoxCAM3"
         Me.TextBoxCAM3.Size = New System.Drawing.Size(75, 20)
         Me.TextBoxCAM3.TabIndex = 20
@@ -484,7 +484,7 @@ Partial Class FECAS
         'TextBoxCAT3
         '
         Me.TextBoxCAT3.BackColor = System.Drawing.SystemColors.Control
-        Me.TextBoxCAT3.Location = New System.Drawing.Point(420, 138)
+        Me.TextBoxCAT3.Location = New System.Drawing.Point(402, 138)
         Me.TextBoxCAT3.Name = "TextBoxCAT3"
         Me.TextBoxCAT3.Size = New System.Drawing.Size(75, 20)
         Me.TextBoxCAT3.TabIndex = 21
@@ -509,15 +509,15 @@ Partial Class FECAS
         Me.ComboBox4.FormattingEnabled = True
         Me.ComboBox4.Location = New System.Drawing.Point(38, 172)
         Me.ComboBox4.Name = "ComboBox4"
-        Me.ComboBox4.Size = New System.Drawing.Size(190, 21)
+        Me.ComboBox4.Size = New System.Drawing.Size(176, 21)
         Me.ComboBox4.TabIndex = 23
         '
         'TextBoxQ4
         '
         Me.TextBoxQ4.Enabled = False
-        Me.TextBoxQ4.Location = New System.Drawing.Point(240, 172)
+        Me.TextBoxQ4.Location = New System.Drawing.Point(222, 172)
         Me.TextBoxQ4.Name = "TextBoxQ4"
-        Me.TextBoxQ4.Size = New System.Drawing.Size(70, 20)
+        Me.TextBoxQ4.Size = New System.Drawing.Size(64, 20)
         Me.TextBoxQ4.TabIndex = 24
         Me.TextBoxQ4.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
         '
@@ -525,7 +525,7 @@ Partial Class FECAS
         '
         Me.Label14.AutoSize = True
         Me.Label14.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Label14.Location = New System.Drawing.Point(314, 175)
+        Me.Label14.Location = New System.Drawing.Point(292, 175)
         Me.Label14.Name = "Label14"
         Me.Label14.Size = New System.Drawing.Size(14, 13)
         Me.Label14.TabIndex = 25
@@ -534,7 +534,7 @@ Partial Class FECAS
         'TextBoxCAM4
         '
         Me.TextBoxCAM4.BackColor = System.Drawing.SystemColors.Control
-        Me.TextBoxCAM4.Location = New System.Drawing.Point(330, 172)
+        Me.TextBoxCAM4.Location = New System.Drawing.Point(308, 172)
         Me.TextBoxCAM4.Name = "TextBoxCAM4"
         Me.TextBoxCAM4.Size = New System.Drawing.Size(75, 20)
         Me.TextBoxCAM4.TabIndex = 26
@@ -545,7 +545,7 @@ Partial Class FECAS
         'TextBoxCAT4
         '
         Me.TextBoxCAT4.BackColor = System.Drawing.SystemColors.Control
-        Me.TextBoxCAT4.Location = New System.Drawing.Point(420, 172)
+        Me.TextBoxCAT4.Location = New System.Drawing.Point(402, 172)
         Me.TextBoxCAT4.Name = "TextBoxCAT4"
         Me.TextBoxCAT4.Size = New System.Drawing.Size(75, 20)
         Me.TextBoxCAT4.TabIndex = 27
@@ -570,15 +570,15 @@ Partial Class FECAS
         Me.ComboBox5.FormattingEnabled = True
         Me.ComboBox5.Location = New System.Drawing.Point(38, 206)
         Me.ComboBox5.Name = "ComboBox5"
-        Me.ComboBox5.Size = New System.Drawing.Size(190, 21)
+        Me.ComboBox5.Size = New System.Drawing.Size(176, 21)
         Me.ComboBox5.TabIndex = 29
         '
         'TextBoxQ5
         '
         Me.TextBoxQ5.Enabled = False
-        Me.TextBoxQ5.Location = New System.Drawing.Point(240, 206)
+        Me.TextBoxQ5.Location = New System.Drawing.Point(222, 206)
         Me.TextBoxQ5.Name = "TextBoxQ5"
-        Me.TextBoxQ5.Size = New System.Drawing.Size(70, 20)
+        Me.TextBoxQ5.Size = New System.Drawing.Size(64, 20)
         Me.TextBoxQ5.TabIndex = 30
         Me.TextBoxQ5.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
         '
@@ -586,7 +586,7 @@ Partial Class FECAS
         '
         Me.Label15.AutoSize = True
         Me.Label15.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Label15.Location = New System.Drawing.Point(314, 209)
+        Me.Label15.Location = New System.Drawing.Point(292, 209)
         Me.Label15.Name = "Label15"
         Me.Label15.Size = New System.Drawing.Size(14, 13)
         Me.Label15.TabIndex = 31
@@ -595,7 +595,7 @@ Partial Class FECAS
         'TextBoxCAM5
         '
         Me.TextBoxCAM5.BackColor = System.Drawing.SystemColors.Control
-        Me.TextBoxCAM5.Location = New System.Drawing.Point(330, 206)
+        Me.TextBoxCAM5.Location = New System.Drawing.Point(308, 206)
         Me.TextBoxCAM5.Name = "TextBoxCAM5"
         Me.TextBoxCAM5.Size = New System.Drawing.Size(75, 20)
         Me.TextBoxCAM5.TabIndex = 32
@@ -606,7 +606,7 @@ Partial Class FECAS
         'TextBoxCAT5
         '
         Me.TextBoxCAT5.BackColor = System.Drawing.SystemColors.Control
-        Me.TextBoxCAT5.Location = New System.Drawing.Point(420, 206)
+        Me.TextBoxCAT5.Location = New System.Drawing.Point(402, 206)
         Me.TextBoxCAT5.Name = "TextBoxCAT5"
         Me.TextBoxCAT5.Size = New System.Drawing.Size(75, 20)
         Me.TextBoxCAT5.TabIndex = 33
@@ -631,15 +631,15 @@ Partial Class FECAS
         Me.ComboBox6.FormattingEnabled = True
         Me.ComboBox6.Location = New System.Drawing.Point(38, 240)
         Me.ComboBox6.Name = "ComboBox6"
-        Me.ComboBox6.Size = New System.Drawing.Size(190, 21)
+        Me.ComboBox6.Size = New System.Drawing.Size(176, 21)
         Me.ComboBox6.TabIndex = 35
         '
         'TextBoxQ6
         '
         Me.TextBoxQ6.Enabled = False
-        Me.TextBoxQ6.Location = New System.Drawing.Point(240, 240)
+        Me.TextBoxQ6.Location = New System.Drawing.Point(222, 240)
         Me.TextBoxQ6.Name = "TextBoxQ6"
-        Me.TextBoxQ6.Size = New System.Drawing.Size(70, 20)
+        Me.TextBoxQ6.Size = New System.Drawing.Size(64, 20)
         Me.TextBoxQ6.TabIndex = 36
         Me.TextBoxQ6.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
         '
@@ -647,7 +647,7 @@ Partial Class FECAS
         '
         Me.Label16.AutoSize = True
         Me.Label16.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Label16.Location = New System.Drawing.Point(314, 243)
+        Me.Label16.Location = New System.Drawing.Point(292, 243)
         Me.Label16.Name = "Label16"
         Me.Label16.Size = New System.Drawing.Size(14, 13)
         Me.Label16.TabIndex = 37
@@ -656,7 +656,7 @@ Partial Class FECAS
         'TextBoxCAM6
         '
         Me.TextBoxCAM6.BackColor = System.Drawing.SystemColors.Control
-        Me.TextBoxCAM6.Location = New System.Drawing.Point(330, 240)
+        Me.TextBoxCAM6.Location = New System.Drawing.Point(308, 240)
         Me.TextBoxCAM6.Name = "TextBoxCAM6"
         Me.TextBoxCAM6.Size = New System.Drawing.Size(75, 20)
         Me.TextBoxCAM6.TabIndex = 38
@@ -667,7 +667,7 @@ Partial Class FECAS
         'TextBoxCAT6
         '
         Me.TextBoxCAT6.BackColor = System.Drawing.SystemColors.Control
-        Me.TextBoxCAT6.Location = New System.Drawing.Point(420, 240)
+        Me.TextBoxCAT6.Location = New System.Drawing.Point(402, 240)
         Me.TextBoxCAT6.Name = "TextBoxCAT6"
         Me.TextBoxCAT6.Size = New System.Drawing.Size(75, 20)
         Me.TextBoxCAT6.TabIndex = 39
@@ -692,15 +692,15 @@ Partial Class FECAS
         Me.ComboBox7.FormattingEnabled = True
         Me.ComboBox7.Location = New System.Drawing.Point(38, 274)
         Me.ComboBox7.Name = "ComboBox7"
-        Me.ComboBox7.Size = New System.Drawing.Size(190, 21)
+        Me.ComboBox7.Size = New System.Drawing.Size(176, 21)
         Me.ComboBox7.TabIndex = 41
         '
         'TextBoxQ7
         '
         Me.TextBoxQ7.Enabled = False
-        Me.TextBoxQ7.Location = New System.Drawing.Point(240, 274)
+        Me.TextBoxQ7.Location = New System.Drawing.Point(222, 274)
         Me.TextBoxQ7.Name = "TextBoxQ7"
-        Me.TextBoxQ7.Size = New System.Drawing.Size(70, 20)
+        Me.TextBoxQ7.Size = New System.Drawing.Size(64, 20)
         Me.TextBoxQ7.TabIndex = 42
         Me.TextBoxQ7.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
         '
@@ -708,7 +708,7 @@ Partial Class FECAS
         '
         Me.Label17.AutoSize = True
         Me.Label17.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Label17.Location = New System.Drawing.Point(314, 277)
+        Me.Label17.Location = New System.Drawing.Point(292, 277)
         Me.Label17.Name = "Label17"
         Me.Label17.Size = New System.Drawing.Size(14, 13)
         Me.Label17.TabIndex = 43
@@ -717,7 +717,7 @@ Partial Class FECAS
         'TextBoxCAM7
         '
         Me.TextBoxCAM7.BackColor = System.Drawing.SystemColors.Control
-        Me.TextBoxCAM7.Location = New System.Drawing.Point(330, 274)
+        Me.TextBoxCAM7.Location = New System.Drawing.Point(308, 274)
         Me.TextBoxCAM7.Name = "TextBoxCAM7"
         Me.TextBoxCAM7.Size = New System.Drawing.Size(75, 20)
         Me.TextBoxCAM7.TabIndex = 44
@@ -728,7 +728,7 @@ Partial Class FECAS
         'TextBoxCAT7
         '
         Me.TextBoxCAT7.BackColor = System.Drawing.SystemColors.Control
-        Me.TextBoxCAT7.Location = New System.Drawing.Point(420, 274)
+        Me.TextBoxCAT7.Location = New System.Drawing.Point(402, 274)
         Me.TextBoxCAT7.Name = "TextBoxCAT7"
         Me.TextBoxCAT7.Size = New System.Drawing.Size(75, 20)
         Me.TextBoxCAT7.TabIndex = 45
@@ -753,15 +753,15 @@ Partial Class FECAS
         Me.ComboBox8.FormattingEnabled = True
         Me.ComboBox8.Location = New System.Drawing.Point(38, 308)
         Me.ComboBox8.Name = "ComboBox8"
-        Me.ComboBox8.Size = New System.Drawing.Size(190, 21)
+        Me.ComboBox8.Size = New System.Drawing.Size(176, 21)
         Me.ComboBox8.TabIndex = 47
         '
         'TextBoxQ8
         '
         Me.TextBoxQ8.Enabled = False
-        Me.TextBoxQ8.Location = New System.Drawing.Point(240, 308)
+        Me.TextBoxQ8.Location = New System.Drawing.Point(222, 308)
         Me.TextBoxQ8.Name = "TextBoxQ8"
-        Me.TextBoxQ8.Size = New System.Drawing.Size(70, 20)
+        Me.TextBoxQ8.Size = New System.Drawing.Size(64, 20)
         Me.TextBoxQ8.TabIndex = 48
         Me.TextBoxQ8.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
         '
@@ -769,7 +769,7 @@ Partial Class FECAS
         '
         Me.Label18.AutoSize = True
         Me.Label18.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Label18.Location = New System.Drawing.Point(314, 311)
+        Me.Label18.Location = New System.Drawing.Point(292, 311)
         Me.Label18.Name = "Label18"
         Me.Label18.Size = New System.Drawing.Size(14, 13)
         Me.Label18.TabIndex = 49
@@ -778,7 +778,7 @@ Partial Class FECAS
         'TextBoxCAM8
         '
         Me.TextBoxCAM8.BackColor = System.Drawing.SystemColors.Control
-        Me.TextBoxCAM8.Location = New System.Drawing.Point(330, 308)
+        Me.TextBoxCAM8.Location = New System.Drawing.Point(308, 308)
         Me.TextBoxCAM8.Name = "TextBoxCAM8"
         Me.TextBoxCAM8.Size = New System.Drawing.Size(75, 20)
         Me.TextBoxCAM8.TabIndex = 50
@@ -789,7 +789,7 @@ Partial Class FECAS
         'TextBoxCAT8
         '
         Me.TextBoxCAT8.BackColor = System.Drawing.SystemColors.Control
-        Me.TextBoxCAT8.Location = New System.Drawing.Point(420, 308)
+        Me.TextBoxCAT8.Location = New System.Drawing.Point(402, 308)
         Me.TextBoxCAT8.Name = "TextBoxCAT8"
         Me.TextBoxCAT8.Size = New System.Drawing.Size(75, 20)
         Me.TextBoxCAT8.TabIndex = 51
@@ -814,15 +814,15 @@ Partial Class FECAS
         Me.ComboBox9.FormattingEnabled = True
         Me.ComboBox9.Location = New System.Drawing.Point(38, 342)
         Me.ComboBox9.Name = "ComboBox9"
-        Me.ComboBox9.Size = New System.Drawing.Size(190, 21)
+        Me.ComboBox9.Size = New System.Drawing.Size(176, 21)
         Me.ComboBox9.TabIndex = 53
         '
         'TextBoxQ9
         '
         Me.TextBoxQ9.Enabled = False
-        Me.TextBoxQ9.Location = New System.Drawing.Point(240, 342)
+        Me.TextBoxQ9.Location = New System.Drawing.Point(222, 342)
         Me.TextBoxQ9.Name = "TextBoxQ9"
-        Me.TextBoxQ9.Size = New System.Drawing.Size(70, 20)
+        Me.TextBoxQ9.Size = New System.Drawing.Size(64, 20)
         Me.TextBoxQ9.TabIndex = 54
         Me.TextBoxQ9.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
         '
@@ -830,7 +830,7 @@ Partial Class FECAS
         '
         Me.Label19.AutoSize = True
         Me.Label19.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Label19.Location = New System.Drawing.Point(314, 345)
+        Me.Label19.Location = New System.Drawing.Point(292, 345)
         Me.Label19.Name = "Label19"
         Me.Label19.Size = New System.Drawing.Size(14, 13)
         Me.Label19.TabIndex = 55
@@ -839,7 +839,7 @@ Partial Class FECAS
         'TextBoxCAM9
         '
         Me.TextBoxCAM9.BackColor = System.Drawing.SystemColors.Control
-        Me.TextBoxCAM9.Location = New System.Drawing.Point(330, 342)
+        Me.TextBoxCAM9.Location = New System.Drawing.Point(308, 342)
         Me.TextBoxCAM9.Name = "TextBoxCAM9"
         Me.TextBoxCAM9.Size = New System.Drawing.Size(75, 20)
         Me.TextBoxCAM9.TabIndex = 56
@@ -850,7 +850,7 @@ Partial Class FECAS
         'TextBoxCAT9
         '
         Me.TextBoxCAT9.BackColor = System.Drawing.SystemColors.Control
-        Me.TextBoxCAT9.Location = New System.Drawing.Point(420, 342)
+        Me.TextBoxCAT9.Location = New System.Drawing.Point(402, 342)
         Me.TextBoxCAT9.Name = "TextBoxCAT9"
         Me.TextBoxCAT9.Size = New System.Drawing.Size(75, 20)
         Me.TextBoxCAT9.TabIndex = 57
@@ -875,15 +875,15 @@ Partial Class FECAS
         Me.ComboBox10.FormattingEnabled = True
         Me.ComboBox10.Location = New System.Drawing.Point(38, 376)
         Me.ComboBox10.Name = "ComboBox10"
-        Me.ComboBox10.Size = New System.Drawing.Size(190, 21)
+        Me.ComboBox10.Size = New System.Drawing.Size(176, 21)
         Me.ComboBox10.TabIndex = 59
         '
         'TextBoxQ10
         '
         Me.TextBoxQ10.Enabled = False
-        Me.TextBoxQ10.Location = New System.Drawing.Point(240, 376)
+        Me.TextBoxQ10.Location = New System.Drawing.Point(222, 376)
         Me.TextBoxQ10.Name = "TextBoxQ10"
-        Me.TextBoxQ10.Size = New System.Drawing.Size(70, 20)
+        Me.TextBoxQ10.Size = New System.Drawing.Size(64, 20)
         Me.TextBoxQ10.TabIndex = 60
         Me.TextBoxQ10.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
         '
@@ -891,7 +891,7 @@ Partial Class FECAS
         '
         Me.Label20.AutoSize = True
         Me.Label20.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Label20.Location = New System.Drawing.Point(314, 379)
+        Me.Label20.Location = New System.Drawing.Point(292, 379)
         Me.Label20.Name = "Label20"
         Me.Label20.Size = New System.Drawing.Size(14, 13)
         Me.Label20.TabIndex = 61
@@ -900,7 +900,7 @@ Partial Class FECAS
         'TextBoxCAM10
         '
         Me.TextBoxCAM10.BackColor = System.Drawing.SystemColors.Control
-        Me.TextBoxCAM10.Location = New System.Drawing.Point(330, 376)
+        Me.TextBoxCAM10.Location = New System.Drawing.Point(308, 376)
         Me.TextBoxCAM10.Name = "TextBoxCAM10"
         Me.TextBoxCAM10.Size = New System.Drawing.Size(75, 20)
         Me.TextBoxCAM10.TabIndex = 62
@@ -911,7 +911,7 @@ Partial Class FECAS
         'TextBoxCAT10
         '
         Me.TextBoxCAT10.BackColor = System.Drawing.SystemColors.Control
-        Me.TextBoxCAT10.Location = New System.Drawing.Point(420, 376)
+        Me.TextBoxCAT10.Location = New System.Drawing.Point(402, 376)
         Me.TextBoxCAT10.Name = "TextBoxCAT10"
         Me.TextBoxCAT10.Size = New System.Drawing.Size(75, 20)
         Me.TextBoxCAT10.TabIndex = 63
@@ -922,9 +922,9 @@ Partial Class FECAS
         'Label23
         '
         Me.Label23.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Label23.Location = New System.Drawing.Point(150, 427)
+        Me.Label23.Location = New System.Drawing.Point(130, 427)
         Me.Label23.Name = "Label23"
-        Me.Label23.Size = New System.Drawing.Size(260, 13)
+        Me.Label23.Size = New System.Drawing.Size(268, 13)
         Me.Label23.TabIndex = 64
         Me.Label23.TextAlign = System.Drawing.ContentAlignment.TopRight
         Me.Label23.Text = "Coefficient d'agressivité moyen total:"
@@ -933,7 +933,7 @@ Partial Class FECAS
         '
         Me.TextBoxCAMT.BackColor = System.Drawing.Color.White
         Me.TextBoxCAMT.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.TextBoxCAMT.Location = New System.Drawing.Point(420, 424)
+        Me.TextBoxCAMT.Location = New System.Drawing.Point(402, 424)
         Me.TextBoxCAMT.Name = "TextBoxCAMT"
         Me.TextBoxCAMT.Size = New System.Drawing.Size(75, 20)
         Me.TextBoxCAMT.TabIndex = 65
