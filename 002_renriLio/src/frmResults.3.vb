@@ -141,7 +141,7 @@ Partial Public Class frmResults
         ' Sorting works on a separate copy because FinalResp.Zeval must stay in its unsorted
         ' order. That order still lines up with the rows of the result arrays that the lookup
         ' below reads.
-        Array.Copy(General.FinalResp.Zeval, Zeval_temp, vec_PosZero)
+        System.Array.Copy(General.FinalResp.Zeval, Zeval_temp, vec_PosZero)
         'se reordena cada vector
         ReDim StressXtemp(vec_PosZero - 1, NElementosVectPrincipal)
         ReDim StressYtemp(vec_PosZero - 1, NElementosVectPrincipal)
@@ -334,7 +334,7 @@ Partial Public Class frmResults
         ReDim Zeval_temp(vec_PosZero - 1)
         ' The copy is sorted so that FinalResp_Reference.Zeval keeps the row order used by the
         ' lookup below.
-        Array.Copy(General.FinalResp_Reference.Zeval, Zeval_temp, vec_PosZero)
+        System.Array.Copy(General.FinalResp_Reference.Zeval, Zeval_temp, vec_PosZero)
         'se reordena cada vector
         ReDim StressXtemp(vec_PosZero - 1, NElementosVectPrincipal)
         ReDim StressYtemp(vec_PosZero - 1, NElementosVectPrincipal)

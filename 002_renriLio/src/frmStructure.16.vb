@@ -270,7 +270,7 @@ Partial Friend Class frmStructure
             NumericUpDownEpaisseur5.Value = 100
             NumericUpDownEpaisseur5.ReadOnly = False
             NumericUpDownEpaisseur5.ForeColor = Color.Black
-            NumericUpDownEpaisseur5.Font = New Font("Microsoft Sans Serif", 8.25, FontStyle.Regular, GraphicsUnit.Point, CType(0, Byte))
+            NumericUpDownEpaisseur5.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25, FontStyle.Regular, GraphicsUnit.Point, CType(0, Byte))
             NumericUpDownPoisson5.Value = 0.35
             NumericUpDownPoisson5.ForeColor = Color.Black
             NumericUpDownPoisson5.ReadOnly = False
@@ -451,7 +451,7 @@ Partial Friend Class frmStructure
             NumericUpDownEpaisseur5.Value = 300
             NumericUpDownEpaisseur5.ReadOnly = False
             NumericUpDownEpaisseur5.ForeColor = Color.Black
-            NumericUpDownEpaisseur5.Font = New Font("Microsoft Sans Serif", 8.25, FontStyle.Regular, GraphicsUnit.Point, CType(0, Byte))
+            NumericUpDownEpaisseur5.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25, FontStyle.Regular, GraphicsUnit.Point, CType(0, Byte))
             NumericUpDownPoisson5.Value = 0.35
             NumericUpDownPoisson5.ForeColor = Color.Black
             NumericUpDownPoisson5.ReadOnly = False
@@ -632,7 +632,7 @@ Partial Friend Class frmStructure
             NumericUpDownEpaisseur5.Value = 300
             NumericUpDownEpaisseur5.ReadOnly = False
             NumericUpDownEpaisseur5.ForeColor = Color.Black
-            NumericUpDownEpaisseur5.Font = New Font("Microsoft Sans Serif", 8.25, FontStyle.Regular, GraphicsUnit.Point, CType(0, Byte))
+            NumericUpDownEpaisseur5.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25, FontStyle.Regular, GraphicsUnit.Point, CType(0, Byte))
             NumericUpDownPoisson5.Value = 0.35
             NumericUpDownPoisson5.ForeColor = Color.Black
             NumericUpDownPoisson5.ReadOnly = False

@@ -182,7 +182,7 @@ Partial Friend Class frmStructure
             NumericUpDownEpaisseur9.ForeColor = Color.Black
             ' The font is restated on each material selection: 8.25 pt Microsoft Sans Serif with
             ' charset 0, the usual Windows Forms default.
-            NumericUpDownEpaisseur9.Font = New Font("Microsoft Sans Serif", 8.25, FontStyle.Regular, GraphicsUnit.Point, CType(0, Byte))
+            NumericUpDownEpaisseur9.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25, FontStyle.Regular, GraphicsUnit.Point, CType(0, Byte))
             ' DecimalPlaces only changes how the value is displayed; 0.35 is stored whatever that
             ' setting is.
             NumericUpDownPoisson9.Value = 0.35
@@ -288,7 +288,7 @@ Partial Friend Class frmStructure
             NumericUpDownEpaisseur9.Value = 300
             NumericUpDownEpaisseur9.ReadOnly = False
             NumericUpDownEpaisseur9.ForeColor = Color.Black
-            NumericUpDownEpaisseur9.Font = New Font("Microsoft Sans Serif", 8.25, FontStyle.Regular, GraphicsUnit.Point, CType(0, Byte))
+            NumericUpDownEpaisseur9.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25, FontStyle.Regular, GraphicsUnit.Point, CType(0, Byte))
             NumericUpDownPoisson9.Value = 0.35
             NumericUpDownPoisson9.ForeColor = Color.Black
             NumericUpDownPoisson9.ReadOnly = False
@@ -387,7 +387,7 @@ Partial Friend Class frmStructure
             NumericUpDownEpaisseur9.Value = 300
             NumericUpDownEpaisseur9.ReadOnly = False
             NumericUpDownEpaisseur9.ForeColor = Color.Black
-            NumericUpDownEpaisseur9.Font = New Font("Microsoft Sans Serif", 8.25, FontStyle.Regular, GraphicsUnit.Point, CType(0, Byte))
+            NumericUpDownEpaisseur9.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25, FontStyle.Regular, GraphicsUnit.Point, CType(0, Byte))
             NumericUpDownPoisson9.Value = 0.35
             NumericUpDownPoisson9.ForeColor = Color.Black
             NumericUpDownPoisson9.ReadOnly = False

@@ -2,7 +2,7 @@ Imports System.IO
 Imports excel = Microsoft.Office.Interop.Excel
 Imports System.Drawing.Printing
 Imports System.Drawing.Drawing2D
-Partial Public Class frmStructure
+Partial Friend Class frmStructure
     Inherits System.Windows.Forms.Form
 
     ''' <summary>

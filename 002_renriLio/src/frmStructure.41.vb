@@ -1,4 +1,4 @@
-Partial Public Class frmStructure
+Partial Friend Class frmStructure
     Inherits System.Windows.Forms.Form
     ''' <summary>
     ''' Restores a structure saved earlier to a fixed file in the temp folder. Each layer's stored
