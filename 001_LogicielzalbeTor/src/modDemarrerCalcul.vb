@@ -449,20 +449,6 @@ Module modDemarrerCalcul
         End If
     End Sub
 
-#Region "depreciated"
-    ''' <summary>
-    ''' Pads SS on the left with spaces to width N. N is ByRef: when SS is longer, the caller's N is
-    ''' raised to Len(SS) and SS comes back unchanged. Example: N = 5 and "ab" give "   ab".
-    ''' </summary>
-    Function LPad(ByRef N As Integer, ByRef SS As String) As String
-        Dim L As Integer
-
-        L = Len(SS)
-        If L > N Then N = L
-        LPad = Space(N - L) + SS
-    End Function
-#End Region
-
 #End Region
 
 #Region "Calcul Module de la resilience couches"
