@@ -62,7 +62,7 @@ Partial Friend Class FStructure
         ' A missing or unreadable file throws here, after the layers are already cleared.
         Dim lines As List(Of String) = File.ReadAllLines(AdresseFichier).ToList
 
-        abrir_estructura_Erdrick(lines)
+        abrir_estructura_Zalreno(lines)
 
 
     End Sub
