@@ -719,7 +719,7 @@ Partial Class FStructure
         '
         RadioButtonNiveau2ElmemexGranulaireTab.AutoSize = True
         RadioButtonNiveau2ElmemexGranulaireTab.Location = New System.Drawing.Point(18, 210)
-        RadioButtonNiveau2ElmemexGranulaireTab.Name = "RadioButtonNiveau2ElmemexGranulaire" + IndiceCoucheTab
+        RadioButtonNiveau2ElmemexGranulaireTab.Name = "RadioButtonNiveau2MellizoGranulaire" + IndiceCoucheTab
         RadioButtonNiveau2ElmemexGranulaireTab.Size = New System.Drawing.Size(274, 17)
         RadioButtonNiveau2ElmemexGranulaireTab.TabIndex = 145
         RadioButtonNiveau2ElmemexGranulaireTab.TabStop = True

@@ -1,0 +1,130 @@
+Imports Logiciel_zalbeTor
+
+''' <summary>
+''' J9, J10, J20/J21 on module 5 (FStructure): layers chosen in the combos, a gap between layers,
+''' the VALIDATE button, and a structure written by 001's own writers then read back.
+''' </summary>
+Public Class StructureModule5Tests
+
+    Private Shared Function Form() As FStructure
+        Dim h = Logiciel_zalbeTor.My.MyProject.Forms.FHome
+        h.ChangeToFrancais.Checked = False : h.ChangeToAnglais.Checked = True
+        Dim s = Logiciel_zalbeTor.My.MyProject.Forms.FStructure
+        s.Show()
+        For i = 1 To 10
+            Couche(s, i).SelectedIndex = -1
+        Next
+        Return s
+    End Function
+
+    Private Shared Function Couche(s As FStructure, i As Integer) As ComboBox
+        Return DirectCast(s.GroupBoxMateriau.Controls("ComboBoxCouche" & i), ComboBox)
+    End Function
+
+    Private Shared Function Ctl(Of T As Control)(s As FStructure, name As String) As T
+        Return DirectCast(s.Controls.Find(name, True)(0), T)
+    End Function
+
+    ' Asphalt 100 mm, granular 200 mm, soil (last layer, 0 mm), each with the first mix or
+    ' class of the database and its typical value (level 3).
+    Private Shared Sub ThreeLayers(s As FStructure)
+        Couche(s, 1).SelectedIndex = 0 : s.NumericUpDownEpaisseur1.Value = 100
+        Ctl(Of ComboBox)(s, "ComboBoxEnrobéTab1").SelectedIndex = 0
+        Ctl(Of ComboBox)(s, "ComboBoxBitumeTab1").SelectedIndex = 0
+        Ctl(Of CheckBox)(s, "CheckBoxNiveau3Tab1").Checked = True
+        Couche(s, 2).SelectedIndex = 1 : s.NumericUpDownEpaisseur2.Value = 200
+        Ctl(Of ComboBox)(s, "ComboBoxGranulaireTab2").SelectedIndex = 0
+        Ctl(Of CheckBox)(s, "CheckBoxNiveau3GranulaireTab2").Checked = True
+        Couche(s, 3).SelectedIndex = 2 : s.NumericUpDownEpaisseur3.Value = 0
+        Ctl(Of ComboBox)(s, "ComboBoxSolTab3").SelectedIndex = 0
+        Ctl(Of CheckBox)(s, "CheckBoxNiveau3SolTab3").Checked = True
+        Application.DoEvents()
+        Assert.True(s.ValidarEstructura(), Errors(s))
+    End Sub
+
+    Private Shared Function Errors(s As FStructure) As String
+        Dim t = ""
+        For i = 1 To 8
+            Dim l = s.GroupBoxInformation.Controls("LabelErreur" & i)
+            If l.Visible Then t &= l.Text & vbLf
+        Next
+        Return t
+    End Function
+
+    <Fact>
+    Public Sub GapBetweenLayersShowsARedError()
+        Dim s = Form()
+        Couche(s, 1).SelectedIndex = 0
+        Couche(s, 3).SelectedIndex = 2
+        Application.DoEvents()
+        Assert.False(s.ValidarEstructura())
+        Assert.True(s.LabelErreur1.Visible)
+        Assert.Equal(Color.Red, s.LabelErreur1.ForeColor)
+        Assert.Contains("Layer3", s.LabelErreur1.Text)
+        s.Hide()
+    End Sub
+
+    <Fact>
+    Public Sub ValidateStoresTheStructureAndTurnsTheLightGreen()
+        Dim s = Form()
+        ThreeLayers(s)
+        s.BoutonValiderStructure.PerformClick()
+        Assert.Equal(1, CalculSetup.StructureChaussee.Valide)
+        Assert.False(s.Visible)
+        Dim h = Logiciel_zalbeTor.My.MyProject.Forms.FHome
+        Assert.True(h.PictureBoxModuleGel.Enabled)
+        Assert.True(h.PictureBoxModuleEndommagement.Enabled)
+        ' The asphalt layer is split into sub-layers; the last layer is the soil.
+        With CalculSetup.StructureChaussee
+            Assert.True(.NCouche > 3)
+            Assert.Equal("Asphalt mixture", .MateriauCouche(1))
+            Assert.Equal("Soil", .MateriauCouche(.NCouche))
+            Assert.Equal(100.0, .EpaisseurCouche(1) + .EpaisseurCouche(2))
+        End With
+        Assert.Equal(100.0, ModuleZalreno.IRI_Hbb)
+        Assert.StartsWith("Module 5_Structure de chaussee", EnregistrementFichierText.EcritureStructureChaussee.EcritureStructure)
+    End Sub
+
+    Private Shared Sub AssertThreeLayers(s As FStructure)
+        Assert.Equal(0, Couche(s, 1).SelectedIndex)
+        Assert.Equal(1, Couche(s, 2).SelectedIndex)
+        Assert.Equal(2, Couche(s, 3).SelectedIndex)
+        Assert.Equal(-1, Couche(s, 4).SelectedIndex)
+        Assert.Equal(100D, s.NumericUpDownEpaisseur1.Value)
+        Assert.Equal(200D, s.NumericUpDownEpaisseur2.Value)
+    End Sub
+
+    <Fact>
+    Public Sub StructureFileIsReadBack()
+        Dim s = Form()
+        ThreeLayers(s)
+        s.BoutonValiderStructure.PerformClick()
+        Dim path = IO.Path.Combine(IO.Path.GetTempPath(), "j10-" & Guid.NewGuid().ToString("N") & ".zalbetorM5")
+        EnregistrementFichierText.SauvegarderModule5_Structure(path, "")
+
+        s = Form()
+        s.abrir_estructura_Zalreno(IO.File.ReadAllLines(path).ToList())
+        AssertThreeLayers(s)
+        Assert.True(s.ValidarEstructura(), Errors(s))
+        s.Hide()
+        IO.File.Delete(path)
+    End Sub
+
+    <Fact>
+    Public Sub ProjectModule5IsReadBack()
+        Dim s = Form()
+        ThreeLayers(s)
+        s.BoutonValiderStructure.PerformClick()
+        Dim path = IO.Path.Combine(IO.Path.GetTempPath(), "j20-" & Guid.NewGuid().ToString("N") & ".zalbetor")
+        EnregistrementFichierText.StructureInformationSauvegardeProjet.NomCompletFichierText = path
+        EnregistrementFichierText.SauvegarderProjetEntier()
+
+        Dim lines = IO.File.ReadAllLines(path).ToList()
+        Dim m5 = lines.GetRange(lines.IndexOf("Module 5_Structure de chaussee"), lines.Count - lines.IndexOf("Module 5_Structure de chaussee"))
+        Assert.NotEqual("Aucune Sauvegarde Module5", m5(1))
+        Form().Hide()
+        EnregistrementFichierText.OuvrirModule5(m5)
+        AssertThreeLayers(Logiciel_zalbeTor.My.MyProject.Forms.FStructure)
+        IO.File.Delete(path)
+    End Sub
+End Class
