@@ -35,9 +35,11 @@ Public Class StructureModule5Tests
         Couche(s, 2).SelectedIndex = 1 : s.NumericUpDownEpaisseur2.Value = 200
         Ctl(Of ComboBox)(s, "ComboBoxGranulaireTab2").SelectedIndex = 0
         Ctl(Of CheckBox)(s, "CheckBoxNiveau3GranulaireTab2").Checked = True
+        Ctl(Of NumericUpDown)(s, "NumericUpDownNiveau3GranulaireTab2").Value = 250
         Couche(s, 3).SelectedIndex = 2 : s.NumericUpDownEpaisseur3.Value = 0
         Ctl(Of ComboBox)(s, "ComboBoxSolTab3").SelectedIndex = 0
         Ctl(Of CheckBox)(s, "CheckBoxNiveau3SolTab3").Checked = True
+        Ctl(Of NumericUpDown)(s, "NumericUpDownNiveau3SolModuleTab3").Value = 40
         Application.DoEvents()
         Assert.True(s.ValidarEstructura(), Errors(s))
     End Sub
@@ -74,13 +76,16 @@ Public Class StructureModule5Tests
         Dim h = Logiciel_zalbeTor.My.MyProject.Forms.FHome
         Assert.True(h.PictureBoxModuleGel.Enabled)
         Assert.True(h.PictureBoxModuleEndommagement.Enabled)
-        ' The asphalt layer is split into sub-layers; the last layer is the soil.
+        ' Typical values (level 3) are not split into sub-layers.
         With CalculSetup.StructureChaussee
-            Assert.True(.NCouche > 3)
+            Assert.Equal(3, .NCouche)
             Assert.Equal("Asphalt mixture", .MateriauCouche(1))
-            Assert.Equal("Soil", .MateriauCouche(.NCouche))
-            Assert.Equal(100.0, .EpaisseurCouche(1) + .EpaisseurCouche(2))
+            Assert.Equal("Granular material", .MateriauCouche(2))
+            Assert.Equal("Soil", .MateriauCouche(3))
+            Assert.Equal(100.0, .EpaisseurCouche(1))
+            Assert.Equal(3.0, .NiveauCouche(2))
         End With
+        Assert.Equal(3, ModuleZalreno.NbcoucheGel)
         Assert.Equal(100.0, ModuleZalreno.IRI_Hbb)
         Assert.StartsWith("Module 5_Structure de chaussee", EnregistrementFichierText.EcritureStructureChaussee.EcritureStructure)
     End Sub
@@ -92,6 +97,10 @@ Public Class StructureModule5Tests
         Assert.Equal(-1, Couche(s, 4).SelectedIndex)
         Assert.Equal(100D, s.NumericUpDownEpaisseur1.Value)
         Assert.Equal(200D, s.NumericUpDownEpaisseur2.Value)
+        Assert.True(Ctl(Of CheckBox)(s, "CheckBoxNiveau3Tab1").Checked)
+        Assert.Equal(250D, Ctl(Of NumericUpDown)(s, "NumericUpDownNiveau3GranulaireTab2").Value)
+        Assert.Equal(40D, Ctl(Of NumericUpDown)(s, "NumericUpDownNiveau3SolModuleTab3").Value)
+        Assert.Equal(0, Ctl(Of ComboBox)(s, "ComboBoxSolTab3").SelectedIndex)
     End Sub
 
     <Fact>
