@@ -136,4 +136,40 @@ Public Class StructureModule5Tests
         AssertThreeLayers(Logiciel_zalbeTor.My.MyProject.Forms.FStructure)
         IO.File.Delete(path)
     End Sub
+    <Fact>
+    Public Sub AsphaltIsSubdividedAndTheDrainingLayerLeavesTheStructure()
+        Dim s = Form()
+        ' Asphalt 150 mm with the Witczak model (level 1), a draining layer, granular, soil.
+        Couche(s, 1).SelectedIndex = 0 : s.NumericUpDownEpaisseur1.Value = 150
+        Ctl(Of ComboBox)(s, "ComboBoxEnrobéTab1").SelectedIndex = 0
+        Ctl(Of ComboBox)(s, "ComboBoxBitumeTab1").SelectedIndex = 0
+        Ctl(Of CheckBox)(s, "CheckBoxNiveau1Tab1").Checked = True
+        Ctl(Of RadioButton)(s, "RadioButtonNiveau1WitTab1").Checked = True
+        For Each t In {"Delta", "Alpha", "Beta", "Gamma", "Coeffa1", "Coeffa2"}
+            Ctl(Of TextBox)(s, "TextBoxNiveau1" & t & "Tab1").Text = "1"
+        Next
+        Couche(s, 2).SelectedIndex = 3 : s.NumericUpDownEpaisseur2.Value = 100
+        Ctl(Of RadioButton)(s, "RadioButtonCoucheDrainanteTab2").Checked = True
+        Couche(s, 3).SelectedIndex = 1 : s.NumericUpDownEpaisseur3.Value = 200
+        Ctl(Of ComboBox)(s, "ComboBoxGranulaireTab3").SelectedIndex = 0
+        Ctl(Of CheckBox)(s, "CheckBoxNiveau3GranulaireTab3").Checked = True
+        Ctl(Of NumericUpDown)(s, "NumericUpDownNiveau3GranulaireTab3").Value = 250
+        Couche(s, 4).SelectedIndex = 2 : s.NumericUpDownEpaisseur4.Value = 0
+        Ctl(Of ComboBox)(s, "ComboBoxSolTab4").SelectedIndex = 0
+        Ctl(Of CheckBox)(s, "CheckBoxNiveau3SolTab4").Checked = True
+        Ctl(Of NumericUpDown)(s, "NumericUpDownNiveau3SolModuleTab4").Value = 40
+        Application.DoEvents()
+        Assert.True(s.ValidarEstructura(), Errors(s))
+
+        Assert.Equal(New Double() {15, 20, 25, 90}, s.subdivide(150, "Asphalt mixture"))
+        With CalculSetup.StructureChaussee
+            Assert.Equal(6, .NCouche)
+            Assert.Equal(New Double() {15, 20, 25, 90}, .EpaisseurCouche.Skip(1).Take(4).ToArray())
+            Assert.Equal("Granular material", .MateriauCouche(5))
+            Assert.Equal("Soil", .MateriauCouche(6))
+        End With
+        Assert.Equal(5, ModuleZalreno.DrainingLayer)
+        Assert.Equal(3, ModuleZalreno.NbcoucheGel)
+        s.Hide()
+    End Sub
 End Class
