@@ -106,7 +106,7 @@ Partial Class FStructure
 
                         ' The file is written last, after the layer levels and the two texts have
                         ' been refreshed from the form.
-                        Call EnregistrerNiveauCouche()
+                        Call actualizar_estructura()
                         SauvegarderTexteEcritureStructure_Zalreno()
                         SauvegarderTexteEcritureStructureFeuilleResultat_Zalreno()
                         EnregistrementFichierText.SauvegarderModule5_Structure(AdressFichier, "")
@@ -116,7 +116,7 @@ Partial Class FStructure
                     ' Only this direct-save path traps errors. The user is told the data was not
                     ' saved, and AdressFichier is kept.
                     Try
-                        Call EnregistrerNiveauCouche()
+                        Call actualizar_estructura()
                         SauvegarderTexteEcritureStructure_Zalreno()
                         SauvegarderTexteEcritureStructureFeuilleResultat_Zalreno()
                         EnregistrementFichierText.SauvegarderModule5_Structure(AdressFichier, "")
@@ -208,7 +208,7 @@ Partial Class FStructure
                     End If
 
 
-                    Call EnregistrerNiveauCouche()
+                    Call actualizar_estructura()
 
                     SauvegarderTexteEcritureStructure_Zalreno()
                     SauvegarderTexteEcritureStructureFeuilleResultat_Zalreno()

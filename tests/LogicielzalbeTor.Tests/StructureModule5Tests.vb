@@ -170,6 +170,22 @@ Public Class StructureModule5Tests
         End With
         Assert.Equal(5, ModuleZalreno.DrainingLayer)
         Assert.Equal(3, ModuleZalreno.NbcoucheGel)
+
+        ' The written structure leaves the draining layer out; read back, the other layers follow
+        ' one another.
+        s.BoutonValiderStructure.PerformClick()
+        Dim path = IO.Path.Combine(IO.Path.GetTempPath(), "j10d-" & Guid.NewGuid().ToString("N") & ".zalbetorM5")
+        EnregistrementFichierText.SauvegarderModule5_Structure(path, "")
+        s = Form()
+        s.abrir_estructura_Zalreno(IO.File.ReadAllLines(path).ToList())
+        Assert.Equal(0, Couche(s, 1).SelectedIndex)
+        Assert.Equal(150D, s.NumericUpDownEpaisseur1.Value)
+        Assert.True(Ctl(Of RadioButton)(s, "RadioButtonNiveau1WitTab1").Checked)
+        Assert.Equal("1", Ctl(Of TextBox)(s, "TextBoxNiveau1Coeffa2Tab1").Text)
+        Assert.Equal(1, Couche(s, 2).SelectedIndex)
+        Assert.Equal(2, Couche(s, 3).SelectedIndex)
+        Assert.Equal(-1, Couche(s, 4).SelectedIndex)
         s.Hide()
+        IO.File.Delete(path)
     End Sub
 End Class
