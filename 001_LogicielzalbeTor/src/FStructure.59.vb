@@ -599,9 +599,7 @@ Partial Class FStructure
 
                                     If sNiveau(i) = 1 Then
 
-                                        Dim cRadioButton As RadioButton = cGroupBox.Controls.Item("RadioButtonNiveau1Lab" + "Granulaire" & "Tab" & CStr(i))
-                                        cRadioButton.Checked = True
-
+                                        ' Level 1 of a granular layer has only the laboratory values (no choice button).
                                         cTextBox = cGroupBox.Controls.Item("TextBoxNiveau1Granulaire" + "K1Lab" & "Tab" & CStr(i))
                                         cTextBox.Text = lignes(Compteur + 6)
                                         cTextBox = cGroupBox.Controls.Item("TextBoxNiveau1Granulaire" + "K2Lab" & "Tab" & CStr(i))

@@ -188,4 +188,41 @@ Public Class StructureModule5Tests
         s.Hide()
         IO.File.Delete(path)
     End Sub
+    <Fact>
+    Public Sub LaboratoryAndCbrValuesAreReadBack()
+        Dim s = Form()
+        Couche(s, 1).SelectedIndex = 0 : s.NumericUpDownEpaisseur1.Value = 100
+        Ctl(Of ComboBox)(s, "ComboBoxEnrobéTab1").SelectedIndex = 0
+        Ctl(Of ComboBox)(s, "ComboBoxBitumeTab1").SelectedIndex = 0
+        Ctl(Of CheckBox)(s, "CheckBoxNiveau3Tab1").Checked = True
+        ' Granular layer, level 1 (laboratory k1 to k3); soil, level 2 by CBR.
+        Couche(s, 2).SelectedIndex = 1 : s.NumericUpDownEpaisseur2.Value = 200
+        Ctl(Of ComboBox)(s, "ComboBoxGranulaireTab2").SelectedIndex = 0
+        Ctl(Of CheckBox)(s, "CheckBoxNiveau1GranulaireTab2").Checked = True
+        Ctl(Of TextBox)(s, "TextBoxNiveau1GranulaireK1LabTab2").Text = "1500"
+        Ctl(Of TextBox)(s, "TextBoxNiveau1GranulaireK2LabTab2").Text = "0.5"
+        Ctl(Of TextBox)(s, "TextBoxNiveau1GranulaireK3LabTab2").Text = "-0.2"
+        Couche(s, 3).SelectedIndex = 2 : s.NumericUpDownEpaisseur3.Value = 0
+        Ctl(Of ComboBox)(s, "ComboBoxSolTab3").SelectedIndex = 0
+        Ctl(Of CheckBox)(s, "CheckBoxNiveau2SolTab3").Checked = True
+        Ctl(Of RadioButton)(s, "RadioButtonNiveau2CBRSolTab3").Checked = True
+        Ctl(Of TextBox)(s, "TextBoxNiveau2SolCBRTab3").Text = "8"
+        Application.DoEvents()
+        Assert.True(s.ValidarEstructura(), Errors(s))
+        s.BoutonValiderStructure.PerformClick()
+        Dim path = IO.Path.Combine(IO.Path.GetTempPath(), "j10l-" & Guid.NewGuid().ToString("N") & ".zalbetorM5")
+        EnregistrementFichierText.SauvegarderModule5_Structure(path, "")
+
+        s = Form()
+        s.abrir_estructura_Zalreno(IO.File.ReadAllLines(path).ToList())
+        Assert.Equal(1, Couche(s, 2).SelectedIndex)
+        Assert.True(Ctl(Of CheckBox)(s, "CheckBoxNiveau1GranulaireTab2").Checked)
+        Assert.Equal(CStr(-0.2), Ctl(Of TextBox)(s, "TextBoxNiveau1GranulaireK3LabTab2").Text)
+        Assert.Equal(2, Couche(s, 3).SelectedIndex)
+        Assert.True(Ctl(Of RadioButton)(s, "RadioButtonNiveau2CBRSolTab3").Checked)
+        Assert.Equal("8", Ctl(Of TextBox)(s, "TextBoxNiveau2SolCBRTab3").Text)
+        Assert.True(s.ValidarEstructura(), Errors(s))
+        s.Hide()
+        IO.File.Delete(path)
+    End Sub
 End Class
