@@ -1,0 +1,228 @@
+Imports Logiciel_zalbeTor
+
+''' <summary>
+''' J9, J10, J20/J21 on module 5 (FStructure): layers chosen in the combos, a gap between layers,
+''' the VALIDATE button, and a structure written by 001's own writers then read back.
+''' </summary>
+Public Class StructureModule5Tests
+
+    Private Shared Function Form() As FStructure
+        Dim h = Logiciel_zalbeTor.My.MyProject.Forms.FHome
+        h.ChangeToFrancais.Checked = False : h.ChangeToAnglais.Checked = True
+        Dim s = Logiciel_zalbeTor.My.MyProject.Forms.FStructure
+        s.Show()
+        For i = 1 To 10
+            Couche(s, i).SelectedIndex = -1
+        Next
+        Return s
+    End Function
+
+    Private Shared Function Couche(s As FStructure, i As Integer) As ComboBox
+        Return DirectCast(s.GroupBoxMateriau.Controls("ComboBoxCouche" & i), ComboBox)
+    End Function
+
+    Private Shared Function Ctl(Of T As Control)(s As FStructure, name As String) As T
+        Return DirectCast(s.Controls.Find(name, True)(0), T)
+    End Function
+
+    ' Asphalt 100 mm, granular 200 mm, soil (last layer, 0 mm), each with the first mix or
+    ' class of the database and its typical value (level 3).
+    Private Shared Sub ThreeLayers(s As FStructure)
+        Couche(s, 1).SelectedIndex = 0 : s.NumericUpDownEpaisseur1.Value = 100
+        Ctl(Of ComboBox)(s, "ComboBoxEnrobéTab1").SelectedIndex = 0
+        Ctl(Of ComboBox)(s, "ComboBoxBitumeTab1").SelectedIndex = 0
+        Ctl(Of CheckBox)(s, "CheckBoxNiveau3Tab1").Checked = True
+        Couche(s, 2).SelectedIndex = 1 : s.NumericUpDownEpaisseur2.Value = 200
+        Ctl(Of ComboBox)(s, "ComboBoxGranulaireTab2").SelectedIndex = 0
+        Ctl(Of CheckBox)(s, "CheckBoxNiveau3GranulaireTab2").Checked = True
+        Ctl(Of NumericUpDown)(s, "NumericUpDownNiveau3GranulaireTab2").Value = 250
+        Couche(s, 3).SelectedIndex = 2 : s.NumericUpDownEpaisseur3.Value = 0
+        Ctl(Of ComboBox)(s, "ComboBoxSolTab3").SelectedIndex = 0
+        Ctl(Of CheckBox)(s, "CheckBoxNiveau3SolTab3").Checked = True
+        Ctl(Of NumericUpDown)(s, "NumericUpDownNiveau3SolModuleTab3").Value = 40
+        Application.DoEvents()
+        Assert.True(s.ValidarEstructura(), Errors(s))
+    End Sub
+
+    Private Shared Function Errors(s As FStructure) As String
+        Dim t = ""
+        For i = 1 To 8
+            Dim l = s.GroupBoxInformation.Controls("LabelErreur" & i)
+            If l.Visible Then t &= l.Text & vbLf
+        Next
+        Return t
+    End Function
+
+    <Fact>
+    Public Sub GapBetweenLayersShowsARedError()
+        Dim s = Form()
+        Couche(s, 1).SelectedIndex = 0
+        Couche(s, 3).SelectedIndex = 2
+        Application.DoEvents()
+        Assert.False(s.ValidarEstructura())
+        Assert.True(s.LabelErreur1.Visible)
+        Assert.Equal(Color.Red, s.LabelErreur1.ForeColor)
+        Assert.Contains("Layer3", s.LabelErreur1.Text)
+        s.Hide()
+    End Sub
+
+    <Fact>
+    Public Sub ValidateStoresTheStructureAndTurnsTheLightGreen()
+        Dim s = Form()
+        ThreeLayers(s)
+        s.BoutonValiderStructure.PerformClick()
+        Assert.Equal(1, CalculSetup.StructureChaussee.Valide)
+        Assert.False(s.Visible)
+        Dim h = Logiciel_zalbeTor.My.MyProject.Forms.FHome
+        Assert.True(h.PictureBoxModuleGel.Enabled)
+        Assert.True(h.PictureBoxModuleEndommagement.Enabled)
+        ' Typical values (level 3) are not split into sub-layers.
+        With CalculSetup.StructureChaussee
+            Assert.Equal(3, .NCouche)
+            Assert.Equal("Asphalt mixture", .MateriauCouche(1))
+            Assert.Equal("Granular material", .MateriauCouche(2))
+            Assert.Equal("Soil", .MateriauCouche(3))
+            Assert.Equal(100.0, .EpaisseurCouche(1))
+            Assert.Equal(3.0, .NiveauCouche(2))
+        End With
+        Assert.Equal(3, ModuleZalreno.NbcoucheGel)
+        Assert.Equal(100.0, ModuleZalreno.IRI_Hbb)
+        Assert.StartsWith("Module 5_Structure de chaussee", EnregistrementFichierText.EcritureStructureChaussee.EcritureStructure)
+    End Sub
+
+    Private Shared Sub AssertThreeLayers(s As FStructure)
+        Assert.Equal(0, Couche(s, 1).SelectedIndex)
+        Assert.Equal(1, Couche(s, 2).SelectedIndex)
+        Assert.Equal(2, Couche(s, 3).SelectedIndex)
+        Assert.Equal(-1, Couche(s, 4).SelectedIndex)
+        Assert.Equal(100D, s.NumericUpDownEpaisseur1.Value)
+        Assert.Equal(200D, s.NumericUpDownEpaisseur2.Value)
+        Assert.True(Ctl(Of CheckBox)(s, "CheckBoxNiveau3Tab1").Checked)
+        Assert.Equal(250D, Ctl(Of NumericUpDown)(s, "NumericUpDownNiveau3GranulaireTab2").Value)
+        Assert.Equal(40D, Ctl(Of NumericUpDown)(s, "NumericUpDownNiveau3SolModuleTab3").Value)
+        Assert.Equal(0, Ctl(Of ComboBox)(s, "ComboBoxSolTab3").SelectedIndex)
+    End Sub
+
+    <Fact>
+    Public Sub StructureFileIsReadBack()
+        Dim s = Form()
+        ThreeLayers(s)
+        s.BoutonValiderStructure.PerformClick()
+        Dim path = IO.Path.Combine(IO.Path.GetTempPath(), "j10-" & Guid.NewGuid().ToString("N") & ".zalbetorM5")
+        EnregistrementFichierText.SauvegarderModule5_Structure(path, "")
+
+        s = Form()
+        s.abrir_estructura_Zalreno(IO.File.ReadAllLines(path).ToList())
+        AssertThreeLayers(s)
+        Assert.True(s.ValidarEstructura(), Errors(s))
+        s.Hide()
+        IO.File.Delete(path)
+    End Sub
+
+    <Fact>
+    Public Sub ProjectModule5IsReadBack()
+        Dim s = Form()
+        ThreeLayers(s)
+        s.BoutonValiderStructure.PerformClick()
+        Dim path = IO.Path.Combine(IO.Path.GetTempPath(), "j20-" & Guid.NewGuid().ToString("N") & ".zalbetor")
+        EnregistrementFichierText.StructureInformationSauvegardeProjet.NomCompletFichierText = path
+        EnregistrementFichierText.SauvegarderProjetEntier()
+
+        Dim lines = IO.File.ReadAllLines(path).ToList()
+        Dim m5 = lines.GetRange(lines.IndexOf("Module 5_Structure de chaussee"), lines.Count - lines.IndexOf("Module 5_Structure de chaussee"))
+        Assert.NotEqual("Aucune Sauvegarde Module5", m5(1))
+        Form().Hide()
+        EnregistrementFichierText.OuvrirModule5(m5)
+        AssertThreeLayers(Logiciel_zalbeTor.My.MyProject.Forms.FStructure)
+        IO.File.Delete(path)
+    End Sub
+    <Fact>
+    Public Sub AsphaltIsSubdividedAndTheDrainingLayerLeavesTheStructure()
+        Dim s = Form()
+        ' Asphalt 150 mm with the Witczak model (level 1), a draining layer, granular, soil.
+        Couche(s, 1).SelectedIndex = 0 : s.NumericUpDownEpaisseur1.Value = 150
+        Ctl(Of ComboBox)(s, "ComboBoxEnrobéTab1").SelectedIndex = 0
+        Ctl(Of ComboBox)(s, "ComboBoxBitumeTab1").SelectedIndex = 0
+        Ctl(Of CheckBox)(s, "CheckBoxNiveau1Tab1").Checked = True
+        Ctl(Of RadioButton)(s, "RadioButtonNiveau1WitTab1").Checked = True
+        For Each t In {"Delta", "Alpha", "Beta", "Gamma", "Coeffa1", "Coeffa2"}
+            Ctl(Of TextBox)(s, "TextBoxNiveau1" & t & "Tab1").Text = "1"
+        Next
+        Couche(s, 2).SelectedIndex = 3 : s.NumericUpDownEpaisseur2.Value = 100
+        Ctl(Of RadioButton)(s, "RadioButtonCoucheDrainanteTab2").Checked = True
+        Couche(s, 3).SelectedIndex = 1 : s.NumericUpDownEpaisseur3.Value = 200
+        Ctl(Of ComboBox)(s, "ComboBoxGranulaireTab3").SelectedIndex = 0
+        Ctl(Of CheckBox)(s, "CheckBoxNiveau3GranulaireTab3").Checked = True
+        Ctl(Of NumericUpDown)(s, "NumericUpDownNiveau3GranulaireTab3").Value = 250
+        Couche(s, 4).SelectedIndex = 2 : s.NumericUpDownEpaisseur4.Value = 0
+        Ctl(Of ComboBox)(s, "ComboBoxSolTab4").SelectedIndex = 0
+        Ctl(Of CheckBox)(s, "CheckBoxNiveau3SolTab4").Checked = True
+        Ctl(Of NumericUpDown)(s, "NumericUpDownNiveau3SolModuleTab4").Value = 40
+        Application.DoEvents()
+        Assert.True(s.ValidarEstructura(), Errors(s))
+
+        Assert.Equal(New Double() {15, 20, 25, 90}, s.subdivide(150, "Asphalt mixture"))
+        With CalculSetup.StructureChaussee
+            Assert.Equal(6, .NCouche)
+            Assert.Equal(New Double() {15, 20, 25, 90}, .EpaisseurCouche.Skip(1).Take(4).ToArray())
+            Assert.Equal("Granular material", .MateriauCouche(5))
+            Assert.Equal("Soil", .MateriauCouche(6))
+        End With
+        Assert.Equal(5, ModuleZalreno.DrainingLayer)
+        Assert.Equal(3, ModuleZalreno.NbcoucheGel)
+
+        ' The written structure leaves the draining layer out; read back, the other layers follow
+        ' one another.
+        s.BoutonValiderStructure.PerformClick()
+        Dim path = IO.Path.Combine(IO.Path.GetTempPath(), "j10d-" & Guid.NewGuid().ToString("N") & ".zalbetorM5")
+        EnregistrementFichierText.SauvegarderModule5_Structure(path, "")
+        s = Form()
+        s.abrir_estructura_Zalreno(IO.File.ReadAllLines(path).ToList())
+        Assert.Equal(0, Couche(s, 1).SelectedIndex)
+        Assert.Equal(150D, s.NumericUpDownEpaisseur1.Value)
+        Assert.True(Ctl(Of RadioButton)(s, "RadioButtonNiveau1WitTab1").Checked)
+        Assert.Equal("1", Ctl(Of TextBox)(s, "TextBoxNiveau1Coeffa2Tab1").Text)
+        Assert.Equal(1, Couche(s, 2).SelectedIndex)
+        Assert.Equal(2, Couche(s, 3).SelectedIndex)
+        Assert.Equal(-1, Couche(s, 4).SelectedIndex)
+        s.Hide()
+        IO.File.Delete(path)
+    End Sub
+    <Fact>
+    Public Sub LaboratoryAndCbrValuesAreReadBack()
+        Dim s = Form()
+        Couche(s, 1).SelectedIndex = 0 : s.NumericUpDownEpaisseur1.Value = 100
+        Ctl(Of ComboBox)(s, "ComboBoxEnrobéTab1").SelectedIndex = 0
+        Ctl(Of ComboBox)(s, "ComboBoxBitumeTab1").SelectedIndex = 0
+        Ctl(Of CheckBox)(s, "CheckBoxNiveau3Tab1").Checked = True
+        ' Granular layer, level 1 (laboratory k1 to k3); soil, level 2 by CBR.
+        Couche(s, 2).SelectedIndex = 1 : s.NumericUpDownEpaisseur2.Value = 200
+        Ctl(Of ComboBox)(s, "ComboBoxGranulaireTab2").SelectedIndex = 0
+        Ctl(Of CheckBox)(s, "CheckBoxNiveau1GranulaireTab2").Checked = True
+        Ctl(Of TextBox)(s, "TextBoxNiveau1GranulaireK1LabTab2").Text = "1500"
+        Ctl(Of TextBox)(s, "TextBoxNiveau1GranulaireK2LabTab2").Text = "0.5"
+        Ctl(Of TextBox)(s, "TextBoxNiveau1GranulaireK3LabTab2").Text = "-0.2"
+        Couche(s, 3).SelectedIndex = 2 : s.NumericUpDownEpaisseur3.Value = 0
+        Ctl(Of ComboBox)(s, "ComboBoxSolTab3").SelectedIndex = 0
+        Ctl(Of CheckBox)(s, "CheckBoxNiveau2SolTab3").Checked = True
+        Ctl(Of RadioButton)(s, "RadioButtonNiveau2CBRSolTab3").Checked = True
+        Ctl(Of TextBox)(s, "TextBoxNiveau2SolCBRTab3").Text = "8"
+        Application.DoEvents()
+        Assert.True(s.ValidarEstructura(), Errors(s))
+        s.BoutonValiderStructure.PerformClick()
+        Dim path = IO.Path.Combine(IO.Path.GetTempPath(), "j10l-" & Guid.NewGuid().ToString("N") & ".zalbetorM5")
+        EnregistrementFichierText.SauvegarderModule5_Structure(path, "")
+
+        s = Form()
+        s.abrir_estructura_Zalreno(IO.File.ReadAllLines(path).ToList())
+        Assert.Equal(1, Couche(s, 2).SelectedIndex)
+        Assert.True(Ctl(Of CheckBox)(s, "CheckBoxNiveau1GranulaireTab2").Checked)
+        Assert.Equal(CStr(-0.2), Ctl(Of TextBox)(s, "TextBoxNiveau1GranulaireK3LabTab2").Text)
+        Assert.Equal(2, Couche(s, 3).SelectedIndex)
+        Assert.True(Ctl(Of RadioButton)(s, "RadioButtonNiveau2CBRSolTab3").Checked)
+        Assert.Equal("8", Ctl(Of TextBox)(s, "TextBoxNiveau2SolCBRTab3").Text)
+        Assert.True(s.ValidarEstructura(), Errors(s))
+        s.Hide()
+        IO.File.Delete(path)
+    End Sub
+End Class
