@@ -10,9 +10,9 @@ Partial Public Class FHome
         WorkingDir = My.Application.Info.DirectoryPath
         If Strings.Right(WorkingDir, 1) <> "\" Then WorkingDir = WorkingDir + "\"
         Me.Show()
-        ' Pumps the message queue until Activated sets FHomeActivated, so the calculation object
-        ' is only created once the form has been shown and activated. If the form never activates,
-        ' this loop never ends.
+        ' Pumps the message queue until Activated or HandleCreated sets FHomeActivated, so the
+        ' calculation object is only created once the form's window exists. Under Mono the window
+        ' is mapped only after Load returns, so Activated alone would never end this loop.
         Do
             System.Windows.Forms.Application.DoEvents()
         Loop Until FHomeActivated
@@ -52,7 +52,7 @@ Partial Public Class FHome
         End If
     End Sub
 
-    Private Sub FHome_Activated(eventSender As Object, eventArgs As System.EventArgs) Handles Me.Activated
+    Private Sub FHome_Activated(eventSender As Object, eventArgs As System.EventArgs) Handles Me.Activated, Me.HandleCreated
         FHomeActivated = True
     End Sub
 
