@@ -1405,7 +1405,6 @@ Partial Class FFeuilleResultat
         Me.TabPageResultat.Controls.Add(Me.GroupBoxCommentaires)
         Me.TabPageResultat.Controls.Add(Me.GroupBoxResistanceauGel)
         Me.TabPageResultat.Controls.Add(Me.GroupBoxResultatMecanique)
-        Me.TabPageResultat.ImageKey = "(aucun)"
         Me.TabPageResultat.Location = New System.Drawing.Point(4, 22)
         Me.TabPageResultat.Name = "TabPageResultat"
         Me.TabPageResultat.Size = New System.Drawing.Size(767, 654)
