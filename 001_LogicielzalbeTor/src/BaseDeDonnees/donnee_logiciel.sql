@@ -372,9 +372,9 @@ INSERT INTO [LoiEndommagement] ([N°], [NomLoi], [Categorie], [C], [KF1], [KF2],
 (4, 'NCAT 2005', 'Fatigue', 1, 0.4801, 3.5, 1.6, 0, 0, 0),
 (5, 'Norwegian fatigue criteria', 'Fatigue', 1, 0, 4, 1, 0, 0, 0),
 (6, 'Sweden PMS Objekt', 'Fatigue', 1, 0, 4, 1, 0, 0, 0),
-(7, 'Asphalt Institute', 'Ornierage', 0, 0, 0, 0, 1, 1.365e-09, 4.477),
-(8, 'Shell', 'Ornierage', 0, 0, 0, 0, 1, 6.15e-07, 4),
-(9, 'Unpaved (CR-KR)', 'Unpaved', 0, 0, 0, 0, 1, 1e-07, 4);
+(7, 'Asphalt Institute', 'Ornierage', 0, 0, 0, 0, 1, 1.365e-09, -4.477),
+(8, 'Shell', 'Ornierage', 0, 0, 0, 0, 1, 6.15e-07, -4),
+(9, 'Unpaved (CR-KR)', 'Unpaved', 0, 0, 0, 0, 1, 1e-07, -4);
 
 INSERT INTO [FacteurSaisonnier] ([ClasseMateriau], [FASAutomne], [FASHiver], [FASDebutDegel], [FASFinDegel], [FASEte]) VALUES
 ('Defaut Granulaire', 1.17, 2.52, 0.35, 0.82, 1),
