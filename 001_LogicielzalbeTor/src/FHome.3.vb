@@ -69,6 +69,8 @@ Partial Public Class FHome
                 ex_Nf(b, 2, t) = 0.0
                 ez_Nd(b, 2, t) = 0.0
             Next b
+            ' The season charts read the damage by season slot; a season left out stays at 0.
+            Nf_season(t) = 0.0 : Nd_season(t) = 0.0
         Next t
 
 

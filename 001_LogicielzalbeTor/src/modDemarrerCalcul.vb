@@ -640,12 +640,12 @@ Module modDemarrerCalcul
                 If Unpaved = False Then
                     ' Percentage of this season's allowed repetitions used: 2 million against a
                     ' life of 8 million gives 25 %. Nf_season is set to 0 for unpaved roads.
-                    Nf_season(i) = (trafic(i) / dureeFatigue(i)) * 100
+                    Nf_season(InputText) = (trafic(i) / dureeFatigue(i)) * 100
                     LabelTab.Text = Format(((trafic(i) / dureeFatigue(i)) * 100), "0.00") & " (en %)"
                     LabelTab.Visible = True
                 Else
                     LabelTab.Visible = False
-                    Nf_season(i) = 0
+                    Nf_season(InputText) = 0
                 End If
 
                 If StructureChaussee.verificationPresenceSol = True Then
@@ -654,7 +654,7 @@ Module modDemarrerCalcul
                     LabelTab.Visible = True
 
                     LabelTab = DirectCast(PageTab.Controls("LabeltexteVieOrniereSaison" & InputText), Label)
-                    Nd_season(i) = (trafic(i) / dureeOrniere(i)) * 100
+                    Nd_season(InputText) = (trafic(i) / dureeOrniere(i)) * 100
                     LabelTab.Text = Format(((trafic(i) / dureeOrniere(i)) * 100), "0.00") & " (en %)"
                     LabelTab.Visible = True
                 Else
@@ -682,11 +682,11 @@ Module modDemarrerCalcul
 
                 LabelTab = DirectCast(PageTab.Controls("LabeltexteVieFatigueSaison" & InputText), Label)
                 If Unpaved = False Then
-                    Nf_season(i) = (trafic(i) / dureeFatigue(i)) * 100
+                    Nf_season(InputText) = (trafic(i) / dureeFatigue(i)) * 100
                     LabelTab.Text = Format(((trafic(i) / dureeFatigue(i)) * 100), "0.00") & " (in %)"
                     LabelTab.Visible = True
                 Else
-                    Nf_season(i) = 0
+                    Nf_season(InputText) = 0
                     LabelTab.Visible = False
                 End If
 
@@ -697,7 +697,7 @@ Module modDemarrerCalcul
                     LabelTab.Visible = True
 
                     LabelTab = DirectCast(PageTab.Controls("LabeltexteVieOrniereSaison" & InputText), Label)
-                    Nd_season(i) = (trafic(i) / dureeOrniere(i)) * 100
+                    Nd_season(InputText) = (trafic(i) / dureeOrniere(i)) * 100
                     LabelTab.Text = Format(((trafic(i) / dureeOrniere(i)) * 100), "0.00") & " (in %)"
                     LabelTab.Visible = True
                 Else
