@@ -33,14 +33,14 @@ Partial Public Class FHome
             FFeuilleResultat.ChartTemp.Series("SerieAire").LegendText = "l'air"
             FFeuilleResultat.ChartTemp.Series("SerieAsfalto").LegendText = "Asphalte"
 
-            ' t starts at 1. The labels cover five seasons in the order fall, winter, early
-            ' spring, late spring, summer, matching indices 1 to 5 of the temperature arrays.
+            ' t starts at 1. Each label comes from the season's stored name, so a season left
+            ' out of the climate does not shift the names of those after it.
             For t = 1 To StructureTemperature.NSaison
                 seasons = "Automne"
-                If t = 2 Then seasons = "Hiver"
-                If t = 3 Then seasons = "Début printemps"
-                If t = 4 Then seasons = "Fin printemps"
-                If t = 5 Then seasons = "Été"
+                If StructureTemperature.NomSaison(t) = "Hiver" Then seasons = "Hiver"
+                If StructureTemperature.NomSaison(t) = "Début Printemps" Then seasons = "Début printemps"
+                If StructureTemperature.NomSaison(t) = "Fin Printemps" Then seasons = "Fin printemps"
+                If StructureTemperature.NomSaison(t) = "Été" Then seasons = "Été"
                 FFeuilleResultat.ChartTemp.Series("SerieAire").Points.AddXY(seasons, StructureTemperature.TemperatureAir(t))
                 FFeuilleResultat.ChartTemp.Series("SerieAsfalto").Points.AddXY(seasons, StructureTemperature.Temperature(t))
             Next
@@ -205,10 +205,10 @@ Partial Public Class FHome
 
             For t = 1 To StructureTemperature.NSaison
                 seasons = "Fall"
-                If t = 2 Then seasons = "Winter"
-                If t = 3 Then seasons = "Early spring"
-                If t = 4 Then seasons = "Late spring"
-                If t = 5 Then seasons = "Summer"
+                If StructureTemperature.NomSaison(t) = "Hiver" Then seasons = "Winter"
+                If StructureTemperature.NomSaison(t) = "Début Printemps" Then seasons = "Early spring"
+                If StructureTemperature.NomSaison(t) = "Fin Printemps" Then seasons = "Late spring"
+                If StructureTemperature.NomSaison(t) = "Été" Then seasons = "Summer"
                 FFeuilleResultat.ChartTemp.Series("SerieAire").Points.AddXY(seasons, StructureTemperature.TemperatureAir(t))
                 FFeuilleResultat.ChartTemp.Series("SerieAsfalto").Points.AddXY(seasons, StructureTemperature.Temperature(t))
             Next
