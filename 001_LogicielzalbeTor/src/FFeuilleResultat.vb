@@ -152,12 +152,21 @@ Partial Public Class FFeuilleResultat
 
     ''' <summary>
     ''' The report is the exported text, written to the temporary folder and opened in the default
-    ''' text viewer. The fixed name means each report replaces the previous one.
+    ''' text viewer. The fixed name means each report replaces the previous one. Where no viewer
+    ''' can open it, as with the help files, a message tells where the report was written.
     ''' </summary>
     Private Sub ButtonReport_Click(sender As Object, e As EventArgs) Handles ButtonReport.Click
         Dim fichier As String = Path.Combine(Path.GetTempPath(), "Rapport.txt")
         File.WriteAllText(fichier, TexteResultats(), New System.Text.UTF8Encoding(True))
-        Process.Start(fichier)
+        Try
+            Process.Start(fichier)
+        Catch ex As Exception
+            If FHome.ChangeToFrancais.Checked Then
+                MsgBox("Le rapport a été enregistré dans : " & fichier, MsgBoxStyle.Information, "Rapport")
+            Else
+                MsgBox("The report was saved in: " & fichier, MsgBoxStyle.Information, "Report")
+            End If
+        End Try
     End Sub
 
 #End Region
