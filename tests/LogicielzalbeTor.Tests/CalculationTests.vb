@@ -1,0 +1,233 @@
+Imports Logiciel_zalbeTor
+
+''' <summary>
+''' J17-J19: modules 1 to 6 filled through their forms, the calculation started from FHome's tile,
+''' the results sheet with its charts, its text export and its report.
+''' </summary>
+Public Class CalculationTests
+
+    Private Shared ReadOnly Forms As Logiciel_zalbeTor.My.MyProject.MyForms = Logiciel_zalbeTor.My.MyProject.Forms
+
+    Private Shared Function Ctl(Of T As Control)(f As Control, name As String) As T
+        Return DirectCast(f.Controls.Find(name, True)(0), T)
+    End Function
+
+    ''' <summary>Raises a control's Click as a mouse click does (the tiles are PictureBoxes).</summary>
+    Private Shared Sub Click(c As Control)
+        GetType(Control).GetMethod("OnClick", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(c, {EventArgs.Empty})
+    End Sub
+
+    ''' <summary>Runs action on the next timer tick, that is from inside a modal dialog's loop.</summary>
+    Private Shared Sub OnNextTick(action As Action)
+        Dim t As New Timer With {.Interval = 300}
+        AddHandler t.Tick, Sub()
+                               t.Stop()
+                               action()
+                           End Sub
+        t.Start()
+    End Sub
+
+    ''' <summary>
+    ''' Modules 1 to 6 as a user fills them, in English: a project name, 5 million ESALs, a dual-tire
+    ''' half axle of 80 kN, four seasons of pavement temperatures (no late spring), asphalt of the
+    ''' given thickness on 300 mm of granular material on soil, and the first fatigue and rutting
+    ''' laws of the database.
+    ''' </summary>
+    Private Shared Function Home(asphalte As Decimal) As FHome
+        Dim h = Forms.FHome
+        h.Show()
+        Application.DoEvents()
+        h.ChangeToFrancais.Checked = False : h.ChangeToAnglais.Checked = True
+
+        Click(h.PictureBoxModuleInformation)
+        Forms.FInformationGenerale.TextBoxNomProjet.Text = "Route 132"
+        Forms.FInformationGenerale.BoutonValiderInformation.PerformClick()
+
+        Click(h.PictureBoxModuleObjectifs)
+        With Forms.FNbEcas
+            .CheckBoxSaisieEcas.Checked = True
+            .TextBoxSaisieEcas.Text = "5"
+            .BoutonValiderNbEcas.PerformClick()
+        End With
+
+        Click(h.PictureBoxModuleCharge)
+        With Forms.FCharge
+            .ComboBox1.SelectedIndex = 1
+            .CheckPneuDouble.Checked = True
+            .CheckDemiEssieu.Checked = True
+            .NumericInflation.Value = 700
+            .NumericLoad.Value = 20
+            .BoutonValiderCharge.PerformClick()
+        End With
+
+        Click(h.PictureBoxModuleClimat)
+        With Forms.FClimat
+            .TabControlTemperature.SelectedIndex = 0
+            .RadioButtonRevetement.Checked = True
+            .NumericUpDownAutomne.Value = 60 : .TextBoxTAutomneEnr.Text = "8"
+            .NumericUpDownHivers.Value = 120 : .TextBoxTHiversEnr.Text = "-5"
+            .NumericUpDownDebutPrintemps.Value = 30 : .TextBoxTDPrintempsEnr.Text = "5"
+            .NumericUpDownFinPrintemps.Value = 0
+            .NumericUpDownEte.Value = 155 : .TextBoxTEteEnr.Text = "25"
+            .BoutonValider.PerformClick()
+        End With
+
+        Click(h.PictureBoxModuleStructure)
+        Dim s = Forms.FStructure
+        Dim couche = Function(i As Integer) DirectCast(s.GroupBoxMateriau.Controls("ComboBoxCouche" & i), ComboBox)
+        For i = 1 To 10
+            couche(i).SelectedIndex = -1
+        Next
+        couche(1).SelectedIndex = 0 : s.NumericUpDownEpaisseur1.Value = asphalte
+        Ctl(Of ComboBox)(s, "ComboBoxEnrobéTab1").SelectedIndex = 0
+        Ctl(Of ComboBox)(s, "ComboBoxBitumeTab1").SelectedIndex = 0
+        Ctl(Of CheckBox)(s, "CheckBoxNiveau3Tab1").Checked = True
+        couche(2).SelectedIndex = 1 : s.NumericUpDownEpaisseur2.Value = 300
+        Ctl(Of ComboBox)(s, "ComboBoxGranulaireTab2").SelectedIndex = 0
+        Ctl(Of CheckBox)(s, "CheckBoxNiveau3GranulaireTab2").Checked = True
+        Ctl(Of NumericUpDown)(s, "NumericUpDownNiveau3GranulaireTab2").Value = 250
+        couche(3).SelectedIndex = 2 : s.NumericUpDownEpaisseur3.Value = 0
+        Ctl(Of ComboBox)(s, "ComboBoxSolTab3").SelectedIndex = 0
+        Ctl(Of CheckBox)(s, "CheckBoxNiveau3SolTab3").Checked = True
+        Ctl(Of NumericUpDown)(s, "NumericUpDownNiveau3SolModuleTab3").Value = 40
+        Application.DoEvents()
+        s.BoutonValiderStructure.PerformClick()
+
+        Click(h.PictureBoxModuleEndommagement)
+        With Forms.FLoiEndommagement
+            .ComboBoxFatigue.SelectedIndex = 0
+            .ComboBoxOrniere.SelectedIndex = 0
+            .BoutonValider.PerformClick()
+        End With
+        h.Focus()
+        Application.DoEvents()
+        Return h
+    End Function
+
+    ''' <summary>Starts the calculation from FHome's tile; returns the results sheet it opens.</summary>
+    Private Shared Function Calculate(h As FHome) As FFeuilleResultat
+        Assert.True(h.PictureBoxLancerCalcul.Enabled)
+        Click(h.PictureBoxLancerCalcul)
+        Application.DoEvents()
+        Return Forms.FFeuilleResultat
+    End Function
+
+    ''' <summary>Closes the sheet with its own button and hides FHome, whatever the test did.</summary>
+    Private Shared Sub Done(h As FHome)
+        If Application.OpenForms.OfType(Of FFeuilleResultat)().Any() Then Forms.FFeuilleResultat.ButtonQuitter.PerformClick()
+        h.Hide()
+    End Sub
+
+    ''' <summary>Leading number of a label such as "450.104 (in millions of ESAL's)".</summary>
+    Private Shared Function Nombre(l As Label) As Double
+        Return Val(l.Text)
+    End Function
+
+    <Fact>
+    Public Sub J17_CalculationFillsTheResultsSheetWithFiniteLivesAndCharts()
+        Dim h = Home(100)
+        Try
+            Assert.Equal(1, CalculSetup.StructureLoiEndommagement.Valide)
+            Dim r = Calculate(h)
+            Assert.True(r.Visible)
+            Assert.False(Application.OpenForms.OfType(Of FCalculEnCours)().Any(Function(f) f.Visible))
+            ' English captions (issue 8).
+            Assert.Equal("Calculation results", r.Text)
+            Assert.Equal("Generate a report", r.ButtonReport.Text)
+
+            ' Lives in millions of ESALs, finite and positive, fatigue and rutting alike.
+            For Each l In {r.LabelEcasFatigue, r.LabelEcasOrniere}
+                Assert.EndsWith("(in millions of ESAL's)", l.Text)
+                Assert.InRange(Nombre(l), 0.001, 1000000.0)
+            Next
+            Assert.InRange(ModuleZalreno.Nd_season(0), 0.001, 1000000.0)
+            Assert.InRange(ModuleZalreno.Nf_season(0), 0.001, 1000000.0)
+            Assert.EndsWith("(in %)", r.LabeltexteVieOrniereSaison5.Text)
+
+            ' Charts: summer is the fourth season entered and is drawn as summer; late spring,
+            ' left out, has no damage.
+            Dim orniere = r.Chart_session.Series("Orniérage").Points
+            Assert.Equal(ModuleZalreno.Nd_season(5), orniere(4).YValues(0))
+            Assert.True(orniere(4).YValues(0) > 0)
+            Assert.Equal(0.0, orniere(3).YValues(0))
+            Dim temperatures = r.ChartTemp.Series("SerieAsfalto").Points
+            Assert.Equal(4, temperatures.Count)
+            Assert.Equal(25.0, temperatures(3).YValues(0))
+            Assert.Equal(3, r.ChartStructure.Series.Count)
+        Finally
+            Done(h)
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub J17_ThickerAsphaltGivesLongerLives()
+        Dim h = Home(100)
+        Try
+            Dim r = Calculate(h)
+            Dim fatigue100 = Nombre(r.LabelEcasFatigue), orniere100 = Nombre(r.LabelEcasOrniere)
+            r.ButtonQuitter.PerformClick()
+
+            ' The user changes the asphalt thickness in module 5 and starts again.
+            Click(h.PictureBoxModuleStructure)
+            Forms.FStructure.NumericUpDownEpaisseur1.Value = 150
+            Application.DoEvents()
+            Forms.FStructure.BoutonValiderStructure.PerformClick()
+            Assert.Equal(150.0, CalculSetup.StructureChaussee.EpaisseurCouche(1))
+            h.Focus()
+            Application.DoEvents()
+            r = Calculate(h)
+            Assert.True(Nombre(r.LabelEcasFatigue) > fatigue100, r.LabelEcasFatigue.Text & " <= " & fatigue100)
+            Assert.True(Nombre(r.LabelEcasOrniere) > orniere100, r.LabelEcasOrniere.Text & " <= " & orniere100)
+        Finally
+            Done(h)
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub J19_ExportWritesTheResultsToTheChosenTextFile()
+        Dim h = Home(100)
+        Dim path = IO.Path.Combine(IO.Path.GetTempPath(), "j19-" & Guid.NewGuid().ToString("N") & ".txt")
+        Try
+            Dim r = Calculate(h)
+            ' The user types a file name in the Save dialog and clicks Save.
+            OnNextTick(Sub()
+                           Dim d = Application.OpenForms.Cast(Of Form)().First(Function(f) f.Visible AndAlso f.GetType().Name = "DialogForm")
+                           d.Controls.OfType(Of ComboBox)().First(Function(c) c.GetType() Is GetType(ComboBox) AndAlso c.Text = "").Text = path
+                           d.Controls.OfType(Of Button)().First(Function(b) b.Text = "Save").PerformClick()
+                       End Sub)
+            r.ButtonExporter.PerformClick()
+            Dim texte = IO.File.ReadAllText(path)
+            Assert.Contains("Project name: Route 132", texte)
+            Assert.Contains("Season n° 4 : Summer", texte)
+            Assert.Contains(r.LabelEcasFatigueText.Text & r.LabelEcasFatigue.Text, texte)
+            Assert.Contains(r.LabelEcasOrniereText.Text & r.LabelEcasOrniere.Text, texte)
+        Finally
+            Done(h)
+            IO.File.Delete(path)
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub ReportGivesTheResultsText()
+        Dim h = Home(100)
+        Dim rapport = IO.Path.Combine(IO.Path.GetTempPath(), "Rapport.txt")
+        Try
+            IO.File.Delete(rapport)
+            Dim r = Calculate(h)
+            ' Where no viewer can open the report, a message names the file; it is closed here.
+            OnNextTick(Sub()
+                           For Each f In Application.OpenForms.Cast(Of Form)().ToList()
+                               If f.GetType().Name = "MessageBoxForm" Then f.Close()
+                           Next
+                       End Sub)
+            r.ButtonReport.PerformClick()
+            Application.DoEvents()
+            Dim texte = IO.File.ReadAllText(rapport)
+            Assert.Contains("Project name: Route 132", texte)
+            Assert.Contains(r.LabelEcasOrniereText.Text & r.LabelEcasOrniere.Text, texte)
+            Assert.True(r.Visible)
+        Finally
+            Done(h)
+        End Try
+    End Sub
+End Class
