@@ -55,6 +55,8 @@ Public Class ElasticResponseTests
         Try
             ' The Accueil form's defaults: 127/203/304/2413 mm on a half-space, 48.645 kN at
             ' 689 kPa, point (0, 0, 635); the run ends on the results sheet.
+            ' Its ten boxes need NLayersMax at its start value, which a FHome calculation lowers.
+            modDemarrerCalcul.NLayersMax = 10
             Logiciel_zalbeTor.My.MyProject.Forms.Accueil.StartupDefaultsLoad()
             modDemarrerCalcul.RunLEAFResponses2()
             Assert.Equal(5, CalculSetup.LEAStructure.NLayers)
