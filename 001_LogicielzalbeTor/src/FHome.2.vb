@@ -40,9 +40,11 @@ Partial Public Class FHome
         StructureInformationSauvegardeProjet.InformationValide = 0
     End Sub
 
-    Private Sub FHome_Focus(eventSender As Object, eventArgs As System.EventArgs) Handles Me.GotFocus
+    Private Sub FHome_Focus(eventSender As Object, eventArgs As System.EventArgs) Handles Me.GotFocus, TableLayoutPanelAccueil.MouseEnter
         ' The light turns green only when all six flags equal 1. StructureGel.Valide is not
-        ' checked, so the frost analysis is not needed to start the calculation.
+        ' checked, so the frost analysis is not needed to start the calculation. The pointer
+        ' coming back onto the home screen also runs this check, since under Mono a window
+        ' manager without activation messages never gives the form focus back.
         If StructureModule1.Valide = 1 And StructureChaussee.Valide = 1 And StructureLoiEndommagement.Valide = 1 And StructureTemperature.Valide = 1 And StructureObjectifConception.Valide = 1 And StructureModule3.Valide = 1 Then
             PictureBoxFeuxCalcul.Image = My.Resources.FeuVert
             PictureBoxLancerCalcul.Enabled = True

@@ -99,10 +99,14 @@ Public Class CalculationTests
             .ComboBoxOrniere.SelectedIndex = 0
             .BoutonValider.PerformClick()
         End With
-        h.Focus()
-        Application.DoEvents()
+        ' The pointer comes back onto the home screen.
+        MouseEnter(h.TableLayoutPanelAccueil)
         Return h
     End Function
+
+    Private Shared Sub MouseEnter(c As Control)
+        GetType(Control).GetMethod("OnMouseEnter", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(c, {EventArgs.Empty})
+    End Sub
 
     ''' <summary>Starts the calculation from FHome's tile; returns the results sheet it opens.</summary>
     Private Shared Function Calculate(h As FHome) As FFeuilleResultat
@@ -173,8 +177,7 @@ Public Class CalculationTests
             Application.DoEvents()
             Forms.FStructure.BoutonValiderStructure.PerformClick()
             Assert.Equal(150.0, CalculSetup.StructureChaussee.EpaisseurCouche(1))
-            h.Focus()
-            Application.DoEvents()
+            MouseEnter(h.TableLayoutPanelAccueil)
             r = Calculate(h)
             Assert.True(Nombre(r.LabelEcasFatigue) > fatigue100, r.LabelEcasFatigue.Text & " <= " & fatigue100)
             Assert.True(Nombre(r.LabelEcasOrniere) > orniere100, r.LabelEcasOrniere.Text & " <= " & orniere100)
