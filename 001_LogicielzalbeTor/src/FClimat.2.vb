@@ -31,8 +31,8 @@ Partial Public Class FClimat
         Me.TopMost = False
 
         'binding cle combobox
-        CleComboBox.DataSource = Donnee_logicielDataSet
-        CleComboBox.DisplayMember = "ConditionClimatique.Cle"
+        CleComboBox.DataSource = Donnee_logicielDataSet.ConditionClimatique
+        CleComboBox.DisplayMember = "Cle"
         ' Starts with no key selected. The record controls are blanked below.
         CleComboBox.SelectedIndex = -1
 
@@ -133,15 +133,15 @@ Partial Public Class FClimat
         NumericUpDownEcartTypeIGSauvegardeTab2.Value = 0
 
         'binds tab 2
-        RadioButtonRevetementTab2.DataBindings.Add(New Binding("Checked", Donnee_logicielDataSet, "ConditionClimatique.DonneeEnrobé", True))
-        ' CleComboBox and these bindings share the same data source and table path, so they share
+        RadioButtonRevetementTab2.DataBindings.Add(New Binding("Checked", Donnee_logicielDataSet.ConditionClimatique, "DonneeEnrobé", True))
+        ' CleComboBox and these bindings share the same ConditionClimatique table, so they share
         ' one position. Choosing a key moves every bound control to that record.
-        DureeAutomneNumericUpDown.DataBindings.Add(New Binding("Value", Donnee_logicielDataSet, "ConditionClimatique.DureeAutomne", True))
-        DureeHiversNumericUpDown.DataBindings.Add(New Binding("Value", Donnee_logicielDataSet, "ConditionClimatique.DureeHiver", True))
-        DureeDebutPrintempsNumericUpDown.DataBindings.Add(New Binding("Value", Donnee_logicielDataSet, "ConditionClimatique.DureeDebutPrintemps", True))
-        DureeFinPrintempsNumericUpDown.DataBindings.Add(New Binding("Value", Donnee_logicielDataSet, "ConditionClimatique.DureeFinPrintemps", True))
-        DureeEteNumericUpDown.DataBindings.Add(New Binding("Value", Donnee_logicielDataSet, "ConditionClimatique.DureeEte", True))
-        NumericUpDownEcartTypeIGSauvegardeTab2.DataBindings.Add(New Binding("Value", Donnee_logicielDataSet, "ConditionClimatique.EcartTypeIG", True))
+        DureeAutomneNumericUpDown.DataBindings.Add(New Binding("Value", Donnee_logicielDataSet.ConditionClimatique, "DureeAutomne", True))
+        DureeHiversNumericUpDown.DataBindings.Add(New Binding("Value", Donnee_logicielDataSet.ConditionClimatique, "DureeHiver", True))
+        DureeDebutPrintempsNumericUpDown.DataBindings.Add(New Binding("Value", Donnee_logicielDataSet.ConditionClimatique, "DureeDebutPrintemps", True))
+        DureeFinPrintempsNumericUpDown.DataBindings.Add(New Binding("Value", Donnee_logicielDataSet.ConditionClimatique, "DureeFinPrintemps", True))
+        DureeEteNumericUpDown.DataBindings.Add(New Binding("Value", Donnee_logicielDataSet.ConditionClimatique, "DureeEte", True))
+        NumericUpDownEcartTypeIGSauvegardeTab2.DataBindings.Add(New Binding("Value", Donnee_logicielDataSet.ConditionClimatique, "EcartTypeIG", True))
 
 
         ' Rounds the values just loaded from the row to whole numbers. Math.Round on a Decimal
@@ -160,8 +160,8 @@ Partial Public Class FClimat
         RadioButtonRevetementTab2_CheckedChanged()
         ' Lat and Long are bound after the temperature boxes and follow the same current record as
         ' the key.
-        TextBoxLat.DataBindings.Add(New Binding("Text", Donnee_logicielDataSet, "ConditionClimatique.Lat", True))
-        TextBoxLon.DataBindings.Add(New Binding("Text", Donnee_logicielDataSet, "ConditionClimatique.Long", True))
+        TextBoxLat.DataBindings.Add(New Binding("Text", Donnee_logicielDataSet.ConditionClimatique, "Lat", True))
+        TextBoxLon.DataBindings.Add(New Binding("Text", Donnee_logicielDataSet.ConditionClimatique, "Long", True))
     End Sub
 
     'Changement du button revetement/air
@@ -198,18 +198,18 @@ Partial Public Class FClimat
         ' The row has a single set of temperature columns. DonneeEnrobé decides whether they show
         ' in the pavement boxes or the air boxes, and the other set stays empty.
         If RadioButtonRevetementTab2.Checked = True Then
-            TextBoxTAutomneEnrTab2.DataBindings.Add(New Binding("Text", Donnee_logicielDataSet, "ConditionClimatique.TemperatureAutomne", True))
-            TextBoxTHiversEnrTab2.DataBindings.Add(New Binding("Text", Donnee_logicielDataSet, "ConditionClimatique.TemperatureHiver", True))
-            TextBoxTPrintemps1EnrTab2.DataBindings.Add(New Binding("Text", Donnee_logicielDataSet, "ConditionClimatique.TemperatureDebutPrintemps", True))
-            TextBoxTPrintemps2EnrTab2.DataBindings.Add(New Binding("Text", Donnee_logicielDataSet, "ConditionClimatique.TemperatureFinPrintemps", True))
-            TextBoxTEteEnrTab2.DataBindings.Add(New Binding("Text", Donnee_logicielDataSet, "ConditionClimatique.TemperatureEte", True))
+            TextBoxTAutomneEnrTab2.DataBindings.Add(New Binding("Text", Donnee_logicielDataSet.ConditionClimatique, "TemperatureAutomne", True))
+            TextBoxTHiversEnrTab2.DataBindings.Add(New Binding("Text", Donnee_logicielDataSet.ConditionClimatique, "TemperatureHiver", True))
+            TextBoxTPrintemps1EnrTab2.DataBindings.Add(New Binding("Text", Donnee_logicielDataSet.ConditionClimatique, "TemperatureDebutPrintemps", True))
+            TextBoxTPrintemps2EnrTab2.DataBindings.Add(New Binding("Text", Donnee_logicielDataSet.ConditionClimatique, "TemperatureFinPrintemps", True))
+            TextBoxTEteEnrTab2.DataBindings.Add(New Binding("Text", Donnee_logicielDataSet.ConditionClimatique, "TemperatureEte", True))
         End If
         If RadioButtonAirTab2.Checked = True Then
-            TextBoxTAutomneAirTab2.DataBindings.Add(New Binding("Text", Donnee_logicielDataSet, "ConditionClimatique.TemperatureAutomne", True))
-            TextBoxTHiversAirTab2.DataBindings.Add(New Binding("Text", Donnee_logicielDataSet, "ConditionClimatique.TemperatureHiver", True))
-            TextBoxTPrintemps1AirTab2.DataBindings.Add(New Binding("Text", Donnee_logicielDataSet, "ConditionClimatique.TemperatureDebutPrintemps", True))
-            TextBoxTPrintemps2AirTab2.DataBindings.Add(New Binding("Text", Donnee_logicielDataSet, "ConditionClimatique.TemperatureFinPrintemps", True))
-            TextBoxTEteAirTab2.DataBindings.Add(New Binding("Text", Donnee_logicielDataSet, "ConditionClimatique.TemperatureEte", True))
+            TextBoxTAutomneAirTab2.DataBindings.Add(New Binding("Text", Donnee_logicielDataSet.ConditionClimatique, "TemperatureAutomne", True))
+            TextBoxTHiversAirTab2.DataBindings.Add(New Binding("Text", Donnee_logicielDataSet.ConditionClimatique, "TemperatureHiver", True))
+            TextBoxTPrintemps1AirTab2.DataBindings.Add(New Binding("Text", Donnee_logicielDataSet.ConditionClimatique, "TemperatureDebutPrintemps", True))
+            TextBoxTPrintemps2AirTab2.DataBindings.Add(New Binding("Text", Donnee_logicielDataSet.ConditionClimatique, "TemperatureFinPrintemps", True))
+            TextBoxTEteAirTab2.DataBindings.Add(New Binding("Text", Donnee_logicielDataSet.ConditionClimatique, "TemperatureEte", True))
         End If
     End Sub
 

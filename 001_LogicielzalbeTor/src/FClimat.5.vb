@@ -162,8 +162,9 @@ Partial Public Class FClimat
 
         'on range le DataGridView2 selon la distance aux stations
         DataGridView2.Sort(DataGridView2.Columns(4), ListSortDirection.Ascending)
-        'on sélectionne la station la plus proche
-        CleComboBox.SelectedIndex = DataGridView2.Rows(0).Cells(0).Value
+        'on sélectionne la station la plus proche (the row of least distance: Mono's
+        ' DataGridView.Sort leaves the rows only partly in order)
+        CleComboBox.SelectedIndex = DataGridView2.Rows.Cast(Of DataGridViewRow)().OrderBy(Function(r) CDbl(r.Cells(4).Value)).First().Cells(0).Value
     End Sub
 #End Region
 

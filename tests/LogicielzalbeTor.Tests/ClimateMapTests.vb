@@ -1,0 +1,85 @@
+Imports System.Reflection
+Imports GMap.NET
+Imports Logiciel_zalbeTor
+
+''' <summary>
+''' J7 on module 4 (FClimat), database tab: the nearest station to the project coordinates, a
+''' click on a station's marker, and the search with empty coordinates.
+''' </summary>
+Public Class ClimateMapTests
+
+    ' Opened as the module 4 tile opens it (FHome.PictureBoxModuleClimat_Click).
+    Private Shared Function Form() As FClimat
+        Dim h = Logiciel_zalbeTor.My.MyProject.Forms.FHome
+        h.ChangeToFrancais.Checked = False : h.ChangeToAnglais.Checked = True
+        Dim c = Logiciel_zalbeTor.My.MyProject.Forms.FClimat
+        ModuleZalreno.loadClima = True
+        c.load_map()
+        c.Show()
+        ModuleZalreno.loadClima = False
+        Application.DoEvents()
+        Return c
+    End Function
+
+    ' The station row of the ConditionClimatique table the form shows.
+    Private Shared Function Station(c As FClimat, name As String) As donnee_logicielDataSet.ConditionClimatiqueRow
+        Return c.Donnee_logicielDataSet.ConditionClimatique.First(Function(r) r.Cle = name)
+    End Function
+
+    ' The selected station's climate fills the database tab.
+    Private Shared Sub AssertShows(c As FClimat, name As String)
+        Dim r = Station(c, name)
+        Assert.Equal(name, c.CleComboBox.Text)
+        Assert.Equal(CDec(r.DureeHiver), c.DureeHiversNumericUpDown.Value)
+        Dim hiver = If(r.DonneeEnrobé, c.TextBoxTHiversEnrTab2, c.TextBoxTHiversAirTab2)
+        Assert.Equal(r.TemperatureHiver, CDbl(hiver.Text))
+        Assert.Equal(r.Lat, CDbl(c.TextBoxLat.Text))
+    End Sub
+
+    <Fact>
+    Public Sub SearchSelectsTheNearestStationThenAMarkerClickAnother()
+        Dim c = Form()
+        Try
+            Dim montreal = Station(c, "Montréal")
+            c.TextBox1.Text = CStr(montreal.Lat + 0.01)
+            c.TextBox2.Text = CStr(montreal._Long - 0.01)
+            c.Button1.PerformClick()
+            AssertShows(c, "Montréal")
+            Assert.Equal(2, c.GMapControl1.Overlays.Count)
+
+            ' A click on Québec's dot: the map is centred on it and clicked in its middle.
+            Dim quebec = Station(c, "Québec")
+            Dim map = c.GMapControl1
+            map.Position = New PointLatLng(quebec.Lat, quebec._Long)
+            Dim click = GetType(Control).GetMethod("OnMouseClick", BindingFlags.NonPublic Or BindingFlags.Instance)
+            click.Invoke(map, {New MouseEventArgs(MouseButtons.Left, 1, map.Width \ 2, map.Height \ 2, 0)})
+            AssertShows(c, "Québec")
+        Finally
+            c.Hide()
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub SearchWithoutCoordinatesAsksForThem()
+        Dim c = Form()
+        Try
+            c.TextBox1.Text = "46.8" : c.TextBox2.Text = ""
+            Dim caption As String = Nothing
+            Dim t As New Timer With {.Interval = 300}
+            AddHandler t.Tick, Sub()
+                                   t.Stop()
+                                   For Each f In Application.OpenForms.Cast(Of Form)().ToList()
+                                       If f.GetType().Name = "MessageBoxForm" Then caption = f.Text : f.Close()
+                                   Next
+                               End Sub
+            t.Start()
+            Dim before = c.CleComboBox.SelectedIndex
+            c.Button1.PerformClick()
+            Assert.Equal("Invalid project coordinates", caption)
+            Assert.Equal(before, c.CleComboBox.SelectedIndex)
+            Assert.Equal("46.8", c.TextBox1.Text)
+        Finally
+            c.Hide()
+        End Try
+    End Sub
+End Class
