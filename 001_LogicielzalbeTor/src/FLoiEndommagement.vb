@@ -80,11 +80,11 @@ Public Class FLoiEndommagement
         End If
 
         ComboBoxFatigue.DataBindings.Clear()
-        ' The combo and every coefficient text box bind to the same DataSet with the same
-        ' "LoiEndommagement" path, so they share one position: picking a law moves that position
+        ' The combo and every coefficient text box bind to the same LoiEndommagement table,
+        ' so they share one position: picking a law moves that position
         ' and the boxes show that row's C, KF1, KF2 and KF3.
-        ComboBoxFatigue.DataSource = Donnee_logicielDataSetFatigue
-        ComboBoxFatigue.DisplayMember = "LoiEndommagement.NomLoi"
+        ComboBoxFatigue.DataSource = Donnee_logicielDataSetFatigue.LoiEndommagement
+        ComboBoxFatigue.DisplayMember = "NomLoi"
         ComboBoxFatigue.SelectedIndex = -1
         ' Going through -1 makes SelectedIndexChanged fire even when the index was already 0, so
         ' the bindings are rebuilt after every refill. Setting 0 needs at least one law in the
@@ -92,8 +92,8 @@ Public Class FLoiEndommagement
         ComboBoxFatigue.SelectedIndex = 0
 
         ComboBoxOrniere.DataBindings.Clear()
-        ComboBoxOrniere.DataSource = Donnee_logicielDataSetOrniere
-        ComboBoxOrniere.DisplayMember = "LoiEndommagement.NomLoi"
+        ComboBoxOrniere.DataSource = Donnee_logicielDataSetOrniere.LoiEndommagement
+        ComboBoxOrniere.DisplayMember = "NomLoi"
         ComboBoxOrniere.SelectedIndex = -1
         ' Same -1 then 0 step for the rutting combo. The category loaded in actualizarBD must
         ' contain at least one row.
@@ -121,13 +121,13 @@ Public Class FLoiEndommagement
         Select Case ComboBoxFatigue.Text
             Case "Asphalt Institute"
                 TextBoxFatigueC.DataBindings.Clear()
-                TextBoxFatigueC.DataBindings.Add(New Binding("Text", Donnee_logicielDataSetFatigue, "LoiEndommagement.C", True))
+                TextBoxFatigueC.DataBindings.Add(New Binding("Text", Donnee_logicielDataSetFatigue.LoiEndommagement, "C", True))
                 TextBoxFatigueKF2.DataBindings.Clear()
-                TextBoxFatigueKF2.DataBindings.Add(New Binding("Text", Donnee_logicielDataSetFatigue, "LoiEndommagement.KF2", True))
+                TextBoxFatigueKF2.DataBindings.Add(New Binding("Text", Donnee_logicielDataSetFatigue.LoiEndommagement, "KF2", True))
                 TextBoxFatigueKF3.DataBindings.Clear()
-                TextBoxFatigueKF3.DataBindings.Add(New Binding("Text", Donnee_logicielDataSetFatigue, "LoiEndommagement.KF3", True))
+                TextBoxFatigueKF3.DataBindings.Add(New Binding("Text", Donnee_logicielDataSetFatigue.LoiEndommagement, "KF3", True))
                 TextBoxFatigueKF1.DataBindings.Clear()
-                TextBoxFatigueKF1.DataBindings.Add(New Binding("Text", Donnee_logicielDataSetFatigue, "LoiEndommagement.KF1", True))
+                TextBoxFatigueKF1.DataBindings.Add(New Binding("Text", Donnee_logicielDataSetFatigue.LoiEndommagement, "KF1", True))
 
                 LabelDonneCalcul.Visible = True
                 LabelVolumeAsphalt.Visible = True
@@ -162,13 +162,13 @@ Public Class FLoiEndommagement
 
             Case "ILLI-Pave"
                 TextBoxFatigueC.DataBindings.Clear()
-                TextBoxFatigueC.DataBindings.Add(New Binding("Text", Donnee_logicielDataSetFatigue, "LoiEndommagement.C", True))
+                TextBoxFatigueC.DataBindings.Add(New Binding("Text", Donnee_logicielDataSetFatigue.LoiEndommagement, "C", True))
                 TextBoxFatigueKF2.DataBindings.Clear()
-                TextBoxFatigueKF2.DataBindings.Add(New Binding("Text", Donnee_logicielDataSetFatigue, "LoiEndommagement.KF2", True))
+                TextBoxFatigueKF2.DataBindings.Add(New Binding("Text", Donnee_logicielDataSetFatigue.LoiEndommagement, "KF2", True))
                 TextBoxFatigueKF3.DataBindings.Clear()
-                TextBoxFatigueKF3.DataBindings.Add(New Binding("Text", Donnee_logicielDataSetFatigue, "LoiEndommagement.KF3", True))
+                TextBoxFatigueKF3.DataBindings.Add(New Binding("Text", Donnee_logicielDataSetFatigue.LoiEndommagement, "KF3", True))
                 TextBoxFatigueKF1.DataBindings.Clear()
-                TextBoxFatigueKF1.DataBindings.Add(New Binding("Text", Donnee_logicielDataSetFatigue, "LoiEndommagement.KF1", True))
+                TextBoxFatigueKF1.DataBindings.Add(New Binding("Text", Donnee_logicielDataSetFatigue.LoiEndommagement, "KF1", True))
 
                 LabelDonneCalcul.Visible = False
                 LabelVolumeAsphalt.Visible = False
@@ -180,13 +180,13 @@ Public Class FLoiEndommagement
 
             Case "AASHTO MEPDG 2002"
                 TextBoxFatigueC.DataBindings.Clear()
-                TextBoxFatigueC.DataBindings.Add(New Binding("Text", Donnee_logicielDataSetFatigue, "LoiEndommagement.C", True))
+                TextBoxFatigueC.DataBindings.Add(New Binding("Text", Donnee_logicielDataSetFatigue.LoiEndommagement, "C", True))
                 TextBoxFatigueKF2.DataBindings.Clear()
-                TextBoxFatigueKF2.DataBindings.Add(New Binding("Text", Donnee_logicielDataSetFatigue, "LoiEndommagement.KF2", True))
+                TextBoxFatigueKF2.DataBindings.Add(New Binding("Text", Donnee_logicielDataSetFatigue.LoiEndommagement, "KF2", True))
                 TextBoxFatigueKF3.DataBindings.Clear()
-                TextBoxFatigueKF3.DataBindings.Add(New Binding("Text", Donnee_logicielDataSetFatigue, "LoiEndommagement.KF3", True))
+                TextBoxFatigueKF3.DataBindings.Add(New Binding("Text", Donnee_logicielDataSetFatigue.LoiEndommagement, "KF3", True))
                 TextBoxFatigueKF1.DataBindings.Clear()
-                TextBoxFatigueKF1.DataBindings.Add(New Binding("Text", Donnee_logicielDataSetFatigue, "LoiEndommagement.KF1", True))
+                TextBoxFatigueKF1.DataBindings.Add(New Binding("Text", Donnee_logicielDataSetFatigue.LoiEndommagement, "KF1", True))
 
                 LabelDonneCalcul.Visible = True
                 LabelVolumeAsphalt.Visible = True
@@ -219,13 +219,13 @@ Public Class FLoiEndommagement
 
             Case "NCAT 2005"
                 TextBoxFatigueC.DataBindings.Clear()
-                TextBoxFatigueC.DataBindings.Add(New Binding("Text", Donnee_logicielDataSetFatigue, "LoiEndommagement.C", True))
+                TextBoxFatigueC.DataBindings.Add(New Binding("Text", Donnee_logicielDataSetFatigue.LoiEndommagement, "C", True))
                 TextBoxFatigueKF2.DataBindings.Clear()
-                TextBoxFatigueKF2.DataBindings.Add(New Binding("Text", Donnee_logicielDataSetFatigue, "LoiEndommagement.KF2", True))
+                TextBoxFatigueKF2.DataBindings.Add(New Binding("Text", Donnee_logicielDataSetFatigue.LoiEndommagement, "KF2", True))
                 TextBoxFatigueKF3.DataBindings.Clear()
-                TextBoxFatigueKF3.DataBindings.Add(New Binding("Text", Donnee_logicielDataSetFatigue, "LoiEndommagement.KF3", True))
+                TextBoxFatigueKF3.DataBindings.Add(New Binding("Text", Donnee_logicielDataSetFatigue.LoiEndommagement, "KF3", True))
                 TextBoxFatigueKF1.DataBindings.Clear()
-                TextBoxFatigueKF1.DataBindings.Add(New Binding("Text", Donnee_logicielDataSetFatigue, "LoiEndommagement.KF1", True))
+                TextBoxFatigueKF1.DataBindings.Add(New Binding("Text", Donnee_logicielDataSetFatigue.LoiEndommagement, "KF1", True))
 
                 LabelDonneCalcul.Visible = False
                 LabelVolumeAsphalt.Visible = False
@@ -237,13 +237,13 @@ Public Class FLoiEndommagement
 
             Case "Norwegian fatigue criteria"
                 TextBoxFatigueC.DataBindings.Clear()
-                TextBoxFatigueC.DataBindings.Add(New Binding("Text", Donnee_logicielDataSetFatigue, "LoiEndommagement.C", True))
+                TextBoxFatigueC.DataBindings.Add(New Binding("Text", Donnee_logicielDataSetFatigue.LoiEndommagement, "C", True))
                 TextBoxFatigueKF2.DataBindings.Clear()
-                TextBoxFatigueKF2.DataBindings.Add(New Binding("Text", Donnee_logicielDataSetFatigue, "LoiEndommagement.KF2", True))
+                TextBoxFatigueKF2.DataBindings.Add(New Binding("Text", Donnee_logicielDataSetFatigue.LoiEndommagement, "KF2", True))
                 TextBoxFatigueKF3.DataBindings.Clear()
-                TextBoxFatigueKF3.DataBindings.Add(New Binding("Text", Donnee_logicielDataSetFatigue, "LoiEndommagement.KF3", True))
+                TextBoxFatigueKF3.DataBindings.Add(New Binding("Text", Donnee_logicielDataSetFatigue.LoiEndommagement, "KF3", True))
                 TextBoxFatigueKF1.DataBindings.Clear()
-                TextBoxFatigueKF1.DataBindings.Add(New Binding("Text", Donnee_logicielDataSetFatigue, "LoiEndommagement.KF1", True))
+                TextBoxFatigueKF1.DataBindings.Add(New Binding("Text", Donnee_logicielDataSetFatigue.LoiEndommagement, "KF1", True))
 
                 LabelDonneCalcul.Visible = True
                 LabelVolumeAsphalt.Visible = True
@@ -289,13 +289,13 @@ Public Class FLoiEndommagement
 
             Case "Sweden PMS Objekt"
                 TextBoxFatigueC.DataBindings.Clear()
-                TextBoxFatigueC.DataBindings.Add(New Binding("Text", Donnee_logicielDataSetFatigue, "LoiEndommagement.C", True))
+                TextBoxFatigueC.DataBindings.Add(New Binding("Text", Donnee_logicielDataSetFatigue.LoiEndommagement, "C", True))
                 TextBoxFatigueKF2.DataBindings.Clear()
-                TextBoxFatigueKF2.DataBindings.Add(New Binding("Text", Donnee_logicielDataSetFatigue, "LoiEndommagement.KF2", True))
+                TextBoxFatigueKF2.DataBindings.Add(New Binding("Text", Donnee_logicielDataSetFatigue.LoiEndommagement, "KF2", True))
                 TextBoxFatigueKF3.DataBindings.Clear()
-                TextBoxFatigueKF3.DataBindings.Add(New Binding("Text", Donnee_logicielDataSetFatigue, "LoiEndommagement.KF3", True))
+                TextBoxFatigueKF3.DataBindings.Add(New Binding("Text", Donnee_logicielDataSetFatigue.LoiEndommagement, "KF3", True))
                 TextBoxFatigueKF1.DataBindings.Clear()
-                TextBoxFatigueKF1.DataBindings.Add(New Binding("Text", Donnee_logicielDataSetFatigue, "LoiEndommagement.KF1", True))
+                TextBoxFatigueKF1.DataBindings.Add(New Binding("Text", Donnee_logicielDataSetFatigue.LoiEndommagement, "KF1", True))
 
                 LabelDonneCalcul.Visible = False
                 LabelVolumeAsphalt.Visible = False
@@ -324,13 +324,13 @@ Public Class FLoiEndommagement
         If ComboBoxFatigue.Text <> "NCAT 2005" And ComboBoxFatigue.Text <> "Sweden PMS Objekt" And ComboBoxFatigue.Text <> "Norwegian fatigue criteria" And ComboBoxFatigue.Text <> "Asphalt Institute" And ComboBoxFatigue.Text <> "AASHTO MEPDG 2002" And ComboBoxFatigue.Text <> "ILLI-Pave" Then
             'Pour toutes les autres lois d'endommagement
             TextBoxFatigueC.DataBindings.Clear()
-            TextBoxFatigueC.DataBindings.Add(New Binding("Text", Donnee_logicielDataSetFatigue, "LoiEndommagement.C", True))
+            TextBoxFatigueC.DataBindings.Add(New Binding("Text", Donnee_logicielDataSetFatigue.LoiEndommagement, "C", True))
             TextBoxFatigueKF2.DataBindings.Clear()
-            TextBoxFatigueKF2.DataBindings.Add(New Binding("Text", Donnee_logicielDataSetFatigue, "LoiEndommagement.KF2", True))
+            TextBoxFatigueKF2.DataBindings.Add(New Binding("Text", Donnee_logicielDataSetFatigue.LoiEndommagement, "KF2", True))
             TextBoxFatigueKF3.DataBindings.Clear()
-            TextBoxFatigueKF3.DataBindings.Add(New Binding("Text", Donnee_logicielDataSetFatigue, "LoiEndommagement.KF3", True))
+            TextBoxFatigueKF3.DataBindings.Add(New Binding("Text", Donnee_logicielDataSetFatigue.LoiEndommagement, "KF3", True))
             TextBoxFatigueKF1.DataBindings.Clear()
-            TextBoxFatigueKF1.DataBindings.Add(New Binding("Text", Donnee_logicielDataSetFatigue, "LoiEndommagement.KF1", True))
+            TextBoxFatigueKF1.DataBindings.Add(New Binding("Text", Donnee_logicielDataSetFatigue.LoiEndommagement, "KF1", True))
 
             LabelDonneCalcul.Visible = False
             LabelVolumeAsphalt.Visible = False
@@ -345,11 +345,11 @@ Public Class FLoiEndommagement
     Private Sub ComboBoxOrniere_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ComboBoxOrniere.SelectedIndexChanged
         'Récupération des données entrées pour le calcul et affichage à l'utilisateur
         TextBoxOrniereCR.DataBindings.Clear()
-        TextBoxOrniereCR.DataBindings.Add(New Binding("Text", Donnee_logicielDataSetOrniere, "LoiEndommagement.CR", True))
+        TextBoxOrniereCR.DataBindings.Add(New Binding("Text", Donnee_logicielDataSetOrniere.LoiEndommagement, "CR", True))
         TextBoxOrniereKR1.DataBindings.Clear()
-        TextBoxOrniereKR1.DataBindings.Add(New Binding("Text", Donnee_logicielDataSetOrniere, "LoiEndommagement.KR1", True))
+        TextBoxOrniereKR1.DataBindings.Add(New Binding("Text", Donnee_logicielDataSetOrniere.LoiEndommagement, "KR1", True))
         TextBoxOrniereKR2.DataBindings.Clear()
-        TextBoxOrniereKR2.DataBindings.Add(New Binding("Text", Donnee_logicielDataSetOrniere, "LoiEndommagement.KR2", True))
+        TextBoxOrniereKR2.DataBindings.Add(New Binding("Text", Donnee_logicielDataSetOrniere.LoiEndommagement, "KR2", True))
     End Sub
 
     Private Sub TextBoxVolumeVide_TextChanged(sender As Object, e As EventArgs) Handles TextBoxVolumeVide.TextChanged

@@ -311,77 +311,77 @@ Partial Friend Class FStructure
 
         Dim ComboBox_NomEnrobe = CType(GroupBoxProprieteMecaniqueEnrobe.Controls.Item("ComboBoxNiveau2NomEnrobe" + Tab), ComboBox)
         ComboBox_NomEnrobe.DataBindings.Clear()
-        ' The combo box and the text boxes below all bind to the same DataSet with the "Enrobe"
-        ' path, so they share one position. Picking a name in the combo box moves every bound
+        ' The combo box and the text boxes below all bind to the same Enrobe table, so they
+        ' share one position. Picking a name in the combo box moves every bound
         ' coefficient box to that row.
-        ComboBox_NomEnrobe.DataSource = Base_donnee
-        ComboBox_NomEnrobe.DisplayMember = ("Enrobe.NomEnrobe")
+        ComboBox_NomEnrobe.DataSource = Base_donnee.Enrobe
+        ComboBox_NomEnrobe.DisplayMember = "NomEnrobe"
 
         Dim TextBoxDelta = CType(GroupBoxProprieteMecaniqueEnrobe.Controls.Item("TextBoxNiveau2Delta" + Tab), TextBox)
         TextBoxDelta.DataBindings.Clear()
-        TextBoxDelta.DataBindings.Add(New System.Windows.Forms.Binding("Text", Base_donnee, "Enrobe.DeltaWit", True))
+        TextBoxDelta.DataBindings.Add(New System.Windows.Forms.Binding("Text", Base_donnee.Enrobe, "DeltaWit", True))
 
         Dim TextBoxAlpha = CType(GroupBoxProprieteMecaniqueEnrobe.Controls.Item("TextBoxNiveau2Alpha" + Tab), TextBox)
         TextBoxAlpha.DataBindings.Clear()
-        TextBoxAlpha.DataBindings.Add(New System.Windows.Forms.Binding("Text", Base_donnee, "Enrobe.AlphaWit", True))
+        TextBoxAlpha.DataBindings.Add(New System.Windows.Forms.Binding("Text", Base_donnee.Enrobe, "AlphaWit", True))
 
         Dim TextBoxBeta = CType(GroupBoxProprieteMecaniqueEnrobe.Controls.Item("TextBoxNiveau2Beta" + Tab), TextBox)
         TextBoxBeta.DataBindings.Clear()
-        TextBoxBeta.DataBindings.Add(New System.Windows.Forms.Binding("Text", Base_donnee, "Enrobe.BetaWit", True))
+        TextBoxBeta.DataBindings.Add(New System.Windows.Forms.Binding("Text", Base_donnee.Enrobe, "BetaWit", True))
 
         Dim TextBoxCoeffa1 = CType(GroupBoxProprieteMecaniqueEnrobe.Controls.Item("TextBoxNiveau2Coeffa1" + Tab), TextBox)
         TextBoxCoeffa1.DataBindings.Clear()
-        TextBoxCoeffa1.DataBindings.Add(New System.Windows.Forms.Binding("Text", Base_donnee, "Enrobe.a1Wit", True))
+        TextBoxCoeffa1.DataBindings.Add(New System.Windows.Forms.Binding("Text", Base_donnee.Enrobe, "a1Wit", True))
 
         Dim TextBoxCoeffa2 = CType(GroupBoxProprieteMecaniqueEnrobe.Controls.Item("TextBoxNiveau2Coeffa2" + Tab), TextBox)
         TextBoxCoeffa2.DataBindings.Clear()
-        TextBoxCoeffa2.DataBindings.Add(New System.Windows.Forms.Binding("Text", Base_donnee, "Enrobe.a2Wit", True))
+        TextBoxCoeffa2.DataBindings.Add(New System.Windows.Forms.Binding("Text", Base_donnee.Enrobe, "a2Wit", True))
 
         Dim TextBoxGamma = CType(GroupBoxProprieteMecaniqueEnrobe.Controls.Item("TextBoxNiveau2Gamma" + Tab), TextBox)
         TextBoxGamma.DataBindings.Clear()
-        TextBoxGamma.DataBindings.Add(New System.Windows.Forms.Binding("Text", Base_donnee, "Enrobe.GamaWit", True))
+        TextBoxGamma.DataBindings.Add(New System.Windows.Forms.Binding("Text", Base_donnee.Enrobe, "GamaWit", True))
 
         '_____________HS___________'
         Dim TextBoxa1HS = CType(GroupBoxProprieteMecaniqueEnrobe.Controls.Item("TextBoxNiveau2Coeffa1HS" + Tab), TextBox)
         TextBoxa1HS.DataBindings.Clear()
-        TextBoxa1HS.DataBindings.Add(New System.Windows.Forms.Binding("Text", Base_donnee, "Enrobe.a1HS", True))
+        TextBoxa1HS.DataBindings.Add(New System.Windows.Forms.Binding("Text", Base_donnee.Enrobe, "a1HS", True))
 
         Dim TextBoxa2HS = CType(GroupBoxProprieteMecaniqueEnrobe.Controls.Item("TextBoxNiveau2Coeffa2HS" + Tab), TextBox)
         TextBoxa2HS.DataBindings.Clear()
-        TextBoxa2HS.DataBindings.Add(New System.Windows.Forms.Binding("Text", Base_donnee, "Enrobe.a2HS", True))
+        TextBoxa2HS.DataBindings.Add(New System.Windows.Forms.Binding("Text", Base_donnee.Enrobe, "a2HS", True))
 
         Dim TextBoxDeltaHS = CType(GroupBoxProprieteMecaniqueEnrobe.Controls.Item("TextBoxNiveau2DeltaHS" + Tab), TextBox)
         TextBoxDeltaHS.DataBindings.Clear()
-        TextBoxDeltaHS.DataBindings.Add(New System.Windows.Forms.Binding("Text", Base_donnee, "Enrobe.DeltaHS", True))
+        TextBoxDeltaHS.DataBindings.Add(New System.Windows.Forms.Binding("Text", Base_donnee.Enrobe, "DeltaHS", True))
 
         Dim TextBoxEinfHS = CType(GroupBoxProprieteMecaniqueEnrobe.Controls.Item("TextBoxNiveau2EinfHS" + Tab), TextBox)
         TextBoxEinfHS.DataBindings.Clear()
-        TextBoxEinfHS.DataBindings.Add(New System.Windows.Forms.Binding("Text", Base_donnee, "Enrobe.EinfHS", True))
+        TextBoxEinfHS.DataBindings.Add(New System.Windows.Forms.Binding("Text", Base_donnee.Enrobe, "EinfHS", True))
 
         Dim TextBoxEoHS = CType(GroupBoxProprieteMecaniqueEnrobe.Controls.Item("TextBoxNiveau2EoHS" + Tab), TextBox)
         TextBoxEoHS.DataBindings.Clear()
-        TextBoxEoHS.DataBindings.Add(New System.Windows.Forms.Binding("Text", Base_donnee, "Enrobe.E0HS", True))
+        TextBoxEoHS.DataBindings.Add(New System.Windows.Forms.Binding("Text", Base_donnee.Enrobe, "E0HS", True))
 
         Dim TextBoxhHS = CType(GroupBoxProprieteMecaniqueEnrobe.Controls.Item("TextBoxNiveau2hHS" + Tab), TextBox)
         TextBoxhHS.DataBindings.Clear()
-        TextBoxhHS.DataBindings.Add(New System.Windows.Forms.Binding("Text", Base_donnee, "Enrobe.hHS", True))
+        TextBoxhHS.DataBindings.Add(New System.Windows.Forms.Binding("Text", Base_donnee.Enrobe, "hHS", True))
 
         Dim TextBoxkHS = CType(GroupBoxProprieteMecaniqueEnrobe.Controls.Item("TextBoxNiveau2kHS" + Tab), TextBox)
         TextBoxkHS.DataBindings.Clear()
-        TextBoxkHS.DataBindings.Add(New System.Windows.Forms.Binding("Text", Base_donnee, "Enrobe.kHS", True))
+        TextBoxkHS.DataBindings.Add(New System.Windows.Forms.Binding("Text", Base_donnee.Enrobe, "kHS", True))
 
         Dim TextBoxTauxHS = CType(GroupBoxProprieteMecaniqueEnrobe.Controls.Item("TextBoxNiveau2TauHS" + Tab), TextBox)
         TextBoxTauxHS.DataBindings.Clear()
-        TextBoxTauxHS.DataBindings.Add(New System.Windows.Forms.Binding("Text", Base_donnee, "Enrobe.TauxHS", True))
+        TextBoxTauxHS.DataBindings.Add(New System.Windows.Forms.Binding("Text", Base_donnee.Enrobe, "TauxHS", True))
 
         '___________________________________________'
 
         TextBoxVa.DataBindings.Clear()
         ' TextBoxVa and TextBoxVb are single form-level boxes, not per tab. They show whichever
         ' layer was loaded last.
-        TextBoxVa.DataBindings.Add(New System.Windows.Forms.Binding("Text", Base_donnee, "Enrobe.Va", True))
+        TextBoxVa.DataBindings.Add(New System.Windows.Forms.Binding("Text", Base_donnee.Enrobe, "Va", True))
         TextBoxVb.DataBindings.Clear()
-        TextBoxVb.DataBindings.Add(New System.Windows.Forms.Binding("Text", Base_donnee, "Enrobe.Vb", True))
+        TextBoxVb.DataBindings.Add(New System.Windows.Forms.Binding("Text", Base_donnee.Enrobe, "Vb", True))
 
         ' An empty box leaves the previous Va for this layer untouched. Non-numeric text throws
         ' here, and the conversion follows the current culture's decimal separator.
@@ -394,10 +394,10 @@ Partial Friend Class FStructure
 
         'On lit ensuite les hauteurs par defaut si elles existent sinon  on met celle propose par la norme en fonction si c'est un GB ou un ESG
         TextBoxHmin.DataBindings.Clear()
-        TextBoxHmin.DataBindings.Add(New System.Windows.Forms.Binding("Text", Base_donnee, "Enrobe.Hmin", True))
+        TextBoxHmin.DataBindings.Add(New System.Windows.Forms.Binding("Text", Base_donnee.Enrobe, "Hmin", True))
 
         TextBoxHmax.DataBindings.Clear()
-        TextBoxHmax.DataBindings.Add(New System.Windows.Forms.Binding("Text", Base_donnee, "Enrobe.Hmax", True))
+        TextBoxHmax.DataBindings.Add(New System.Windows.Forms.Binding("Text", Base_donnee.Enrobe, "Hmax", True))
 
         ' These defaults are written before either lookup, so a value left by a previously chosen
         ' mix never carries over.

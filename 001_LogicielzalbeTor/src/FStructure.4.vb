@@ -192,12 +192,11 @@ Partial Class FStructure
 
         'remplissage des combobox avec les matériaux correspondant au critère de granularite
         CourbeGranulo.DataBindings.Clear()
-        ' Binding the combo to the whole dataset through the "MateriauxGranulaire." path makes it
-        ' share one position with every control on this form bound to Base_donnee through the same
-        ' path. Picking a material here therefore moves the row shown by the k1, k2, k3,
+        ' Binding the combo to the MateriauxGranulaire table of Base_donnee makes it share one
+        ' position with every control on this form bound to that same table. Picking a material here therefore moves the row shown by the k1, k2, k3,
         ' description and thickness boxes.
-        CourbeGranulo.DataSource = Base_donnee
-        CourbeGranulo.DisplayMember = "MateriauxGranulaire.NomMateriau"
+        CourbeGranulo.DataSource = Base_donnee.MateriauxGranulaire
+        CourbeGranulo.DisplayMember = "NomMateriau"
         ' Clearing the selection after binding leaves no material chosen.
         ' DeterminerParametreMateriauGranulaireNiveau1Selectionne then finds SelectedIndex at -1
         ' and unlocks the fields for manual entry.
@@ -263,17 +262,17 @@ Partial Class FStructure
             TextBoxK1Donne.DataBindings.Clear()
             ' Clear must come before Add, because adding a second binding on the Text property of
             ' the same control throws.
-            TextBoxK1Donne.DataBindings.Add(New Binding("Text", Base_donnee, "MateriauxGranulaire.k1", True))
+            TextBoxK1Donne.DataBindings.Add(New Binding("Text", Base_donnee.MateriauxGranulaire, "k1", True))
             TextBoxK1Donne.ReadOnly = True
             TextBoxK1Donne.BackColor = SystemColors.ControlLightLight
             Dim TextBoxK2 As TextBox = CType(groupbox.Controls("TextBoxNiveau1GranulaireK2Donnee" & Tab), TextBox)
             TextBoxK2.DataBindings.Clear()
-            TextBoxK2.DataBindings.Add(New Binding("Text", Base_donnee, "MateriauxGranulaire.k2", True))
+            TextBoxK2.DataBindings.Add(New Binding("Text", Base_donnee.MateriauxGranulaire, "k2", True))
             TextBoxK2.ReadOnly = True
             TextBoxK2.BackColor = SystemColors.ControlLightLight
             Dim TextBoxK3 As TextBox = CType(groupbox.Controls("TextBoxNiveau1GranulaireK3Donnee" & Tab), TextBox)
             TextBoxK3.DataBindings.Clear()
-            TextBoxK3.DataBindings.Add(New Binding("Text", Base_donnee, "MateriauxGranulaire.k3", True))
+            TextBoxK3.DataBindings.Add(New Binding("Text", Base_donnee.MateriauxGranulaire, "k3", True))
             TextBoxK3.ReadOnly = True
             TextBoxK3.BackColor = SystemColors.ControlLightLight
 
@@ -282,13 +281,13 @@ Partial Class FStructure
 
             Dim Description As Label = CType(groupbox.Controls("LabelInfoMateriau" & Tab), Label)
             Description.DataBindings.Clear()
-            Description.DataBindings.Add(New Binding("Text", Base_donnee, "MateriauxGranulaire.Description", True))
+            Description.DataBindings.Add(New Binding("Text", Base_donnee.MateriauxGranulaire, "Description", True))
             Description.Visible = True
             CType(groupbox.Controls("LabelInfoMateriauFixe" & Tab), Label).Visible = True
 
             'Lecture de l'épaisseur applicable pour la couche
             TextBoxHmax.DataBindings.Clear()
-            TextBoxHmax.DataBindings.Add(New Binding("Text", Base_donnee, "MateriauxGranulaire.Hmax", True))
+            TextBoxHmax.DataBindings.Add(New Binding("Text", Base_donnee.MateriauxGranulaire, "Hmax", True))
             Try
                 ' Text is read right after the binding is added, so it holds Hmax of the row
                 ' currently selected in the shared list. This replaces the value taken from the
@@ -300,7 +299,7 @@ Partial Class FStructure
             End Try
 
             TextBoxHmin.DataBindings.Clear()
-            TextBoxHmin.DataBindings.Add(New Binding("Text", Base_donnee, "MateriauxGranulaire.Hmin", True))
+            TextBoxHmin.DataBindings.Add(New Binding("Text", Base_donnee.MateriauxGranulaire, "Hmin", True))
             Try
                 EpaisseurCoucheMini(indice) = CType(TextBoxHmin.Text, Double)
             Catch ex As Exception
@@ -338,8 +337,8 @@ Partial Class FStructure
         MateriauxGranulaireTableAdapter.FillByNiveau2(Base_donnee.MateriauxGranulaire, TypeMateriau)
         'remplissage des combobox avec les matériaux correspondant au critère de granularite
         CourbeGranulo.DataBindings.Clear()
-        CourbeGranulo.DataSource = Base_donnee
-        CourbeGranulo.DisplayMember = "MateriauxGranulaire.NomMateriau"
+        CourbeGranulo.DataSource = Base_donnee.MateriauxGranulaire
+        CourbeGranulo.DisplayMember = "NomMateriau"
         CourbeGranulo.SelectedIndex = -1
 
 
@@ -425,49 +424,49 @@ Partial Class FStructure
 
             Dim TextBoxFine As TextBox = CType(groupbox.Controls("TextBoxNiveau2GranulaireFine" & Tab), TextBox)
             TextBoxFine.DataBindings.Clear()
-            TextBoxFine.DataBindings.Add(New Binding("Text", Base_donnee, "MateriauxGranulaire.Fine", True))
+            TextBoxFine.DataBindings.Add(New Binding("Text", Base_donnee.MateriauxGranulaire, "Fine", True))
             TextBoxFine.ReadOnly = True
             TextBoxFine.BackColor = SystemColors.ControlLightLight
             Dim TextBoxCu As TextBox = CType(groupbox.Controls("TextBoxNiveau2GranulaireCu" & Tab), TextBox)
             TextBoxCu.DataBindings.Clear()
-            TextBoxCu.DataBindings.Add(New Binding("Text", Base_donnee, "MateriauxGranulaire.Cu", True))
+            TextBoxCu.DataBindings.Add(New Binding("Text", Base_donnee.MateriauxGranulaire, "Cu", True))
             TextBoxCu.ReadOnly = True
             TextBoxCu.BackColor = SystemColors.ControlLightLight
             Dim TextBoxwopt As TextBox = CType(groupbox.Controls("TextBoxNiveau2GranulaireWopt" & Tab), TextBox)
             TextBoxwopt.DataBindings.Clear()
-            TextBoxwopt.DataBindings.Add(New Binding("Text", Base_donnee, "MateriauxGranulaire.wopt", True))
+            TextBoxwopt.DataBindings.Add(New Binding("Text", Base_donnee.MateriauxGranulaire, "wopt", True))
             TextBoxwopt.ReadOnly = True
             TextBoxwopt.BackColor = SystemColors.ControlLightLight
             Dim TextBoxsat As TextBox = CType(groupbox.Controls("TextBoxNiveau2GranulaireSat" & Tab), TextBox)
             TextBoxsat.DataBindings.Clear()
-            TextBoxsat.DataBindings.Add(New Binding("Text", Base_donnee, "MateriauxGranulaire.DegreSat", True))
+            TextBoxsat.DataBindings.Add(New Binding("Text", Base_donnee.MateriauxGranulaire, "DegreSat", True))
             TextBoxsat.ReadOnly = True
             TextBoxsat.BackColor = SystemColors.ControlLightLight
             Dim TextBoxw As TextBox = CType(groupbox.Controls("TextBoxNiveau2GranulaireW" & Tab), TextBox)
             TextBoxw.DataBindings.Clear()
-            TextBoxw.DataBindings.Add(New Binding("Text", Base_donnee, "MateriauxGranulaire.w", True))
+            TextBoxw.DataBindings.Add(New Binding("Text", Base_donnee.MateriauxGranulaire, "w", True))
             TextBoxw.ReadOnly = True
             TextBoxw.BackColor = SystemColors.ControlLightLight
             Dim TextBoxrhodmax As TextBox = CType(groupbox.Controls("TextBoxNiveau2GranulaireDensite" & Tab), TextBox)
             TextBoxrhodmax.DataBindings.Clear()
             ' Column and control names differ here: the Densite box shows Rhodmax, DensiteGrain
             ' shows RhoS, DensiteSeche shows Rhod, and Sat shows DegreSat.
-            TextBoxrhodmax.DataBindings.Add(New Binding("Text", Base_donnee, "MateriauxGranulaire.Rhodmax", True))
+            TextBoxrhodmax.DataBindings.Add(New Binding("Text", Base_donnee.MateriauxGranulaire, "Rhodmax", True))
             TextBoxrhodmax.ReadOnly = True
             TextBoxrhodmax.BackColor = SystemColors.ControlLightLight
             Dim TextBoxrhos As TextBox = CType(groupbox.Controls("TextBoxNiveau2GranulaireDensiteGrain" & Tab), TextBox)
             TextBoxrhos.DataBindings.Clear()
-            TextBoxrhos.DataBindings.Add(New Binding("Text", Base_donnee, "MateriauxGranulaire.RhoS", True))
+            TextBoxrhos.DataBindings.Add(New Binding("Text", Base_donnee.MateriauxGranulaire, "RhoS", True))
             TextBoxrhos.ReadOnly = True
             TextBoxrhos.BackColor = SystemColors.ControlLightLight
             Dim TextBoxrhod As TextBox = CType(groupbox.Controls("TextBoxNiveau2GranulaireDensiteSeche" & Tab), TextBox)
             TextBoxrhod.DataBindings.Clear()
-            TextBoxrhod.DataBindings.Add(New Binding("Text", Base_donnee, "MateriauxGranulaire.Rhod", True))
+            TextBoxrhod.DataBindings.Add(New Binding("Text", Base_donnee.MateriauxGranulaire, "Rhod", True))
             TextBoxrhod.ReadOnly = True
             TextBoxrhod.BackColor = SystemColors.ControlLightLight
             Dim TextBoxAbs As TextBox = CType(groupbox.Controls("TextBoxNiveau2GranulaireAbs" & Tab), TextBox)
             TextBoxAbs.DataBindings.Clear()
-            TextBoxAbs.DataBindings.Add(New Binding("Text", Base_donnee, "MateriauxGranulaire.Abs", True))
+            TextBoxAbs.DataBindings.Add(New Binding("Text", Base_donnee.MateriauxGranulaire, "Abs", True))
             TextBoxAbs.ReadOnly = True
             TextBoxAbs.BackColor = SystemColors.ControlLightLight
 
@@ -476,7 +475,7 @@ Partial Class FStructure
 
             Dim Description As Label = CType(groupbox.Controls("LabelInfoMateriau" & Tab), Label)
             Description.DataBindings.Clear()
-            Description.DataBindings.Add(New Binding("Text", Base_donnee, "MateriauxGranulaire.Description", True))
+            Description.DataBindings.Add(New Binding("Text", Base_donnee.MateriauxGranulaire, "Description", True))
             Description.Visible = True
             CType(groupbox.Controls("LabelInfoMateriauFixe" & Tab), Label).Visible = True
 
@@ -484,7 +483,7 @@ Partial Class FStructure
             TextBoxHmax.DataBindings.Clear()
             ' As at level 1, this overwrites the thickness read earlier with the selected row's
             ' Hmax. Empty or non-numeric text leaves the previous value.
-            TextBoxHmax.DataBindings.Add(New Binding("Text", Base_donnee, "MateriauxGranulaire.Hmax", True))
+            TextBoxHmax.DataBindings.Add(New Binding("Text", Base_donnee.MateriauxGranulaire, "Hmax", True))
             Try
                 EpaisseurCoucheMax(indice) = CType(TextBoxHmax.Text, Double)
             Catch ex As Exception
@@ -492,7 +491,7 @@ Partial Class FStructure
             End Try
 
             TextBoxHmin.DataBindings.Clear()
-            TextBoxHmin.DataBindings.Add(New Binding("Text", Base_donnee, "MateriauxGranulaire.Hmin", True))
+            TextBoxHmin.DataBindings.Add(New Binding("Text", Base_donnee.MateriauxGranulaire, "Hmin", True))
             Try
                 EpaisseurCoucheMini(indice) = CType(TextBoxHmin.Text, Double)
             Catch ex As Exception

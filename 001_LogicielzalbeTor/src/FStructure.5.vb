@@ -575,8 +575,8 @@ Partial Class FStructure
             ComboBoxSol.DataBindings.Clear()
             ' Both level-1 combos are bound to the same dataset and MateriauxSol table, so each
             ' refill also changes the list the other one shows.
-            ComboBoxSol.DataSource = Base_donnee
-            ComboBoxSol.DisplayMember = "MateriauxSol.NomMateriau"
+            ComboBoxSol.DataSource = Base_donnee.MateriauxSol
+            ComboBoxSol.DisplayMember = "NomMateriau"
             ' Setting DataSource selects the first item. Resetting the index to -1 leaves no
             ' material chosen until the user picks one.
             ComboBoxSol.SelectedIndex = -1
@@ -585,8 +585,8 @@ Partial Class FStructure
 
             Me.MateriauxSolTableAdapter.FillBySolTerrainNiveau1(Base_donnee.MateriauxSol, Sol)
             ComboBoxSol.DataBindings.Clear()
-            ComboBoxSol.DataSource = Base_donnee
-            ComboBoxSol.DisplayMember = "MateriauxSol.NomMateriau"
+            ComboBoxSol.DataSource = Base_donnee.MateriauxSol
+            ComboBoxSol.DisplayMember = "NomMateriau"
             ComboBoxSol.SelectedIndex = -1
         End If
 

@@ -64,25 +64,24 @@ Partial Class FStructure
                     ' property throws an ArgumentException, and this branch runs again each time
                     ' the selection changes.
                     .DataBindings.Clear()
-                    ' The binding goes through the DataSet with a "MateriauxSol.k1" path. The box
-                    ' therefore follows the current row of MateriauxSol in this form's binding
-                    ' context, not one fixed row. Any control bound to the same source and path
-                    ' moves it.
-                    .DataBindings.Add(New Binding("Text", Base_donnee, "MateriauxSol.k1", True))
+                    ' The binding goes through the MateriauxSol table. The box therefore follows
+                    ' the current row of MateriauxSol in this form's binding context, not one
+                    ' fixed row. Any control bound to the same table moves it.
+                    .DataBindings.Add(New Binding("Text", Base_donnee.MateriauxSol, "k1", True))
                     .ReadOnly = True
                     .BackColor = SystemColors.ControlLightLight
                 End With
 
                 With DirectCast(GroupBoxProprieteMecaniqueSol.Controls("TextBoxNiveau1SolK2Lab" & Tab), TextBox)
                     .DataBindings.Clear()
-                    .DataBindings.Add(New Binding("Text", Base_donnee, "MateriauxSol.k2", True))
+                    .DataBindings.Add(New Binding("Text", Base_donnee.MateriauxSol, "k2", True))
                     .ReadOnly = True
                     .BackColor = SystemColors.ControlLightLight
                 End With
 
                 With DirectCast(GroupBoxProprieteMecaniqueSol.Controls("TextBoxNiveau1SolK3Lab" & Tab), TextBox)
                     .DataBindings.Clear()
-                    .DataBindings.Add(New Binding("Text", Base_donnee, "MateriauxSol.k3", True))
+                    .DataBindings.Add(New Binding("Text", Base_donnee.MateriauxSol, "k3", True))
                     .ReadOnly = True
                     .BackColor = SystemColors.ControlLightLight
                 End With
@@ -90,7 +89,7 @@ Partial Class FStructure
                 GroupBoxProprieteMecaniqueSol = TabCouchePage.Controls("GroupBoxCommentaire" & Tab)
                 With DirectCast(GroupBoxProprieteMecaniqueSol.Controls("LabelInfoMateriau" & Tab), Label)
                     .DataBindings.Clear()
-                    .DataBindings.Add(New Binding("Text", Base_donnee, "MateriauxSol.Description", True))
+                    .DataBindings.Add(New Binding("Text", Base_donnee.MateriauxSol, "Description", True))
                     .Visible = True
                 End With
                 DirectCast(GroupBoxProprieteMecaniqueSol.Controls("LabelInfoMateriauFixe" & Tab), Label).Visible = True
@@ -120,7 +119,7 @@ Partial Class FStructure
 
                 With DirectCast(GroupBoxProprieteMecaniqueSol.Controls("TextBoxNiveau1SolTerrain" & Tab), TextBox)
                     .DataBindings.Clear()
-                    .DataBindings.Add(New Binding("Text", Base_donnee, "MateriauxSol.Deflecto", True))
+                    .DataBindings.Add(New Binding("Text", Base_donnee.MateriauxSol, "Deflecto", True))
                     .ReadOnly = True
                     .BackColor = SystemColors.ControlLightLight
                 End With
@@ -128,7 +127,7 @@ Partial Class FStructure
                 GroupBoxProprieteMecaniqueSol = TabCouchePage.Controls("GroupBoxCommentaire" & Tab)
                 With DirectCast(GroupBoxProprieteMecaniqueSol.Controls("LabelInfoMateriau" & Tab), Label)
                     .DataBindings.Clear()
-                    .DataBindings.Add(New Binding("Text", Base_donnee, "MateriauxSol.Description", True))
+                    .DataBindings.Add(New Binding("Text", Base_donnee.MateriauxSol, "Description", True))
                     .Visible = True
                 End With
                 DirectCast(GroupBoxProprieteMecaniqueSol.Controls("LabelInfoMateriauFixe" & Tab), Label).Visible = True
@@ -149,11 +148,10 @@ Partial Class FStructure
 
         With ComboboxSolGeorge
             .DataBindings.Clear()
-            ' Setting DataSource to the whole DataSet with a "Table.Column" DisplayMember lets the
-            ' property text boxes share this combo's current row. Binding directly to the
-            ' DataTable would give them separate positions.
-            .DataSource = Base_donnee
-            .DisplayMember = "MateriauxSol.NomMateriau"
+            ' The combo and the property text boxes bind to the same MateriauxSol table, so the
+            ' boxes share this combo's current row.
+            .DataSource = Base_donnee.MateriauxSol
+            .DisplayMember = "NomMateriau"
             ' Setting DataSource selects the first item. Resetting to -1 leaves no material
             ' chosen, so the level 2 selection handler takes its clearing branch until the user
             ' picks one.
@@ -248,53 +246,53 @@ Partial Class FStructure
 
             With DirectCast(GroupBoxProprieteMecaniqueSol.Controls("TextBoxNiveau2SolFineGeorge" & Tab), TextBox)
                 .DataBindings.Clear()
-                ' This box uses the same source and "MateriauxSol" path as
+                ' This box uses the same MateriauxSol table as
                 ' ComboBoxNiveau2SolGeorge (set in DeterminerParametreMateriauSolNiveau2). They
                 ' share one currency manager, so picking a material in that combo moves the row
                 ' these seven boxes show.
-                .DataBindings.Add(New Binding("Text", Base_donnee, "MateriauxSol.Fine", True))
+                .DataBindings.Add(New Binding("Text", Base_donnee.MateriauxSol, "Fine", True))
                 .ReadOnly = True
                 .BackColor = SystemColors.ControlLightLight
             End With
 
             With DirectCast(GroupBoxProprieteMecaniqueSol.Controls("TextBoxNiveau2SolWoptGeorge" & Tab), TextBox)
                 .DataBindings.Clear()
-                .DataBindings.Add(New Binding("Text", Base_donnee, "MateriauxSol.Wopt", True))
+                .DataBindings.Add(New Binding("Text", Base_donnee.MateriauxSol, "Wopt", True))
                 .ReadOnly = True
                 .BackColor = SystemColors.ControlLightLight
             End With
 
             With DirectCast(GroupBoxProprieteMecaniqueSol.Controls("TextBoxNiveau2SolWGeorge" & Tab), TextBox)
                 .DataBindings.Clear()
-                .DataBindings.Add(New Binding("Text", Base_donnee, "MateriauxSol.W", True))
+                .DataBindings.Add(New Binding("Text", Base_donnee.MateriauxSol, "W", True))
                 .ReadOnly = True
                 .BackColor = SystemColors.ControlLightLight
             End With
 
             With DirectCast(GroupBoxProprieteMecaniqueSol.Controls("TextBoxNiveau2SolCuGeorge" & Tab), TextBox)
                 .DataBindings.Clear()
-                .DataBindings.Add(New Binding("Text", Base_donnee, "MateriauxSol.Cu", True))
+                .DataBindings.Add(New Binding("Text", Base_donnee.MateriauxSol, "Cu", True))
                 .ReadOnly = True
                 .BackColor = SystemColors.ControlLightLight
             End With
 
             With DirectCast(GroupBoxProprieteMecaniqueSol.Controls("TextBoxNiveau2SolRhodmaxGeorge" & Tab), TextBox)
                 .DataBindings.Clear()
-                .DataBindings.Add(New Binding("Text", Base_donnee, "MateriauxSol.Rhodmax", True))
+                .DataBindings.Add(New Binding("Text", Base_donnee.MateriauxSol, "Rhodmax", True))
                 .ReadOnly = True
                 .BackColor = SystemColors.ControlLightLight
             End With
 
             With DirectCast(GroupBoxProprieteMecaniqueSol.Controls("TextBoxNiveau2SolRhodGeorge" & Tab), TextBox)
                 .DataBindings.Clear()
-                .DataBindings.Add(New Binding("Text", Base_donnee, "MateriauxSol.Rhod", True))
+                .DataBindings.Add(New Binding("Text", Base_donnee.MateriauxSol, "Rhod", True))
                 .ReadOnly = True
                 .BackColor = SystemColors.ControlLightLight
             End With
 
             With DirectCast(GroupBoxProprieteMecaniqueSol.Controls("TextBoxNiveau2SolILGeorge" & Tab), TextBox)
                 .DataBindings.Clear()
-                .DataBindings.Add(New Binding("Text", Base_donnee, "MateriauxSol.IL", True))
+                .DataBindings.Add(New Binding("Text", Base_donnee.MateriauxSol, "IL", True))
                 .ReadOnly = True
                 .BackColor = SystemColors.ControlLightLight
             End With
@@ -302,7 +300,7 @@ Partial Class FStructure
             GroupBoxProprieteMecaniqueSol = TabCouchePage.Controls("GroupBoxCommentaire" & Tab)
             With DirectCast(GroupBoxProprieteMecaniqueSol.Controls("LabelInfoMateriau" & Tab), Label)
                 .DataBindings.Clear()
-                .DataBindings.Add(New Binding("Text", Base_donnee, "MateriauxSol.Description", True))
+                .DataBindings.Add(New Binding("Text", Base_donnee.MateriauxSol, "Description", True))
                 .Visible = True
             End With
             DirectCast(GroupBoxProprieteMecaniqueSol.Controls("LabelInfoMateriauFixe" & Tab), Label).Visible = True
@@ -385,8 +383,8 @@ Partial Class FStructure
 
         With NomMateriau
             .DataBindings.Clear()
-            .DataSource = Base_donnee
-            .DisplayMember = "AutreMateriau.NomMateriau"
+            .DataSource = Base_donnee.AutreMateriau
+            .DisplayMember = "NomMateriau"
             ' As for the soil combo, nothing is selected after loading, so
             ' ActualiserParametreAutreMateriau clears the fields until a material is picked.
             .SelectedIndex = -1
@@ -462,28 +460,28 @@ Partial Class FStructure
                 .DataBindings.Clear()
                 ' This box is bound to the "Module" column of AutreMateriau, while MateriauxSol
                 ' exposes its module as _Module in the level 3 code.
-                .DataBindings.Add(New Binding("Text", Base_donnee, "AutreMateriau.Module", True))
+                .DataBindings.Add(New Binding("Text", Base_donnee.AutreMateriau, "Module", True))
                 .ReadOnly = True
                 .BackColor = SystemColors.Control
             End With
 
             With DirectCast(GroupBoxProprieteRevetement.Controls("TextBoxResistanceC" & Tab), TextBox)
                 .DataBindings.Clear()
-                .DataBindings.Add(New Binding("Text", Base_donnee, "AutreMateriau.ResistanceC", True))
+                .DataBindings.Add(New Binding("Text", Base_donnee.AutreMateriau, "ResistanceC", True))
                 .ReadOnly = True
                 .BackColor = SystemColors.Control
             End With
 
             With DirectCast(GroupBoxProprieteRevetement.Controls("TextBoxKu" & Tab), TextBox)
                 .DataBindings.Clear()
-                .DataBindings.Add(New Binding("Text", Base_donnee, "AutreMateriau.GelKu", True))
+                .DataBindings.Add(New Binding("Text", Base_donnee.AutreMateriau, "GelKu", True))
                 .ReadOnly = True
                 .BackColor = SystemColors.Control
             End With
 
             With DirectCast(GroupBoxProprieteRevetement.Controls("TextBoxKf" & Tab), TextBox)
                 .DataBindings.Clear()
-                .DataBindings.Add(New Binding("Text", Base_donnee, "AutreMateriau.GelKf", True))
+                .DataBindings.Add(New Binding("Text", Base_donnee.AutreMateriau, "GelKf", True))
                 .ReadOnly = True
                 .BackColor = SystemColors.Control
             End With
@@ -493,27 +491,27 @@ Partial Class FStructure
             ' validates.
             With DirectCast(GroupBoxProprieteRevetement.Controls("TextBoxW" & Tab), TextBox)
                 .DataBindings.Clear()
-                .DataBindings.Add(New Binding("Text", Base_donnee, "AutreMateriau.Gelw", True))
+                .DataBindings.Add(New Binding("Text", Base_donnee.AutreMateriau, "Gelw", True))
             End With
 
             With DirectCast(GroupBoxProprieteRevetement.Controls("TextBoxMasseVolumique" & Tab), TextBox)
                 .DataBindings.Clear()
-                .DataBindings.Add(New Binding("Text", Base_donnee, "AutreMateriau.GelMvSeche", True))
+                .DataBindings.Add(New Binding("Text", Base_donnee.AutreMateriau, "GelMvSeche", True))
             End With
 
             With DirectCast(GroupBoxProprieteRevetement.Controls("textboxfine" & Tab), TextBox)
                 .DataBindings.Clear()
-                .DataBindings.Add(New Binding("Text", Base_donnee, "AutreMateriau.GelFines", True))
+                .DataBindings.Add(New Binding("Text", Base_donnee.AutreMateriau, "GelFines", True))
             End With
 
             With DirectCast(GroupBoxProprieteRevetement.Controls("TextBoxSp0" & Tab), TextBox)
                 .DataBindings.Clear()
-                .DataBindings.Add(New Binding("Text", Base_donnee, "AutreMateriau.GelSpo", True))
+                .DataBindings.Add(New Binding("Text", Base_donnee.AutreMateriau, "GelSpo", True))
             End With
 
             With DirectCast(GroupBoxProprieteRevetement.Controls("TextBoxKs" & Tab), TextBox)
                 .DataBindings.Clear()
-                .DataBindings.Add(New Binding("Text", Base_donnee, "AutreMateriau.Ks", True))
+                .DataBindings.Add(New Binding("Text", Base_donnee.AutreMateriau, "Ks", True))
             End With
 
         End If
