@@ -123,6 +123,7 @@ Partial Class FBaseDonneeClimatModifier
         '
         'ConditionClimatiqueDataGridView
         '
+        Me.ConditionClimatiqueDataGridView.AllowUserToAddRows = False
         Me.ConditionClimatiqueDataGridView.AllowUserToDeleteRows = False
         Me.ConditionClimatiqueDataGridView.AutoGenerateColumns = False
         DataGridViewCellStyle1.Alignment = System.Windows.Forms.DataGridViewContentAlignment.MiddleCenter

@@ -206,6 +206,7 @@ Partial Class FFacteurSaisonnier
         '
         'DataGridViewFAS
         '
+        Me.DataGridViewFAS.AllowUserToAddRows = False
         Me.DataGridViewFAS.AllowUserToDeleteRows = False
         Me.DataGridViewFAS.AutoGenerateColumns = False
         Me.DataGridViewFAS.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize

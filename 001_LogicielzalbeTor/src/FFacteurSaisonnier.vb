@@ -18,6 +18,9 @@ Public Class FFacteurSaisonnier
     Private Sub FFacteurSaisonnier_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         ' The adapter clears the table before filling it, so each load shows only the stored rows.
         FacteurSaisonnierTableAdapter.Fill(Me.Donnee_logicielDataSet.FacteurSaisonnier)
+        ' The grid's new-row line is turned on once the rows are in (under Mono, a grid holding it
+        ' while the table fills shows no rows).
+        DataGridViewFAS.AllowUserToAddRows = True
 
         ' dimension du formulaire adapté à l'ordinateur de l'utilisateur
         Try

@@ -1,0 +1,163 @@
+Imports Logiciel_zalbeTor
+Imports Logiciel_zalbeTor.donnee_logicielDataSetTableAdapters
+
+''' <summary>
+''' J8, J12, J14 and J9: the climate, seasonal-factor and damage-law database forms save their
+''' rows (to the test folder's copy of the database, read back afresh), and the structure tabs
+''' list their materials.
+''' </summary>
+Public Class DatabaseFormsTests
+
+    Private Shared Function Db() As donnee_logicielDataSet
+        Dim h = Logiciel_zalbeTor.My.MyProject.Forms.FHome
+        h.ChangeToFrancais.Checked = False : h.ChangeToAnglais.Checked = True
+        Return New donnee_logicielDataSet()
+    End Function
+
+    ' Runs the action, closing every message box it shows; gives their captions.
+    Private Shared Function Boxes(action As Action) As List(Of String)
+        Dim captions As New List(Of String)
+        Dim t As New Timer With {.Interval = 200}
+        AddHandler t.Tick, Sub()
+                               For Each f In Application.OpenForms.Cast(Of Form)().ToList()
+                                   If f.GetType().Name = "MessageBoxForm" Then captions.Add(f.Text) : f.Close()
+                               Next
+                           End Sub
+        t.Start()
+        Try
+            action()
+        Finally
+            t.Stop()
+        End Try
+        Return captions
+    End Function
+
+    <Fact>
+    Public Sub ClimateRowsAreChangedAndAddedInTheDatabase()
+        Dim ds = Db()
+        Dim c = Logiciel_zalbeTor.My.MyProject.Forms.FClimat
+        c.Show()
+        ' Tools › Modify the database: FClimat closes and the editor opens.
+        c.ModifierLaBaseDeDonnéesToolStripMenuItem.PerformClick()
+        Dim m = Logiciel_zalbeTor.My.MyProject.Forms.FBaseDonneeClimatModifier
+        Try
+            Application.DoEvents()
+            Dim g = m.ConditionClimatiqueDataGridView
+            Dim nom = CStr(g.Rows(2).Cells(0).Value)
+            g.Rows(2).Cells(12).Value = 222
+            ' A new station typed in the grid's last row.
+            m.BindingNavigatorAddNewItem.PerformClick()
+            Dim n = g.RowCount - 1
+            g.CurrentCell = g.Rows(n).Cells(0)
+            Dim nouveau = "Essai " & Guid.NewGuid().ToString("N").Substring(0, 8)
+            Dim valeurs As Object() = {nouveau, 1.5, 90, -12.5, 120, 0.5, 30, 8, 60, 17, 65, True, 150, 47.0, -71.0}
+            For j = 0 To 12
+                g.Rows(n).Cells(j).Value = valeurs(j)
+            Next
+            Assert.Empty(Boxes(Sub() m.EnregistrerToolStripButton.PerformClick()))
+
+            Call New ConditionClimatiqueTableAdapter().Fill(ds.ConditionClimatique)
+            Assert.Equal(222.0, ds.ConditionClimatique.FindByCle(nom).EcartTypeIG)
+            Dim r = ds.ConditionClimatique.FindByCle(nouveau)
+            Assert.Equal(-12.5, r.TemperatureHiver)
+            Assert.Equal(120, r.DureeHiver)
+            Assert.True(r.DonneeEnrobé)
+        Finally
+            m.Close()
+            c.Hide()
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub SeasonalFactorIsChangedAndAZeroFactorRefused()
+        Dim ds = Db()
+        ' Module 5 › Seasonal parameter › Seasonal factor.
+        Dim s = Logiciel_zalbeTor.My.MyProject.Forms.FStructure
+        s.FacteurSaisonnierToolStripMenuItem.PerformClick()
+        Dim f = Logiciel_zalbeTor.My.MyProject.Forms.FFacteurSaisonnier
+        Try
+            Application.DoEvents()
+            Dim g = f.DataGridViewFAS
+            Call New FacteurSaisonnierTableAdapter().Fill(ds.FacteurSaisonnier)
+            Assert.Equal(ds.FacteurSaisonnier.Count + 1, g.RowCount)
+            Dim classe = CStr(g.Rows(1).Cells(0).Value)
+            Dim hiver = Math.Round(CDbl(g.Rows(1).Cells(2).Value) + 0.25, 2)
+
+            g.Rows(1).Cells(2).Value = 0
+            Assert.Single(Boxes(Sub() f.EnregistrerToolStripButton.PerformClick()))
+            g.Rows(1).Cells(2).Value = hiver
+            Assert.Empty(Boxes(Sub() f.EnregistrerToolStripButton.PerformClick()))
+
+            Call New FacteurSaisonnierTableAdapter().Fill(ds.FacteurSaisonnier)
+            Assert.Equal(hiver, ds.FacteurSaisonnier.FindByClasseMateriau(classe).FASHiver)
+        Finally
+            f.Close()
+            s.Hide()
+        End Try
+    End Sub
+
+    ' Module 6 opens once a structure is validated: asphalt, granular and soil at level 3.
+    Private Shared Sub ValidStructure()
+        Dim s = Logiciel_zalbeTor.My.MyProject.Forms.FStructure
+        s.Show()
+        Dim c = Function(n As String) s.Controls.Find(n, True)(0)
+        For i = 1 To 10
+            DirectCast(c("ComboBoxCouche" & i), ComboBox).SelectedIndex = -1
+        Next
+        DirectCast(c("ComboBoxCouche1"), ComboBox).SelectedIndex = 0 : s.NumericUpDownEpaisseur1.Value = 100
+        DirectCast(c("ComboBoxEnrobéTab1"), ComboBox).SelectedIndex = 0
+        DirectCast(c("ComboBoxBitumeTab1"), ComboBox).SelectedIndex = 0
+        DirectCast(c("CheckBoxNiveau3Tab1"), CheckBox).Checked = True
+        DirectCast(c("ComboBoxCouche2"), ComboBox).SelectedIndex = 1 : s.NumericUpDownEpaisseur2.Value = 200
+        DirectCast(c("ComboBoxGranulaireTab2"), ComboBox).SelectedIndex = 0
+        DirectCast(c("CheckBoxNiveau3GranulaireTab2"), CheckBox).Checked = True
+        DirectCast(c("NumericUpDownNiveau3GranulaireTab2"), NumericUpDown).Value = 250
+        DirectCast(c("ComboBoxCouche3"), ComboBox).SelectedIndex = 2 : s.NumericUpDownEpaisseur3.Value = 0
+        DirectCast(c("ComboBoxSolTab3"), ComboBox).SelectedIndex = 0
+        DirectCast(c("CheckBoxNiveau3SolTab3"), CheckBox).Checked = True
+        DirectCast(c("NumericUpDownNiveau3SolModuleTab3"), NumericUpDown).Value = 40
+        s.BoutonValiderStructure.PerformClick()
+        Assert.Equal(1, CalculSetup.StructureChaussee.Valide)
+    End Sub
+
+    <Fact>
+    Public Sub DamageLawIsAddedAndModule6ListsIt()
+        Dim ds = Db()
+        ValidStructure()
+        Dim l = Logiciel_zalbeTor.My.MyProject.Forms.FLoiEndommagement
+        l.Show()
+        ' Tools › Modify the database, then "Add new".
+        l.OptionsToolStripMenuItem.PerformClick()
+        Dim b = Logiciel_zalbeTor.My.MyProject.Forms.FBaseDonneeEndommagement
+        b.ToolStripButton1.PerformClick()
+        Dim a = Logiciel_zalbeTor.My.MyProject.Forms.FBaseDonneeEndommagementAjout
+        Dim nom = "Essai " & Guid.NewGuid().ToString("N").Substring(0, 8)
+        a.ComboBoxMecanisme.SelectedIndex = 0
+        a.TextBoxNomLoi.Text = nom
+        a.TextBoxFatigueC.Text = "1"
+        a.TextBoxFatigueKF1.Text = "0.0796"
+        a.TextBoxFatigueKF2.Text = "3.291"
+        a.TextBoxFatigueKF3.Text = "0.854"
+        Assert.Empty(Boxes(Sub() a.ButtonValider.PerformClick()))
+        Assert.False(a.Visible)
+
+        Call New LoiEndommagementTableAdapter().Fill(ds.LoiEndommagement)
+        Dim r = ds.LoiEndommagement.First(Function(x) x.NomLoi = nom)
+        Assert.Equal("Fatigue", r.Categorie)
+        Assert.Equal(3.291F, r.KF2)
+
+        ' Back in module 6, the fatigue list offers it with its coefficients.
+        b = Logiciel_zalbeTor.My.MyProject.Forms.FBaseDonneeEndommagement
+        b.ButtonValider.PerformClick()
+        l = Logiciel_zalbeTor.My.MyProject.Forms.FLoiEndommagement
+        Try
+            Assert.True(l.Visible)
+            l.ComboBoxFatigue.SelectedIndex = l.ComboBoxFatigue.FindStringExact(nom)
+            Assert.Equal("3.291", l.TextBoxFatigueKF2.Text)
+            l.ComboBoxOrniere.SelectedIndex = 0
+            Assert.NotEqual("", l.TextBoxOrniereKR2.Text)
+        Finally
+            l.Hide()
+        End Try
+    End Sub
+End Class
