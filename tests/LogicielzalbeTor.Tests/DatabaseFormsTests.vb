@@ -160,4 +160,58 @@ Public Class DatabaseFormsTests
             l.Hide()
         End Try
     End Sub
+
+    <Fact>
+    Public Sub StructureTabsListTheirMaterials()
+        Dim ds = Db()
+        Dim s = Logiciel_zalbeTor.My.MyProject.Forms.FStructure
+        s.Show()
+        Dim c = Function(n As String) s.Controls.Find(n, True)(0)
+        Dim liste = Function(n As String) DirectCast(c(n), ComboBox)
+        Dim noms = Function(n As String) liste(n).Items.Cast(Of Object)().Select(Function(i) liste(n).GetItemText(i)).ToList()
+        Try
+            For i = 1 To 10
+                liste("ComboBoxCouche" & i).SelectedIndex = -1
+            Next
+            ' Asphalt, level 2: the mixes of the chosen type and grade, and their coefficients.
+            liste("ComboBoxCouche1").SelectedIndex = 0
+            liste("ComboBoxEnrobéTab1").SelectedIndex = 0
+            liste("ComboBoxBitumeTab1").SelectedIndex = 0
+            DirectCast(c("CheckBoxNiveau2Tab1"), CheckBox).Checked = True
+            Call New EnrobeTableAdapter().FillByNomEtType(ds.Enrobe, liste("ComboBoxEnrobéTab1").Text, liste("ComboBoxBitumeTab1").Text)
+            Assert.Equal(ds.Enrobe.Select(Function(r) r.NomEnrobe), noms("ComboBoxNiveau2NomEnrobeTab1"))
+            liste("ComboBoxNiveau2NomEnrobeTab1").SelectedIndex = ds.Enrobe.Count - 1
+            Assert.Equal(ds.Enrobe.Last().DeltaWit, CDbl(c("TextBoxNiveau2DeltaTab1").Text))
+
+            ' Granular, level 2 from the database: the class's level-2 materials.
+            liste("ComboBoxCouche2").SelectedIndex = 1
+            liste("ComboBoxGranulaireTab2").SelectedIndex = 0
+            DirectCast(c("CheckBoxNiveau2GranulaireTab2"), CheckBox).Checked = True
+            DirectCast(c("RadioButtonNiveau2MellizoGranulaireTab2"), RadioButton).Checked = True
+            Call New MateriauxGranulaireTableAdapter().FillByNiveau2(ds.MateriauxGranulaire, liste("ComboBoxGranulaireTab2").Text)
+            Assert.NotEmpty(ds.MateriauxGranulaire)
+            Assert.Equal(ds.MateriauxGranulaire.Select(Function(r) r.NomMateriau), noms("ComboBoxNiveau2GranulaireDonneeTab2"))
+
+            ' Insulating layer: the insulation materials and their modulus.
+            liste("ComboBoxCouche3").SelectedIndex = 3
+            DirectCast(c("RadioButtonCoucheIsolanteTab3"), RadioButton).Checked = True
+            Call New AutreMateriauTableAdapter().FillByType(ds.AutreMateriau, "isolant")
+            Assert.Equal(ds.AutreMateriau.Select(Function(r) r.NomMateriau), noms("ComboBoxAutreMateriauTab3"))
+            liste("ComboBoxAutreMateriauTab3").SelectedIndex = 0
+            Assert.Equal(ds.AutreMateriau(0)._Module, CDbl(c("TextBoxModuleCTab3").Text))
+
+            ' Soil, level 1 from laboratory data: the class's materials and their k1.
+            liste("ComboBoxCouche4").SelectedIndex = 2
+            liste("ComboBoxSolTab4").SelectedIndex = 0
+            DirectCast(c("CheckBoxNiveau1SolTab4"), CheckBox).Checked = True
+            DirectCast(c("RadioButtonNiveau1LabSolTab4"), RadioButton).Checked = True
+            Call New MateriauxSolTableAdapter().FillBySolLaboNiveau1(ds.MateriauxSol, liste("ComboBoxSolTab4").Text)
+            Assert.NotEmpty(ds.MateriauxSol)
+            Assert.Equal(ds.MateriauxSol.Select(Function(r) r.NomMateriau), noms("ComboBoxNiveau1SolLabTab4"))
+            liste("ComboBoxNiveau1SolLabTab4").SelectedIndex = 0
+            Assert.Equal(ds.MateriauxSol(0).k1, CDbl(c("TextBoxNiveau1SolK1LabTab4").Text))
+        Finally
+            s.Hide()
+        End Try
+    End Sub
 End Class
