@@ -18,9 +18,6 @@ Public Class FFacteurSaisonnier
     Private Sub FFacteurSaisonnier_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         ' The adapter clears the table before filling it, so each load shows only the stored rows.
         FacteurSaisonnierTableAdapter.Fill(Me.Donnee_logicielDataSet.FacteurSaisonnier)
-        ' The grid's new-row line is turned on once the rows are in (under Mono, a grid holding it
-        ' while the table fills shows no rows).
-        DataGridViewFAS.AllowUserToAddRows = True
 
         ' dimension du formulaire adapté à l'ordinateur de l'utilisateur
         Try
@@ -73,9 +70,9 @@ Public Class FFacteurSaisonnier
         ' Moving the current cell ends any edit in progress, so a value still being typed is in
         ' the cell before the checks read it.
         DataGridViewFAS.CurrentCell = DataGridViewFAS.Rows(0).Cells(0)
-        ' The grid's last row is the empty new-row placeholder, so the loop stops at RowCount - 2;
-        ' with only that row present, nothing is checked.
-        For i = 0 To lignes - 2
+        ' The grid has no new-row line (rows are added with the navigator), so every row is
+        ' checked.
+        For i = 0 To lignes - 1
             If IsNothing(DataGridViewFAS.Rows(i).Cells(0).Value) Then
                 erreur = 1
             Else
@@ -130,6 +127,9 @@ Public Class FFacteurSaisonnier
             ' Only the FacteurSaisonnier adapter is set on the manager, so only that table is
             ' written, with inserts first, then updates, then deletes.
             Me.TableAdapterManager.UpdateAll(Me.Donnee_logicielDataSet)
+            ' Redraws the grid from the table: under Mono, a row added with the navigator leaves an
+            ' empty extra line in the grid once saved, which would stop the next save.
+            Me.FacteurSaisonnierBindingSource.ResetBindings(False)
             ' This is reset only after a successful write, so a failed save still leads to the
             ' prompt on closing.
             verificationenregistrement = 0

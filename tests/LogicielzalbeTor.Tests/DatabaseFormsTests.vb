@@ -79,9 +79,20 @@ Public Class DatabaseFormsTests
             Application.DoEvents()
             Dim g = f.DataGridViewFAS
             Call New FacteurSaisonnierTableAdapter().Fill(ds.FacteurSaisonnier)
-            Assert.Equal(ds.FacteurSaisonnier.Count + 1, g.RowCount)
+            Assert.Equal(ds.FacteurSaisonnier.Count, g.RowCount)
             Dim classe = CStr(g.Rows(1).Cells(0).Value)
             Dim hiver = Math.Round(CDbl(g.Rows(1).Cells(2).Value) + 0.25, 2)
+
+            ' A new class, added with the navigator, is saved; so is a change made after it.
+            f.BindingNavigatorAddNewItem.PerformClick()
+            Dim n = g.RowCount - 1
+            g.CurrentCell = g.Rows(n).Cells(0)
+            Dim nouveau = "Essai " & Guid.NewGuid().ToString("N").Substring(0, 8)
+            Dim valeurs As Object() = {nouveau, 1.1, 2.2, 3.3, 4.4, 1}
+            For j = 0 To 5
+                g.Rows(n).Cells(j).Value = valeurs(j)
+            Next
+            Assert.Empty(Boxes(Sub() f.EnregistrerToolStripButton.PerformClick()))
 
             g.Rows(1).Cells(2).Value = 0
             Assert.Single(Boxes(Sub() f.EnregistrerToolStripButton.PerformClick()))
@@ -90,6 +101,7 @@ Public Class DatabaseFormsTests
 
             Call New FacteurSaisonnierTableAdapter().Fill(ds.FacteurSaisonnier)
             Assert.Equal(hiver, ds.FacteurSaisonnier.FindByClasseMateriau(classe).FASHiver)
+            Assert.Equal(4.4, ds.FacteurSaisonnier.FindByClasseMateriau(nouveau).FASFinDegel)
         Finally
             f.Close()
             s.Hide()
