@@ -70,9 +70,9 @@ Public Class FFacteurSaisonnier
         ' Moving the current cell ends any edit in progress, so a value still being typed is in
         ' the cell before the checks read it.
         DataGridViewFAS.CurrentCell = DataGridViewFAS.Rows(0).Cells(0)
-        ' The grid's last row is the empty new-row placeholder, so the loop stops at RowCount - 2;
-        ' with only that row present, nothing is checked.
-        For i = 0 To lignes - 2
+        ' The grid has no new-row line (rows are added with the navigator), so every row is
+        ' checked.
+        For i = 0 To lignes - 1
             If IsNothing(DataGridViewFAS.Rows(i).Cells(0).Value) Then
                 erreur = 1
             Else
@@ -127,6 +127,9 @@ Public Class FFacteurSaisonnier
             ' Only the FacteurSaisonnier adapter is set on the manager, so only that table is
             ' written, with inserts first, then updates, then deletes.
             Me.TableAdapterManager.UpdateAll(Me.Donnee_logicielDataSet)
+            ' Redraws the grid from the table: under Mono, a row added with the navigator leaves an
+            ' empty extra line in the grid once saved, which would stop the next save.
+            Me.FacteurSaisonnierBindingSource.ResetBindings(False)
             ' This is reset only after a successful write, so a failed save still leads to the
             ' prompt on closing.
             verificationenregistrement = 0
