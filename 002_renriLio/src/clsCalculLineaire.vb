@@ -61,7 +61,8 @@ Public Class clsCalculLineaire
     ''' </summary>
     Private Shared Sub EcrireReponses(ByRef Str As LEAFStrParms, ByVal AllResp(,) As LEAFAllResponses, ByVal nPts As Integer, ByRef Zeval() As Double, ByRef StressX(,) As Double, ByRef StressY(,) As Double, ByRef StressZ(,) As Double, ByRef StrainX(,) As Double, ByRef StrainY(,) As Double, ByRef StrainZ(,) As Double, ByRef StressPrin1(,) As Double, ByRef StressPrin2(,) As Double, ByRef StressPrin3(,) As Double)
         Dim Ligne As Integer = Math.Max(1, Str.EvalLayer) + 1
-        Dim nLignes As Integer = Ligne
+        ' Rows up to NCouche + 1 always exist, since the life laws read the soil row (i_Suelo) at once.
+        Dim nLignes As Integer = Math.Max(Ligne, CalculSetup.StrChaussee.NCouche + 1)
         If Zeval IsNot Nothing Then nLignes = Math.Max(nLignes, Zeval.Length - 1)
         If StressX IsNot Nothing Then nLignes = Math.Max(nLignes, StressX.GetUpperBound(0))
         If Zeval Is Nothing OrElse Zeval.Length <= nLignes Then ReDim Preserve Zeval(nLignes)
