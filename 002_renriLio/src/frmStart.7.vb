@@ -57,7 +57,8 @@ Partial Public Class frmStart
         If frmInfo IsNot Nothing Then cierre = True : frmInfo.Close()
         If frmLoad IsNot Nothing Then cierre = True : frmLoad.Close()
         If frmStructure IsNot Nothing Then cierre = True : frmStructure.Close()
-        If frmConditions IsNot Nothing Then frmConditions.Close()
+        ' Closing disposes frmConditions, so the next one is filled again as the first time.
+        If frmConditions IsNot Nothing Then frmConditions.Close() : FirstTime_Conditions = True
         If frmResults IsNot Nothing Then frmResults.Close()
         cierre = False
         StructureHome.NouveauProjet = False
