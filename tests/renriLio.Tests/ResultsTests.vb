@@ -1,0 +1,276 @@
+Imports renriLio
+
+''' <summary>
+''' J9 to J13: the results of a calculation as a user sees them. Each test fills the dashboard
+''' (information, axles, a three-layer pavement, analysis parameters), runs Begin calculation and
+''' reads frmResults: damage and pavement tables, stress/strain maps, the Pérez limit-state plots,
+''' the probable deformation against traffic, and the PDF report.
+''' </summary>
+Public Class ResultsTests
+
+    ''' <summary>
+    ''' One user session in English. Message boxes are answered with their close box (Cancel/No)
+    ''' and their texts kept; at the end File, New and File, Exit close every form.
+    ''' </summary>
+    Private Shared Sub Session(job As Action(Of frmStart, List(Of String)))
+        Dim boxes As New List(Of String)
+        Dim t As New Timer With {.Interval = 200}
+        AddHandler t.Tick, Sub()
+                               For Each f In Application.OpenForms.Cast(Of Form)().ToList()
+                                   If f.GetType().Name = "MessageBoxForm" Then boxes.Add(f.Text) : f.Close()
+                               Next
+                           End Sub
+        Dim s = renriLio.My.MyProject.Forms.frmStart
+        s.Show()
+        Application.DoEvents()
+        t.Start()
+        Try
+            s.EnglishToolStripMenuItem2.PerformClick()
+            job(s, boxes)
+        Finally
+            t.Stop()
+            s.NewToolStripMenuItem1.PerformClick()
+            s.ExitToolStripMenuItem2.PerformClick()
+            Application.DoEvents()
+        End Try
+    End Sub
+
+    Private Shared Function Find(Of T As Control)(c As Control, name As String) As T
+        Return CType(c.Controls.Find(name, True).Single(), T)
+    End Function
+
+    ''' <summary>
+    ''' Fills the four dashboard steps with the program's defaults where it has them (3 axles of
+    ''' 4000 kg, Montréal in summer) and runs the calculation: 100 mm GB-20 asphalt (level 3), 300 mm
+    ''' MG-20 (level 3 at 250 MPa, or level 2 Mellizo from the database) and a sand subgrade.
+    ''' </summary>
+    Private Shared Function Calculate(s As frmStart, mellizo As Boolean) As frmResults
+        Dim d = CType(s.ActiveMdiChild, frmMain)
+        d.btnInfo.PerformClick()
+        Dim info = renriLio.My.MyProject.Forms.frmInfo
+        info.TextBoxNomProjet.Text = "Route 132"
+        info.TextBoxChargeProjet.Text = "A. Roy"
+        info.txtLicense.Text = "5521"
+        info.btnValidate.PerformClick()
+        d.btnLoad.PerformClick()
+        renriLio.My.MyProject.Forms.frmLoad.btnValidate.PerformClick()
+
+        d.btnPavement.PerformClick()
+        Dim st = renriLio.My.MyProject.Forms.frmStructure
+        Dim tabs = Find(Of TabControl)(st, "TabCouche")
+        For i = 1 To 3
+            Find(Of ComboBox)(st, "ComboBoxCouche" & i).SelectedIndex = i - 1
+        Next
+        Find(Of NumericUpDown)(st, "NumericUpDownEpaisseur1").Value = 100
+        Find(Of NumericUpDown)(st, "NumericUpDownEpaisseur2").Value = 300
+        Find(Of NumericUpDown)(st, "NumericUpDownEpaisseur3").Value = 0
+        tabs.SelectedIndex = 0
+        Find(Of ComboBox)(st, "ComboBoxEnrobéTab1").SelectedIndex = 0
+        Find(Of ComboBox)(st, "ComboBoxBitumeTab1").SelectedIndex = 0
+        Find(Of CheckBox)(st, "CheckBoxNiveau3Tab1").Checked = True
+        tabs.SelectedIndex = 1
+        Find(Of ComboBox)(st, "ComboBoxGranulaireTab2").SelectedIndex = 0
+        If mellizo Then
+            Find(Of CheckBox)(st, "CheckBoxNiveau2GranulaireTab2").Checked = True
+            Find(Of RadioButton)(st, "RadioButtonNiveau2MellizoGranulaireTab2").Checked = True
+            Find(Of ComboBox)(st, "ComboBoxNiveau2GranulaireDonneeTab2").SelectedIndex = 0
+        Else
+            Find(Of CheckBox)(st, "CheckBoxNiveau3GranulaireTab2").Checked = True
+            Find(Of NumericUpDown)(st, "NumericUpDownNiveau3GranulaireTab2").Value = 250
+        End If
+        tabs.SelectedIndex = 2
+        Find(Of ComboBox)(st, "ComboBoxSolTab3").SelectedIndex = 0
+        Find(Of CheckBox)(st, "CheckBoxNiveau3SolTab3").Checked = True
+        st.btnValidate.PerformClick()
+
+        d.btnConditions.PerformClick()
+        Dim co = renriLio.My.MyProject.Forms.frmConditions
+        For i = 0 To co.TabControl1.TabPages.Count - 1
+            co.TabControl1.SelectedIndex = i
+        Next
+        co.cbGranular_PD.SelectedIndex = 0
+        co.cbSeason.SelectedIndex = 0
+        co.btnValidate.PerformClick()
+        Assert.Equal(Color.LightGreen, d.pnlPavement.BackColor)
+        Assert.Equal(Color.LightGreen, d.pnlCondition.BackColor)
+
+        d.btnCalcul.PerformClick()
+        Application.DoEvents()
+        Dim r = renriLio.My.MyProject.Forms.frmResults
+        Assert.True(r.Visible)
+        Return r
+    End Function
+
+    Private Shared Function Cells(g As DataGridView, col As Integer) As String()
+        Return g.Rows.Cast(Of DataGridViewRow)().Where(Function(row) Not row.IsNewRow).Select(Function(row) CStr(row.Cells(col).FormattedValue)).ToArray()
+    End Function
+
+    Private Shared Function Points(pv As OxyPlot.WindowsForms.PlotView, serie As Integer) As List(Of OxyPlot.DataPoint)
+        Return CType(pv.Model.Series(serie), OxyPlot.Series.LineSeries).Points
+    End Function
+
+    <Fact>
+    Public Sub J9_ResultsShowDamageAndPavementTablesForTwoStructures()
+        Session(Sub(s, boxes)
+                    Dim r = Calculate(s, False)
+                    Assert.Equal({"Asphalt concrete (fatigue), Nf (1E-6)", "Asphalt concrete (permanent deformation), (microstrain)",
+                                  "Granular materials (permanent deformation), (1E-6 m)", "Subgrade soil (permanent deformation), Nr (1E-6)"},
+                                 Cells(r.DataGridView1, 0))
+                    Assert.All(Cells(r.DataGridView1, 3), Sub(v) Assert.True(IsNumeric(v), v))
+                    Assert.Equal({"Asphalt mixture", "Granular material", "Soil"}, Cells(r.tablePavement, 1))
+                    Assert.Equal({"100.0", "400.0"}, Cells(r.tablePavement, 2).Take(2))
+                    Assert.Equal("250.0", Cells(r.tablePavement, 4)(1))
+                    ' The cross section: one point per transverse position, measured from the first.
+                    Assert.Equal({"Total", "Granular layers"}, r.cb_CrossSection.Items.Cast(Of String)())
+                    Dim total = Points(r.PlotDeformTransv_Total, 0)
+                    Assert.Equal(General.Truck.disDx.Length, total.Count)
+                    Assert.Equal(0.0, total(0).Y)
+                    Assert.Equal(r.DataGridXYZ_Granular.Rows.Count - 1, total.Count)
+                    r.cb_CrossSection.SelectedIndex = 1
+                    Assert.True(r.PlotDeformTransv_Granular.Visible)
+                    Assert.False(r.PlotDeformTransv_Total.Visible)
+                    r.ExitToolStripMenuItem.PerformClick()
+                    Assert.True(r.IsDisposed)
+
+                    ' A second structure: the granular modulus now comes from the Mellizo model.
+                    r = Calculate(s, True)
+                    Assert.NotEqual("250.0", Cells(r.tablePavement, 4)(1))
+                    Assert.Equal(4, Cells(r.DataGridView1, 0).Length)
+                    Assert.Empty(boxes)
+                End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub J10_StressStrainMapAtAChosenDepth()
+        Session(Sub(s, boxes)
+                    Dim r = Calculate(s, True)
+                    ' Bottom of the asphalt, middle of the granular layer, top of the subgrade.
+                    Assert.Equal({"99", "250", "450"}, r.ComboBoxDepth.Items.Cast(Of Object)().Select(Function(o) CStr(o)))
+                    r.ComboBoxDepth.SelectedIndex = 2
+                    r.ComboBoxStressType.SelectedIndex = 5
+                    Assert.Equal("Strain Z", r.PlotView1.Model.Title)
+                    Dim map = CType(r.PlotView1.Model.Series(0), OxyPlot.Series.HeatMapSeries)
+                    Dim heavy = map.Data.Cast(Of Double)().ToArray()
+                    Assert.Equal(General.NEvalPoints, heavy.Length)
+                    Assert.Equal(General.FinalResp.StrainZ(2, 1) * 1000000.0, map.Data(0, 0))
+                    Assert.True(heavy.Min() < 0)
+
+                    r.ck_reference.Checked = True
+                    Dim reference = CType(r.PlotView1.Model.Series(0), OxyPlot.Series.HeatMapSeries).Data.Cast(Of Double)().ToArray()
+                    Assert.NotEqual(heavy, reference)
+
+                    ' Another depth and quantity: stress X at the bottom of the asphalt, in kPa.
+                    r.ck_reference.Checked = False
+                    r.ComboBoxDepth.SelectedIndex = 0
+                    r.ComboBoxStressType.SelectedIndex = 0
+                    Assert.Equal("Stress X", r.PlotView1.Model.Title)
+                    map = CType(r.PlotView1.Model.Series(0), OxyPlot.Series.HeatMapSeries)
+                    Assert.Equal(General.FinalResp.StressX(0, 1) * 1000, map.Data(0, 0))
+                    Assert.Empty(boxes)
+                End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub J11_PerezLimitStatePlotsForTheGranularLayer()
+        Session(Sub(s, boxes)
+                    Dim r = Calculate(s, True)
+                    r.TabControl1.SelectedTab = r.TabPage2
+                    r.ComboBoxTypeDamage.SelectedIndex = 2
+                    Assert.True(r.pnlDeformGranulares.Visible)
+                    Assert.Equal({"250"}, r.ComboBoxDepthDamageGranular.Items.Cast(Of Object)().Select(Function(o) CStr(o)))
+                    Assert.Equal("Granular materials (permanent deformation)", r.Plot_Performance.Model.Title)
+
+                    Assert.Equal(3, r.PlotLimitState.Model.Series.Count)
+                    Assert.Equal(11, Points(r.PlotLimitState, 1).Count)
+                    Dim path = Points(r.PlotLimitState, 2)
+                    Assert.True(path.Max(Function(p) p.Y) > 0)
+                    ' Against time along the wheel path: time grows, the plastic strain only adds up,
+                    ' and the shakedown curve is 0.14 of the post-compaction one.
+                    Dim q = Points(r.Plot_q_t, 0)
+                    Assert.Equal(General.Truck.disDy.Length, q.Count)
+                    Assert.True(q.Zip(q.Skip(1), Function(a, b) b.X > a.X).All(Function(ok) ok))
+                    Dim ep = Points(r.Plot_ep_t, 0)
+                    Assert.True(ep.Zip(ep.Skip(1), Function(a, b) b.Y >= a.Y).All(Function(ok) ok))
+                    Assert.Equal(ep.Last().Y * 0.14, Points(r.Plot_ep_t, 1).Last().Y, 12)
+                    Assert.Equal(q.Count, Points(r.Plot_s3_t, 0).Count)
+
+                    r.CheckBoxReferenceDamage.Checked = True
+                    Assert.NotEqual(path.Max(Function(p) p.Y), Points(r.PlotLimitState, 2).Max(Function(p) p.Y))
+
+                    ' Fatigue has no limit-state panel.
+                    r.ComboBoxTypeDamage.SelectedIndex = 0
+                    Assert.False(r.pnlDeformGranulares.Visible)
+                    Assert.Equal("Nf (1E6)", r.Plot_Performance.Model.Axes(0).Title)
+                    Assert.Empty(boxes)
+                End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub J12_ProbableDeformationAgainstTraffic()
+        Session(Sub(s, boxes)
+                    Dim r = Calculate(s, True)
+                    r.TabControl1.SelectedTab = r.TabPage1
+                    ' 3 axles of 4000 kg: 118 kN in all, 39 kN per axle, 41 below the 80 kN standard.
+                    Assert.Equal("118", r.TextBoxL.Text)
+                    Assert.Equal("3", r.TextBoxNess.Text)
+                    Assert.Equal("-41", r.TextBoxDL.Text)
+                    ' Passage in the construction year: nothing consumed yet.
+                    Assert.Equal("0", r.TextBoxECASconsom.Text)
+                    Assert.Equal("Probability of shakedown state : 10.3 %", r.Label_pss.Text)
+
+                    ' 5 million design ESALs over 20 years at 2 %: 6 years later 5 / 24.297 × 6.308.
+                    r.NumericUpDownAnneeConstr.Value = r.NumericUpDownAnneePass.Value - 6
+                    Assert.Equal("1.298", r.TextBoxECASconsom.Text)
+                    Assert.Equal("Probability of shakedown state : 99.99 %", r.Label_pss.Text)
+                    Assert.True(Double.Parse(r.TextBoxDPcrit.Text, Globalization.CultureInfo.InvariantCulture) > 0)
+                    Assert.Equal(General.Truck.disDx.Length, Points(r.PlotViewDP_Prob, 0).Count)
+
+                    r.TextBoxTauxAccr.Text = "4"
+                    Assert.Equal("1.114", r.TextBoxECASconsom.Text)
+
+                    ' A passage before construction is moved to the construction year.
+                    r.NumericUpDownAnneePass.Value = r.NumericUpDownAnneeConstr.Value - 1
+                    Assert.Equal(r.NumericUpDownAnneeConstr.Value, r.NumericUpDownAnneePass.Value)
+                    Assert.Equal("0", r.TextBoxECASconsom.Text)
+                    Assert.Empty(boxes)
+                End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub J13_PrintPdfWritesTheReport()
+        Dim pdf = Path.Combine(Path.GetTempPath(), "renriLio_report_test.pdf")
+        If File.Exists(pdf) Then File.Delete(pdf)
+        Session(Sub(s, boxes)
+                    Dim r = Calculate(s, True)
+                    ' The save dialog: the file name is typed and Save pressed.
+                    Dim t As New Timer With {.Interval = 300}
+                    AddHandler t.Tick, Sub()
+                                           Dim dlg = Application.OpenForms.Cast(Of Form)().FirstOrDefault(Function(f) f.GetType().FullName.EndsWith("CommonDialog+DialogForm"))
+                                           If dlg Is Nothing Then Return
+                                           t.Stop()
+                                           dlg.Controls.OfType(Of ComboBox)().First(Function(c) c.Text = "").Text = pdf
+                                           dlg.Controls.OfType(Of Button)().First(Function(c) c.Text = "Save").PerformClick()
+                                       End Sub
+                    t.Start()
+                    r.PrintPreviewToolStripMenuItem.PerformClick()
+                    t.Stop()
+                    ' Only the "open it?" question, answered No.
+                    Assert.Equal({"Design and Analysis Report"}, boxes)
+                End Sub)
+        Dim reader As New iTextSharp.text.pdf.PdfReader(pdf)
+        Try
+            Assert.Equal(2, reader.NumberOfPages)
+            Dim page1 = Text.Encoding.GetEncoding("iso-8859-1").GetString(reader.GetPageContent(1))
+            Dim page2 = Text.Encoding.GetEncoding("iso-8859-1").GetString(reader.GetPageContent(2))
+            Assert.Contains("(Route 132)", page1)
+            Assert.Contains("(5521)", page1)
+            Assert.Contains("Pavement structure)", page1)
+            Assert.Contains("Equivalent damage to the pavement)", page2)
+            ' The logo and the cross-section chart.
+            Assert.Equal(2, Text.RegularExpressions.Regex.Matches(page2, "/img\d+ Do").Count)
+        Finally
+            reader.Close()
+            File.Delete(pdf)
+        End Try
+    End Sub
+End Class
