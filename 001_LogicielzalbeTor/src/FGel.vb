@@ -42,9 +42,8 @@ Partial Class FGel
     Private VerificationErreur As Integer
     Private VerificateurChangementCase As Integer
     ''' <summary>
-    ''' Declared without bounds, so the array is Nothing until a ReDim or an assignment sizes it.
-    ''' Indexing it before then throws NullReferenceException.
+    ''' One slot per layer, 1 to 10 (slot 0 unused).
     ''' </summary>
-    Private VerificationErreurKersten() As Integer
+    Private VerificationErreurKersten(10) As Integer
 
 End Class
