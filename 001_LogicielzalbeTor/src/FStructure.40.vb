@@ -1496,10 +1496,10 @@ Partial Friend Class FStructure
                 NumericUpDownEpaisseur = CType(ParametreGroupBox.Controls("TextBoxEpaisseur" & cmptCoucheMateriau), NumericUpDown)
 
                 ' The thickness is read from FStructure's NumericUpDownEpaisseur at the visible
-                ' slot and written to FGel's TextBoxEpaisseur at the material slot. It is assigned
-                ' through Text, so the Decimal is converted to its string form.
+                ' slot and written to FGel's TextBoxEpaisseur at the material slot, as its Value
+                ' (under Mono a Text set leaves Value unchanged, and FGel's VALIDATE reads Value).
                 Dim NumericUpDownEpaisseurHome As System.Windows.Forms.NumericUpDown = CType(CType(Me.Controls("GroupBoxMateriau"), System.Windows.Forms.GroupBox).Controls("NumericUpDownEpaisseur" & cmptCoucheVisible), System.Windows.Forms.NumericUpDown)
-                NumericUpDownEpaisseur.Text = NumericUpDownEpaisseurHome.Value
+                NumericUpDownEpaisseur.Value = NumericUpDownEpaisseurHome.Value
                 NumericUpDownEpaisseur.Visible = True
 
                 ' The last layer of StructureChaussee is recorded and displayed with thickness 0,
@@ -1507,7 +1507,7 @@ Partial Friend Class FStructure
                 ' 1; otherwise no layer gets the zero override.
                 If CRHL5 = NbCoucheTrouve Then
                     CalculSetup.StructureGel.EpaisseurCouche(cmptCoucheMateriau) = 0
-                    NumericUpDownEpaisseur.Text = 0
+                    NumericUpDownEpaisseur.Value = 0
                 Else
                     ' The Decimal thickness is converted to Double for the frost calculation
                     ' arrays, in the units of the FStructure field.
