@@ -577,7 +577,7 @@ Partial Public Class FNbEcas
                 Next
                 'for the file name (last information)
                 NameLenght = result(id - 1).Length
-                ext = Microsoft.VisualBasic.Right(result(id - 1), 12)
+                ext = Microsoft.VisualBasic.Right(result(id - 1), 11)
                 NomFichier = Microsoft.VisualBasic.Left(result(id - 1), NameLenght - 6)
                 If ext <> ".zalbetorM2" Then
                     AdressFichier = letitre & "\" & NomFichier & ".zalbetorM2"
@@ -643,7 +643,7 @@ Partial Public Class FNbEcas
             Next
             'for the file name (last information)
             NameLenght = result(id - 1).Length
-            ext = Microsoft.VisualBasic.Right(result(id - 1), 12)
+            ext = Microsoft.VisualBasic.Right(result(id - 1), 11)
             NomFichier = Microsoft.VisualBasic.Left(result(id - 1), NameLenght - 6)
             If ext <> ".zalbetorM2" Then
                 AdressFichier = letitre & "\" & NomFichier & ".zalbetorM2"
