@@ -71,15 +71,15 @@ Partial Public Class FNbEcas
                 ' "No Data" leaves a field as ReinitialiserFormulaire set it.
                 If 1 < n Then
                     If Not lignes(1) = "No Data" Then
-                        If lignes(1) = "Autoroute" Or lignes(1) = "Autoroute" Then
+                        If lignes(1) = "Autoroute" Or lignes(1) = "Highway" Then
                             Me.ComboBoxTypeRoute.SelectedIndex = 0
-                        ElseIf lignes(1) = "Nationale" Or lignes(1) = "Autoroute" Then
+                        ElseIf lignes(1) = "Nationale" Or lignes(1) = "National" Then
                             Me.ComboBoxTypeRoute.SelectedIndex = 1
-                        ElseIf lignes(1) = "Régionale" Or lignes(1) = "Autoroute" Then
+                        ElseIf lignes(1) = "Régionale" Or lignes(1) = "Regional" Then
                             Me.ComboBoxTypeRoute.SelectedIndex = 2
-                        ElseIf lignes(1) = "Collectrice" Or lignes(1) = "Autoroute" Then
+                        ElseIf lignes(1) = "Collectrice" Or lignes(1) = "Collector" Then
                             Me.ComboBoxTypeRoute.SelectedIndex = 3
-                        ElseIf lignes(1) = "Locale" Or lignes(1) = "Autoroute" Then
+                        ElseIf lignes(1) = "Locale" Or lignes(1) = "Local" Then
                             Me.ComboBoxTypeRoute.SelectedIndex = 4
                         Else
                             If FHome.ChangeToFrancais.Checked Then
