@@ -48,4 +48,69 @@ Public Class ProjectFileTests
         f.Hide()
         IO.File.Delete(path)
     End Sub
+
+    ''' <summary>Modules 1 to 5 filled and validated from their tiles.</summary>
+    Private Shared Sub FiveModules(nom As String)
+        Dim h = Home(False)
+        Click(h.PictureBoxModuleInformation)
+        Dim info = Logiciel_zalbeTor.My.MyProject.Forms.FInformationGenerale
+        info.TextBoxNomProjet.Text = nom
+        info.TextBoxVille.Text = "Québec"
+        info.BoutonValiderInformation.PerformClick()
+        Objectives().BoutonValiderNbEcas.PerformClick()
+        Click(h.PictureBoxModuleCharge)
+        Dim c = Logiciel_zalbeTor.My.MyProject.Forms.FCharge
+        c.ComboBox1.SelectedIndex = 1
+        c.BoutonValiderCharge.PerformClick()
+        ValidClimate()
+        ValidStructure()
+        Assert.Equal({1, 1, 1, 1, 1}, {CalculSetup.StructureModule1.Valide, CalculSetup.StructureObjectifConception.Valide, CalculSetup.StructureModule3.Valide, CalculSetup.StructureTemperature.Valide, CalculSetup.StructureChaussee.Valide})
+    End Sub
+
+    <Fact>
+    Public Sub ProjectIsSavedAtExitAndOpenedAfterARestart()
+        NewProject()
+        FiveModules("Route 132")
+        Dim h = Home()
+        Dim path = TempFile(".zalbetor")
+        NextFileDialog(path)
+        h.EnregistrersousToolStripMenuItem.PerformClick()
+        Assert.Equal("Module 1_Informations générales", IO.File.ReadAllLines(path)(0))
+
+        ' A change, then File, Quit: the prompt's Yes saves it to the same file.
+        Dim info = Logiciel_zalbeTor.My.MyProject.Forms.FInformationGenerale
+        info.Show()
+        info.TextBoxNomProjet.Text = "Route 133"
+        info.BoutonValiderInformation.PerformClick()
+        Dim m = NextMessage("Yes")
+        h.QuitterToolStripMenuItem.PerformClick()
+        Assert.Equal(1, m.Count)
+        Assert.Contains("Do you want to save the changes before closing?", m(0))
+        Assert.True(h.IsDisposed)
+        Dim lines = IO.File.ReadAllLines(path)
+        Assert.Equal("Route 133", lines(1))
+        Assert.Contains("Module 5_Structure de chaussee", lines)
+
+        ' Start again (a new home form resets every module) and open the file.
+        h = Home(False)
+        Assert.NotSame(h, Nothing)
+        Assert.Equal(0, CalculSetup.StructureModule1.Valide)
+        NextFileDialog(path)
+        m = NextMessage()
+        h.OuvrirToolStripMenuItem.PerformClick()
+        Assert.Equal(1, m.Count)
+        Assert.Contains("It is necessary to open each module", m(0))
+        info = Logiciel_zalbeTor.My.MyProject.Forms.FInformationGenerale
+        Assert.Equal("Route 133", info.TextBoxNomProjet.Text)
+        Assert.Equal("Québec", info.TextBoxVille.Text)
+        Dim f = Logiciel_zalbeTor.My.MyProject.Forms.FNbEcas
+        Assert.Equal(1, f.ComboBoxTypeRoute.SelectedIndex)
+        Assert.Equal("5", f.TextBoxSaisieEcas.Text)
+        Assert.Equal("40", Logiciel_zalbeTor.My.MyProject.Forms.FCharge.TextBoxCharge.Text)
+        Assert.Equal(0, Logiciel_zalbeTor.My.MyProject.Forms.FClimat.CleComboBox.SelectedIndex)
+        Dim s = Logiciel_zalbeTor.My.MyProject.Forms.FStructure
+        Assert.Equal(300D, s.NumericUpDownEpaisseur2.Value)
+        Assert.Equal(1, Ctl(Of ComboBox)(s, "ComboBoxSolTab3").SelectedIndex)
+        IO.File.Delete(path)
+    End Sub
 End Class
