@@ -124,8 +124,132 @@ End Module
 ''' </summary>
 Public Class HomeTests
 
+    Private Shared Function Forms() As Object
+        Return Logiciel_zalbeTor.My.MyProject.Forms
+    End Function
+
+    Private Shared Function FormNamed(name As String) As Form
+        Return CType(Forms().GetType().GetProperty(name).GetValue(Forms()), Form)
+    End Function
+
+    Private Shared Sub CloseNotices()
+        For Each f In Application.OpenForms.OfType(Of FMessageTemporaire)().ToList()
+            f.Close()
+        Next
+    End Sub
+
     <Fact>
-    Public Sub Scratch()
+    Public Sub TilesOpenTheirFormsAndTheXLeavesANotice()
         NewProject()
+        Dim h = Home(False)
+        ValidStructure()
+        ValidClimate()
+        Dim tiles = {
+            (h.PictureBoxModuleInformation, "FInformationGenerale", h.PictureBoxFeuxInformation),
+            (h.PictureBoxModuleObjectifs, "FNbEcas", h.PictureBoxFeuxObjectifs),
+            (h.PictureBoxModuleCharge, "FCharge", h.PictureBoxFeuxCharge),
+            (h.PictureBoxModuleGel, "FGel", h.PictureBoxFeuxGel),
+            (h.PictureBoxModuleEndommagement, "FLoiEndommagement", h.PictureBoxFeuxEndommagement),
+            (h.PictureBoxModuleStructure, "FStructure", h.PictureBoxFeuxStructure),
+            (h.PictureBoxModuleClimat, "FClimat", h.PictureBoxFeuxClimat)}
+        For Each t In tiles
+            Click(t.Item1)
+            Dim f = FormNamed(t.Item2)
+            Assert.True(f.Visible, t.Item2)
+            ' The damage-law form is not kept by its X: it closes.
+            If t.Item2 = "FLoiEndommagement" Then f.Hide() : Continue For
+            Dim light = t.Item3.Image
+            CloseNotices()
+            f.Close()
+            Application.DoEvents()
+            Assert.False(f.IsDisposed, t.Item2)
+            Assert.False(f.Visible, t.Item2)
+            Assert.Single(Application.OpenForms.OfType(Of FMessageTemporaire)())
+            Assert.Equal("Module not validated", Application.OpenForms.OfType(Of FMessageTemporaire)().Single().Text)
+            ' The light is given a new picture (yellow).
+            Assert.NotSame(light, t.Item3.Image)
+        Next
+        ' Closed by its X, a validated module is no longer valid.
+        Assert.Equal(0, CalculSetup.StructureTemperature.Valide)
+        Assert.Equal(0, CalculSetup.StructureChaussee.Valide)
+        CloseNotices()
+    End Sub
+
+    <Fact>
+    Public Sub EveryFormOpensWithItsResources()
+        NewProject()
+        Home(True)
+        ValidStructure()
+        ValidClimate()
+        For Each name In {"FInformationGenerale", "FNbEcas", "FCharge", "FClimat", "FStructure", "FLoiEndommagement", "FGel",
+                          "FBaseDonneeClimat", "FBaseDonneeClimatModifier", "FBaseDonneeEndommagement", "FBaseDonneeEndommagementAjout",
+                          "FBaseDonneeVehicule", "FBaseDonneeVehiculeAjout", "FFacteurSaisonnier", "FECAS", "FFrequenceSollicitation",
+                          "FParametreb", "FCalculEnCours", "FFeuilleResultat", "FApropos", "FMessageTemporaire"}
+            Dim f = FormNamed(name)
+            f.Show()
+            Application.DoEvents()
+            Assert.True(f.Visible, name)
+            f.Hide()
+        Next
+        ' File, New closes the module forms; the others go here.
+        NewProject()
+        For Each name In {"FBaseDonneeEndommagement", "FBaseDonneeEndommagementAjout", "FBaseDonneeVehicule", "FBaseDonneeVehiculeAjout", "FFeuilleResultat", "FMessageTemporaire"}
+            FormNamed(name).Dispose()
+        Next
+    End Sub
+
+    <Fact>
+    Public Sub HelpIconsHandTheirGuide()
+        Dim h = Home(True)
+        Dim icons = {h.PictureBoxInfoInformation, h.PictureBoxInfoObjectifs, h.PictureBoxInfoCharge, h.PictureBoxInfoClimat,
+                     h.PictureBoxInfoStructure, h.PictureBoxInfoEndommagement, h.PictureBoxInfoGel}
+        Dim guides = IO.Path.Combine(IO.Path.GetDirectoryName(GetType(FHome).Assembly.Location), "Guide utilisateur")
+        For i = 1 To 7
+            Assert.True(IO.File.Exists(IO.Path.Combine(guides, "(FRA) Module" & i & ".pdf")), i.ToString())
+            ' Mono refuses to start a document that is not executable: the handler then says so.
+            Dim m = NextMessage()
+            Click(icons(i - 1))
+            Assert.Equal({"Impossible de trouver le fichier d'aide "}, m)
+        Next
+        Assert.True(IO.File.Exists(IO.Path.Combine(guides, "(FRA) 2019-12-20-Guide de l utilisateur- zalbeTor-ME.pdf")))
+        Dim g = NextMessage()
+        h.SommaireToolStripMenuItem.PerformClick()
+        Assert.Single(g)
+    End Sub
+
+    <Fact>
+    Public Sub AboutShowsTheVersionAndCloses()
+        Dim h = Home(False)
+        h.ÀproposdeToolStripMenuItem.PerformClick()
+        Dim a = Logiciel_zalbeTor.My.MyProject.Forms.FApropos
+        Assert.True(a.Visible)
+        Assert.Equal("Version : 2.6", a.LabelVersion.Text)
+        a.ButtonValider.PerformClick()
+        Assert.True(a.IsDisposed)
+    End Sub
+
+    <Fact>
+    Public Sub LanguageMenuSwitchesAndAModuleFormLocksIt()
+        NewProject()
+        Dim h = Home(True)
+        h.Activate()
+        Application.DoEvents()
+        h.ChangeToAnglais.PerformClick()
+        Assert.True(h.ChangeToAnglais.Checked)
+        Assert.False(h.ChangeToFrancais.Checked)
+        Assert.Equal("&File", h.FichierToolStripMenuItem.Text)
+        Assert.Equal("FROST" & vbCrLf & "ANALYSIS", h.LabelGel.Text)
+        Click(h.PictureBoxModuleInformation)
+        Dim info = Logiciel_zalbeTor.My.MyProject.Forms.FInformationGenerale
+        Assert.Equal("General information about the project", info.Text)
+        Assert.False(h.ChangeToFrancais.Enabled)
+        info.Hide()
+        h.Activate()
+        Application.DoEvents()
+        NewProject()
+        Assert.True(h.ChangeToFrancais.Enabled)
+        h.ChangeToFrancais.PerformClick()
+        Assert.Equal("&Fichier", h.FichierToolStripMenuItem.Text)
+        Assert.Equal("VÉRIFICATION" & vbNewLine & "AU GEL", h.LabelGel.Text)
     End Sub
 End Class
