@@ -13,6 +13,7 @@ Friend Module Ui
 
     ''' <summary>FHome in English or French, with the language items enabled (as after File, New).</summary>
     Friend Function Home(francais As Boolean) As FHome
+        Disarm()
         Dim h = Home()
         h.ChangeToFrancais.Checked = francais : h.ChangeToAnglais.Checked = Not francais
         Return h
@@ -28,21 +29,37 @@ Friend Module Ui
         Return DirectCast(f.Controls.Find(name, True)(0), T)
     End Function
 
-    ''' <summary>Runs action on timer ticks until it returns True: from inside a modal dialog's loop.</summary>
-    Friend Sub WhenShown(action As Func(Of Boolean))
+    Private ReadOnly Pending As New Dictionary(Of String, Timer)
+
+    ''' <summary>
+    ''' Runs action on timer ticks until it returns True: from inside a modal dialog's loop. A
+    ''' new watch of the same kind ends the one before, so none outlives its test.
+    ''' </summary>
+    Friend Sub WhenShown(kind As String, action As Func(Of Boolean))
+        Disarm(kind)
         Dim t As New Timer With {.Interval = 200}
         Dim n = 0
+        Pending(kind) = t
         AddHandler t.Tick, Sub()
                                n += 1
-                               If action() OrElse n > 50 Then t.Stop() : t.Dispose()
+                               If action() OrElse n > 50 Then t.Stop()
                            End Sub
         t.Start()
+    End Sub
+
+    Friend Sub Disarm(Optional kind As String = Nothing)
+        For Each k In Pending.Keys.ToList()
+            If kind Is Nothing OrElse k = kind Then
+                Pending(k).Stop()
+                Pending.Remove(k)
+            End If
+        Next
     End Sub
 
     ''' <summary>Answers the next message box with button (its text: OK, Yes, No...); its text lands in the list.</summary>
     Friend Function NextMessage(Optional button As String = "") As List(Of String)
         Dim texts As New List(Of String)
-        WhenShown(Function()
+        WhenShown("message", Function()
                       For Each f In Application.OpenForms.Cast(Of Form)().ToList()
                           If f.GetType().Name = "MessageBoxForm" Then
                               texts.Add(CStr(f.GetType().GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(f)))
@@ -58,7 +75,7 @@ Friend Module Ui
 
     ''' <summary>Types path into the next open or save dialog and presses its Open/Save button.</summary>
     Friend Sub NextFileDialog(path As String)
-        WhenShown(Function()
+        WhenShown("file", Function()
                       For Each f In Application.OpenForms.Cast(Of Form)().ToList()
                           Dim ok = f.Controls.OfType(Of Button)().FirstOrDefault(Function(x) x.Text = "Open" OrElse x.Text = "Save")
                           Dim name = f.Controls.OfType(Of ComboBox)().FirstOrDefault(Function(x) x.DropDownStyle = ComboBoxStyle.DropDown)
@@ -108,6 +125,7 @@ Friend Module Ui
 
     ''' <summary>File, New: every module form closed, every flag reset (as a new user starts).</summary>
     Friend Sub NewProject()
+        Disarm()
         Dim h = Home()
         h.NouveauToolStripMenuItem.PerformClick()
         For Each f In Application.OpenForms.Cast(Of Form)().Where(Function(x) x.GetType().Name = "FMessageTemporaire").ToList()
