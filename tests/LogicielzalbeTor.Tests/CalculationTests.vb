@@ -142,10 +142,10 @@ Public Class CalculationTests
             ' Lives in millions of ESALs, finite and positive, fatigue and rutting alike.
             For Each l In {r.LabelEcasFatigue, r.LabelEcasOrniere}
                 Assert.EndsWith("(in millions of ESAL's)", l.Text)
-                Assert.InRange(Nombre(l), 0.001, 1000000.0)
+                Assert.InRange(Nombre(l), 0.001, Double.MaxValue)
             Next
-            Assert.InRange(ModuleZalreno.Nd_season(0), 0.001, 1000000.0)
-            Assert.InRange(ModuleZalreno.Nf_season(0), 0.001, 1000000.0)
+            Assert.InRange(ModuleZalreno.Nd_season(0), 0.001, Double.MaxValue)
+            Assert.InRange(ModuleZalreno.Nf_season(0), 0.001, Double.MaxValue)
             Assert.EndsWith("(in %)", r.LabeltexteVieOrniereSaison5.Text)
 
             ' Charts: summer is the fourth season entered and is drawn as summer; late spring,

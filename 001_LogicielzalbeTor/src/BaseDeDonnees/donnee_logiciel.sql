@@ -428,10 +428,10 @@ INSERT INTO [MateriauxGranulaire] ([Cle], [Classe], [NomMateriau], [Type], [Desc
 (6, 'MG-112', 'MG-112 propre', 'Granulaire', 'Matériau granulaire MG-112 (propre)', 1, 4500, 0.6, -0.1, 1, 3, 20, 6, 4, 60, 2250, 2150, 2650, 1, 2200, 2650, 4, 3, 15, 0, 2.5, 0.5, 1.7, 1.8, 4.6, 1.7, 400, 200, 800, 0);
 
 INSERT INTO [MateriauxSol] ([Cle], [ClasseMateriau], [NomMateriau], [Description], [Type_Cheminement], [Niveau_1_Labo], [k1], [k2], [k3], [Niveau_1_Terrain], [Deflecto], [Niveau_2], [Fine], [Wopt], [W], [Cu], [RhodMax], [Rhod], [IL], [Niveau_3], [Module], [GelMvSeche], [GelMvSolide], [Gelw], [GelSPo], [GelFine], [GelaSP], [Ks], [SSSol], [Chi], [Eta], [KappaKu], [KappaKf], [DefautGel]) VALUES
-(1, 'Sable', 'Sable typique', 'Sol de classe Sable', 'Sable', 1, 2000, 0.5, -0.2, 1, 80000, 1, 10, 12, 15, 10, 1900, 1800, 10, 1, 80000, 1800, 2650, 15, 0, 10, 10, 2.9, 0.5, 1.7, 1.8, 1.9, 0.9, 1),
-(2, 'Silt', 'Silt typique', 'Sol de classe Silt', 'Sol Fin', 1, 2000, 0.5, -0.2, 1, 40000, 1, 60, 12, 15, 10, 1900, 1800, 10, 1, 40000, 1800, 2650, 15, 0, 60, 10, 2.9, 40, 1.7, 1.8, 1.9, 0.9, 1),
-(3, 'Argile', 'Argile typique', 'Sol de classe Argile', 'Sol Fin', 1, 2000, 0.5, -0.2, 1, 30000, 1, 80, 12, 15, 10, 1900, 1800, 10, 1, 30000, 1800, 2650, 15, 0, 80, 10, 2.9, 60, 1.7, 1.8, 1.9, 0.9, 1),
-(4, 'Gravier', 'Gravier typique', 'Sol de classe Gravier', 'Grossier', 1, 2000, 0.5, -0.2, 1, 100000, 1, 5, 12, 15, 10, 1900, 1800, 10, 1, 100000, 1800, 2650, 15, 0, 5, 10, 2.9, 0.3, 1.7, 1.8, 1.9, 0.9, 1);
+(1, 'Sable', 'Sable typique', 'Sol de classe Sable', 'Sable', 1, 2000, 0.5, -0.2, 1, 80, 1, 10, 12, 15, 10, 1900, 1800, 10, 1, 80, 1800, 2650, 15, 0, 10, 10, 2.9, 0.5, 1.7, 1.8, 1.9, 0.9, 1),
+(2, 'Silt', 'Silt typique', 'Sol de classe Silt', 'Sol Fin', 1, 2000, 0.5, -0.2, 1, 40, 1, 60, 12, 15, 10, 1900, 1800, 10, 1, 40, 1800, 2650, 15, 0, 60, 10, 2.9, 40, 1.7, 1.8, 1.9, 0.9, 1),
+(3, 'Argile', 'Argile typique', 'Sol de classe Argile', 'Sol Fin', 1, 2000, 0.5, -0.2, 1, 30, 1, 80, 12, 15, 10, 1900, 1800, 10, 1, 30, 1800, 2650, 15, 0, 80, 10, 2.9, 60, 1.7, 1.8, 1.9, 0.9, 1),
+(4, 'Gravier', 'Gravier typique', 'Sol de classe Gravier', 'Grossier', 1, 2000, 0.5, -0.2, 1, 100, 1, 5, 12, 15, 10, 1900, 1800, 10, 1, 100, 1800, 2650, 15, 0, 5, 10, 2.9, 0.3, 1.7, 1.8, 1.9, 0.9, 1);
 
 INSERT INTO [AutreMateriau] ([NomMateriau], [Type], [Module], [ResistanceC], [GelKu], [GelKf], [Gelw], [GelMvSeche], [GelMvSolide], [GelFines], [GelSPo], [Ks]) VALUES
 ('Polystyrène extrudé', 'isolant', 15, 0.3, 0.035, 0.035, 1, 35, 300, 0, 0, 0.1),
