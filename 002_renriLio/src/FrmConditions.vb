@@ -5,7 +5,7 @@ Partial Public Class frmConditions
     '==================================================================================
     '------------------------ FORM CONDITIONS ----------------------------------------
     '==================================================================================
-    Sub frmConditions_Load(sender As System.Object, e As System.EventArgs)
+    Sub frmConditions_Load(sender As System.Object, e As System.EventArgs) Handles MyBase.Load
         ' Runs before the defaults below are set. Index 80 requires cbStation to hold at least 81
         ' entries, or setting it throws. Each SelectedIndex assignment raises that combo's change
         ' event.

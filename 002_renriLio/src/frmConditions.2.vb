@@ -433,7 +433,7 @@ Partial Public Class frmConditions
             ckGranular.Enabled = False
         End If
     End Sub
-    Private Sub frmConditions_Closing(sender As Object, e As System.ComponentModel.CancelEventArgs)
+    Private Sub frmConditions_Closing(sender As Object, e As System.ComponentModel.CancelEventArgs) Handles Me.FormClosing
         Dim LA As Panel
         Dim i As Integer
 

@@ -57,10 +57,11 @@ Partial Public Class frmStart
         If frmInfo IsNot Nothing Then cierre = True : frmInfo.Close()
         If frmLoad IsNot Nothing Then cierre = True : frmLoad.Close()
         If frmStructure IsNot Nothing Then cierre = True : frmStructure.Close()
-        If frmConditions IsNot Nothing Then frmConditions.Close()
+        If frmConditions IsNot Nothing Then cierre = True : frmConditions.Close()
         If frmResults IsNot Nothing Then frmResults.Close()
         cierre = False
         StructureHome.NouveauProjet = False
+        FirstTime_Conditions = True
 
         For Each child As Form In Me.MdiChildren
             child.Close()
