@@ -57,11 +57,12 @@ Public Class clsCalculLineaire
 
     ''' <summary>
     ''' Writes AllResp(1, 1..nPts) into row EvalLayer + 1 of the result arrays, with Zeval(row) = the
-    ''' depth. The arrays grow when the row or the points do not fit; the rows already written stay.
+    ''' depth. The arrays grow to NLayers + 1 rows (the soil row the readers take) or more when the
+    ''' row or the points do not fit; the rows already written stay.
     ''' </summary>
     Private Shared Sub EcrireReponses(ByRef Str As LEAFStrParms, ByVal AllResp(,) As LEAFAllResponses, ByVal nPts As Integer, ByRef Zeval() As Double, ByRef StressX(,) As Double, ByRef StressY(,) As Double, ByRef StressZ(,) As Double, ByRef StrainX(,) As Double, ByRef StrainY(,) As Double, ByRef StrainZ(,) As Double, ByRef StressPrin1(,) As Double, ByRef StressPrin2(,) As Double, ByRef StressPrin3(,) As Double)
         Dim Ligne As Integer = Math.Max(1, Str.EvalLayer) + 1
-        Dim nLignes As Integer = Ligne
+        Dim nLignes As Integer = Math.Max(Ligne, Str.NLayers + 1)
         If Zeval IsNot Nothing Then nLignes = Math.Max(nLignes, Zeval.Length - 1)
         If StressX IsNot Nothing Then nLignes = Math.Max(nLignes, StressX.GetUpperBound(0))
         If Zeval Is Nothing OrElse Zeval.Length <= nLignes Then ReDim Preserve Zeval(nLignes)

@@ -73,8 +73,9 @@ Partial Public Class frmResults
         Loop
         Dim factor_multiplicar = Math.Abs(valor) / aux
         ' Walks down in whole steps until at or below the deepest point. For −0.37 with step 0.092
-        ' the minimum is −0.46, so the axis spans −0.46 to 0.184.
-        Do While max01 > General.max_def_JALVETRA
+        ' the minimum is −0.46, so the axis spans −0.46 to 0.184. A step of 0 (a profile flat to
+        ' 1e-11) leaves the minimum at 0.
+        Do While max01 > General.max_def_JALVETRA And factor_multiplicar > 0
             max01 = max01 - factor_multiplicar
         Loop
         Defo_Compacted.Maximum = 2 * factor_multiplicar
@@ -260,7 +261,7 @@ Partial Public Class frmResults
             valor_ = (General.max_def_JALVETRA * aux_) / 4
         Loop
         Dim factor_multiplicar_ As Double = Math.Abs(valor_) / aux_
-        Do While max02 > General.max_def_JALVETRA
+        Do While max02 > General.max_def_JALVETRA And factor_multiplicar_ > 0
             max02 = max02 - factor_multiplicar_
         Loop
         defo_granular_P3.Maximum = 2 * factor_multiplicar_
@@ -385,7 +386,7 @@ Partial Public Class frmResults
             valor = (General.max_def_JALVETRA * aux) / 4
         Loop
         Dim factor_multiplicar = Math.Abs(valor) / aux
-        Do While max01 > General.max_def_JALVETRA
+        Do While max01 > General.max_def_JALVETRA And factor_multiplicar > 0
             max01 = max01 - factor_multiplicar
         Loop
         defo_granular_P2.Maximum = 2 * factor_multiplicar
