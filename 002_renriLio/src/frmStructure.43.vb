@@ -80,14 +80,6 @@ Partial Friend Class frmStructure
                 i_Ligne += 1
                 CalculSetup.StrChaussee.SousNiveauCouche(i) = CDbl(ToolStripItems(i_Ligne))
                 i_Ligne += 1
-                ' NumericUpDown.Value throws ArgumentOutOfRangeException outside the control's
-                ' Minimum to Maximum range, so saved thickness, Poisson and interface values must
-                ' fit those ranges. Names are looked up only among the direct children of
-                ' GroupBoxMateriau. A missing name gives Nothing, and the member access after the
-                ' cast then fails.
-                CType(GroupBoxMateriau.Controls("NumericUpDownEpaisseur" & i), NumericUpDown).Value = CDec(CalculSetup.StrChaussee.EpaisseurCouche(i))
-                CType(GroupBoxMateriau.Controls("NumericUpDownPoisson" & i), NumericUpDown).Value = CDec(CalculSetup.StrChaussee.PoissonCouche(i, 1))
-                CType(GroupBoxMateriau.Controls("NumericUpDownInterface" & i), NumericUpDown).Value = CDec(CalculSetup.StrChaussee.InterfaceCouche(i))
                 ' Both the French and the English label are accepted, so a file saved under either
                 ' interface language loads. A material matching none of the three pairs reads no
                 ' tail lines, so the next layer starts right after its six fixed lines.
@@ -451,6 +443,15 @@ Partial Friend Class frmStructure
                         i_Ligne += 1
                     End If
                 End If
+                ' Set after the material, whose change puts the default thickness and Poisson ratio.
+                ' NumericUpDown.Value throws ArgumentOutOfRangeException outside the control's
+                ' Minimum to Maximum range, so saved thickness, Poisson and interface values must
+                ' fit those ranges. Names are looked up only among the direct children of
+                ' GroupBoxMateriau. A missing name gives Nothing, and the member access after the
+                ' cast then fails.
+                CType(GroupBoxMateriau.Controls("NumericUpDownEpaisseur" & i), NumericUpDown).Value = CDec(CalculSetup.StrChaussee.EpaisseurCouche(i))
+                CType(GroupBoxMateriau.Controls("NumericUpDownPoisson" & i), NumericUpDown).Value = CDec(CalculSetup.StrChaussee.PoissonCouche(i, 1))
+                CType(GroupBoxMateriau.Controls("NumericUpDownInterface" & i), NumericUpDown).Value = CDec(CalculSetup.StrChaussee.InterfaceCouche(i))
                 ' The division is done in floating point before CInt rounds. With 3 layers the bar
                 ' shows 33, 67 and 100, staying within 0 to 100. No division happens with zero
                 ' layers because the loop body does not run.
