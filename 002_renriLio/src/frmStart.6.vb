@@ -130,11 +130,6 @@ Partial Public Class frmStart
                 Dim TextEpaisseur As NumericUpDown = frmStructure.GroupBoxMateriau.Controls("NumericUpDownEpaisseur" & Couche)
                 Dim TextInterface As NumericUpDown = frmStructure.GroupBoxMateriau.Controls("NumericUpDownInterface" & Couche)
 
-                ' A stored value outside the control's Minimum..Maximum throws
-                ' ArgumentOutOfRangeException, and the load stops partway.
-                TextEpaisseur.Value = StrChaussee.EpaisseurCouche(Couche)
-                TextPoisson.Value = StrChaussee.PoissonCouche(Couche, 1)
-                TextInterface.Value = StrChaussee.InterfaceCouche(Couche)
                 ' The material label is checked in both French and English, so files saved in
                 ' either language open. Any other label reads no material lines, and the next
                 ' layer starts at the current A.
@@ -451,6 +446,12 @@ Partial Public Class frmStart
                         CType(m_groupbox.Controls("NumericUpDownNiveau3SolModuleTab" & Couche), NumericUpDown).Value = Val(SplitStr(A)) : A = A + 1
                     End If
                 End If
+                ' Set after the material, whose change puts the default thickness and Poisson ratio.
+                ' A stored value outside the control's Minimum..Maximum throws
+                ' ArgumentOutOfRangeException, and the load stops partway.
+                TextEpaisseur.Value = StrChaussee.EpaisseurCouche(Couche)
+                TextPoisson.Value = StrChaussee.PoissonCouche(Couche, 1)
+                TextInterface.Value = StrChaussee.InterfaceCouche(Couche)
             Next
 
             frmStructure.WindowState = FormWindowState.Normal
@@ -458,6 +459,9 @@ Partial Public Class frmStart
             ToolStripProgressBar.Value = 75
             mdiParent.pnlPavement.BackColor = Color.Yellow
             'Menu Conditions
+            ' Shown like the other forms, so that its lists are bound to their data before they are set.
+            frmConditions.WindowState = FormWindowState.Minimized
+            frmConditions.Show()
             frmConditions.updateConditions()
             ' Conditions take 15 lines: the database flag, station and season indexes, air
             ' temperature, then flags and model indexes for asphalt, granular and soil.
@@ -508,6 +512,8 @@ Partial Public Class frmStart
             End If
             frmConditions.ckSoil_PD.Checked = f : A = A + 1
             frmConditions.cbSoil_PD.SelectedIndex = Val(SplitStr(A)) : A = A + 1
+            frmConditions.WindowState = FormWindowState.Normal
+            frmConditions.Hide()
             'End of Data
             ToolStripProgressBar.Value = 100
             mdiParent.pnlCondition.BackColor = Color.Yellow
