@@ -11,6 +11,10 @@ Public Class SotoParameterBTests
         s.Show()
         s.ComboBoxCouche1.SelectedIndex = 2 ' soil
         s.TabCouche.SelectedTab = s.Tab1
+        ' The b button shows only for a soil class at level 2 with the Soto model.
+        s.ComboBoxSolTab1.SelectedIndex = 0
+        s.CheckBoxNiveau2SolTab1.Checked = True
+        s.RadioButtonNiveau2SotoSolTab1.Checked = True
         s.ButtonNiveau2SolbSotoTab1.PerformClick()
         Application.DoEvents()
 
@@ -24,6 +28,12 @@ Public Class SotoParameterBTests
 
         Assert.Equal("15", s.TextBoNiveau2SolParametreBSotoTab1.Text)
         Assert.False(f.Visible)
-        s.Hide()
+        ' Closed for real (no prompt), so no later test finds this layer.
+        renriLio.General.cierre = True : s.Close() : renriLio.General.cierre = False
+        renriLio.General.French = True : renriLio.General.English = False
+        ' frmStructure's language locked the menus of a start form it made; that form and the
+        ' helper go too, so later tests start afresh.
+        renriLio.My.MyProject.Forms.frmStart = Nothing
+        renriLio.My.MyProject.Forms.FParametreb = Nothing
     End Sub
 End Class
