@@ -73,7 +73,8 @@ Partial Public Class frmResults
         Loop
         Dim factor_multiplicar = Math.Abs(valor) / aux
         ' Walks down in whole steps until at or below the deepest point. For −0.37 with step 0.092
-        ' the minimum is −0.46, so the axis spans −0.46 to 0.184. A step of 0 (a nearly flat profile) stops at once.
+        ' the minimum is −0.46, so the axis spans −0.46 to 0.184. A step of 0 (a profile flat to
+        ' 1e-11) leaves the minimum at 0.
         Do While max01 > General.max_def_JALVETRA And factor_multiplicar > 0
             max01 = max01 - factor_multiplicar
         Loop
