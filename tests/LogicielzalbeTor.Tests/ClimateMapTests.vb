@@ -17,6 +17,8 @@ Public Class ClimateMapTests
         c.load_map()
         c.Show()
         ModuleZalreno.loadClima = False
+        ' The search and the map are on the database tab; the form keeps the tab a test before left.
+        c.TabControlTemperature.SelectTab("TabPageBaseDonnee")
         Application.DoEvents()
         Return c
     End Function

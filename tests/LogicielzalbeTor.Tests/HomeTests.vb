@@ -262,9 +262,14 @@ Public Class HomeTests
         Assert.Equal("General information about the project", info.Text)
         Assert.False(h.ChangeToFrancais.Enabled)
         info.Hide()
-        h.Activate()
-        Application.DoEvents()
         NewProject()
+        ' The French item names the active form (FHome once the user clicks its menu).
+        h.Activate()
+        For i = 1 To 50
+            Application.DoEvents()
+            If Form.ActiveForm Is h Then Exit For
+            Threading.Thread.Sleep(20)
+        Next
         Assert.True(h.ChangeToFrancais.Enabled)
         h.ChangeToFrancais.PerformClick()
         Assert.Equal("&Fichier", h.FichierToolStripMenuItem.Text)
