@@ -242,6 +242,8 @@ Partial Public Class FClimat
                 Me.Hide()
             End If
         End If
+        ' The flag serves this one close: Mono shows this same form again when the editor closes.
+        ModificationClimat = False
     End Sub
 
     ''' <summary>
