@@ -8,25 +8,6 @@ Public Class CalculationTests
 
     Private Shared ReadOnly Forms As Logiciel_zalbeTor.My.MyProject.MyForms = Logiciel_zalbeTor.My.MyProject.Forms
 
-    Private Shared Function Ctl(Of T As Control)(f As Control, name As String) As T
-        Return DirectCast(f.Controls.Find(name, True)(0), T)
-    End Function
-
-    ''' <summary>Raises a control's Click as a mouse click does (the tiles are PictureBoxes).</summary>
-    Private Shared Sub Click(c As Control)
-        GetType(Control).GetMethod("OnClick", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(c, {EventArgs.Empty})
-    End Sub
-
-    ''' <summary>Runs action on the next timer tick, that is from inside a modal dialog's loop.</summary>
-    Private Shared Sub OnNextTick(action As Action)
-        Dim t As New Timer With {.Interval = 300}
-        AddHandler t.Tick, Sub()
-                               t.Stop()
-                               action()
-                           End Sub
-        t.Start()
-    End Sub
-
     ''' <summary>
     ''' Modules 1 to 6 as a user fills them, in English: a project name, 5 million ESALs, a dual-tire
     ''' half axle of 80 kN, four seasons of pavement temperatures (no late spring), asphalt of the
@@ -34,10 +15,7 @@ Public Class CalculationTests
     ''' laws of the database.
     ''' </summary>
     Private Shared Function Home(asphalte As Decimal) As FHome
-        Dim h = Forms.FHome
-        h.Show()
-        Application.DoEvents()
-        h.ChangeToFrancais.Checked = False : h.ChangeToAnglais.Checked = True
+        Dim h = Ui.Home(False)
 
         Click(h.PictureBoxModuleInformation)
         Forms.FInformationGenerale.TextBoxNomProjet.Text = "Route 132"
@@ -73,25 +51,7 @@ Public Class CalculationTests
         End With
 
         Click(h.PictureBoxModuleStructure)
-        Dim s = Forms.FStructure
-        Dim couche = Function(i As Integer) DirectCast(s.GroupBoxMateriau.Controls("ComboBoxCouche" & i), ComboBox)
-        For i = 1 To 10
-            couche(i).SelectedIndex = -1
-        Next
-        couche(1).SelectedIndex = 0 : s.NumericUpDownEpaisseur1.Value = asphalte
-        Ctl(Of ComboBox)(s, "ComboBoxEnrobéTab1").SelectedIndex = 0
-        Ctl(Of ComboBox)(s, "ComboBoxBitumeTab1").SelectedIndex = 0
-        Ctl(Of CheckBox)(s, "CheckBoxNiveau3Tab1").Checked = True
-        couche(2).SelectedIndex = 1 : s.NumericUpDownEpaisseur2.Value = 300
-        Ctl(Of ComboBox)(s, "ComboBoxGranulaireTab2").SelectedIndex = 0
-        Ctl(Of CheckBox)(s, "CheckBoxNiveau3GranulaireTab2").Checked = True
-        Ctl(Of NumericUpDown)(s, "NumericUpDownNiveau3GranulaireTab2").Value = 250
-        couche(3).SelectedIndex = 2 : s.NumericUpDownEpaisseur3.Value = 0
-        Ctl(Of ComboBox)(s, "ComboBoxSolTab3").SelectedIndex = 0
-        Ctl(Of CheckBox)(s, "CheckBoxNiveau3SolTab3").Checked = True
-        Ctl(Of NumericUpDown)(s, "NumericUpDownNiveau3SolModuleTab3").Value = 40
-        Application.DoEvents()
-        s.BoutonValiderStructure.PerformClick()
+        ValidStructure(asphalte)
 
         Click(h.PictureBoxModuleEndommagement)
         With Forms.FLoiEndommagement
@@ -103,10 +63,6 @@ Public Class CalculationTests
         MouseEnter(h.TableLayoutPanelAccueil)
         Return h
     End Function
-
-    Private Shared Sub MouseEnter(c As Control)
-        GetType(Control).GetMethod("OnMouseEnter", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(c, {EventArgs.Empty})
-    End Sub
 
     ''' <summary>Starts the calculation from FHome's tile; returns the results sheet it opens.</summary>
     Private Shared Function Calculate(h As FHome) As FFeuilleResultat
@@ -193,12 +149,7 @@ Public Class CalculationTests
         Try
             Dim r = Calculate(h)
             ' The user types a file name in the Save dialog and clicks Save.
-            OnNextTick(Sub()
-                           Dim d = Application.OpenForms.Cast(Of Form)().First(Function(f) f.Visible AndAlso f.GetType().Name = "DialogForm")
-                           d.Controls.OfType(Of ComboBox)().First(Function(c) c.GetType() Is GetType(ComboBox) AndAlso c.Text = "").Text = path
-                           d.Controls.OfType(Of Button)().First(Function(b) b.Text = "Save").PerformClick()
-                       End Sub)
-            r.ButtonExporter.PerformClick()
+            FileDialog(path, Sub() r.ButtonExporter.PerformClick())
             Dim texte = IO.File.ReadAllText(path)
             Assert.Contains("Project name: Route 132", texte)
             Assert.Contains("Season n° 4 : Summer", texte)
@@ -218,12 +169,7 @@ Public Class CalculationTests
             IO.File.Delete(rapport)
             Dim r = Calculate(h)
             ' Where no viewer can open the report, a message names the file; it is closed here.
-            OnNextTick(Sub()
-                           For Each f In Application.OpenForms.Cast(Of Form)().ToList()
-                               If f.GetType().Name = "MessageBoxForm" Then f.Close()
-                           Next
-                       End Sub)
-            r.ButtonReport.PerformClick()
+            Messages(Sub() r.ButtonReport.PerformClick())
             Application.DoEvents()
             Dim texte = IO.File.ReadAllText(rapport)
             Assert.Contains("Project name: Route 132", texte)

@@ -1,4 +1,3 @@
-Imports System.Reflection
 Imports GMap.NET
 Imports Logiciel_zalbeTor
 
@@ -10,8 +9,7 @@ Public Class ClimateMapTests
 
     ' Opened as the module 4 tile opens it (FHome.PictureBoxModuleClimat_Click).
     Private Shared Function Form() As FClimat
-        Dim h = Logiciel_zalbeTor.My.MyProject.Forms.FHome
-        h.ChangeToFrancais.Checked = False : h.ChangeToAnglais.Checked = True
+        Language(False)
         Dim c = Logiciel_zalbeTor.My.MyProject.Forms.FClimat
         ModuleZalreno.loadClima = True
         c.load_map()
@@ -53,7 +51,7 @@ Public Class ClimateMapTests
             Dim quebec = Station(c, "Québec")
             Dim map = c.GMapControl1
             map.Position = New PointLatLng(quebec.Lat, quebec._Long)
-            Dim click = GetType(Control).GetMethod("OnMouseClick", BindingFlags.NonPublic Or BindingFlags.Instance)
+            Dim click = GetType(Control).GetMethod("OnMouseClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
             click.Invoke(map, {New MouseEventArgs(MouseButtons.Left, 1, map.Width \ 2, map.Height \ 2, 0)})
             AssertShows(c, "Québec")
         Finally
@@ -66,18 +64,8 @@ Public Class ClimateMapTests
         Dim c = Form()
         Try
             c.TextBox1.Text = "46.8" : c.TextBox2.Text = ""
-            Dim caption As String = Nothing
-            Dim t As New Timer With {.Interval = 300}
-            AddHandler t.Tick, Sub()
-                                   t.Stop()
-                                   For Each f In Application.OpenForms.Cast(Of Form)().ToList()
-                                       If f.GetType().Name = "MessageBoxForm" Then caption = f.Text : f.Close()
-                                   Next
-                               End Sub
-            t.Start()
             Dim before = c.CleComboBox.SelectedIndex
-            c.Button1.PerformClick()
-            Assert.Equal("Invalid project coordinates", caption)
+            Assert.Equal({"You must provide valid coordinates for the project."}, Messages(Sub() c.Button1.PerformClick()))
             Assert.Equal(before, c.CleComboBox.SelectedIndex)
             Assert.Equal("46.8", c.TextBox1.Text)
         Finally

@@ -9,27 +9,8 @@ Imports Logiciel_zalbeTor.donnee_logicielDataSetTableAdapters
 Public Class DatabaseFormsTests
 
     Private Shared Function Db() As donnee_logicielDataSet
-        Dim h = Logiciel_zalbeTor.My.MyProject.Forms.FHome
-        h.ChangeToFrancais.Checked = False : h.ChangeToAnglais.Checked = True
+        Language(False)
         Return New donnee_logicielDataSet()
-    End Function
-
-    ' Runs the action, closing every message box it shows; gives their captions.
-    Private Shared Function Boxes(action As Action) As List(Of String)
-        Dim captions As New List(Of String)
-        Dim t As New Timer With {.Interval = 200}
-        AddHandler t.Tick, Sub()
-                               For Each f In Application.OpenForms.Cast(Of Form)().ToList()
-                                   If f.GetType().Name = "MessageBoxForm" Then captions.Add(f.Text) : f.Close()
-                               Next
-                           End Sub
-        t.Start()
-        Try
-            action()
-        Finally
-            t.Stop()
-        End Try
-        Return captions
     End Function
 
     <Fact>
@@ -54,7 +35,7 @@ Public Class DatabaseFormsTests
             For j = 0 To 12
                 g.Rows(n).Cells(j).Value = valeurs(j)
             Next
-            Assert.Empty(Boxes(Sub() m.EnregistrerToolStripButton.PerformClick()))
+            Assert.Empty(Messages(Sub() m.EnregistrerToolStripButton.PerformClick()))
 
             Call New ConditionClimatiqueTableAdapter().Fill(ds.ConditionClimatique)
             Assert.Equal(222.0, ds.ConditionClimatique.FindByCle(nom).EcartTypeIG)
@@ -92,12 +73,12 @@ Public Class DatabaseFormsTests
             For j = 0 To 5
                 g.Rows(n).Cells(j).Value = valeurs(j)
             Next
-            Assert.Empty(Boxes(Sub() f.EnregistrerToolStripButton.PerformClick()))
+            Assert.Empty(Messages(Sub() f.EnregistrerToolStripButton.PerformClick()))
 
             g.Rows(1).Cells(2).Value = 0
-            Assert.Single(Boxes(Sub() f.EnregistrerToolStripButton.PerformClick()))
+            Assert.Single(Messages(Sub() f.EnregistrerToolStripButton.PerformClick()))
             g.Rows(1).Cells(2).Value = hiver
-            Assert.Empty(Boxes(Sub() f.EnregistrerToolStripButton.PerformClick()))
+            Assert.Empty(Messages(Sub() f.EnregistrerToolStripButton.PerformClick()))
 
             Call New FacteurSaisonnierTableAdapter().Fill(ds.FacteurSaisonnier)
             Assert.Equal(hiver, ds.FacteurSaisonnier.FindByClasseMateriau(classe).FASHiver)
@@ -108,30 +89,7 @@ Public Class DatabaseFormsTests
         End Try
     End Sub
 
-    ' Module 6 opens once a structure is validated: asphalt, granular and soil at level 3.
-    Private Shared Sub ValidStructure()
-        Dim s = Logiciel_zalbeTor.My.MyProject.Forms.FStructure
-        s.Show()
-        Dim c = Function(n As String) s.Controls.Find(n, True)(0)
-        For i = 1 To 10
-            DirectCast(c("ComboBoxCouche" & i), ComboBox).SelectedIndex = -1
-        Next
-        DirectCast(c("ComboBoxCouche1"), ComboBox).SelectedIndex = 0 : s.NumericUpDownEpaisseur1.Value = 100
-        DirectCast(c("ComboBoxEnrobéTab1"), ComboBox).SelectedIndex = 0
-        DirectCast(c("ComboBoxBitumeTab1"), ComboBox).SelectedIndex = 0
-        DirectCast(c("CheckBoxNiveau3Tab1"), CheckBox).Checked = True
-        DirectCast(c("ComboBoxCouche2"), ComboBox).SelectedIndex = 1 : s.NumericUpDownEpaisseur2.Value = 200
-        DirectCast(c("ComboBoxGranulaireTab2"), ComboBox).SelectedIndex = 0
-        DirectCast(c("CheckBoxNiveau3GranulaireTab2"), CheckBox).Checked = True
-        DirectCast(c("NumericUpDownNiveau3GranulaireTab2"), NumericUpDown).Value = 250
-        DirectCast(c("ComboBoxCouche3"), ComboBox).SelectedIndex = 2 : s.NumericUpDownEpaisseur3.Value = 0
-        DirectCast(c("ComboBoxSolTab3"), ComboBox).SelectedIndex = 0
-        DirectCast(c("CheckBoxNiveau3SolTab3"), CheckBox).Checked = True
-        DirectCast(c("NumericUpDownNiveau3SolModuleTab3"), NumericUpDown).Value = 40
-        s.BoutonValiderStructure.PerformClick()
-        Assert.Equal(1, CalculSetup.StructureChaussee.Valide)
-    End Sub
-
+    ' Module 6 opens once a structure is validated.
     <Fact>
     Public Sub DamageLawIsAddedAndModule6ListsIt()
         Dim ds = Db()
@@ -150,7 +108,7 @@ Public Class DatabaseFormsTests
         a.TextBoxFatigueKF1.Text = "0.0796"
         a.TextBoxFatigueKF2.Text = "3.291"
         a.TextBoxFatigueKF3.Text = "0.854"
-        Assert.Empty(Boxes(Sub() a.ButtonValider.PerformClick()))
+        Assert.Empty(Messages(Sub() a.ButtonValider.PerformClick()))
         Assert.False(a.Visible)
 
         Call New LoiEndommagementTableAdapter().Fill(ds.LoiEndommagement)
@@ -178,50 +136,48 @@ Public Class DatabaseFormsTests
         Dim ds = Db()
         Dim s = Logiciel_zalbeTor.My.MyProject.Forms.FStructure
         s.Show()
-        Dim c = Function(n As String) s.Controls.Find(n, True)(0)
-        Dim liste = Function(n As String) DirectCast(c(n), ComboBox)
-        Dim noms = Function(n As String) liste(n).Items.Cast(Of Object)().Select(Function(i) liste(n).GetItemText(i)).ToList()
+        Dim noms = Function(n As String) Ctl(Of ComboBox)(s, n).Items.Cast(Of Object)().Select(Function(i) Ctl(Of ComboBox)(s, n).GetItemText(i)).ToList()
         Try
             For i = 1 To 10
-                liste("ComboBoxCouche" & i).SelectedIndex = -1
+                Ctl(Of ComboBox)(s, "ComboBoxCouche" & i).SelectedIndex = -1
             Next
             ' Asphalt, level 2: the mixes of the chosen type and grade, and their coefficients.
-            liste("ComboBoxCouche1").SelectedIndex = 0
-            liste("ComboBoxEnrobéTab1").SelectedIndex = 0
-            liste("ComboBoxBitumeTab1").SelectedIndex = 0
-            DirectCast(c("CheckBoxNiveau2Tab1"), CheckBox).Checked = True
-            Call New EnrobeTableAdapter().FillByNomEtType(ds.Enrobe, liste("ComboBoxEnrobéTab1").Text, liste("ComboBoxBitumeTab1").Text)
+            Ctl(Of ComboBox)(s, "ComboBoxCouche1").SelectedIndex = 0
+            Ctl(Of ComboBox)(s, "ComboBoxEnrobéTab1").SelectedIndex = 0
+            Ctl(Of ComboBox)(s, "ComboBoxBitumeTab1").SelectedIndex = 0
+            Ctl(Of CheckBox)(s, "CheckBoxNiveau2Tab1").Checked = True
+            Call New EnrobeTableAdapter().FillByNomEtType(ds.Enrobe, Ctl(Of ComboBox)(s, "ComboBoxEnrobéTab1").Text, Ctl(Of ComboBox)(s, "ComboBoxBitumeTab1").Text)
             Assert.Equal(ds.Enrobe.Select(Function(r) r.NomEnrobe), noms("ComboBoxNiveau2NomEnrobeTab1"))
-            liste("ComboBoxNiveau2NomEnrobeTab1").SelectedIndex = ds.Enrobe.Count - 1
-            Assert.Equal(ds.Enrobe.Last().DeltaWit, CDbl(c("TextBoxNiveau2DeltaTab1").Text))
+            Ctl(Of ComboBox)(s, "ComboBoxNiveau2NomEnrobeTab1").SelectedIndex = ds.Enrobe.Count - 1
+            Assert.Equal(ds.Enrobe.Last().DeltaWit, CDbl(Ctl(Of TextBox)(s, "TextBoxNiveau2DeltaTab1").Text))
 
             ' Granular, level 2 from the database: the class's level-2 materials.
-            liste("ComboBoxCouche2").SelectedIndex = 1
-            liste("ComboBoxGranulaireTab2").SelectedIndex = 0
-            DirectCast(c("CheckBoxNiveau2GranulaireTab2"), CheckBox).Checked = True
-            DirectCast(c("RadioButtonNiveau2MellizoGranulaireTab2"), RadioButton).Checked = True
-            Call New MateriauxGranulaireTableAdapter().FillByNiveau2(ds.MateriauxGranulaire, liste("ComboBoxGranulaireTab2").Text)
+            Ctl(Of ComboBox)(s, "ComboBoxCouche2").SelectedIndex = 1
+            Ctl(Of ComboBox)(s, "ComboBoxGranulaireTab2").SelectedIndex = 0
+            Ctl(Of CheckBox)(s, "CheckBoxNiveau2GranulaireTab2").Checked = True
+            Ctl(Of RadioButton)(s, "RadioButtonNiveau2MellizoGranulaireTab2").Checked = True
+            Call New MateriauxGranulaireTableAdapter().FillByNiveau2(ds.MateriauxGranulaire, Ctl(Of ComboBox)(s, "ComboBoxGranulaireTab2").Text)
             Assert.NotEmpty(ds.MateriauxGranulaire)
             Assert.Equal(ds.MateriauxGranulaire.Select(Function(r) r.NomMateriau), noms("ComboBoxNiveau2GranulaireDonneeTab2"))
 
             ' Insulating layer: the insulation materials and their modulus.
-            liste("ComboBoxCouche3").SelectedIndex = 3
-            DirectCast(c("RadioButtonCoucheIsolanteTab3"), RadioButton).Checked = True
+            Ctl(Of ComboBox)(s, "ComboBoxCouche3").SelectedIndex = 3
+            Ctl(Of RadioButton)(s, "RadioButtonCoucheIsolanteTab3").Checked = True
             Call New AutreMateriauTableAdapter().FillByType(ds.AutreMateriau, "isolant")
             Assert.Equal(ds.AutreMateriau.Select(Function(r) r.NomMateriau), noms("ComboBoxAutreMateriauTab3"))
-            liste("ComboBoxAutreMateriauTab3").SelectedIndex = 0
-            Assert.Equal(ds.AutreMateriau(0)._Module, CDbl(c("TextBoxModuleCTab3").Text))
+            Ctl(Of ComboBox)(s, "ComboBoxAutreMateriauTab3").SelectedIndex = 0
+            Assert.Equal(ds.AutreMateriau(0)._Module, CDbl(Ctl(Of TextBox)(s, "TextBoxModuleCTab3").Text))
 
             ' Soil, level 1 from laboratory data: the class's materials and their k1.
-            liste("ComboBoxCouche4").SelectedIndex = 2
-            liste("ComboBoxSolTab4").SelectedIndex = 0
-            DirectCast(c("CheckBoxNiveau1SolTab4"), CheckBox).Checked = True
-            DirectCast(c("RadioButtonNiveau1LabSolTab4"), RadioButton).Checked = True
-            Call New MateriauxSolTableAdapter().FillBySolLaboNiveau1(ds.MateriauxSol, liste("ComboBoxSolTab4").Text)
+            Ctl(Of ComboBox)(s, "ComboBoxCouche4").SelectedIndex = 2
+            Ctl(Of ComboBox)(s, "ComboBoxSolTab4").SelectedIndex = 0
+            Ctl(Of CheckBox)(s, "CheckBoxNiveau1SolTab4").Checked = True
+            Ctl(Of RadioButton)(s, "RadioButtonNiveau1LabSolTab4").Checked = True
+            Call New MateriauxSolTableAdapter().FillBySolLaboNiveau1(ds.MateriauxSol, Ctl(Of ComboBox)(s, "ComboBoxSolTab4").Text)
             Assert.NotEmpty(ds.MateriauxSol)
             Assert.Equal(ds.MateriauxSol.Select(Function(r) r.NomMateriau), noms("ComboBoxNiveau1SolLabTab4"))
-            liste("ComboBoxNiveau1SolLabTab4").SelectedIndex = 0
-            Assert.Equal(ds.MateriauxSol(0).k1, CDbl(c("TextBoxNiveau1SolK1LabTab4").Text))
+            Ctl(Of ComboBox)(s, "ComboBoxNiveau1SolLabTab4").SelectedIndex = 0
+            Assert.Equal(ds.MateriauxSol(0).k1, CDbl(Ctl(Of TextBox)(s, "TextBoxNiveau1SolK1LabTab4").Text))
         Finally
             s.Hide()
         End Try

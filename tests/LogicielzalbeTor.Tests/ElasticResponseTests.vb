@@ -7,17 +7,15 @@ Imports Logiciel_zalbeTor
 ''' </summary>
 Public Class ElasticResponseTests
 
-    Private Shared Function Home() As FHome
-        Dim h = Logiciel_zalbeTor.My.MyProject.Forms.FHome
-        h.Show()
-        Application.DoEvents()
+    Private Shared Function Started() As FHome
+        Dim h = Ui.Home()
         Assert.NotNull(CalculSetup.DemarrerCalcul)
         Return h
     End Function
 
     <Fact>
     Public Sub OneLayerReproducesBoussinesqOnTheAxis()
-        Dim h = Home()
+        Dim h = Started()
         Try
             Const p = 0.7, a = 150.0, E = 100.0, nu = 0.35
             ReDim CalculSetup.CallAC(1)
@@ -51,7 +49,7 @@ Public Class ElasticResponseTests
 
     <Fact>
     Public Sub AccueilDefaultStructureGivesFiniteResponsesOfTheRightSigns()
-        Dim h = Home()
+        Dim h = Started()
         Try
             ' The Accueil form's defaults: 127/203/304/2413 mm on a half-space, 48.645 kN at
             ' 689 kPa, point (0, 0, 635); the run ends on the results sheet.

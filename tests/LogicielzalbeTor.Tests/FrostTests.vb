@@ -29,9 +29,7 @@ Public Class FrostTests
         Dim h = Home(False)
         ValidStructure()
         Assert.True(h.PictureBoxModuleGel.Enabled)
-        Dim m = NextMessage()
-        Click(h.PictureBoxModuleGel)
-        Assert.Equal({"Attention: You must indicate the climatic data before performing this analysis."}, m)
+        Assert.Equal({"Attention: You must indicate the climatic data before performing this analysis."}, Messages(Sub() Click(h.PictureBoxModuleGel)))
         Assert.False(Logiciel_zalbeTor.My.MyProject.Forms.FGel.Visible)
     End Sub
 
@@ -87,8 +85,7 @@ Public Class FrostTests
         IO.File.WriteAllLines(path, lines)
         Dim g = Frost()
         g.TabMethodeCalculGel.SelectedTab = g.TabMethode3
-        NextFileDialog(path)
-        g.ButtonMeteo.PerformClick()
+        FileDialog(path, Sub() g.ButtonMeteo.PerformClick())
         Assert.Equal(121, g.DataGridViewMethode3.Rows.Cast(Of DataGridViewRow).Count(Function(r) Not r.IsNewRow))
         ' Ts = Tair x n (0.9); day 60 is the coldest (-13.0).
         Assert.Equal("-11.70", CStr(g.DataGridViewMethode3.Rows(60).Cells(3).Value).Replace(",", "."))

@@ -1,7 +1,7 @@
 Imports Logiciel_zalbeTor
 Imports System.Reflection
 
-''' <summary>What the tests of FHome, the frost module and the project files share: clicks, message boxes and file dialogs.</summary>
+''' <summary>What every test shares: clicks, message boxes, file dialogs, the language and modules 4 and 5.</summary>
 Friend Module Ui
 
     Friend Function Home() As FHome
@@ -13,11 +13,16 @@ Friend Module Ui
 
     ''' <summary>FHome in English or French, with the language items enabled (as after File, New).</summary>
     Friend Function Home(francais As Boolean) As FHome
-        Disarm()
         Dim h = Home()
-        h.ChangeToFrancais.Checked = francais : h.ChangeToAnglais.Checked = Not francais
+        Language(francais)
         Return h
     End Function
+
+    ''' <summary>The language the forms read from FHome's two items (FHome need not be shown).</summary>
+    Friend Sub Language(francais As Boolean)
+        Dim h = Logiciel_zalbeTor.My.MyProject.Forms.FHome
+        h.ChangeToFrancais.Checked = francais : h.ChangeToAnglais.Checked = Not francais
+    End Sub
 
     ''' <summary>A click on a picture-box tile or icon, as the mouse gives it.</summary>
     Friend Sub Click(c As Control)
@@ -25,78 +30,74 @@ Friend Module Ui
         Application.DoEvents()
     End Sub
 
+    ''' <summary>The pointer comes onto a control.</summary>
+    Friend Sub MouseEnter(c As Control)
+        GetType(Control).GetMethod("OnMouseEnter", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(c, {EventArgs.Empty})
+    End Sub
+
     Friend Function Ctl(Of T As Control)(f As Control, name As String) As T
         Return DirectCast(f.Controls.Find(name, True)(0), T)
     End Function
 
-    Private ReadOnly Pending As New Dictionary(Of String, Timer)
+    ''' <summary>
+    ''' Runs action while watch runs on timer ticks (so from inside the modal dialogs action opens)
+    ''' until it returns True; the watch ends with action, so none outlives its test.
+    ''' </summary>
+    Private Sub Watching(watch As Func(Of Boolean), action As Action)
+        Dim t As New Timer With {.Interval = 200}
+        AddHandler t.Tick, Sub() If watch() Then t.Stop()
+        t.Start()
+        Try
+            action()
+        Finally
+            t.Stop()
+            t.Dispose()
+        End Try
+    End Sub
 
     ''' <summary>
-    ''' Runs action on timer ticks until it returns True: from inside a modal dialog's loop. A
-    ''' new watch of the same kind ends the one before, so none outlives its test.
+    ''' Runs action and answers every message box it shows with button (its text: OK, Yes, No...;
+    ''' none closes the box); gives the boxes' texts.
     ''' </summary>
-    Friend Sub WhenShown(kind As String, action As Func(Of Boolean))
-        Disarm(kind)
-        Dim t As New Timer With {.Interval = 200}
-        Dim n = 0
-        Pending(kind) = t
-        AddHandler t.Tick, Sub()
-                               n += 1
-                               If action() OrElse n > 50 Then t.Stop()
-                           End Sub
-        t.Start()
-    End Sub
-
-    Friend Sub Disarm(Optional kind As String = Nothing)
-        For Each k In Pending.Keys.ToList()
-            If kind Is Nothing OrElse k = kind Then
-                Pending(k).Stop()
-                Pending.Remove(k)
-            End If
-        Next
-    End Sub
-
-    ''' <summary>Answers the next message box with button (its text: OK, Yes, No...); its text lands in the list.</summary>
-    Friend Function NextMessage(Optional button As String = "") As List(Of String)
+    Friend Function Messages(action As Action, Optional button As String = "") As List(Of String)
         Dim texts As New List(Of String)
-        WhenShown("message", Function()
-                      For Each f In Application.OpenForms.Cast(Of Form)().ToList()
-                          If f.GetType().Name = "MessageBoxForm" Then
-                              texts.Add(CStr(f.GetType().GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(f)))
-                              Dim b = f.Controls.OfType(Of Button)().FirstOrDefault(Function(x) x.Text = button)
-                              If b Is Nothing Then f.Close() Else b.PerformClick()
-                              Return True
-                          End If
-                      Next
-                      Return False
-                  End Function)
+        Watching(Function()
+                     For Each f In Application.OpenForms.Cast(Of Form)().ToList()
+                         If f.GetType().Name = "MessageBoxForm" Then
+                             texts.Add(CStr(f.GetType().GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(f)))
+                             Dim b = f.Controls.OfType(Of Button)().FirstOrDefault(Function(x) x.Text = button)
+                             If b Is Nothing Then f.Close() Else b.PerformClick()
+                         End If
+                     Next
+                     Return False
+                 End Function, action)
         Return texts
     End Function
 
-    ''' <summary>Types path into the next open or save dialog and presses its Open/Save button.</summary>
-    Friend Sub NextFileDialog(path As String)
-        WhenShown("file", Function()
-                      For Each f In Application.OpenForms.Cast(Of Form)().ToList()
-                          Dim ok = f.Controls.OfType(Of Button)().FirstOrDefault(Function(x) x.Text = "Open" OrElse x.Text = "Save")
-                          Dim name = f.Controls.OfType(Of ComboBox)().FirstOrDefault(Function(x) x.DropDownStyle = ComboBoxStyle.DropDown)
-                          If ok IsNot Nothing AndAlso name IsNot Nothing Then
-                              name.Text = path
-                              ok.PerformClick()
-                              Return True
-                          End If
-                      Next
-                      Return False
-                  End Function)
+    ''' <summary>Runs action, typing path into the open or save dialog it shows and pressing its Open/Save button.</summary>
+    Friend Sub FileDialog(path As String, action As Action)
+        Watching(Function()
+                     For Each f In Application.OpenForms.Cast(Of Form)().ToList()
+                         Dim ok = f.Controls.OfType(Of Button)().FirstOrDefault(Function(x) x.Text = "Open" OrElse x.Text = "Save")
+                         Dim name = f.Controls.OfType(Of ComboBox)().FirstOrDefault(Function(x) x.DropDownStyle = ComboBoxStyle.DropDown)
+                         If ok IsNot Nothing AndAlso name IsNot Nothing Then
+                             name.Text = path
+                             ok.PerformClick()
+                             Return True
+                         End If
+                     Next
+                     Return False
+                 End Function, action)
     End Sub
 
-    ''' <summary>Module 5: asphalt 100 mm, granular 300 mm, silt; typical values; validated.</summary>
-    Friend Sub ValidStructure()
+    ''' <summary>Module 5: asphalt (100 mm unless given), granular 300 mm, silt; typical values; validated.</summary>
+    Friend Sub ValidStructure(Optional asphalte As Decimal = 100)
         Dim s = Logiciel_zalbeTor.My.MyProject.Forms.FStructure
         s.Show()
         For i = 1 To 10
             Ctl(Of ComboBox)(s, "ComboBoxCouche" & i).SelectedIndex = -1
         Next
-        Ctl(Of ComboBox)(s, "ComboBoxCouche1").SelectedIndex = 0 : s.NumericUpDownEpaisseur1.Value = 100
+        Ctl(Of ComboBox)(s, "ComboBoxCouche1").SelectedIndex = 0 : s.NumericUpDownEpaisseur1.Value = asphalte
         Ctl(Of ComboBox)(s, "ComboBoxEnrobéTab1").SelectedIndex = 0
         Ctl(Of ComboBox)(s, "ComboBoxBitumeTab1").SelectedIndex = 0
         Ctl(Of CheckBox)(s, "CheckBoxNiveau3Tab1").Checked = True
@@ -125,7 +126,6 @@ Friend Module Ui
 
     ''' <summary>File, New: every module form closed, every flag reset (as a new user starts).</summary>
     Friend Sub NewProject()
-        Disarm()
         Dim h = Home()
         h.NouveauToolStripMenuItem.PerformClick()
         For Each f In Application.OpenForms.Cast(Of Form)().Where(Function(x) x.GetType().Name = "FMessageTemporaire").ToList()
@@ -225,14 +225,10 @@ Public Class HomeTests
         For i = 1 To 7
             Assert.True(IO.File.Exists(IO.Path.Combine(guides, "(FRA) Module" & i & ".pdf")), i.ToString())
             ' Mono refuses to start a document that is not executable: the handler then says so.
-            Dim m = NextMessage()
-            Click(icons(i - 1))
-            Assert.Equal({"Impossible de trouver le fichier d'aide "}, m)
+            Assert.Equal({"Impossible de trouver le fichier d'aide "}, Messages(Sub() Click(icons(i - 1))))
         Next
         Assert.True(IO.File.Exists(IO.Path.Combine(guides, "(FRA) 2019-12-20-Guide de l utilisateur- zalbeTor-ME.pdf")))
-        Dim g = NextMessage()
-        h.SommaireToolStripMenuItem.PerformClick()
-        Assert.Single(g)
+        Assert.Single(Messages(Sub() h.SommaireToolStripMenuItem.PerformClick()))
     End Sub
 
     <Fact>
@@ -263,7 +259,12 @@ Public Class HomeTests
         Assert.False(h.ChangeToFrancais.Enabled)
         info.Hide()
         NewProject()
-        ' The French item names the active form (FHome once the user clicks its menu).
+        ' The French item names the active form: FHome, once the user's pointer is on its menu
+        ' (the window manager gives the focus to the window under the pointer).
+        Dim menu = h.FichierToolStripMenuItem.Owner
+        Cursor.Position = Point.Empty
+        Application.DoEvents()
+        Cursor.Position = menu.PointToScreen(New Point(menu.Width \ 2, menu.Height \ 2))
         h.Activate()
         For i = 1 To 50
             Application.DoEvents()

@@ -1,14 +1,13 @@
 Imports Logiciel_zalbeTor
 
 ''' <summary>
-''' J9, J10, J20/J21 on module 5 (FStructure): layers chosen in the combos, a gap between layers,
+''' J9 and J10 on module 5 (FStructure): layers chosen in the combos, a gap between layers,
 ''' the VALIDATE button, and a structure written by 001's own writers then read back.
 ''' </summary>
 Public Class StructureModule5Tests
 
     Private Shared Function Form() As FStructure
-        Dim h = Logiciel_zalbeTor.My.MyProject.Forms.FHome
-        h.ChangeToFrancais.Checked = False : h.ChangeToAnglais.Checked = True
+        Language(False)
         Dim s = Logiciel_zalbeTor.My.MyProject.Forms.FStructure
         s.Show()
         For i = 1 To 10
@@ -20,29 +19,6 @@ Public Class StructureModule5Tests
     Private Shared Function Couche(s As FStructure, i As Integer) As ComboBox
         Return DirectCast(s.GroupBoxMateriau.Controls("ComboBoxCouche" & i), ComboBox)
     End Function
-
-    Private Shared Function Ctl(Of T As Control)(s As FStructure, name As String) As T
-        Return DirectCast(s.Controls.Find(name, True)(0), T)
-    End Function
-
-    ' Asphalt 100 mm, granular 200 mm, soil (last layer, 0 mm), each with the first mix or
-    ' class of the database and its typical value (level 3).
-    Private Shared Sub ThreeLayers(s As FStructure)
-        Couche(s, 1).SelectedIndex = 0 : s.NumericUpDownEpaisseur1.Value = 100
-        Ctl(Of ComboBox)(s, "ComboBoxEnrobéTab1").SelectedIndex = 0
-        Ctl(Of ComboBox)(s, "ComboBoxBitumeTab1").SelectedIndex = 0
-        Ctl(Of CheckBox)(s, "CheckBoxNiveau3Tab1").Checked = True
-        Couche(s, 2).SelectedIndex = 1 : s.NumericUpDownEpaisseur2.Value = 200
-        Ctl(Of ComboBox)(s, "ComboBoxGranulaireTab2").SelectedIndex = 0
-        Ctl(Of CheckBox)(s, "CheckBoxNiveau3GranulaireTab2").Checked = True
-        Ctl(Of NumericUpDown)(s, "NumericUpDownNiveau3GranulaireTab2").Value = 250
-        Couche(s, 3).SelectedIndex = 2 : s.NumericUpDownEpaisseur3.Value = 0
-        Ctl(Of ComboBox)(s, "ComboBoxSolTab3").SelectedIndex = 0
-        Ctl(Of CheckBox)(s, "CheckBoxNiveau3SolTab3").Checked = True
-        Ctl(Of NumericUpDown)(s, "NumericUpDownNiveau3SolModuleTab3").Value = 40
-        Application.DoEvents()
-        Assert.True(s.ValidarEstructura(), Errors(s))
-    End Sub
 
     Private Shared Function Errors(s As FStructure) As String
         Dim t = ""
@@ -68,11 +44,9 @@ Public Class StructureModule5Tests
 
     <Fact>
     Public Sub ValidateStoresTheStructureAndTurnsTheLightGreen()
-        Dim s = Form()
-        ThreeLayers(s)
-        s.BoutonValiderStructure.PerformClick()
-        Assert.Equal(1, CalculSetup.StructureChaussee.Valide)
-        Assert.False(s.Visible)
+        Form()
+        ValidStructure()
+        Assert.False(Logiciel_zalbeTor.My.MyProject.Forms.FStructure.Visible)
         Dim h = Logiciel_zalbeTor.My.MyProject.Forms.FHome
         Assert.True(h.PictureBoxModuleGel.Enabled)
         Assert.True(h.PictureBoxModuleEndommagement.Enabled)
@@ -96,22 +70,21 @@ Public Class StructureModule5Tests
         Assert.Equal(2, Couche(s, 3).SelectedIndex)
         Assert.Equal(-1, Couche(s, 4).SelectedIndex)
         Assert.Equal(100D, s.NumericUpDownEpaisseur1.Value)
-        Assert.Equal(200D, s.NumericUpDownEpaisseur2.Value)
+        Assert.Equal(300D, s.NumericUpDownEpaisseur2.Value)
         Assert.True(Ctl(Of CheckBox)(s, "CheckBoxNiveau3Tab1").Checked)
         Assert.Equal(250D, Ctl(Of NumericUpDown)(s, "NumericUpDownNiveau3GranulaireTab2").Value)
         Assert.Equal(40D, Ctl(Of NumericUpDown)(s, "NumericUpDownNiveau3SolModuleTab3").Value)
-        Assert.Equal(0, Ctl(Of ComboBox)(s, "ComboBoxSolTab3").SelectedIndex)
+        Assert.Equal(1, Ctl(Of ComboBox)(s, "ComboBoxSolTab3").SelectedIndex)
     End Sub
 
     <Fact>
     Public Sub StructureFileIsReadBack()
-        Dim s = Form()
-        ThreeLayers(s)
-        s.BoutonValiderStructure.PerformClick()
+        Form()
+        ValidStructure()
         Dim path = IO.Path.Combine(IO.Path.GetTempPath(), "j10-" & Guid.NewGuid().ToString("N") & ".zalbetorM5")
         EnregistrementFichierText.SauvegarderModule5_Structure(path, "")
 
-        s = Form()
+        Dim s = Form()
         s.abrir_estructura_Zalreno(IO.File.ReadAllLines(path).ToList())
         AssertThreeLayers(s)
         Assert.True(s.ValidarEstructura(), Errors(s))
@@ -119,23 +92,6 @@ Public Class StructureModule5Tests
         IO.File.Delete(path)
     End Sub
 
-    <Fact>
-    Public Sub ProjectModule5IsReadBack()
-        Dim s = Form()
-        ThreeLayers(s)
-        s.BoutonValiderStructure.PerformClick()
-        Dim path = IO.Path.Combine(IO.Path.GetTempPath(), "j20-" & Guid.NewGuid().ToString("N") & ".zalbetor")
-        EnregistrementFichierText.StructureInformationSauvegardeProjet.NomCompletFichierText = path
-        EnregistrementFichierText.SauvegarderProjetEntier()
-
-        Dim lines = IO.File.ReadAllLines(path).ToList()
-        Dim m5 = lines.GetRange(lines.IndexOf("Module 5_Structure de chaussee"), lines.Count - lines.IndexOf("Module 5_Structure de chaussee"))
-        Assert.NotEqual("Aucune Sauvegarde Module5", m5(1))
-        Form().Hide()
-        EnregistrementFichierText.OuvrirModule5(m5)
-        AssertThreeLayers(Logiciel_zalbeTor.My.MyProject.Forms.FStructure)
-        IO.File.Delete(path)
-    End Sub
     <Fact>
     Public Sub AsphaltIsSubdividedAndTheDrainingLayerLeavesTheStructure()
         Dim s = Form()
@@ -188,6 +144,7 @@ Public Class StructureModule5Tests
         s.Hide()
         IO.File.Delete(path)
     End Sub
+
     <Fact>
     Public Sub LaboratoryAndCbrValuesAreReadBack()
         Dim s = Form()

@@ -17,8 +17,7 @@ Public Class VehicleAggressivenessTests
 
     ' FECAS opened as module 2 opens it: the "calculation tool" choice of FNbEcas.
     Private Shared Function Ecas() As FECAS
-        Dim h = Logiciel_zalbeTor.My.MyProject.Forms.FHome
-        h.ChangeToFrancais.Checked = False : h.ChangeToAnglais.Checked = True
+        Language(False)
         Dim n = Logiciel_zalbeTor.My.MyProject.Forms.FNbEcas
         n.Show()
         n.RadioButtonOutilCalcul.Checked = True
