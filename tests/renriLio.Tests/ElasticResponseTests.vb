@@ -9,21 +9,6 @@ Imports Solveur = renriLio.clsCalculLineaire
 ''' </summary>
 Public Class ElasticResponseTests
 
-    ''' <summary>Runs job with frmStart open (its dashboard frmMain creates the solver), then exits.</summary>
-    Private Shared Sub Session(job As Action)
-        Dim s = renriLio.My.MyProject.Forms.frmStart
-        s.Show()
-        Application.DoEvents()
-        Try
-            Assert.NotNull(CalculSetup.DemarrerCalcul)
-            job()
-        Finally
-            s.NewToolStripMenuItem1.PerformClick()
-            s.ExitToolStripMenuItem2.PerformClick()
-            Application.DoEvents()
-        End Try
-    End Sub
-
     ''' <summary>One axle: tires (x, y) of equal load at pressure p (MPa) and radius a (mm), evaluated at the points x.</summary>
     Private Shared Sub Charge(p As Double, a As Double, pneus As Double(,), points As Double())
         Dim n = pneus.GetLength(0)
@@ -61,6 +46,7 @@ Public Class ElasticResponseTests
             Next
             .EvalDepth = z
         End With
+        Assert.NotNull(CalculSetup.DemarrerCalcul)
         modDemarrerCalcul.RunLEAFResponses()
         Assert.DoesNotContain("Fatal Error", If(CalculSetup.DemarrerCalcul.LEAFError, ""))
         Return Enumerable.Range(1, CalculSetup.CallAC(1).NEvalPoints).Select(Function(i) CalculSetup.AllResp(1, i)).ToArray()
@@ -72,7 +58,7 @@ Public Class ElasticResponseTests
 
     <Fact>
     Public Sub OneLayerReproducesBoussinesqOnTheAxis()
-        Session(Sub()
+        Session(Sub(start, main)
                     Const p = 0.7, a = 150.0, E = 100.0, nu = 0.35
                     Charge(p, a, {{0.0, 0.0}}, {0.0})
                     For Each z In {75.0, 150.0, 450.0}
@@ -90,7 +76,7 @@ Public Class ElasticResponseTests
 
     <Fact>
     Public Sub EqualLayersReproduceTheHalfSpace()
-        Session(Sub()
+        Session(Sub(start, main)
                     Charge(0.7, 150, {{0.0, 0.0}}, {0.0, 200.0, 600.0})
                     Dim couches = Reponses(250, {100, 300, 0.3}, {200, 300, 0.3}, {0, 300, 0.3})
                     Dim demiEspace = Reponses(250, {0, 300, 0.3})
@@ -109,24 +95,8 @@ Public Class ElasticResponseTests
         New Double() {2413, 62.05, 0.35}, New Double() {0, 413.7, 0.35}}
 
     <Fact>
-    Public Sub TwoSymmetricTiresGiveSymmetricResults()
-        Session(Sub()
-                    ' Duals 340 mm apart; points mirrored about the middle (x = 170).
-                    Charge(0.689, 150, {{0.0, 0.0}, {340.0, 0.0}}, {-100.0, 440.0, 50.0, 290.0})
-                    Dim r = Reponses(126, Accueil)
-                    For Each paire In {(0, 1), (2, 3)}
-                        Proche(r(paire.Item1).StressZ, r(paire.Item2).StressZ, 0.001)
-                        Proche(r(paire.Item1).StrainZ, r(paire.Item2).StrainZ, 0.001)
-                        Proche(r(paire.Item1).StrainX, r(paire.Item2).StrainX, 0.001)
-                        Proche(r(paire.Item1).DeflZ, r(paire.Item2).DeflZ, 0.001)
-                        Proche(r(paire.Item1).StressXZ, -r(paire.Item2).StressXZ, 0.001)
-                    Next
-                End Sub)
-    End Sub
-
-    <Fact>
-    Public Sub AccueilDefaultStructureGivesFiniteResponsesOfTheRightSigns()
-        Session(Sub()
+    Public Sub AccueilDefaultStructureGivesRightSignsUnderOneTireAndSymmetryUnderTwo()
+        Session(Sub(start, main)
                     ' 48.645 kN at 689 kPa, evaluated at (0, 0, 635), just inside the fourth layer.
                     Dim a = Math.Sqrt(48645 / (Math.PI * 0.689))
                     Charge(0.689, a, {{0.0, 0.0}}, {0.0})
@@ -143,6 +113,17 @@ Public Class ElasticResponseTests
                     ' Under the axis, in the soft layer below stiffer ones, the horizontal strain is
                     ' tensile where the vertical one is compressive.
                     Assert.True(r.StrainX > 0)
+
+                    ' Duals 340 mm apart; points mirrored about the middle (x = 170).
+                    Charge(0.689, 150, {{0.0, 0.0}, {340.0, 0.0}}, {-100.0, 440.0, 50.0, 290.0})
+                    Dim deux = Reponses(126, Accueil)
+                    For Each paire In {(0, 1), (2, 3)}
+                        Proche(deux(paire.Item1).StressZ, deux(paire.Item2).StressZ, 0.001)
+                        Proche(deux(paire.Item1).StrainZ, deux(paire.Item2).StrainZ, 0.001)
+                        Proche(deux(paire.Item1).StrainX, deux(paire.Item2).StrainX, 0.001)
+                        Proche(deux(paire.Item1).DeflZ, deux(paire.Item2).DeflZ, 0.001)
+                        Proche(deux(paire.Item1).StressXZ, -deux(paire.Item2).StressXZ, 0.001)
+                    Next
                 End Sub)
     End Sub
 End Class

@@ -9,88 +9,44 @@ Imports renriLio
 Public Class ResultsTests
 
     ''' <summary>
-    ''' One user session in English. Message boxes are answered with their close box (Cancel/No)
-    ''' and their texts kept; at the end File, New and File, Exit close every form.
-    ''' </summary>
-    Private Shared Sub Session(job As Action(Of frmStart, List(Of String)))
-        Dim boxes As New List(Of String)
-        Dim t As New Timer With {.Interval = 200}
-        AddHandler t.Tick, Sub()
-                               For Each f In Application.OpenForms.Cast(Of Form)().ToList()
-                                   If f.GetType().Name = "MessageBoxForm" Then boxes.Add(f.Text) : f.Close()
-                               Next
-                           End Sub
-        Dim s = renriLio.My.MyProject.Forms.frmStart
-        s.Show()
-        Application.DoEvents()
-        t.Start()
-        Try
-            s.EnglishToolStripMenuItem2.PerformClick()
-            job(s, boxes)
-        Finally
-            t.Stop()
-            s.NewToolStripMenuItem1.PerformClick()
-            s.ExitToolStripMenuItem2.PerformClick()
-            Application.DoEvents()
-        End Try
-    End Sub
-
-    Private Shared Function Find(Of T As Control)(c As Control, name As String) As T
-        Return CType(c.Controls.Find(name, True).Single(), T)
-    End Function
-
-    ''' <summary>
     ''' Fills the four dashboard steps with the program's defaults where it has them (3 axles of
     ''' 4000 kg, Montréal in summer) and runs the calculation: 100 mm GB-20 asphalt (level 3), 300 mm
     ''' MG-20 (level 3 at 250 MPa, or level 2 Mellizo from the database) and a sand subgrade.
     ''' </summary>
-    Private Shared Function Calculate(s As frmStart, mellizo As Boolean) As frmResults
-        Dim d = CType(s.ActiveMdiChild, frmMain)
-        d.btnInfo.PerformClick()
-        Dim info = renriLio.My.MyProject.Forms.frmInfo
-        info.TextBoxNomProjet.Text = "Route 132"
-        info.TextBoxChargeProjet.Text = "A. Roy"
-        info.txtLicense.Text = "5521"
-        info.btnValidate.PerformClick()
+    Private Shared Function Calculate(d As frmMain, mellizo As Boolean) As frmResults
+        FillInformation(d)
         d.btnLoad.PerformClick()
         renriLio.My.MyProject.Forms.frmLoad.btnValidate.PerformClick()
 
         d.btnPavement.PerformClick()
         Dim st = renriLio.My.MyProject.Forms.frmStructure
-        Dim tabs = Find(Of TabControl)(st, "TabCouche")
+        Dim tabs = st.TabCouche
         For i = 1 To 3
-            Find(Of ComboBox)(st, "ComboBoxCouche" & i).SelectedIndex = i - 1
+            Ctl(st, "ComboBoxCouche" & i).SelectedIndex = i - 1
         Next
-        Find(Of NumericUpDown)(st, "NumericUpDownEpaisseur1").Value = 100
-        Find(Of NumericUpDown)(st, "NumericUpDownEpaisseur2").Value = 300
-        Find(Of NumericUpDown)(st, "NumericUpDownEpaisseur3").Value = 0
+        Ctl(st, "NumericUpDownEpaisseur1").Value = 100
+        Ctl(st, "NumericUpDownEpaisseur2").Value = 300
+        Ctl(st, "NumericUpDownEpaisseur3").Value = 0
         tabs.SelectedIndex = 0
-        Find(Of ComboBox)(st, "ComboBoxEnrobéTab1").SelectedIndex = 0
-        Find(Of ComboBox)(st, "ComboBoxBitumeTab1").SelectedIndex = 0
-        Find(Of CheckBox)(st, "CheckBoxNiveau3Tab1").Checked = True
+        Ctl(st, "ComboBoxEnrobéTab1").SelectedIndex = 0
+        Ctl(st, "ComboBoxBitumeTab1").SelectedIndex = 0
+        Ctl(st, "CheckBoxNiveau3Tab1").Checked = True
         tabs.SelectedIndex = 1
-        Find(Of ComboBox)(st, "ComboBoxGranulaireTab2").SelectedIndex = 0
+        Ctl(st, "ComboBoxGranulaireTab2").SelectedIndex = 0
         If mellizo Then
-            Find(Of CheckBox)(st, "CheckBoxNiveau2GranulaireTab2").Checked = True
-            Find(Of RadioButton)(st, "RadioButtonNiveau2MellizoGranulaireTab2").Checked = True
-            Find(Of ComboBox)(st, "ComboBoxNiveau2GranulaireDonneeTab2").SelectedIndex = 0
+            Ctl(st, "CheckBoxNiveau2GranulaireTab2").Checked = True
+            Ctl(st, "RadioButtonNiveau2MellizoGranulaireTab2").Checked = True
+            Ctl(st, "ComboBoxNiveau2GranulaireDonneeTab2").SelectedIndex = 0
         Else
-            Find(Of CheckBox)(st, "CheckBoxNiveau3GranulaireTab2").Checked = True
-            Find(Of NumericUpDown)(st, "NumericUpDownNiveau3GranulaireTab2").Value = 250
+            Ctl(st, "CheckBoxNiveau3GranulaireTab2").Checked = True
+            Ctl(st, "NumericUpDownNiveau3GranulaireTab2").Value = 250
         End If
         tabs.SelectedIndex = 2
-        Find(Of ComboBox)(st, "ComboBoxSolTab3").SelectedIndex = 0
-        Find(Of CheckBox)(st, "CheckBoxNiveau3SolTab3").Checked = True
+        Ctl(st, "ComboBoxSolTab3").SelectedIndex = 0
+        Ctl(st, "CheckBoxNiveau3SolTab3").Checked = True
         st.btnValidate.PerformClick()
 
-        d.btnConditions.PerformClick()
-        Dim co = renriLio.My.MyProject.Forms.frmConditions
-        For i = 0 To co.TabControl1.TabPages.Count - 1
-            co.TabControl1.SelectedIndex = i
-        Next
-        co.cbGranular_PD.SelectedIndex = 0
-        co.cbSeason.SelectedIndex = 0
-        co.btnValidate.PerformClick()
+        FillConditions(d)
         Assert.Equal(Color.LightGreen, d.pnlPavement.BackColor)
         Assert.Equal(Color.LightGreen, d.pnlCondition.BackColor)
 
@@ -111,8 +67,8 @@ Public Class ResultsTests
 
     <Fact>
     Public Sub J9_ResultsShowDamageAndPavementTablesForTwoStructures()
-        Session(Sub(s, boxes)
-                    Dim r = Calculate(s, False)
+        Session(Sub(s, d)
+                    Dim r = Calculate(d, False)
                     Assert.Equal({"Asphalt concrete (fatigue), Nf (1E-6)", "Asphalt concrete (permanent deformation), (microstrain)",
                                   "Granular materials (permanent deformation), (1E-6 m)", "Subgrade soil (permanent deformation), Nr (1E-6)"},
                                  Cells(r.DataGridView1, 0))
@@ -133,17 +89,17 @@ Public Class ResultsTests
                     Assert.True(r.IsDisposed)
 
                     ' A second structure: the granular modulus now comes from the Mellizo model.
-                    r = Calculate(s, True)
+                    r = Calculate(d, True)
                     Assert.NotEqual("250.0", Cells(r.tablePavement, 4)(1))
                     Assert.Equal(4, Cells(r.DataGridView1, 0).Length)
-                    Assert.Empty(boxes)
+                    Assert.Empty(Messages)
                 End Sub)
     End Sub
 
     <Fact>
     Public Sub J10_StressStrainMapAtAChosenDepth()
-        Session(Sub(s, boxes)
-                    Dim r = Calculate(s, True)
+        Session(Sub(s, d)
+                    Dim r = Calculate(d, True)
                     ' Bottom of the asphalt, middle of the granular layer, top of the subgrade.
                     Assert.Equal({"99", "250", "450"}, r.ComboBoxDepth.Items.Cast(Of Object)().Select(Function(o) CStr(o)))
                     r.ComboBoxDepth.SelectedIndex = 2
@@ -166,14 +122,14 @@ Public Class ResultsTests
                     Assert.Equal("Stress X", r.PlotView1.Model.Title)
                     map = CType(r.PlotView1.Model.Series(0), OxyPlot.Series.HeatMapSeries)
                     Assert.Equal(General.FinalResp.StressX(0, 1) * 1000, map.Data(0, 0))
-                    Assert.Empty(boxes)
+                    Assert.Empty(Messages)
                 End Sub)
     End Sub
 
     <Fact>
     Public Sub J11_PerezLimitStatePlotsForTheGranularLayer()
-        Session(Sub(s, boxes)
-                    Dim r = Calculate(s, True)
+        Session(Sub(s, d)
+                    Dim r = Calculate(d, True)
                     r.TabControl1.SelectedTab = r.TabPage2
                     r.ComboBoxTypeDamage.SelectedIndex = 2
                     Assert.True(r.pnlDeformGranulares.Visible)
@@ -201,14 +157,14 @@ Public Class ResultsTests
                     r.ComboBoxTypeDamage.SelectedIndex = 0
                     Assert.False(r.pnlDeformGranulares.Visible)
                     Assert.Equal("Nf (1E6)", r.Plot_Performance.Model.Axes(0).Title)
-                    Assert.Empty(boxes)
+                    Assert.Empty(Messages)
                 End Sub)
     End Sub
 
     <Fact>
     Public Sub J12_ProbableDeformationAgainstTraffic()
-        Session(Sub(s, boxes)
-                    Dim r = Calculate(s, True)
+        Session(Sub(s, d)
+                    Dim r = Calculate(d, True)
                     r.TabControl1.SelectedTab = r.TabPage1
                     ' 3 axles of 4000 kg: 118 kN in all, 39 kN per axle, 41 below the 80 kN standard.
                     Assert.Equal("118", r.TextBoxL.Text)
@@ -232,7 +188,7 @@ Public Class ResultsTests
                     r.NumericUpDownAnneePass.Value = r.NumericUpDownAnneeConstr.Value - 1
                     Assert.Equal(r.NumericUpDownAnneeConstr.Value, r.NumericUpDownAnneePass.Value)
                     Assert.Equal("0", r.TextBoxECASconsom.Text)
-                    Assert.Empty(boxes)
+                    Assert.Empty(Messages)
                 End Sub)
     End Sub
 
@@ -240,22 +196,13 @@ Public Class ResultsTests
     Public Sub J13_PrintPdfWritesTheReport()
         Dim pdf = Path.Combine(Path.GetTempPath(), "renriLio_report_test.pdf")
         If File.Exists(pdf) Then File.Delete(pdf)
-        Session(Sub(s, boxes)
-                    Dim r = Calculate(s, True)
+        Session(Sub(s, d)
+                    Dim r = Calculate(d, True)
                     ' The save dialog: the file name is typed and Save pressed.
-                    Dim t As New Timer With {.Interval = 300}
-                    AddHandler t.Tick, Sub()
-                                           Dim dlg = Application.OpenForms.Cast(Of Form)().FirstOrDefault(Function(f) f.GetType().FullName.EndsWith("CommonDialog+DialogForm"))
-                                           If dlg Is Nothing Then Return
-                                           t.Stop()
-                                           dlg.Controls.OfType(Of ComboBox)().First(Function(c) c.Text = "").Text = pdf
-                                           dlg.Controls.OfType(Of Button)().First(Function(c) c.Text = "Save").PerformClick()
-                                       End Sub
-                    t.Start()
+                    ChooseFile(pdf)
                     r.PrintPreviewToolStripMenuItem.PerformClick()
-                    t.Stop()
                     ' Only the "open it?" question, answered No.
-                    Assert.Equal({"Design and Analysis Report"}, boxes)
+                    Assert.Equal({"The report was successfully created." & vbCrLf & "Would you like to open it?"}, Messages)
                 End Sub)
         Dim reader As New iTextSharp.text.pdf.PdfReader(pdf)
         Try
