@@ -194,8 +194,7 @@ Public Class ResultsTests
 
     <Fact>
     Public Sub J13_PrintPdfWritesTheReport()
-        Dim pdf = Path.Combine(Path.GetTempPath(), "renriLio_report_test.pdf")
-        If File.Exists(pdf) Then File.Delete(pdf)
+        Dim pdf = TempFile("renriLio_report_test.pdf")
         Session(Sub(s, d)
                     Dim r = Calculate(d, True)
                     ' The save dialog: the file name is typed and Save pressed.
