@@ -1,5 +1,9 @@
 Imports System.Math
+#If RENRILIO Then
+Partial Class frmStructure
+#Else
 Partial Class FStructure
+#End If
     Inherits System.Windows.Forms.Form
 
 #Region "Fonctions permettant de manipuler la structure"
@@ -12,6 +16,11 @@ Partial Class FStructure
     ''' </summary>
     Private Sub CreerCoucheAutre(Tab As TabPage, GroupBoxTypeCoucheAutreTab As GroupBox, GroupBoxProprieteCoucheAutreTab As GroupBox, LabelAVenirTab As Label, PictureBoxAVenirTab As PictureBox, RadioButtonCoucheRenforcementTab As RadioButton, RadioButtonCoucheDrainanteTab As RadioButton, RadioButtonCoucheIsolanteTab As RadioButton, GroupBoxInformationTab As GroupBox, LabelInformationLigne2Tab As Label, LabelInformationLigne1Tab As Label, LabelInformationDrenajeLigne1Tab As Label, ComboBoxAutreMateriauTab As ComboBox, LabelAutreCoucheSelectionTab As Label, TextBoxKfTab As TextBox, TextBoxResistanceCTab As TextBox, LabelKfTab As Label, LabelResistanceCTab As Label, TextBoxKuTab As TextBox, TextBoxModuleCTab As TextBox, LabelKuTab As Label, LabelModuleCTab As Label, NumericUpDownEpaisseurIsolantTab As NumericUpDown, LabelEpaisseurIsolantTab As Label, RadioButtonMethode1Tab As RadioButton, RadioButtonMethode2Tab As RadioButton, LabelMethodeProtectionTab As Label, TextboxWTab As TextBox, TextBoxMasseVolumiqueTab As TextBox, TextBoxFineTab As TextBox, TextBoxSp0Tab As TextBox, TextBoxKsTab As TextBox,
     LabelAvgSR_SRrefTab1 As Label, TextAvgSR_SRrefTab1 As TextBox, Label_FPTab1 As Label, Label_EteTab1 As Label, Label_AutTab1 As Label, Label_TempsTab1 As Label, Label_SRrefTab1 As Label, Label_SRdefTab1 As Label, Label_GainTab1 As Label, Label_FactorS_sdrTab1 As Label, Label_FactorS_drTab1 As Label, Text_Temps_FPTab1 As NumericUpDown, Text_Temps_EteTab1 As NumericUpDown, Text_Temps_AutTab1 As NumericUpDown, Text_SRref_FPTab1 As NumericUpDown, Text_SRref_EteTab1 As NumericUpDown, Text_SRref_AutTab1 As NumericUpDown, Text_SRdef_FPTab1 As TextBox, Text_SRdef_EteTab1 As TextBox, Text_SRdef_AutTab1 As TextBox, Text_Gain_FPTab1 As TextBox, Text_Gain_EteTab1 As TextBox, Text_Gain_AutTab1 As TextBox, Text_FactorS_sdr_FPTab1 As TextBox, Text_FactorS_sdr_EteTab1 As TextBox, Text_FactorS_sdr_AutTab1 As TextBox, Text_FactorS_dr_FPTab1 As TextBox, Text_FactorS_dr_EteTab1 As TextBox, Text_FactorS_dr_AutTab1 As TextBox)
+#If RENRILIO Then
+        ' renriLio builds its frmStructure with this method too; its captions follow General's
+        ' language flags, which stand there for FHome's two language items.
+        Dim FHome = New With {.ChangeToFrancais = New With {.Checked = General.French}, .ChangeToAnglais = New With {.Checked = General.English}}
+#End If
         ' Controls.Add puts the first added control in front. The two group boxes do not overlap,
         ' though: the type box spans y 26 to 227 and the property box y 241 to 650.
         Tab.Controls.Add(GroupBoxTypeCoucheAutreTab)
@@ -706,7 +715,7 @@ Partial Class FStructure
         Text_Temps_FPTab1.Size = New System.Drawing.Size(HauteurText, YText_Temps_AutLabelCoucheAutre)
         Text_Temps_FPTab1.Name = "Text_Temps_FP" & NumCouchehit
         ' Each season starts at 25 % time saturated, within the 0 to 100 range set just below.
-        Text_Temps_FPTab1.Text = 25
+        Text_Temps_FPTab1.Value = 25
         Text_Temps_FPTab1.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
         Text_Temps_FPTab1.Visible = False
         Text_Temps_FPTab1.Minimum = 0
@@ -718,7 +727,7 @@ Partial Class FStructure
         Text_Temps_EteTab1.Location = New System.Drawing.Point(XLabelCoucheAutre, YLabelCoucheAutre)
         Text_Temps_EteTab1.Size = New System.Drawing.Size(HauteurText, YText_Temps_AutLabelCoucheAutre)
         Text_Temps_EteTab1.Name = "Text_Temps_Ete" & NumCouchehit
-        Text_Temps_EteTab1.Text = 25
+        Text_Temps_EteTab1.Value = 25
         Text_Temps_EteTab1.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
         Text_Temps_EteTab1.Visible = False
         Text_Temps_EteTab1.Minimum = 0
@@ -730,7 +739,7 @@ Partial Class FStructure
         Text_Temps_AutTab1.Location = New System.Drawing.Point(XLabelCoucheAutre, YLabelCoucheAutre)
         Text_Temps_AutTab1.Size = New System.Drawing.Size(HauteurText, YText_Temps_AutLabelCoucheAutre)
         Text_Temps_AutTab1.Name = "Text_Temps_Aut" & NumCouchehit
-        Text_Temps_AutTab1.Text = 25
+        Text_Temps_AutTab1.Value = 25
         Text_Temps_AutTab1.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
         Text_Temps_AutTab1.Visible = False
         Text_Temps_AutTab1.Minimum = 0
@@ -747,7 +756,7 @@ Partial Class FStructure
         Text_SRref_FPTab1.Size = New System.Drawing.Size(HauteurText, YText_Temps_AutLabelCoucheAutre)
         Text_SRref_FPTab1.Name = "Text_SRref_FP" & NumCouchehit
         ' The reference saturation ratio ranges from 0 to 1 and defaults to 0.90 for every season.
-        Text_SRref_FPTab1.Text = 0.90
+        Text_SRref_FPTab1.Value = 0.90
         Text_SRref_FPTab1.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
         Text_SRref_FPTab1.Visible = False
         Text_SRref_FPTab1.Minimum = 0
@@ -765,7 +774,7 @@ Partial Class FStructure
         Text_SRref_EteTab1.Location = New System.Drawing.Point(XLabelCoucheAutre, YLabelCoucheAutre)
         Text_SRref_EteTab1.Size = New System.Drawing.Size(HauteurText, YText_Temps_AutLabelCoucheAutre)
         Text_SRref_EteTab1.Name = "Text_SRref_Ete" & NumCouchehit
-        Text_SRref_EteTab1.Text = 0.90
+        Text_SRref_EteTab1.Value = 0.90
         Text_SRref_EteTab1.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
         Text_SRref_EteTab1.Visible = False
         Text_SRref_EteTab1.Minimum = 0
@@ -779,7 +788,7 @@ Partial Class FStructure
         Text_SRref_AutTab1.Location = New System.Drawing.Point(XLabelCoucheAutre, YLabelCoucheAutre)
         Text_SRref_AutTab1.Size = New System.Drawing.Size(HauteurText, YText_Temps_AutLabelCoucheAutre)
         Text_SRref_AutTab1.Name = "Text_SRref_Aut" & NumCouchehit
-        Text_SRref_AutTab1.Text = 0.90
+        Text_SRref_AutTab1.Value = 0.90
         Text_SRref_AutTab1.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
         Text_SRref_AutTab1.Visible = False
         Text_SRref_AutTab1.Minimum = 0

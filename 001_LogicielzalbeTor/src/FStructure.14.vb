@@ -53,6 +53,12 @@ Partial Class FStructure
             NumericUpDownEpaisseur2.ForeColor = Color.White
             NumericUpDownPoisson2.BackColor = Color.White
             NumericUpDownPoisson2.ForeColor = Color.White
+            ' The range an "Autre couche" choice narrowed is widened again before a material sets
+            ' its thickness, as the other layers do for every material but asphalt.
+            NumericUpDownEpaisseur2.Increment = 10
+            NumericUpDownEpaisseur2.DecimalPlaces = 0
+            NumericUpDownEpaisseur2.Minimum = 0
+            NumericUpDownEpaisseur2.Maximum = 3000
 
         End If
 

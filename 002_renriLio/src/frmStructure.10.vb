@@ -875,4 +875,101 @@ Partial Class frmStructure
     End Sub
 
 
+    ''' <summary>
+    ''' Creates the controls of an "Autre Couche" / "Other layer" tab and lays them out with
+    ''' CreerCoucheAutre, in the order of its parameter list. The fields are passed ByRef, so each
+    ''' new control is stored in its WithEvents field when this returns, and the field's Handles
+    ''' clauses take it over.
+    ''' </summary>
+    Private Sub CreerTabAutre(Tab As TabPage, ByRef GroupBoxTypeCoucheAutreTab As GroupBox, ByRef GroupBoxProprieteCoucheAutreTab As GroupBox, ByRef LabelAVenirTab As Label, ByRef PictureBoxAVenirTab As PictureBox, ByRef RadioButtonCoucheRenforcementTab As RadioButton, ByRef RadioButtonCoucheDrainanteTab As RadioButton, ByRef RadioButtonCoucheIsolanteTab As RadioButton, ByRef GroupBoxInformationTab As GroupBox, ByRef LabelInformationLigne2Tab As Label, ByRef LabelInformationLigne1Tab As Label, ByRef LabelInformationDrenajeLigne1Tab As Label, ByRef ComboBoxAutreMateriauTab As ComboBox, ByRef LabelAutreCoucheSelectionTab As Label, ByRef TextBoxKfTab As TextBox, ByRef TextBoxResistanceCTab As TextBox, ByRef LabelKfTab As Label, ByRef LabelResistanceCTab As Label, ByRef TextBoxKuTab As TextBox, ByRef TextBoxModuleCTab As TextBox, ByRef LabelKuTab As Label, ByRef LabelModuleCTab As Label, ByRef NumericUpDownEpaisseurIsolantTab As NumericUpDown, ByRef LabelEpaisseurIsolantTab As Label, ByRef RadioButtonMethode1Tab As RadioButton, ByRef RadioButtonMethode2Tab As RadioButton, ByRef LabelMethodeProtectionTab As Label, ByRef TextBoxWTab As TextBox, ByRef TextBoxMasseVolumiqueTab As TextBox, ByRef TextBoxFineTab As TextBox, ByRef TextBoxSp0Tab As TextBox, ByRef TextBoxKsTab As TextBox, ByRef LabelAvgSR_SRrefTab As Label, ByRef TextAvgSR_SRrefTab As TextBox, ByRef Label_FPTab As Label, ByRef Label_EteTab As Label, ByRef Label_AutTab As Label, ByRef Label_TempsTab As Label, ByRef Label_SRrefTab As Label, ByRef Label_SRdefTab As Label, ByRef Label_GainTab As Label, ByRef Label_FactorS_sdrTab As Label, ByRef Label_FactorS_drTab As Label, ByRef Text_Temps_FPTab As NumericUpDown, ByRef Text_Temps_EteTab As NumericUpDown, ByRef Text_Temps_AutTab As NumericUpDown, ByRef Text_SRref_FPTab As NumericUpDown, ByRef Text_SRref_EteTab As NumericUpDown, ByRef Text_SRref_AutTab As NumericUpDown, ByRef Text_SRdef_FPTab As TextBox, ByRef Text_SRdef_EteTab As TextBox, ByRef Text_SRdef_AutTab As TextBox, ByRef Text_Gain_FPTab As TextBox, ByRef Text_Gain_EteTab As TextBox, ByRef Text_Gain_AutTab As TextBox, ByRef Text_FactorS_sdr_FPTab As TextBox, ByRef Text_FactorS_sdr_EteTab As TextBox, ByRef Text_FactorS_sdr_AutTab As TextBox, ByRef Text_FactorS_dr_FPTab As TextBox, ByRef Text_FactorS_dr_EteTab As TextBox, ByRef Text_FactorS_dr_AutTab As TextBox)
+
+        GroupBoxTypeCoucheAutreTab = New GroupBox
+        GroupBoxProprieteCoucheAutreTab = New GroupBox
+        LabelAVenirTab = New Label
+        PictureBoxAVenirTab = New PictureBox
+        RadioButtonCoucheRenforcementTab = New RadioButton
+        RadioButtonCoucheDrainanteTab = New RadioButton
+        RadioButtonCoucheIsolanteTab = New RadioButton
+        GroupBoxInformationTab = New GroupBox
+        LabelInformationLigne2Tab = New Label
+        LabelInformationLigne1Tab = New Label
+        LabelInformationDrenajeLigne1Tab = New Label
+        ComboBoxAutreMateriauTab = New ComboBox
+        LabelAutreCoucheSelectionTab = New Label
+        TextBoxKfTab = New TextBox
+        TextBoxResistanceCTab = New TextBox
+        LabelKfTab = New Label
+        LabelResistanceCTab = New Label
+        TextBoxKuTab = New TextBox
+        TextBoxModuleCTab = New TextBox
+        LabelKuTab = New Label
+        LabelModuleCTab = New Label
+        NumericUpDownEpaisseurIsolantTab = New NumericUpDown
+        LabelEpaisseurIsolantTab = New Label
+        RadioButtonMethode1Tab = New RadioButton
+        RadioButtonMethode2Tab = New RadioButton
+        LabelMethodeProtectionTab = New Label
+        TextBoxWTab = New TextBox
+        TextBoxMasseVolumiqueTab = New TextBox
+        TextBoxFineTab = New TextBox
+        TextBoxSp0Tab = New TextBox
+        TextBoxKsTab = New TextBox
+        LabelAvgSR_SRrefTab = New Label
+        TextAvgSR_SRrefTab = New TextBox
+        Label_FPTab = New Label
+        Label_EteTab = New Label
+        Label_AutTab = New Label
+        Label_TempsTab = New Label
+        Label_SRrefTab = New Label
+        Label_SRdefTab = New Label
+        Label_GainTab = New Label
+        Label_FactorS_sdrTab = New Label
+        Label_FactorS_drTab = New Label
+        Text_Temps_FPTab = New NumericUpDown
+        Text_Temps_EteTab = New NumericUpDown
+        Text_Temps_AutTab = New NumericUpDown
+        Text_SRref_FPTab = New NumericUpDown
+        Text_SRref_EteTab = New NumericUpDown
+        Text_SRref_AutTab = New NumericUpDown
+        Text_SRdef_FPTab = New TextBox
+        Text_SRdef_EteTab = New TextBox
+        Text_SRdef_AutTab = New TextBox
+        Text_Gain_FPTab = New TextBox
+        Text_Gain_EteTab = New TextBox
+        Text_Gain_AutTab = New TextBox
+        Text_FactorS_sdr_FPTab = New TextBox
+        Text_FactorS_sdr_EteTab = New TextBox
+        Text_FactorS_sdr_AutTab = New TextBox
+        Text_FactorS_dr_FPTab = New TextBox
+        Text_FactorS_dr_EteTab = New TextBox
+        Text_FactorS_dr_AutTab = New TextBox
+
+        CreerCoucheAutre(Tab, GroupBoxTypeCoucheAutreTab, GroupBoxProprieteCoucheAutreTab, LabelAVenirTab, PictureBoxAVenirTab, RadioButtonCoucheRenforcementTab, RadioButtonCoucheDrainanteTab, RadioButtonCoucheIsolanteTab, GroupBoxInformationTab, LabelInformationLigne2Tab, LabelInformationLigne1Tab, LabelInformationDrenajeLigne1Tab, ComboBoxAutreMateriauTab, LabelAutreCoucheSelectionTab, TextBoxKfTab, TextBoxResistanceCTab, LabelKfTab, LabelResistanceCTab, TextBoxKuTab, TextBoxModuleCTab, LabelKuTab, LabelModuleCTab, NumericUpDownEpaisseurIsolantTab, LabelEpaisseurIsolantTab, RadioButtonMethode1Tab, RadioButtonMethode2Tab, LabelMethodeProtectionTab, TextBoxWTab, TextBoxMasseVolumiqueTab, TextBoxFineTab, TextBoxSp0Tab, TextBoxKsTab, LabelAvgSR_SRrefTab, TextAvgSR_SRrefTab, Label_FPTab, Label_EteTab, Label_AutTab, Label_TempsTab, Label_SRrefTab, Label_SRdefTab, Label_GainTab, Label_FactorS_sdrTab, Label_FactorS_drTab, Text_Temps_FPTab, Text_Temps_EteTab, Text_Temps_AutTab, Text_SRref_FPTab, Text_SRref_EteTab, Text_SRref_AutTab, Text_SRdef_FPTab, Text_SRdef_EteTab, Text_SRdef_AutTab, Text_Gain_FPTab, Text_Gain_EteTab, Text_Gain_AutTab, Text_FactorS_sdr_FPTab, Text_FactorS_sdr_EteTab, Text_FactorS_sdr_AutTab, Text_FactorS_dr_FPTab, Text_FactorS_dr_EteTab, Text_FactorS_dr_AutTab)
+
+    End Sub
+
+    ''' <summary>
+    ''' Thickness, Poisson ratio and interface of an "Other layer" row. The thickness steps by 12.5
+    ''' from 25 to 100 mm, the range of the insulating thickness it is copied to and from. It runs
+    ''' after CreerTabAutre has returned: the thickness change raises handlers that read the new
+    ''' controls from their fields.
+    ''' </summary>
+    Private Sub ProprieteCoucheAutre(NumericUpDownEpaisseur As NumericUpDown, NumericUpDownPoisson As NumericUpDown, NumericUpDownInterface As NumericUpDown)
+        NumericUpDownEpaisseur.Value = 0
+        NumericUpDownEpaisseur.ReadOnly = True
+        NumericUpDownEpaisseur.ForeColor = Color.Black
+        NumericUpDownEpaisseur.Increment = 12.5
+        NumericUpDownEpaisseur.DecimalPlaces = 1
+        NumericUpDownEpaisseur.Minimum = 25
+        NumericUpDownEpaisseur.Maximum = 100
+        NumericUpDownPoisson.Value = 0.35
+        NumericUpDownPoisson.ForeColor = Color.Black
+        NumericUpDownPoisson.ReadOnly = False
+        NumericUpDownPoisson.DecimalPlaces = 2
+        NumericUpDownInterface.Value = 1
+        NumericUpDownInterface.ReadOnly = False
+        NumericUpDownInterface.ForeColor = Color.Black
+    End Sub
+
+
 End Class

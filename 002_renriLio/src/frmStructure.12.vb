@@ -22,6 +22,8 @@ Partial Friend Class frmStructure
             NumericUpDownEpaisseur1.Enabled = False
             NumericUpDownPoisson1.Enabled = False
             ' Assigning 0 requires Minimum ≤ 0 on this control, or the assignment throws.
+            ' An "Other layer" choice leaves a 25 mm Minimum, which the 0 below would not fit.
+            NumericUpDownEpaisseur1.Minimum = 0
             NumericUpDownEpaisseur1.Value = 0
             NumericUpDownEpaisseur1.BackColor = SystemColors.Control
             ' Grey text on a grey field hides the zero written below. This only holds while
@@ -388,6 +390,10 @@ Partial Friend Class frmStructure
             NumericUpDownInterface1.ForeColor = Color.Black
             'Mise à jour de la variation de l'épaisseur
             NumericUpDownPoisson1.DecimalPlaces = 2
+        End If
+        If ComboBoxCouche1.Text = "Autre Couche" Or ComboBoxCouche1.Text = "Other layer" Then
+            CreerTabAutre(Tab1, GroupBoxTypeCoucheAutreTab1, GroupBoxProprieteCoucheAutreTab1, LabelAVenirTab1, PictureBoxAVenirTab1, RadioButtonCoucheRenforcementTab1, RadioButtonCoucheDrainanteTab1, RadioButtonCoucheIsolanteTab1, GroupBoxInformationTab1, LabelInformationLigne2Tab1, LabelInformationLigne1Tab1, LabelInformationDrenajeLigne1Tab1, ComboBoxAutreMateriauTab1, LabelAutreCoucheSelectionTab1, TextBoxKfTab1, TextBoxResistanceCTab1, LabelKfTab1, LabelResistanceCTab1, TextBoxKuTab1, TextBoxModuleCTab1, LabelKuTab1, LabelModuleCTab1, NumericUpDownEpaisseurIsolantTab1, LabelEpaisseurIsolantTab1, RadioButtonMethode1Tab1, RadioButtonMethode2Tab1, LabelMethodeProtectionTab1, TextBoxWTab1, TextBoxMasseVolumiqueTab1, TextBoxFineTab1, TextBoxSp0Tab1, TextBoxKsTab1, LabelAvgSR_SRrefTab1, TextAvgSR_SRrefTab1, Label_FPTab1, Label_EteTab1, Label_AutTab1, Label_TempsTab1, Label_SRrefTab1, Label_SRdefTab1, Label_GainTab1, Label_FactorS_sdrTab1, Label_FactorS_drTab1, Text_Temps_FPTab1, Text_Temps_EteTab1, Text_Temps_AutTab1, Text_SRref_FPTab1, Text_SRref_EteTab1, Text_SRref_AutTab1, Text_SRdef_FPTab1, Text_SRdef_EteTab1, Text_SRdef_AutTab1, Text_Gain_FPTab1, Text_Gain_EteTab1, Text_Gain_AutTab1, Text_FactorS_sdr_FPTab1, Text_FactorS_sdr_EteTab1, Text_FactorS_sdr_AutTab1, Text_FactorS_dr_FPTab1, Text_FactorS_dr_EteTab1, Text_FactorS_dr_AutTab1)
+            ProprieteCoucheAutre(NumericUpDownEpaisseur1, NumericUpDownPoisson1, NumericUpDownInterface1)
         End If
         ' This runs after every selection, removal included, so the final background is always
         ' Window. The Control grey set in the removal branch does not survive to the end of the

@@ -4,7 +4,7 @@ Partial Friend Class frmStructure
 
     ''' <summary>
     ''' Rebuilds the second layer's property page whenever its material choice changes. The page is
-    ''' emptied first, then refilled by one of three material branches. A removal or empty choice
+    ''' emptied first, then refilled by one of four branches (three materials and the other layer). A removal or empty choice
     ''' leaves the page empty and disables the thickness and Poisson inputs. Both the French and
     ''' English item texts are matched, so any new material needs both spellings here.
     ''' </summary>
@@ -33,6 +33,8 @@ Partial Friend Class frmStructure
             NumericUpDownPoisson2.Enabled = False
             ' Value must lie between Minimum and Maximum or the assignment throws, so both inputs
             ' need a Minimum of 0 or less.
+            ' An "Other layer" choice leaves a 25 mm Minimum, which the 0 below would not fit.
+            NumericUpDownEpaisseur2.Minimum = 0
             NumericUpDownEpaisseur2.Value = 0
             NumericUpDownEpaisseur2.BackColor = SystemColors.Control
             ' With ForeColor equal to BackColor the zero is drawn invisibly, so a removed layer
@@ -51,6 +53,12 @@ Partial Friend Class frmStructure
             NumericUpDownEpaisseur2.ForeColor = Color.White
             NumericUpDownPoisson2.BackColor = Color.White
             NumericUpDownPoisson2.ForeColor = Color.White
+            ' The range an "Other layer" choice narrowed is widened again before a material sets
+            ' its thickness, as the other layers do for every material but asphalt.
+            NumericUpDownEpaisseur2.Increment = 10
+            NumericUpDownEpaisseur2.DecimalPlaces = 0
+            NumericUpDownEpaisseur2.Minimum = 0
+            NumericUpDownEpaisseur2.Maximum = 3000
         End If
 
         '=========================================================================================
@@ -349,6 +357,9 @@ Partial Friend Class frmStructure
             NumericUpDownInterface2.ReadOnly = False
             NumericUpDownInterface2.ForeColor = Color.Black
             NumericUpDownPoisson2.DecimalPlaces = 2
+        ElseIf ComboBoxCouche2.Text = "Autre Couche" Or ComboBoxCouche2.Text = "Other layer" Then
+            CreerTabAutre(Tab2, GroupBoxTypeCoucheAutreTab2, GroupBoxProprieteCoucheAutreTab2, LabelAVenirTab2, PictureBoxAVenirTab2, RadioButtonCoucheRenforcementTab2, RadioButtonCoucheDrainanteTab2, RadioButtonCoucheIsolanteTab2, GroupBoxInformationTab2, LabelInformationLigne2Tab2, LabelInformationLigne1Tab2, LabelInformationDrenajeLigne1Tab2, ComboBoxAutreMateriauTab2, LabelAutreCoucheSelectionTab2, TextBoxKfTab2, TextBoxResistanceCTab2, LabelKfTab2, LabelResistanceCTab2, TextBoxKuTab2, TextBoxModuleCTab2, LabelKuTab2, LabelModuleCTab2, NumericUpDownEpaisseurIsolantTab2, LabelEpaisseurIsolantTab2, RadioButtonMethode1Tab2, RadioButtonMethode2Tab2, LabelMethodeProtectionTab2, TextBoxWTab2, TextBoxMasseVolumiqueTab2, TextBoxFineTab2, TextBoxSp0Tab2, TextBoxKsTab2, LabelAvgSR_SRrefTab2, TextAvgSR_SRrefTab2, Label_FPTab2, Label_EteTab2, Label_AutTab2, Label_TempsTab2, Label_SRrefTab2, Label_SRdefTab2, Label_GainTab2, Label_FactorS_sdrTab2, Label_FactorS_drTab2, Text_Temps_FPTab2, Text_Temps_EteTab2, Text_Temps_AutTab2, Text_SRref_FPTab2, Text_SRref_EteTab2, Text_SRref_AutTab2, Text_SRdef_FPTab2, Text_SRdef_EteTab2, Text_SRdef_AutTab2, Text_Gain_FPTab2, Text_Gain_EteTab2, Text_Gain_AutTab2, Text_FactorS_sdr_FPTab2, Text_FactorS_sdr_EteTab2, Text_FactorS_sdr_AutTab2, Text_FactorS_dr_FPTab2, Text_FactorS_dr_EteTab2, Text_FactorS_dr_AutTab2)
+            ProprieteCoucheAutre(NumericUpDownEpaisseur2, NumericUpDownPoisson2, NumericUpDownInterface2)
         End If
 
     End Sub

@@ -36,6 +36,8 @@ Partial Class frmStructure
 
             ' Setting ForeColor equal to BackColor hides the zeroed values so an absent layer
             ' shows no thickness or ratio. The interface control is not touched in this branch.
+            ' An "Other layer" choice leaves a 25 mm Minimum, which the 0 below would not fit.
+            NumericUpDownEpaisseur3.Minimum = 0
             NumericUpDownEpaisseur3.Value = 0
             NumericUpDownEpaisseur3.BackColor = SystemColors.Control
             NumericUpDownEpaisseur3.ForeColor = SystemColors.Control
@@ -380,6 +382,10 @@ Partial Class frmStructure
             NumericUpDownInterface3.ReadOnly = False
             NumericUpDownInterface3.ForeColor = Color.Black
             NumericUpDownPoisson3.DecimalPlaces = 2
+        End If
+        If ComboBoxCouche3.Text = "Autre Couche" Or ComboBoxCouche3.Text = "Other layer" Then
+            CreerTabAutre(Tab3, GroupBoxTypeCoucheAutreTab3, GroupBoxProprieteCoucheAutreTab3, LabelAVenirTab3, PictureBoxAVenirTab3, RadioButtonCoucheRenforcementTab3, RadioButtonCoucheDrainanteTab3, RadioButtonCoucheIsolanteTab3, GroupBoxInformationTab3, LabelInformationLigne2Tab3, LabelInformationLigne1Tab3, LabelInformationDrenajeLigne1Tab3, ComboBoxAutreMateriauTab3, LabelAutreCoucheSelectionTab3, TextBoxKfTab3, TextBoxResistanceCTab3, LabelKfTab3, LabelResistanceCTab3, TextBoxKuTab3, TextBoxModuleCTab3, LabelKuTab3, LabelModuleCTab3, NumericUpDownEpaisseurIsolantTab3, LabelEpaisseurIsolantTab3, RadioButtonMethode1Tab3, RadioButtonMethode2Tab3, LabelMethodeProtectionTab3, TextBoxWTab3, TextBoxMasseVolumiqueTab3, TextBoxFineTab3, TextBoxSp0Tab3, TextBoxKsTab3, LabelAvgSR_SRrefTab3, TextAvgSR_SRrefTab3, Label_FPTab3, Label_EteTab3, Label_AutTab3, Label_TempsTab3, Label_SRrefTab3, Label_SRdefTab3, Label_GainTab3, Label_FactorS_sdrTab3, Label_FactorS_drTab3, Text_Temps_FPTab3, Text_Temps_EteTab3, Text_Temps_AutTab3, Text_SRref_FPTab3, Text_SRref_EteTab3, Text_SRref_AutTab3, Text_SRdef_FPTab3, Text_SRdef_EteTab3, Text_SRdef_AutTab3, Text_Gain_FPTab3, Text_Gain_EteTab3, Text_Gain_AutTab3, Text_FactorS_sdr_FPTab3, Text_FactorS_sdr_EteTab3, Text_FactorS_sdr_AutTab3, Text_FactorS_dr_FPTab3, Text_FactorS_dr_EteTab3, Text_FactorS_dr_AutTab3)
+            ProprieteCoucheAutre(NumericUpDownEpaisseur3, NumericUpDownPoisson3, NumericUpDownInterface3)
         End If
 
         ' Runs for every selection, including removal. It replaces the BackColor set in either

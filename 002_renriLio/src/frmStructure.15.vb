@@ -3,7 +3,7 @@ Partial Class frmStructure
 
     ''' <summary>
     ''' Rebuilds the fourth layer's tab each time its material changes. Removal or no selection
-    ''' zeroes and disables thickness and Poisson ratio. Asphalt, granular material and soil each
+    ''' zeroes and disables thickness and Poisson ratio. Asphalt, granular material, soil and other layer each
     ''' get newly built controls plus default thickness, Poisson ratio and interface values.
     ''' </summary>
     Private Sub ComboBoxCouche4_SelectedIndexChanged(sender As Object, e As EventArgs) Handles ComboBoxCouche4.SelectedIndexChanged
@@ -39,6 +39,8 @@ Partial Class frmStructure
             ' By the same range rule, both controls must allow 0 at this point. For thickness, the
             ' Minimum of 0 from the non-asphalt Else below is only set later in this pass, so it
             ' must already hold from the designer or an earlier pass.
+            ' An "Other layer" choice leaves a 25 mm Minimum, which the 0 below would not fit.
+            NumericUpDownEpaisseur4.Minimum = 0
             NumericUpDownEpaisseur4.Value = 0
 
             NumericUpDownEpaisseur4.BackColor = SystemColors.Control
@@ -427,6 +429,10 @@ Partial Class frmStructure
             NumericUpDownInterface4.ForeColor = Color.Black
             NumericUpDownPoisson4.DecimalPlaces = 2
 
+        End If
+        If ComboBoxCouche4.Text = "Autre Couche" Or ComboBoxCouche4.Text = "Other layer" Then
+            CreerTabAutre(Tab4, GroupBoxTypeCoucheAutreTab4, GroupBoxProprieteCoucheAutreTab4, LabelAVenirTab4, PictureBoxAVenirTab4, RadioButtonCoucheRenforcementTab4, RadioButtonCoucheDrainanteTab4, RadioButtonCoucheIsolanteTab4, GroupBoxInformationTab4, LabelInformationLigne2Tab4, LabelInformationLigne1Tab4, LabelInformationDrenajeLigne1Tab4, ComboBoxAutreMateriauTab4, LabelAutreCoucheSelectionTab4, TextBoxKfTab4, TextBoxResistanceCTab4, LabelKfTab4, LabelResistanceCTab4, TextBoxKuTab4, TextBoxModuleCTab4, LabelKuTab4, LabelModuleCTab4, NumericUpDownEpaisseurIsolantTab4, LabelEpaisseurIsolantTab4, RadioButtonMethode1Tab4, RadioButtonMethode2Tab4, LabelMethodeProtectionTab4, TextBoxWTab4, TextBoxMasseVolumiqueTab4, TextBoxFineTab4, TextBoxSp0Tab4, TextBoxKsTab4, LabelAvgSR_SRrefTab4, TextAvgSR_SRrefTab4, Label_FPTab4, Label_EteTab4, Label_AutTab4, Label_TempsTab4, Label_SRrefTab4, Label_SRdefTab4, Label_GainTab4, Label_FactorS_sdrTab4, Label_FactorS_drTab4, Text_Temps_FPTab4, Text_Temps_EteTab4, Text_Temps_AutTab4, Text_SRref_FPTab4, Text_SRref_EteTab4, Text_SRref_AutTab4, Text_SRdef_FPTab4, Text_SRdef_EteTab4, Text_SRdef_AutTab4, Text_Gain_FPTab4, Text_Gain_EteTab4, Text_Gain_AutTab4, Text_FactorS_sdr_FPTab4, Text_FactorS_sdr_EteTab4, Text_FactorS_sdr_AutTab4, Text_FactorS_dr_FPTab4, Text_FactorS_dr_EteTab4, Text_FactorS_dr_AutTab4)
+            ProprieteCoucheAutre(NumericUpDownEpaisseur4, NumericUpDownPoisson4, NumericUpDownInterface4)
         End If
 
         ' These two lines run on every path, removal included, so the Window background replaces

@@ -13,7 +13,7 @@ Partial Friend Class frmStructure
 
     ''' <summary>
     ''' Rebuilds the fifth layer's property page whenever its material changes. The page is emptied
-    ''' first, then one of three builders fills it (asphalt mix, granular material or soil). The
+    ''' first, then one of four builders fills it (asphalt mix, granular material, soil or other layer). The
     ''' layer's thickness, Poisson and interface boxes then receive that material's defaults.
     ''' Removal disables and blanks them instead.
     ''' </summary>
@@ -40,6 +40,8 @@ Partial Friend Class frmStructure
             NumericUpDownEpaisseur5.Enabled = 0
             NumericUpDownPoisson5.Enabled = 0
             ' Zero must lie within each control's Minimum..Maximum, or the assignment throws.
+            ' An "Other layer" choice leaves a 25 mm Minimum, which the 0 below would not fit.
+            NumericUpDownEpaisseur5.Minimum = 0
             NumericUpDownEpaisseur5.Value = 0
             NumericUpDownEpaisseur5.BackColor = SystemColors.Control
             ' ForeColor equal to BackColor hides the zero while the layer is removed.
@@ -643,6 +645,10 @@ Partial Friend Class frmStructure
             NumericUpDownInterface5.ReadOnly = False
             NumericUpDownInterface5.ForeColor = Color.Black
             NumericUpDownPoisson5.DecimalPlaces = 2
+        End If
+        If ComboBoxCouche5.Text = "Autre Couche" Or ComboBoxCouche5.Text = "Other layer" Then
+            CreerTabAutre(Tab5, GroupBoxTypeCoucheAutreTab5, GroupBoxProprieteCoucheAutreTab5, LabelAVenirTab5, PictureBoxAVenirTab5, RadioButtonCoucheRenforcementTab5, RadioButtonCoucheDrainanteTab5, RadioButtonCoucheIsolanteTab5, GroupBoxInformationTab5, LabelInformationLigne2Tab5, LabelInformationLigne1Tab5, LabelInformationDrenajeLigne1Tab5, ComboBoxAutreMateriauTab5, LabelAutreCoucheSelectionTab5, TextBoxKfTab5, TextBoxResistanceCTab5, LabelKfTab5, LabelResistanceCTab5, TextBoxKuTab5, TextBoxModuleCTab5, LabelKuTab5, LabelModuleCTab5, NumericUpDownEpaisseurIsolantTab5, LabelEpaisseurIsolantTab5, RadioButtonMethode1Tab5, RadioButtonMethode2Tab5, LabelMethodeProtectionTab5, TextBoxWTab5, TextBoxMasseVolumiqueTab5, TextBoxFineTab5, TextBoxSp0Tab5, TextBoxKsTab5, LabelAvgSR_SRrefTab5, TextAvgSR_SRrefTab5, Label_FPTab5, Label_EteTab5, Label_AutTab5, Label_TempsTab5, Label_SRrefTab5, Label_SRdefTab5, Label_GainTab5, Label_FactorS_sdrTab5, Label_FactorS_drTab5, Text_Temps_FPTab5, Text_Temps_EteTab5, Text_Temps_AutTab5, Text_SRref_FPTab5, Text_SRref_EteTab5, Text_SRref_AutTab5, Text_SRdef_FPTab5, Text_SRdef_EteTab5, Text_SRdef_AutTab5, Text_Gain_FPTab5, Text_Gain_EteTab5, Text_Gain_AutTab5, Text_FactorS_sdr_FPTab5, Text_FactorS_sdr_EteTab5, Text_FactorS_sdr_AutTab5, Text_FactorS_dr_FPTab5, Text_FactorS_dr_EteTab5, Text_FactorS_dr_AutTab5)
+            ProprieteCoucheAutre(NumericUpDownEpaisseur5, NumericUpDownPoisson5, NumericUpDownInterface5)
         End If
 
         ' This runs on every path, the removal path included, so the BackColor values set above

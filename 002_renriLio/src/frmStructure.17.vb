@@ -51,6 +51,8 @@ Partial Class frmStructure
             ' NumericUpDown throws ArgumentOutOfRangeException when Value falls outside
             ' Minimum..Maximum, so this needs Minimum at most 0. The same rule holds for the
             ' Poisson zero below and for every default assigned in the material blocks.
+            ' An "Other layer" choice leaves a 25 mm Minimum, which the 0 below would not fit.
+            NumericUpDownEpaisseur6.Minimum = 0
             NumericUpDownEpaisseur6.Value = 0
             NumericUpDownEpaisseur6.BackColor = System.Drawing.SystemColors.Control
             ' With the foreground equal to the background, the zero left in the box does not show.
@@ -412,6 +414,10 @@ Partial Class frmStructure
             NumericUpDownInterface6.ForeColor = Color.Black
 
             NumericUpDownPoisson6.DecimalPlaces = 2
+        End If
+        If ComboBoxCouche6.Text = "Autre Couche" Or ComboBoxCouche6.Text = "Other layer" Then
+            CreerTabAutre(Tab6, GroupBoxTypeCoucheAutreTab6, GroupBoxProprieteCoucheAutreTab6, LabelAVenirTab6, PictureBoxAVenirTab6, RadioButtonCoucheRenforcementTab6, RadioButtonCoucheDrainanteTab6, RadioButtonCoucheIsolanteTab6, GroupBoxInformationTab6, LabelInformationLigne2Tab6, LabelInformationLigne1Tab6, LabelInformationDrenajeLigne1Tab6, ComboBoxAutreMateriauTab6, LabelAutreCoucheSelectionTab6, TextBoxKfTab6, TextBoxResistanceCTab6, LabelKfTab6, LabelResistanceCTab6, TextBoxKuTab6, TextBoxModuleCTab6, LabelKuTab6, LabelModuleCTab6, NumericUpDownEpaisseurIsolantTab6, LabelEpaisseurIsolantTab6, RadioButtonMethode1Tab6, RadioButtonMethode2Tab6, LabelMethodeProtectionTab6, TextBoxWTab6, TextBoxMasseVolumiqueTab6, TextBoxFineTab6, TextBoxSp0Tab6, TextBoxKsTab6, LabelAvgSR_SRrefTab6, TextAvgSR_SRrefTab6, Label_FPTab6, Label_EteTab6, Label_AutTab6, Label_TempsTab6, Label_SRrefTab6, Label_SRdefTab6, Label_GainTab6, Label_FactorS_sdrTab6, Label_FactorS_drTab6, Text_Temps_FPTab6, Text_Temps_EteTab6, Text_Temps_AutTab6, Text_SRref_FPTab6, Text_SRref_EteTab6, Text_SRref_AutTab6, Text_SRdef_FPTab6, Text_SRdef_EteTab6, Text_SRdef_AutTab6, Text_Gain_FPTab6, Text_Gain_EteTab6, Text_Gain_AutTab6, Text_FactorS_sdr_FPTab6, Text_FactorS_sdr_EteTab6, Text_FactorS_sdr_AutTab6, Text_FactorS_dr_FPTab6, Text_FactorS_dr_EteTab6, Text_FactorS_dr_AutTab6)
+            ProprieteCoucheAutre(NumericUpDownEpaisseur6, NumericUpDownPoisson6, NumericUpDownInterface6)
         End If
         ' These run after every branch, removal included, so the final background is always
         ' Window. The Control and White backgrounds set above never remain.

@@ -44,6 +44,8 @@ Partial Class frmStructure
             NumericUpDownPoisson7.Enabled = False
 
             'numericupdwon
+            ' An "Other layer" choice leaves a 25 mm Minimum, which the 0 below would not fit.
+            NumericUpDownEpaisseur7.Minimum = 0
             NumericUpDownEpaisseur7.Value = 0
             ' Fore and back colours are both the system control colour, so the zero left in the
             ' box cannot be read.
@@ -436,6 +438,10 @@ Partial Class frmStructure
             NumericUpDownInterface7.ForeColor = Color.Black
             NumericUpDownPoisson7.DecimalPlaces = 2
 
+        End If
+        If ComboBoxCouche7.Text = "Autre Couche" Or ComboBoxCouche7.Text = "Other layer" Then
+            CreerTabAutre(Tab7, GroupBoxTypeCoucheAutreTab7, GroupBoxProprieteCoucheAutreTab7, LabelAVenirTab7, PictureBoxAVenirTab7, RadioButtonCoucheRenforcementTab7, RadioButtonCoucheDrainanteTab7, RadioButtonCoucheIsolanteTab7, GroupBoxInformationTab7, LabelInformationLigne2Tab7, LabelInformationLigne1Tab7, LabelInformationDrenajeLigne1Tab7, ComboBoxAutreMateriauTab7, LabelAutreCoucheSelectionTab7, TextBoxKfTab7, TextBoxResistanceCTab7, LabelKfTab7, LabelResistanceCTab7, TextBoxKuTab7, TextBoxModuleCTab7, LabelKuTab7, LabelModuleCTab7, NumericUpDownEpaisseurIsolantTab7, LabelEpaisseurIsolantTab7, RadioButtonMethode1Tab7, RadioButtonMethode2Tab7, LabelMethodeProtectionTab7, TextBoxWTab7, TextBoxMasseVolumiqueTab7, TextBoxFineTab7, TextBoxSp0Tab7, TextBoxKsTab7, LabelAvgSR_SRrefTab7, TextAvgSR_SRrefTab7, Label_FPTab7, Label_EteTab7, Label_AutTab7, Label_TempsTab7, Label_SRrefTab7, Label_SRdefTab7, Label_GainTab7, Label_FactorS_sdrTab7, Label_FactorS_drTab7, Text_Temps_FPTab7, Text_Temps_EteTab7, Text_Temps_AutTab7, Text_SRref_FPTab7, Text_SRref_EteTab7, Text_SRref_AutTab7, Text_SRdef_FPTab7, Text_SRdef_EteTab7, Text_SRdef_AutTab7, Text_Gain_FPTab7, Text_Gain_EteTab7, Text_Gain_AutTab7, Text_FactorS_sdr_FPTab7, Text_FactorS_sdr_EteTab7, Text_FactorS_sdr_AutTab7, Text_FactorS_dr_FPTab7, Text_FactorS_dr_EteTab7, Text_FactorS_dr_AutTab7)
+            ProprieteCoucheAutre(NumericUpDownEpaisseur7, NumericUpDownPoisson7, NumericUpDownInterface7)
         End If
 
         ' Runs on every path, removal included, so it replaces the back colours set in both

@@ -29,6 +29,8 @@ Partial Friend Class frmStructure
             NumericUpDownEpaisseur8.Enabled = False
             NumericUpDownPoisson8.Enabled = False
 
+            ' An "Other layer" choice leaves a 25 mm Minimum, which the 0 below would not fit.
+            NumericUpDownEpaisseur8.Minimum = 0
             NumericUpDownEpaisseur8.Value = 0
             NumericUpDownEpaisseur8.BackColor = System.Drawing.SystemColors.Control
             ' A fore color equal to the back color hides the 0 in the disabled box.
@@ -409,6 +411,10 @@ Partial Friend Class frmStructure
             NumericUpDownInterface8.ReadOnly = False
             NumericUpDownInterface8.ForeColor = Color.Black
             NumericUpDownPoisson8.DecimalPlaces = 2
+        End If
+        If ComboBoxCouche8.Text = "Autre Couche" Or ComboBoxCouche8.Text = "Other layer" Then
+            CreerTabAutre(Tab8, GroupBoxTypeCoucheAutreTab8, GroupBoxProprieteCoucheAutreTab8, LabelAVenirTab8, PictureBoxAVenirTab8, RadioButtonCoucheRenforcementTab8, RadioButtonCoucheDrainanteTab8, RadioButtonCoucheIsolanteTab8, GroupBoxInformationTab8, LabelInformationLigne2Tab8, LabelInformationLigne1Tab8, LabelInformationDrenajeLigne1Tab8, ComboBoxAutreMateriauTab8, LabelAutreCoucheSelectionTab8, TextBoxKfTab8, TextBoxResistanceCTab8, LabelKfTab8, LabelResistanceCTab8, TextBoxKuTab8, TextBoxModuleCTab8, LabelKuTab8, LabelModuleCTab8, NumericUpDownEpaisseurIsolantTab8, LabelEpaisseurIsolantTab8, RadioButtonMethode1Tab8, RadioButtonMethode2Tab8, LabelMethodeProtectionTab8, TextBoxWTab8, TextBoxMasseVolumiqueTab8, TextBoxFineTab8, TextBoxSp0Tab8, TextBoxKsTab8, LabelAvgSR_SRrefTab8, TextAvgSR_SRrefTab8, Label_FPTab8, Label_EteTab8, Label_AutTab8, Label_TempsTab8, Label_SRrefTab8, Label_SRdefTab8, Label_GainTab8, Label_FactorS_sdrTab8, Label_FactorS_drTab8, Text_Temps_FPTab8, Text_Temps_EteTab8, Text_Temps_AutTab8, Text_SRref_FPTab8, Text_SRref_EteTab8, Text_SRref_AutTab8, Text_SRdef_FPTab8, Text_SRdef_EteTab8, Text_SRdef_AutTab8, Text_Gain_FPTab8, Text_Gain_EteTab8, Text_Gain_AutTab8, Text_FactorS_sdr_FPTab8, Text_FactorS_sdr_EteTab8, Text_FactorS_sdr_AutTab8, Text_FactorS_dr_FPTab8, Text_FactorS_dr_EteTab8, Text_FactorS_dr_AutTab8)
+            ProprieteCoucheAutre(NumericUpDownEpaisseur8, NumericUpDownPoisson8, NumericUpDownInterface8)
         End If
 
         ' This runs on every path, including removal. The back color set in the removal branch

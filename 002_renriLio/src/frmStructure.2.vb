@@ -317,74 +317,74 @@ Partial Class frmStructure
         'niveau2
         ComboBoxTypeEnrobe = GroupBoxCouche.Controls("ComboBoxNiveau2NomEnrobe" & Tab)
         ComboBoxTypeEnrobe.DataBindings.Clear()
-        ' The source is the DataSet with the path "Enrobe", the same source and path as the text
+        ' The source is the Enrobe table, the same source as the text
         ' boxes below. So they all share one CurrencyManager, and picking a name in this combo box
         ' moves every bound coefficient box to that row.
-        ComboBoxTypeEnrobe.DataSource = Base_donnee
-        ComboBoxTypeEnrobe.DisplayMember = "Enrobe.NomEnrobe"
+        ComboBoxTypeEnrobe.DataSource = Base_donnee.Enrobe
+        ComboBoxTypeEnrobe.DisplayMember = "NomEnrobe"
 
         TextBoxCoeffNiveau2 = GroupBoxCouche.Controls("TextBoxNiveau2Delta" & Tab)
         TextBoxCoeffNiveau2.DataBindings.Clear()
         ' With formatting enabled, a null DeltaWit shows as empty text instead of failing the
         ' binding. The same holds for every coefficient bound below.
-        TextBoxCoeffNiveau2.DataBindings.Add(New Binding("Text", Base_donnee, "Enrobe.DeltaWit", True))
+        TextBoxCoeffNiveau2.DataBindings.Add(New Binding("Text", Base_donnee.Enrobe, "DeltaWit", True))
 
         TextBoxCoeffNiveau2 = GroupBoxCouche.Controls("TextBoxNiveau2Alpha" & Tab)
         TextBoxCoeffNiveau2.DataBindings.Clear()
-        TextBoxCoeffNiveau2.DataBindings.Add(New Binding("Text", Base_donnee, "Enrobe.AlphaWit", True))
+        TextBoxCoeffNiveau2.DataBindings.Add(New Binding("Text", Base_donnee.Enrobe, "AlphaWit", True))
 
         TextBoxCoeffNiveau2 = GroupBoxCouche.Controls("TextBoxNiveau2Beta" & Tab)
         TextBoxCoeffNiveau2.DataBindings.Clear()
-        TextBoxCoeffNiveau2.DataBindings.Add(New Binding("Text", Base_donnee, "Enrobe.BetaWit", True))
+        TextBoxCoeffNiveau2.DataBindings.Add(New Binding("Text", Base_donnee.Enrobe, "BetaWit", True))
 
         TextBoxCoeffNiveau2 = GroupBoxCouche.Controls("TextBoxNiveau2Coeffa1" & Tab)
         TextBoxCoeffNiveau2.DataBindings.Clear()
-        TextBoxCoeffNiveau2.DataBindings.Add(New Binding("Text", Base_donnee, "Enrobe.a1Wit", True))
+        TextBoxCoeffNiveau2.DataBindings.Add(New Binding("Text", Base_donnee.Enrobe, "a1Wit", True))
 
         TextBoxCoeffNiveau2 = GroupBoxCouche.Controls("TextBoxNiveau2Coeffa2" & Tab)
         TextBoxCoeffNiveau2.DataBindings.Clear()
-        TextBoxCoeffNiveau2.DataBindings.Add(New Binding("Text", Base_donnee, "Enrobe.a2Wit", True))
+        TextBoxCoeffNiveau2.DataBindings.Add(New Binding("Text", Base_donnee.Enrobe, "a2Wit", True))
 
         TextBoxCoeffNiveau2 = GroupBoxCouche.Controls("TextBoxNiveau2Gamma" & Tab)
         TextBoxCoeffNiveau2.DataBindings.Clear()
-        TextBoxCoeffNiveau2.DataBindings.Add(New Binding("Text", Base_donnee, "Enrobe.GamaWit", True))
+        TextBoxCoeffNiveau2.DataBindings.Add(New Binding("Text", Base_donnee.Enrobe, "GamaWit", True))
 
         TextBoxCoeffNiveau2 = GroupBoxCouche.Controls("TextBoxNiveau2Coeffa1HS" & Tab)
         TextBoxCoeffNiveau2.DataBindings.Clear()
-        TextBoxCoeffNiveau2.DataBindings.Add(New Binding("Text", Base_donnee, "Enrobe.a1HS", True))
+        TextBoxCoeffNiveau2.DataBindings.Add(New Binding("Text", Base_donnee.Enrobe, "a1HS", True))
 
         TextBoxCoeffNiveau2 = GroupBoxCouche.Controls("TextBoxNiveau2Coeffa2HS" & Tab)
         TextBoxCoeffNiveau2.DataBindings.Clear()
-        TextBoxCoeffNiveau2.DataBindings.Add(New Binding("Text", Base_donnee, "Enrobe.a2HS", True))
+        TextBoxCoeffNiveau2.DataBindings.Add(New Binding("Text", Base_donnee.Enrobe, "a2HS", True))
 
         TextBoxCoeffNiveau2 = GroupBoxCouche.Controls("TextBoxNiveau2DeltaHS" & Tab)
         TextBoxCoeffNiveau2.DataBindings.Clear()
-        TextBoxCoeffNiveau2.DataBindings.Add(New Binding("Text", Base_donnee, "Enrobe.DeltaHS", True))
+        TextBoxCoeffNiveau2.DataBindings.Add(New Binding("Text", Base_donnee.Enrobe, "DeltaHS", True))
 
         TextBoxCoeffNiveau2 = GroupBoxCouche.Controls("TextBoxNiveau2EinfHS" & Tab)
         TextBoxCoeffNiveau2.DataBindings.Clear()
-        TextBoxCoeffNiveau2.DataBindings.Add(New Binding("Text", Base_donnee, "Enrobe.EinfHS", True))
+        TextBoxCoeffNiveau2.DataBindings.Add(New Binding("Text", Base_donnee.Enrobe, "EinfHS", True))
 
         TextBoxCoeffNiveau2 = GroupBoxCouche.Controls("TextBoxNiveau2EoHS" & Tab)
         TextBoxCoeffNiveau2.DataBindings.Clear()
-        TextBoxCoeffNiveau2.DataBindings.Add(New Binding("Text", Base_donnee, "Enrobe.E0HS", True))
+        TextBoxCoeffNiveau2.DataBindings.Add(New Binding("Text", Base_donnee.Enrobe, "E0HS", True))
 
         TextBoxCoeffNiveau2 = GroupBoxCouche.Controls("TextBoxNiveau2hHS" & Tab)
         TextBoxCoeffNiveau2.DataBindings.Clear()
-        TextBoxCoeffNiveau2.DataBindings.Add(New Binding("Text", Base_donnee, "Enrobe.hHS", True))
+        TextBoxCoeffNiveau2.DataBindings.Add(New Binding("Text", Base_donnee.Enrobe, "hHS", True))
 
         TextBoxCoeffNiveau2 = GroupBoxCouche.Controls("TextBoxNiveau2kHS" & Tab)
         TextBoxCoeffNiveau2.DataBindings.Clear()
-        TextBoxCoeffNiveau2.DataBindings.Add(New Binding("Text", Base_donnee, "Enrobe.kHS", True))
+        TextBoxCoeffNiveau2.DataBindings.Add(New Binding("Text", Base_donnee.Enrobe, "kHS", True))
 
         TextBoxCoeffNiveau2 = GroupBoxCouche.Controls("TextBoxNiveau2TauHS" & Tab)
         TextBoxCoeffNiveau2.DataBindings.Clear()
-        TextBoxCoeffNiveau2.DataBindings.Add(New Binding("Text", Base_donnee, "Enrobe.TauxHS", True))
+        TextBoxCoeffNiveau2.DataBindings.Add(New Binding("Text", Base_donnee.Enrobe, "TauxHS", True))
         'préparation des CiloStuc
         TextBoxVa.DataBindings.Clear()
-        TextBoxVa.DataBindings.Add(New Binding("Text", Base_donnee, "Enrobe.Va", True))
+        TextBoxVa.DataBindings.Add(New Binding("Text", Base_donnee.Enrobe, "Va", True))
         TextBoxVb.DataBindings.Clear()
-        TextBoxVb.DataBindings.Add(New Binding("Text", Base_donnee, "Enrobe.Vb", True))
+        TextBoxVb.DataBindings.Add(New Binding("Text", Base_donnee.Enrobe, "Vb", True))
         ' This reads the value the box shows right now, which is the current row just after the
         ' filtered Fill. Choosing another row in the combo box later does not update Va or Vb
         ' here. An empty box, meaning no row or a null column, leaves the old value.
@@ -396,9 +396,9 @@ Partial Class frmStructure
         End If
         'epaisseur limite de couches
         TextBoxHmin.DataBindings.Clear()
-        TextBoxHmin.DataBindings.Add(New Binding("Text", Base_donnee, "Enrobe.Hmin", True))
+        TextBoxHmin.DataBindings.Add(New Binding("Text", Base_donnee.Enrobe, "Hmin", True))
         TextBoxHmax.DataBindings.Clear()
-        TextBoxHmax.DataBindings.Add(New Binding("Text", Base_donnee, "Enrobe.Hmax", True))
+        TextBoxHmax.DataBindings.Add(New Binding("Text", Base_donnee.Enrobe, "Hmax", True))
         ' These are the limits for a mix type not named below and with no database value. Both are
         ' in the same units as the listed limits, so 40 to 120 applies to any unknown type.
         EpaisseurCoucheMini(NCouche) = 40

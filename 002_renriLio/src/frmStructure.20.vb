@@ -35,6 +35,8 @@ Partial Friend Class frmStructure
             ' This runs before the Minimum of 0 is set further down, so 0 must already be inside
             ' the control's range. NumericUpDownPoisson9's range is never set in this method at
             ' all.
+            ' An "Other layer" choice leaves a 25 mm Minimum, which the 0 below would not fit.
+            NumericUpDownEpaisseur9.Minimum = 0
             NumericUpDownEpaisseur9.Value = 0
             NumericUpDownEpaisseur9.BackColor = SystemColors.Control
             ' ForeColor equal to BackColor hides the zero left in the box.
@@ -396,6 +398,10 @@ Partial Friend Class frmStructure
             NumericUpDownInterface9.ReadOnly = False
             NumericUpDownInterface9.ForeColor = Color.Black
             NumericUpDownPoisson9.DecimalPlaces = 2
+        End If
+        If ComboBoxCouche9.Text = "Autre Couche" Or ComboBoxCouche9.Text = "Other layer" Then
+            CreerTabAutre(Tab9, GroupBoxTypeCoucheAutreTab9, GroupBoxProprieteCoucheAutreTab9, LabelAVenirTab9, PictureBoxAVenirTab9, RadioButtonCoucheRenforcementTab9, RadioButtonCoucheDrainanteTab9, RadioButtonCoucheIsolanteTab9, GroupBoxInformationTab9, LabelInformationLigne2Tab9, LabelInformationLigne1Tab9, LabelInformationDrenajeLigne1Tab9, ComboBoxAutreMateriauTab9, LabelAutreCoucheSelectionTab9, TextBoxKfTab9, TextBoxResistanceCTab9, LabelKfTab9, LabelResistanceCTab9, TextBoxKuTab9, TextBoxModuleCTab9, LabelKuTab9, LabelModuleCTab9, NumericUpDownEpaisseurIsolantTab9, LabelEpaisseurIsolantTab9, RadioButtonMethode1Tab9, RadioButtonMethode2Tab9, LabelMethodeProtectionTab9, TextBoxWTab9, TextBoxMasseVolumiqueTab9, TextBoxFineTab9, TextBoxSp0Tab9, TextBoxKsTab9, LabelAvgSR_SRrefTab9, TextAvgSR_SRrefTab9, Label_FPTab9, Label_EteTab9, Label_AutTab9, Label_TempsTab9, Label_SRrefTab9, Label_SRdefTab9, Label_GainTab9, Label_FactorS_sdrTab9, Label_FactorS_drTab9, Text_Temps_FPTab9, Text_Temps_EteTab9, Text_Temps_AutTab9, Text_SRref_FPTab9, Text_SRref_EteTab9, Text_SRref_AutTab9, Text_SRdef_FPTab9, Text_SRdef_EteTab9, Text_SRdef_AutTab9, Text_Gain_FPTab9, Text_Gain_EteTab9, Text_Gain_AutTab9, Text_FactorS_sdr_FPTab9, Text_FactorS_sdr_EteTab9, Text_FactorS_sdr_AutTab9, Text_FactorS_dr_FPTab9, Text_FactorS_dr_EteTab9, Text_FactorS_dr_AutTab9)
+            ProprieteCoucheAutre(NumericUpDownEpaisseur9, NumericUpDownPoisson9, NumericUpDownInterface9)
         End If
 
         ' This runs for every selection, including removal, so these are the backgrounds the boxes

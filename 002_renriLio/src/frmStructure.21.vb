@@ -23,6 +23,8 @@ Partial Class frmStructure
             ComboBoxCouche10.SelectedIndex = -1
             NumericUpDownEpaisseur10.Enabled = False
             NumericUpDownPoisson10.Enabled = False
+            ' An "Other layer" choice leaves a 25 mm Minimum, which the 0 below would not fit.
+            NumericUpDownEpaisseur10.Minimum = 0
             NumericUpDownEpaisseur10.Value = 0.0
             NumericUpDownEpaisseur10.BackColor = SystemColors.Control
             ' Text colour matches the background, so the zeroed value does not show in the
@@ -420,6 +422,10 @@ Partial Class frmStructure
             NumericUpDownInterface10.ForeColor = Color.Black
             NumericUpDownPoisson10.DecimalPlaces = 2
 
+        End If
+        If ComboBoxCouche10.Text = "Autre Couche" Or ComboBoxCouche10.Text = "Other layer" Then
+            CreerTabAutre(Tab10, GroupBoxTypeCoucheAutreTab10, GroupBoxProprieteCoucheAutreTab10, LabelAVenirTab10, PictureBoxAVenirTab10, RadioButtonCoucheRenforcementTab10, RadioButtonCoucheDrainanteTab10, RadioButtonCoucheIsolanteTab10, GroupBoxInformationTab10, LabelInformationLigne2Tab10, LabelInformationLigne1Tab10, LabelInformationDrenajeLigne1Tab10, ComboBoxAutreMateriauTab10, LabelAutreCoucheSelectionTab10, TextBoxKfTab10, TextBoxResistanceCTab10, LabelKfTab10, LabelResistanceCTab10, TextBoxKuTab10, TextBoxModuleCTab10, LabelKuTab10, LabelModuleCTab10, NumericUpDownEpaisseurIsolantTab10, LabelEpaisseurIsolantTab10, RadioButtonMethode1Tab10, RadioButtonMethode2Tab10, LabelMethodeProtectionTab10, TextBoxWTab10, TextBoxMasseVolumiqueTab10, TextBoxFineTab10, TextBoxSp0Tab10, TextBoxKsTab10, LabelAvgSR_SRrefTab10, TextAvgSR_SRrefTab10, Label_FPTab10, Label_EteTab10, Label_AutTab10, Label_TempsTab10, Label_SRrefTab10, Label_SRdefTab10, Label_GainTab10, Label_FactorS_sdrTab10, Label_FactorS_drTab10, Text_Temps_FPTab10, Text_Temps_EteTab10, Text_Temps_AutTab10, Text_SRref_FPTab10, Text_SRref_EteTab10, Text_SRref_AutTab10, Text_SRdef_FPTab10, Text_SRdef_EteTab10, Text_SRdef_AutTab10, Text_Gain_FPTab10, Text_Gain_EteTab10, Text_Gain_AutTab10, Text_FactorS_sdr_FPTab10, Text_FactorS_sdr_EteTab10, Text_FactorS_sdr_AutTab10, Text_FactorS_dr_FPTab10, Text_FactorS_dr_EteTab10, Text_FactorS_dr_AutTab10)
+            ProprieteCoucheAutre(NumericUpDownEpaisseur10, NumericUpDownPoisson10, NumericUpDownInterface10)
         End If
 
         ' Runs after every branch, including removal, so the back colour always ends as Window.

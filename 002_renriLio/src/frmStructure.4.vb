@@ -313,12 +313,12 @@ Partial Friend Class frmStructure
 
         Me.MateriauxGranulaireTableAdapter.FillByNiveau1(Base_donnee.MateriauxGranulaire, ClasseMateriaux)
         ListecomboBoxGranulaire.DataBindings.Clear()
-        ' The combo is bound to the whole DataSet through the path MateriauxGranulaire. The detail
+        ' The combo is bound to the MateriauxGranulaire table. The detail
         ' fields in the matching Selectionne routine use the same source and table. They all share
         ' one CurrencyManager in the form's BindingContext, so choosing an item moves the row
         ' those fields display.
-        ListecomboBoxGranulaire.DataSource = Base_donnee
-        ListecomboBoxGranulaire.DisplayMember = "MateriauxGranulaire.NomMateriau"
+        ListecomboBoxGranulaire.DataSource = Base_donnee.MateriauxGranulaire
+        ListecomboBoxGranulaire.DisplayMember = "NomMateriau"
         ' Setting a DataSource selects the first row. Resetting the index to -1 leaves no material
         ' chosen, and the Selectionne routine treats that state as manual entry.
         ListecomboBoxGranulaire.SelectedIndex = -1
@@ -385,19 +385,19 @@ Partial Friend Class frmStructure
             TextBoxGranulaireK1.DataBindings.Clear()
             ' The fourth argument enables formatting, so a null column appears as empty text
             ' instead of failing to convert.
-            TextBoxGranulaireK1.DataBindings.Add(New System.Windows.Forms.Binding("Text", Base_donnee, "MateriauxGranulaire.k1", True))
+            TextBoxGranulaireK1.DataBindings.Add(New System.Windows.Forms.Binding("Text", Base_donnee.MateriauxGranulaire, "k1", True))
             TextBoxGranulaireK1.ReadOnly = True
             TextBoxGranulaireK1.BackColor = SystemColors.ControlLightLight
             Dim TextBoxGranulaireK2 As System.Windows.Forms.TextBox
             TextBoxGranulaireK2 = CType(GroupBoxProprieteMecanique.Controls("TextBoxNiveau1GranulaireK2Donnee" & Tab), System.Windows.Forms.TextBox)
             TextBoxGranulaireK2.DataBindings.Clear()
-            TextBoxGranulaireK2.DataBindings.Add(New System.Windows.Forms.Binding("Text", Base_donnee, "MateriauxGranulaire.k2", True))
+            TextBoxGranulaireK2.DataBindings.Add(New System.Windows.Forms.Binding("Text", Base_donnee.MateriauxGranulaire, "k2", True))
             TextBoxGranulaireK2.ReadOnly = True
             TextBoxGranulaireK2.BackColor = SystemColors.ControlLightLight
             Dim TextBoxGranulaireK3 As System.Windows.Forms.TextBox
             TextBoxGranulaireK3 = CType(GroupBoxProprieteMecanique.Controls("TextBoxNiveau1GranulaireK3Donnee" & Tab), System.Windows.Forms.TextBox)
             TextBoxGranulaireK3.DataBindings.Clear()
-            TextBoxGranulaireK3.DataBindings.Add(New System.Windows.Forms.Binding("Text", Base_donnee, "MateriauxGranulaire.k3", True))
+            TextBoxGranulaireK3.DataBindings.Add(New System.Windows.Forms.Binding("Text", Base_donnee.MateriauxGranulaire, "k3", True))
             TextBoxGranulaireK3.ReadOnly = True
             TextBoxGranulaireK3.BackColor = SystemColors.ControlLightLight
 
@@ -408,7 +408,7 @@ Partial Friend Class frmStructure
             LabelCommentaireMateriau.DataBindings.Clear()
             ' The description follows the same current row as k1 to k3, so it changes together
             ' with the combo selection.
-            LabelCommentaireMateriau.DataBindings.Add(New System.Windows.Forms.Binding("Text", Base_donnee, "MateriauxGranulaire.Description", True))
+            LabelCommentaireMateriau.DataBindings.Add(New System.Windows.Forms.Binding("Text", Base_donnee.MateriauxGranulaire, "Description", True))
 
             LabelCommentaireMateriau.Visible = True
             Dim LabelCommentaireMateriauFixe As System.Windows.Forms.Label
@@ -420,13 +420,13 @@ Partial Friend Class frmStructure
             ' Text is read right after the binding is added. CDbl parses it with the current
             ' culture. Empty or non-numeric text makes CDbl throw, and the entry set by
             ' FillByEpaisseur in DeterminerParametreMateriauGranulaireNiveau1 remains.
-            TextBoxHmax.DataBindings.Add(New System.Windows.Forms.Binding("Text", Base_donnee, "MateriauxGranulaire.Hmax", True))
+            TextBoxHmax.DataBindings.Add(New System.Windows.Forms.Binding("Text", Base_donnee.MateriauxGranulaire, "Hmax", True))
             Try
                 EpaisseurCoucheMax(Numero) = CDbl(TextBoxHmax.Text)
             Catch ex As Exception
             End Try
             TextBoxHmin.DataBindings.Clear()
-            TextBoxHmin.DataBindings.Add(New System.Windows.Forms.Binding("Text", Base_donnee, "MateriauxGranulaire.Hmin", True))
+            TextBoxHmin.DataBindings.Add(New System.Windows.Forms.Binding("Text", Base_donnee.MateriauxGranulaire, "Hmin", True))
             ' The same rule applies to the minimum. If Hmin fails but Hmax succeeded, the two
             ' entries come from different sources.
             Try
@@ -465,8 +465,8 @@ Partial Friend Class frmStructure
 
         Me.MateriauxGranulaireTableAdapter.FillByNiveau2(Base_donnee.MateriauxGranulaire, ClasseMateriaux)
         ListecomboBoxGranulaire.DataBindings.Clear()
-        ListecomboBoxGranulaire.DataSource = Base_donnee
-        ListecomboBoxGranulaire.DisplayMember = "MateriauxGranulaire.NomMateriau"
+        ListecomboBoxGranulaire.DataSource = Base_donnee.MateriauxGranulaire
+        ListecomboBoxGranulaire.DisplayMember = "NomMateriau"
         ' Clears the automatic selection of the first row. Nothing is chosen until the user picks
         ' an item.
         ListecomboBoxGranulaire.SelectedIndex = -1
@@ -573,31 +573,31 @@ Partial Friend Class frmStructure
             ' Clear must run before Add, because a second binding on the same property throws
             ' ArgumentException.
             TextBoxGranulaireFine.DataBindings.Clear()
-            TextBoxGranulaireFine.DataBindings.Add(New System.Windows.Forms.Binding("Text", Base_donnee, "MateriauxGranulaire.Fine", True))
+            TextBoxGranulaireFine.DataBindings.Add(New System.Windows.Forms.Binding("Text", Base_donnee.MateriauxGranulaire, "Fine", True))
             TextBoxGranulaireFine.ReadOnly = True
             TextBoxGranulaireFine.BackColor = SystemColors.ControlLightLight
             Dim TextBoxGranulaireCu As System.Windows.Forms.TextBox
             TextBoxGranulaireCu = CType(GroupBoxProprieteMecanique.Controls("TextBoxNiveau2GranulaireCu" & Tab), System.Windows.Forms.TextBox)
             TextBoxGranulaireCu.DataBindings.Clear()
-            TextBoxGranulaireCu.DataBindings.Add(New System.Windows.Forms.Binding("Text", Base_donnee, "MateriauxGranulaire.Cu", True))
+            TextBoxGranulaireCu.DataBindings.Add(New System.Windows.Forms.Binding("Text", Base_donnee.MateriauxGranulaire, "Cu", True))
             TextBoxGranulaireCu.ReadOnly = True
             TextBoxGranulaireCu.BackColor = SystemColors.ControlLightLight
             Dim TextBoxGranulaireWopt As System.Windows.Forms.TextBox
             TextBoxGranulaireWopt = CType(GroupBoxProprieteMecanique.Controls("TextBoxNiveau2GranulaireWopt" & Tab), System.Windows.Forms.TextBox)
             TextBoxGranulaireWopt.DataBindings.Clear()
-            TextBoxGranulaireWopt.DataBindings.Add(New System.Windows.Forms.Binding("Text", Base_donnee, "MateriauxGranulaire.wopt", True))
+            TextBoxGranulaireWopt.DataBindings.Add(New System.Windows.Forms.Binding("Text", Base_donnee.MateriauxGranulaire, "wopt", True))
             TextBoxGranulaireWopt.ReadOnly = True
             TextBoxGranulaireWopt.BackColor = SystemColors.ControlLightLight
             Dim TextBoxGranulaireSat As System.Windows.Forms.TextBox
             TextBoxGranulaireSat = CType(GroupBoxProprieteMecanique.Controls("TextBoxNiveau2GranulaireSat" & Tab), System.Windows.Forms.TextBox)
             TextBoxGranulaireSat.DataBindings.Clear()
-            TextBoxGranulaireSat.DataBindings.Add(New System.Windows.Forms.Binding("Text", Base_donnee, "MateriauxGranulaire.DegreSat", True))
+            TextBoxGranulaireSat.DataBindings.Add(New System.Windows.Forms.Binding("Text", Base_donnee.MateriauxGranulaire, "DegreSat", True))
             TextBoxGranulaireSat.ReadOnly = True
             TextBoxGranulaireSat.BackColor = SystemColors.ControlLightLight
             Dim TextBoxGranulaireW As System.Windows.Forms.TextBox
             TextBoxGranulaireW = CType(GroupBoxProprieteMecanique.Controls("TextBoxNiveau2GranulaireW" & Tab), System.Windows.Forms.TextBox)
             TextBoxGranulaireW.DataBindings.Clear()
-            TextBoxGranulaireW.DataBindings.Add(New System.Windows.Forms.Binding("Text", Base_donnee, "MateriauxGranulaire.w", True))
+            TextBoxGranulaireW.DataBindings.Add(New System.Windows.Forms.Binding("Text", Base_donnee.MateriauxGranulaire, "w", True))
             TextBoxGranulaireW.ReadOnly = True
             TextBoxGranulaireW.BackColor = SystemColors.ControlLightLight
             Dim TextBoxGranulaireDensite As System.Windows.Forms.TextBox
@@ -605,25 +605,25 @@ Partial Friend Class frmStructure
             TextBoxGranulaireDensite.DataBindings.Clear()
             ' Control names and columns do not match one to one. Densite shows Rhodmax,
             ' DensiteGrain shows RhoS, and DensiteSeche shows Rhod.
-            TextBoxGranulaireDensite.DataBindings.Add(New System.Windows.Forms.Binding("Text", Base_donnee, "MateriauxGranulaire.Rhodmax", True))
+            TextBoxGranulaireDensite.DataBindings.Add(New System.Windows.Forms.Binding("Text", Base_donnee.MateriauxGranulaire, "Rhodmax", True))
             TextBoxGranulaireDensite.ReadOnly = True
             TextBoxGranulaireDensite.BackColor = SystemColors.ControlLightLight
             Dim TextBoxGranulaireDensiteGrain As System.Windows.Forms.TextBox
             TextBoxGranulaireDensiteGrain = CType(GroupBoxProprieteMecanique.Controls("TextBoxNiveau2GranulaireDensiteGrain" & Tab), System.Windows.Forms.TextBox)
             TextBoxGranulaireDensiteGrain.DataBindings.Clear()
-            TextBoxGranulaireDensiteGrain.DataBindings.Add(New System.Windows.Forms.Binding("Text", Base_donnee, "MateriauxGranulaire.RhoS", True))
+            TextBoxGranulaireDensiteGrain.DataBindings.Add(New System.Windows.Forms.Binding("Text", Base_donnee.MateriauxGranulaire, "RhoS", True))
             TextBoxGranulaireDensiteGrain.ReadOnly = True
             TextBoxGranulaireDensiteGrain.BackColor = SystemColors.ControlLightLight
             Dim TextBoxGranulaireDensiteSeche As System.Windows.Forms.TextBox
             TextBoxGranulaireDensiteSeche = CType(GroupBoxProprieteMecanique.Controls("TextBoxNiveau2GranulaireDensiteSeche" & Tab), System.Windows.Forms.TextBox)
             TextBoxGranulaireDensiteSeche.DataBindings.Clear()
-            TextBoxGranulaireDensiteSeche.DataBindings.Add(New System.Windows.Forms.Binding("Text", Base_donnee, "MateriauxGranulaire.Rhod", True))
+            TextBoxGranulaireDensiteSeche.DataBindings.Add(New System.Windows.Forms.Binding("Text", Base_donnee.MateriauxGranulaire, "Rhod", True))
             TextBoxGranulaireDensiteSeche.ReadOnly = True
             TextBoxGranulaireDensiteSeche.BackColor = SystemColors.ControlLightLight
             Dim TextBoxGranulaireAbs As System.Windows.Forms.TextBox
             TextBoxGranulaireAbs = CType(GroupBoxProprieteMecanique.Controls("TextBoxNiveau2GranulaireAbs" & Tab), System.Windows.Forms.TextBox)
             TextBoxGranulaireAbs.DataBindings.Clear()
-            TextBoxGranulaireAbs.DataBindings.Add(New System.Windows.Forms.Binding("Text", Base_donnee, "MateriauxGranulaire.Abs", True))
+            TextBoxGranulaireAbs.DataBindings.Add(New System.Windows.Forms.Binding("Text", Base_donnee.MateriauxGranulaire, "Abs", True))
             TextBoxGranulaireAbs.ReadOnly = True
             TextBoxGranulaireAbs.BackColor = SystemColors.ControlLightLight
             Dim GroupBoxCommentaire As System.Windows.Forms.GroupBox
@@ -632,7 +632,7 @@ Partial Friend Class frmStructure
             LabelCommentaireMateriau = CType(GroupBoxCommentaire.Controls("LabelInfoMateriau" & Tab), System.Windows.Forms.Label)
             LabelCommentaireMateriau.DataBindings.Clear()
             ' The description is bound to the same current row as the nine level 2 fields.
-            LabelCommentaireMateriau.DataBindings.Add(New System.Windows.Forms.Binding("Text", Base_donnee, "MateriauxGranulaire.Description", True))
+            LabelCommentaireMateriau.DataBindings.Add(New System.Windows.Forms.Binding("Text", Base_donnee.MateriauxGranulaire, "Description", True))
             LabelCommentaireMateriau.Visible = True
             Dim LabelCommentaireMateriauFixe As System.Windows.Forms.Label
             LabelCommentaireMateriauFixe = CType(GroupBoxCommentaire.Controls("LabelInfoMateriauFixe" & Tab), System.Windows.Forms.Label)
@@ -640,7 +640,7 @@ Partial Friend Class frmStructure
 
             TextBoxHmax.DataBindings.Clear()
             ' Rebinding moves the form-wide thickness boxes to this tab's level 2 row.
-            TextBoxHmax.DataBindings.Add(New System.Windows.Forms.Binding("Text", Base_donnee, "MateriauxGranulaire.Hmax", True))
+            TextBoxHmax.DataBindings.Add(New System.Windows.Forms.Binding("Text", Base_donnee.MateriauxGranulaire, "Hmax", True))
             Try
                 ' If the text is empty or not numeric, CDbl throws and the maximum stored by
                 ' FillByEpaisseur is kept.
@@ -648,7 +648,7 @@ Partial Friend Class frmStructure
             Catch ex As Exception
             End Try
             TextBoxHmin.DataBindings.Clear()
-            TextBoxHmin.DataBindings.Add(New System.Windows.Forms.Binding("Text", Base_donnee, "MateriauxGranulaire.Hmin", True))
+            TextBoxHmin.DataBindings.Add(New System.Windows.Forms.Binding("Text", Base_donnee.MateriauxGranulaire, "Hmin", True))
             Try
                 ' If the text is empty or not numeric, CDbl throws and the minimum stored by
                 ' FillByEpaisseur is kept. The maximum may already have been updated above.

@@ -48,42 +48,52 @@ Partial Class frmStructure
             Me.ComboBoxCouche1.Items(0) = ("Enrobé bitumineux")
             Me.ComboBoxCouche1.Items(1) = ("Matériaux granulaire")
             Me.ComboBoxCouche1.Items(2) = ("Sol")
+            Me.ComboBoxCouche1.Items(3) = ("Autre Couche")
 
             Me.ComboBoxCouche2.Items(0) = ("Enrobé bitumineux")
             Me.ComboBoxCouche2.Items(1) = ("Matériaux granulaire")
             Me.ComboBoxCouche2.Items(2) = ("Sol")
+            Me.ComboBoxCouche2.Items(3) = ("Autre Couche")
 
             Me.ComboBoxCouche3.Items(0) = ("Enrobé bitumineux")
             Me.ComboBoxCouche3.Items(1) = ("Matériaux granulaire")
             Me.ComboBoxCouche3.Items(2) = ("Sol")
+            Me.ComboBoxCouche3.Items(3) = ("Autre Couche")
 
             Me.ComboBoxCouche4.Items(0) = ("Enrobé bitumineux")
             Me.ComboBoxCouche4.Items(1) = ("Matériaux granulaire")
             Me.ComboBoxCouche4.Items(2) = ("Sol")
+            Me.ComboBoxCouche4.Items(3) = ("Autre Couche")
 
             Me.ComboBoxCouche5.Items(0) = ("Enrobé bitumineux")
             Me.ComboBoxCouche5.Items(1) = ("Matériaux granulaire")
             Me.ComboBoxCouche5.Items(2) = ("Sol")
+            Me.ComboBoxCouche5.Items(3) = ("Autre Couche")
 
             Me.ComboBoxCouche6.Items(0) = ("Enrobé bitumineux")
             Me.ComboBoxCouche6.Items(1) = ("Matériaux granulaire")
             Me.ComboBoxCouche6.Items(2) = ("Sol")
+            Me.ComboBoxCouche6.Items(3) = ("Autre Couche")
 
             Me.ComboBoxCouche7.Items(0) = ("Enrobé bitumineux")
             Me.ComboBoxCouche7.Items(1) = ("Matériaux granulaire")
             Me.ComboBoxCouche7.Items(2) = ("Sol")
+            Me.ComboBoxCouche7.Items(3) = ("Autre Couche")
 
             Me.ComboBoxCouche8.Items(0) = ("Enrobé bitumineux")
             Me.ComboBoxCouche8.Items(1) = ("Matériaux granulaire")
             Me.ComboBoxCouche8.Items(2) = ("Sol")
+            Me.ComboBoxCouche8.Items(3) = ("Autre Couche")
 
             Me.ComboBoxCouche9.Items(0) = ("Enrobé bitumineux")
             Me.ComboBoxCouche9.Items(1) = ("Matériaux granulaire")
             Me.ComboBoxCouche9.Items(2) = ("Sol")
+            Me.ComboBoxCouche9.Items(3) = ("Autre Couche")
 
             Me.ComboBoxCouche10.Items(0) = ("Enrobé bitumineux")
             Me.ComboBoxCouche10.Items(1) = ("Matériaux granulaire")
             Me.ComboBoxCouche10.Items(2) = ("Sol")
+            Me.ComboBoxCouche10.Items(3) = ("Autre Couche")
 
             Me.btnValidate.Text = "Valider"
 
@@ -123,42 +133,52 @@ Partial Class frmStructure
             Me.ComboBoxCouche1.Items(0) = ("Asphalt mixture")
             Me.ComboBoxCouche1.Items(1) = ("Granular material")
             Me.ComboBoxCouche1.Items(2) = ("Soil")
+            Me.ComboBoxCouche1.Items(3) = ("Other layer")
 
             Me.ComboBoxCouche2.Items(0) = ("Asphalt mixture")
             Me.ComboBoxCouche2.Items(1) = ("Granular material")
             Me.ComboBoxCouche2.Items(2) = ("Soil")
+            Me.ComboBoxCouche2.Items(3) = ("Other layer")
 
             Me.ComboBoxCouche3.Items(0) = ("Asphalt mixture")
             Me.ComboBoxCouche3.Items(1) = ("Granular material")
             Me.ComboBoxCouche3.Items(2) = ("Soil")
+            Me.ComboBoxCouche3.Items(3) = ("Other layer")
 
             Me.ComboBoxCouche4.Items(0) = ("Asphalt mixture")
             Me.ComboBoxCouche4.Items(1) = ("Granular material")
             Me.ComboBoxCouche4.Items(2) = ("Soil")
+            Me.ComboBoxCouche4.Items(3) = ("Other layer")
 
             Me.ComboBoxCouche5.Items(0) = ("Asphalt mixture")
             Me.ComboBoxCouche5.Items(1) = ("Granular material")
             Me.ComboBoxCouche5.Items(2) = ("Soil")
+            Me.ComboBoxCouche5.Items(3) = ("Other layer")
 
             Me.ComboBoxCouche6.Items(0) = ("Asphalt mixture")
             Me.ComboBoxCouche6.Items(1) = ("Granular material")
             Me.ComboBoxCouche6.Items(2) = ("Soil")
+            Me.ComboBoxCouche6.Items(3) = ("Other layer")
 
             Me.ComboBoxCouche7.Items(0) = ("Asphalt mixture")
             Me.ComboBoxCouche7.Items(1) = ("Granular material")
             Me.ComboBoxCouche7.Items(2) = ("Soil")
+            Me.ComboBoxCouche7.Items(3) = ("Other layer")
 
             Me.ComboBoxCouche8.Items(0) = ("Asphalt mixture")
             Me.ComboBoxCouche8.Items(1) = ("Granular material")
             Me.ComboBoxCouche8.Items(2) = ("Soil")
+            Me.ComboBoxCouche8.Items(3) = ("Other layer")
 
             Me.ComboBoxCouche9.Items(0) = ("Asphalt mixture")
             Me.ComboBoxCouche9.Items(1) = ("Granular material")
             Me.ComboBoxCouche9.Items(2) = ("Soil")
+            Me.ComboBoxCouche9.Items(3) = ("Other layer")
 
             Me.ComboBoxCouche10.Items(0) = ("Asphalt mixture")
             Me.ComboBoxCouche10.Items(1) = ("Granular material")
             Me.ComboBoxCouche10.Items(2) = ("Soil")
+            Me.ComboBoxCouche10.Items(3) = ("Other layer")
 
             Me.btnValidate.Text = "Validate"
 

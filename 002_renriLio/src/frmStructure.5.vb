@@ -440,11 +440,11 @@ Partial Friend Class frmStructure
             MateriauxSolTableAdapter.FillBySolLaboNiveau1(Base_donnee.MateriauxSol, NomSol)
             'On retire la lien avec comboboxsol
             ComboBoxNiveau1SolLab.DataBindings.Clear()
-            ' The list is bound to the whole DataSet with a "table.column" DisplayMember, so it
+            ' The list is bound to the MateriauxSol table, so it
             ' shows whatever MateriauxSol holds at any moment. A later fill of that table, such as
             ' FillByClasseSol in DeterminerParametreSol, changes this list too.
-            ComboBoxNiveau1SolLab.DataSource = Base_donnee
-            ComboBoxNiveau1SolLab.DisplayMember = "MateriauxSol.NomMateriau"
+            ComboBoxNiveau1SolLab.DataSource = Base_donnee.MateriauxSol
+            ComboBoxNiveau1SolLab.DisplayMember = "NomMateriau"
             ' Binding a DataSource selects the first row, so the index is reset to -1 to leave no
             ' material chosen until the user picks one.
             ComboBoxNiveau1SolLab.SelectedIndex = -1
@@ -457,8 +457,8 @@ Partial Friend Class frmStructure
             MateriauxSolTableAdapter.FillBySolTerrainNiveau1(Base_donnee.MateriauxSol, NomSol)
             'On retire la lien avec comboboxsol
             ComboBoxNiveau1SolTerrainDonnee.DataBindings.Clear()
-            ComboBoxNiveau1SolTerrainDonnee.DataSource = Base_donnee
-            ComboBoxNiveau1SolTerrainDonnee.DisplayMember = "MateriauxSol.NomMateriau"
+            ComboBoxNiveau1SolTerrainDonnee.DataSource = Base_donnee.MateriauxSol
+            ComboBoxNiveau1SolTerrainDonnee.DisplayMember = "NomMateriau"
             ComboBoxNiveau1SolTerrainDonnee.SelectedIndex = -1
         End If
 

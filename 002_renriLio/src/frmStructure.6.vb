@@ -66,10 +66,10 @@ Partial Class frmStructure
                     ' Adding a second Text binding without clearing would raise an error, since a
                     ' property can hold only one binding.
                     .DataBindings.Clear()
-                    ' The binding uses the same source object and the "MateriauxSol." path prefix
+                    ' The binding uses the same MateriauxSol table
                     ' as the material combo boxes. They therefore share one position in the form's
                     ' binding context, and the box shows the row that is current in the combo.
-                    .DataBindings.Add(New Binding("Text", Base_donnee, "MateriauxSol.k1", True))
+                    .DataBindings.Add(New Binding("Text", Base_donnee.MateriauxSol, "k1", True))
                     .ReadOnly = True
                     ' ReadOnly with the ControlLightLight color marks a value taken from the
                     ' database. Window color with ReadOnly off marks a value the user types.
@@ -78,14 +78,14 @@ Partial Class frmStructure
 
                 With CType(GRP_propriete.Controls("TextBoxNiveau1SolK2Lab" + Tab), TextBox)
                     .DataBindings.Clear()
-                    .DataBindings.Add(New Binding("Text", Base_donnee, "MateriauxSol.k2", True))
+                    .DataBindings.Add(New Binding("Text", Base_donnee.MateriauxSol, "k2", True))
                     .ReadOnly = True
                     .BackColor = SystemColors.ControlLightLight
                 End With
 
                 With CType(GRP_propriete.Controls("TextBoxNiveau1SolK3Lab" + Tab), TextBox)
                     .DataBindings.Clear()
-                    .DataBindings.Add(New Binding("Text", Base_donnee, "MateriauxSol.k3", True))
+                    .DataBindings.Add(New Binding("Text", Base_donnee.MateriauxSol, "k3", True))
                     .ReadOnly = True
                     .BackColor = SystemColors.ControlLightLight
                 End With
@@ -94,7 +94,7 @@ Partial Class frmStructure
                 GRP_propriete = Onglet.Controls("GroupBoxCommentaire" + Tab)
                 With CType(GRP_propriete.Controls("LabelInfoMateriau" + Tab), Label)
                     .DataBindings.Clear()
-                    .DataBindings.Add(New Binding("Text", Base_donnee, "MateriauxSol.Description", True))
+                    .DataBindings.Add(New Binding("Text", Base_donnee.MateriauxSol, "Description", True))
                     .Visible = True
                 End With
                 CType(GRP_propriete.Controls("LabelInfoMateriauFixe" + Tab), Label).Visible = True
@@ -124,7 +124,7 @@ Partial Class frmStructure
 
                     With CType(GRP_propriete.Controls("TextBoxNiveau1SolTerrain" + Tab), TextBox)
                         .DataBindings.Clear()
-                        .DataBindings.Add(New Binding("Text", Base_donnee, "MateriauxSol.Deflecto", True))
+                        .DataBindings.Add(New Binding("Text", Base_donnee.MateriauxSol, "Deflecto", True))
                         .ReadOnly = True
                         .BackColor = SystemColors.ControlLightLight
                     End With
@@ -133,7 +133,7 @@ Partial Class frmStructure
                     GRP_propriete = Onglet.Controls("GroupBoxCommentaire" + Tab)
                     With CType(GRP_propriete.Controls("LabelInfoMateriau" + Tab), Label)
                         .DataBindings.Clear()
-                        .DataBindings.Add(New Binding("Text", Base_donnee, "MateriauxSol.Description", True))
+                        .DataBindings.Add(New Binding("Text", Base_donnee.MateriauxSol, "Description", True))
                         .Visible = True
                     End With
                     CType(GRP_propriete.Controls("LabelInfoMateriauFixe" + Tab), Label).Visible = True
@@ -168,11 +168,11 @@ Partial Class frmStructure
             MateriauxSolTableAdapter.FillBySolNiveau2(Base_donnee.MateriauxSol, Nom_materiau)
             'Lier la table à l'objet
             .DataBindings.Clear()
-            ' Binding to the whole DataSet with a "MateriauxSol." member keeps the list on the
+            ' Binding to the MateriauxSol table keeps the list on the
             ' same position as the text boxes bound in
             ' DeterminerParametreMateriauSolNiveau2Selectionne.
-            .DataSource = Base_donnee
-            .DisplayMember = "MateriauxSol.NomMateriau"
+            .DataSource = Base_donnee.MateriauxSol
+            .DisplayMember = "NomMateriau"
             ' Binding a list selects its first row by itself. Resetting to -1 leaves nothing
             ' chosen, so the fields start unlocked until the user picks a material.
             .SelectedIndex = -1
@@ -297,49 +297,49 @@ Partial Class frmStructure
 
             With CType(GRP_propriete.Controls("TextBoxNiveau2SolFineGeorge" + Tab), TextBox)
                 .DataBindings.Clear()
-                .DataBindings.Add(New Binding("Text", Base_donnee, "MateriauxSol.Fine", True))
+                .DataBindings.Add(New Binding("Text", Base_donnee.MateriauxSol, "Fine", True))
                 .ReadOnly = True
                 .BackColor = SystemColors.ControlLightLight
             End With
 
             With CType(GRP_propriete.Controls("TextBoxNiveau2SolWoptGeorge" + Tab), TextBox)
                 .DataBindings.Clear()
-                .DataBindings.Add(New Binding("Text", Base_donnee, "MateriauxSol.Wopt", True))
+                .DataBindings.Add(New Binding("Text", Base_donnee.MateriauxSol, "Wopt", True))
                 .ReadOnly = True
                 .BackColor = SystemColors.ControlLightLight
             End With
 
             With CType(GRP_propriete.Controls("TextBoxNiveau2SolWGeorge" + Tab), TextBox)
                 .DataBindings.Clear()
-                .DataBindings.Add(New Binding("Text", Base_donnee, "MateriauxSol.W", True))
+                .DataBindings.Add(New Binding("Text", Base_donnee.MateriauxSol, "W", True))
                 .ReadOnly = True
                 .BackColor = SystemColors.ControlLightLight
             End With
 
             With CType(GRP_propriete.Controls("TextBoxNiveau2SolCuGeorge" + Tab), TextBox)
                 .DataBindings.Clear()
-                .DataBindings.Add(New Binding("Text", Base_donnee, "MateriauxSol.Cu", True))
+                .DataBindings.Add(New Binding("Text", Base_donnee.MateriauxSol, "Cu", True))
                 .ReadOnly = True
                 .BackColor = SystemColors.ControlLightLight
             End With
 
             With CType(GRP_propriete.Controls("TextBoxNiveau2SolRhodmaxGeorge" + Tab), TextBox)
                 .DataBindings.Clear()
-                .DataBindings.Add(New Binding("Text", Base_donnee, "MateriauxSol.Rhodmax", True))
+                .DataBindings.Add(New Binding("Text", Base_donnee.MateriauxSol, "Rhodmax", True))
                 .ReadOnly = True
                 .BackColor = SystemColors.ControlLightLight
             End With
 
             With CType(GRP_propriete.Controls("TextBoxNiveau2SolRhodGeorge" + Tab), TextBox)
                 .DataBindings.Clear()
-                .DataBindings.Add(New Binding("Text", Base_donnee, "MateriauxSol.Rhod", True))
+                .DataBindings.Add(New Binding("Text", Base_donnee.MateriauxSol, "Rhod", True))
                 .ReadOnly = True
                 .BackColor = SystemColors.ControlLightLight
             End With
 
             With CType(GRP_propriete.Controls("TextBoxNiveau2SolILGeorge" + Tab), TextBox)
                 .DataBindings.Clear()
-                .DataBindings.Add(New Binding("Text", Base_donnee, "MateriauxSol.IL", True))
+                .DataBindings.Add(New Binding("Text", Base_donnee.MateriauxSol, "IL", True))
                 .ReadOnly = True
                 .BackColor = SystemColors.ControlLightLight
             End With
@@ -347,7 +347,7 @@ Partial Class frmStructure
             GRP_propriete = Onglet.Controls("GroupBoxCommentaire" + Tab)
             With CType(GRP_propriete.Controls("LabelInfoMateriau" + Tab), Label)
                 .DataBindings.Clear()
-                .DataBindings.Add(New Binding("Text", Base_donnee, "MateriauxSol.Description", True))
+                .DataBindings.Add(New Binding("Text", Base_donnee.MateriauxSol, "Description", True))
                 .Visible = True
             End With
             CType(GRP_propriete.Controls("LabelInfoMateriauFixe" + Tab), Label).Visible = True
@@ -468,10 +468,10 @@ Partial Class frmStructure
             AutreMateriauTableAdapter.FillByType(Base_donnee.AutreMateriau, "isolant")
             'Lier data avec les objets
             .DataBindings.Clear()
-            ' Same shared source and path prefix as the bindings in
+            ' Same table as the bindings in
             ' ActualiserParametreAutreMateriau, so the chosen row drives those text boxes.
-            .DataSource = Base_donnee
-            .DisplayMember = "AutreMateriau.NomMateriau"
+            .DataSource = Base_donnee.AutreMateriau
+            .DisplayMember = "NomMateriau"
             ' Starts with no material chosen, so ActualiserParametreAutreMateriau takes its empty
             ' branch.
             .SelectedIndex = -1
@@ -556,28 +556,28 @@ Partial Class frmStructure
                 .DataBindings.Clear()
                 ' Each binding follows the current AutreMateriau row chosen in
                 ' ComboBoxAutreMateriau.
-                .DataBindings.Add(New Binding("Text", Base_donnee, "AutreMateriau.Module", True))
+                .DataBindings.Add(New Binding("Text", Base_donnee.AutreMateriau, "Module", True))
                 .ReadOnly = True
                 .BackColor = SystemColors.Control
             End With
 
             With CType(GroupBoxProprieteCoucheAutre.Controls("TextBoxResistanceC" + Tab), TextBox)
                 .DataBindings.Clear()
-                .DataBindings.Add(New Binding("Text", Base_donnee, "AutreMateriau.ResistanceC", True))
+                .DataBindings.Add(New Binding("Text", Base_donnee.AutreMateriau, "ResistanceC", True))
                 .ReadOnly = True
                 .BackColor = SystemColors.Control
             End With
 
             With CType(GroupBoxProprieteCoucheAutre.Controls("TextBoxKu" + Tab), TextBox)
                 .DataBindings.Clear()
-                .DataBindings.Add(New Binding("Text", Base_donnee, "AutreMateriau.GelKu", True))
+                .DataBindings.Add(New Binding("Text", Base_donnee.AutreMateriau, "GelKu", True))
                 .ReadOnly = True
                 .BackColor = SystemColors.Control
             End With
 
             With CType(GroupBoxProprieteCoucheAutre.Controls("TextBoxKf" + Tab), TextBox)
                 .DataBindings.Clear()
-                .DataBindings.Add(New Binding("Text", Base_donnee, "AutreMateriau.GelKf", True))
+                .DataBindings.Add(New Binding("Text", Base_donnee.AutreMateriau, "GelKf", True))
                 .ReadOnly = True
                 .BackColor = SystemColors.Control
             End With
@@ -586,27 +586,27 @@ Partial Class frmStructure
             ' set elsewhere.
             With CType(GroupBoxProprieteCoucheAutre.Controls("TextBoxW" + Tab), TextBox)
                 .DataBindings.Clear()
-                .DataBindings.Add(New Binding("Text", Base_donnee, "AutreMateriau.Gelw", True))
+                .DataBindings.Add(New Binding("Text", Base_donnee.AutreMateriau, "Gelw", True))
             End With
 
             With CType(GroupBoxProprieteCoucheAutre.Controls("TextBoxMasseVolumique" + Tab), TextBox)
                 .DataBindings.Clear()
-                .DataBindings.Add(New Binding("Text", Base_donnee, "AutreMateriau.GelMvSeche", True))
+                .DataBindings.Add(New Binding("Text", Base_donnee.AutreMateriau, "GelMvSeche", True))
             End With
 
             With CType(GroupBoxProprieteCoucheAutre.Controls("textboxfine" + Tab), TextBox)
                 .DataBindings.Clear()
-                .DataBindings.Add(New Binding("Text", Base_donnee, "AutreMateriau.GelFines", True))
+                .DataBindings.Add(New Binding("Text", Base_donnee.AutreMateriau, "GelFines", True))
             End With
 
             With CType(GroupBoxProprieteCoucheAutre.Controls("TextBoxSp0" + Tab), TextBox)
                 .DataBindings.Clear()
-                .DataBindings.Add(New Binding("Text", Base_donnee, "AutreMateriau.GelSpo", True))
+                .DataBindings.Add(New Binding("Text", Base_donnee.AutreMateriau, "GelSpo", True))
             End With
 
             With CType(GroupBoxProprieteCoucheAutre.Controls("TextBoxKs" + Tab), TextBox)
                 .DataBindings.Clear()
-                .DataBindings.Add(New Binding("Text", Base_donnee, "AutreMateriau.Ks", True))
+                .DataBindings.Add(New Binding("Text", Base_donnee.AutreMateriau, "Ks", True))
 
             End With
 

@@ -352,7 +352,7 @@ Partial Class frmStructure
         Me.ComboBoxCouche4.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
         Me.ComboBoxCouche4.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.ComboBoxCouche4.FormattingEnabled = True
-        Me.ComboBoxCouche4.Items.AddRange(New Object() {"Enrobé bitumineux", "Matériaux granulaire", "Sol"})
+        Me.ComboBoxCouche4.Items.AddRange(New Object() {"Enrobé bitumineux", "Matériaux granulaire", "Sol", "Autre Couche"})
         Me.ComboBoxCouche4.Location = New System.Drawing.Point(74, 122)
         Me.ComboBoxCouche4.Margin = New System.Windows.Forms.Padding(2)
         Me.ComboBoxCouche4.Name = "ComboBoxCouche4"
@@ -562,7 +562,7 @@ Partial Class frmStructure
         Me.ComboBoxCouche10.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
         Me.ComboBoxCouche10.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.ComboBoxCouche10.FormattingEnabled = True
-        Me.ComboBoxCouche10.Items.AddRange(New Object() {"Enrobé bitumineux", "Matériaux granulaire", "Sol"})
+        Me.ComboBoxCouche10.Items.AddRange(New Object() {"Enrobé bitumineux", "Matériaux granulaire", "Sol", "Autre Couche"})
         Me.ComboBoxCouche10.Location = New System.Drawing.Point(74, 284)
         Me.ComboBoxCouche10.Margin = New System.Windows.Forms.Padding(2)
         Me.ComboBoxCouche10.Name = "ComboBoxCouche10"
@@ -1032,7 +1032,7 @@ Partial Class frmStructure
         Me.ComboBoxCouche9.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
         Me.ComboBoxCouche9.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.ComboBoxCouche9.FormattingEnabled = True
-        Me.ComboBoxCouche9.Items.AddRange(New Object() {"Enrobé bitumineux", "Matériaux granulaire", "Sol"})
+        Me.ComboBoxCouche9.Items.AddRange(New Object() {"Enrobé bitumineux", "Matériaux granulaire", "Sol", "Autre Couche"})
         Me.ComboBoxCouche9.Location = New System.Drawing.Point(74, 257)
         Me.ComboBoxCouche9.Margin = New System.Windows.Forms.Padding(2)
         Me.ComboBoxCouche9.Name = "ComboBoxCouche9"
@@ -1044,7 +1044,7 @@ Partial Class frmStructure
         Me.ComboBoxCouche8.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
         Me.ComboBoxCouche8.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.ComboBoxCouche8.FormattingEnabled = True
-        Me.ComboBoxCouche8.Items.AddRange(New Object() {"Enrobé bitumineux", "Matériaux granulaire", "Sol"})
+        Me.ComboBoxCouche8.Items.AddRange(New Object() {"Enrobé bitumineux", "Matériaux granulaire", "Sol", "Autre Couche"})
         Me.ComboBoxCouche8.Location = New System.Drawing.Point(74, 230)
         Me.ComboBoxCouche8.Margin = New System.Windows.Forms.Padding(2)
         Me.ComboBoxCouche8.Name = "ComboBoxCouche8"
@@ -1056,7 +1056,7 @@ Partial Class frmStructure
         Me.ComboBoxCouche7.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
         Me.ComboBoxCouche7.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.ComboBoxCouche7.FormattingEnabled = True
-        Me.ComboBoxCouche7.Items.AddRange(New Object() {"Enrobé bitumineux", "Matériaux granulaire", "Sol"})
+        Me.ComboBoxCouche7.Items.AddRange(New Object() {"Enrobé bitumineux", "Matériaux granulaire", "Sol", "Autre Couche"})
         Me.ComboBoxCouche7.Location = New System.Drawing.Point(74, 203)
         Me.ComboBoxCouche7.Margin = New System.Windows.Forms.Padding(2)
         Me.ComboBoxCouche7.Name = "ComboBoxCouche7"
@@ -1068,7 +1068,7 @@ Partial Class frmStructure
         Me.ComboBoxCouche6.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
         Me.ComboBoxCouche6.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.ComboBoxCouche6.FormattingEnabled = True
-        Me.ComboBoxCouche6.Items.AddRange(New Object() {"Enrobé bitumineux", "Matériaux granulaire", "Sol"})
+        Me.ComboBoxCouche6.Items.AddRange(New Object() {"Enrobé bitumineux", "Matériaux granulaire", "Sol", "Autre Couche"})
         Me.ComboBoxCouche6.Location = New System.Drawing.Point(74, 176)
         Me.ComboBoxCouche6.Margin = New System.Windows.Forms.Padding(2)
         Me.ComboBoxCouche6.Name = "ComboBoxCouche6"
@@ -1080,7 +1080,7 @@ Partial Class frmStructure
         Me.ComboBoxCouche5.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
         Me.ComboBoxCouche5.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.ComboBoxCouche5.FormattingEnabled = True
-        Me.ComboBoxCouche5.Items.AddRange(New Object() {"Enrobé bitumineux", "Matériaux granulaire", "Sol"})
+        Me.ComboBoxCouche5.Items.AddRange(New Object() {"Enrobé bitumineux", "Matériaux granulaire", "Sol", "Autre Couche"})
         Me.ComboBoxCouche5.Location = New System.Drawing.Point(74, 149)
         Me.ComboBoxCouche5.Margin = New System.Windows.Forms.Padding(2)
         Me.ComboBoxCouche5.Name = "ComboBoxCouche5"
@@ -1094,7 +1094,7 @@ Partial Class frmStructure
         Me.ComboBoxCouche3.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
         Me.ComboBoxCouche3.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.ComboBoxCouche3.FormattingEnabled = True
-        Me.ComboBoxCouche3.Items.AddRange(New Object() {"Enrobé bitumineux", "Matériaux granulaire", "Sol"})
+        Me.ComboBoxCouche3.Items.AddRange(New Object() {"Enrobé bitumineux", "Matériaux granulaire", "Sol", "Autre Couche"})
         Me.ComboBoxCouche3.Location = New System.Drawing.Point(74, 95)
         Me.ComboBoxCouche3.Margin = New System.Windows.Forms.Padding(2)
         Me.ComboBoxCouche3.Name = "ComboBoxCouche3"
@@ -1106,7 +1106,7 @@ Partial Class frmStructure
         Me.ComboBoxCouche2.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
         Me.ComboBoxCouche2.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.ComboBoxCouche2.FormattingEnabled = True
-        Me.ComboBoxCouche2.Items.AddRange(New Object() {"Enrobé bitumineux", "Matériaux granulaire", "Sol"})
+        Me.ComboBoxCouche2.Items.AddRange(New Object() {"Enrobé bitumineux", "Matériaux granulaire", "Sol", "Autre Couche"})
         Me.ComboBoxCouche2.Location = New System.Drawing.Point(74, 68)
         Me.ComboBoxCouche2.Margin = New System.Windows.Forms.Padding(2)
         Me.ComboBoxCouche2.Name = "ComboBoxCouche2"
@@ -1118,7 +1118,7 @@ Partial Class frmStructure
         Me.ComboBoxCouche1.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
         Me.ComboBoxCouche1.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.ComboBoxCouche1.FormattingEnabled = True
-        Me.ComboBoxCouche1.Items.AddRange(New Object() {"Enrobé bitumineux", "Matériaux granulaire", "Sol"})
+        Me.ComboBoxCouche1.Items.AddRange(New Object() {"Enrobé bitumineux", "Matériaux granulaire", "Sol", "Autre Couche"})
         Me.ComboBoxCouche1.Location = New System.Drawing.Point(74, 41)
         Me.ComboBoxCouche1.Margin = New System.Windows.Forms.Padding(2)
         Me.ComboBoxCouche1.Name = "ComboBoxCouche1"

@@ -106,6 +106,8 @@ Public Class StructureModule5Tests
         Next
         Couche(s, 2).SelectedIndex = 3 : s.NumericUpDownEpaisseur2.Value = 100
         Ctl(Of RadioButton)(s, "RadioButtonCoucheDrainanteTab2").Checked = True
+        ' Spring factor with drainage: 0.82 x (1 + 15.7 % gain x 25 % of the time saturated).
+        Assert.Equal("0.852", Ctl(Of TextBox)(s, "Text_FactorS_dr_FPTab2").Text)
         Couche(s, 3).SelectedIndex = 1 : s.NumericUpDownEpaisseur3.Value = 200
         Ctl(Of ComboBox)(s, "ComboBoxGranulaireTab3").SelectedIndex = 0
         Ctl(Of CheckBox)(s, "CheckBoxNiveau3GranulaireTab3").Checked = True
@@ -141,6 +143,10 @@ Public Class StructureModule5Tests
         Assert.Equal(1, Couche(s, 2).SelectedIndex)
         Assert.Equal(2, Couche(s, 3).SelectedIndex)
         Assert.Equal(-1, Couche(s, 4).SelectedIndex)
+        ' An "Autre couche" row (25 to 100 mm) can become granular again (300 mm).
+        Couche(s, 2).SelectedIndex = 3
+        Couche(s, 2).SelectedIndex = 1
+        Assert.Equal(300D, s.NumericUpDownEpaisseur2.Value)
         s.Hide()
         IO.File.Delete(path)
     End Sub

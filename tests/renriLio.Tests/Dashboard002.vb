@@ -132,14 +132,7 @@ Friend Module Dashboard002
         Ctl(st, "ComboBoxCouche2").SelectedIndex = 1
         Ctl(st, "ComboBoxCouche3").SelectedIndex = 2
         Ctl(st, "NumericUpDownEpaisseur1").Value = asphalt
-        st.TabCouche.SelectedTab = st.Tab1
-        Ctl(st, "ComboBoxEnrobéTab1").SelectedIndex = 0
-        Ctl(st, "ComboBoxBitumeTab1").SelectedIndex = 0
-        Ctl(st, "CheckBoxNiveau3Tab1").Checked = True
-        st.TabCouche.SelectedTab = st.Tab2
-        Ctl(st, "ComboBoxGranulaireTab2").SelectedIndex = 0
-        Ctl(st, "CheckBoxNiveau3GranulaireTab2").Checked = True
-        Ctl(st, "NumericUpDownNiveau3GranulaireTab2").Value = 250
+        FillAsphaltAndGranular(st)
         st.TabCouche.SelectedTab = st.Tab3
         Ctl(st, "ComboBoxSolTab3").SelectedIndex = 0
         Ctl(st, "CheckBoxNiveau2SolTab3").Checked = True
@@ -156,6 +149,18 @@ Friend Module Dashboard002
         st.btnValidate.PerformClick()
         Return st
     End Function
+
+    ''' <summary>Layer 1 asphalt and layer 2 granular material, both with typical values (level 3).</summary>
+    Friend Sub FillAsphaltAndGranular(st As frmStructure)
+        st.TabCouche.SelectedTab = st.Tab1
+        Ctl(st, "ComboBoxEnrobéTab1").SelectedIndex = 0
+        Ctl(st, "ComboBoxBitumeTab1").SelectedIndex = 0
+        Ctl(st, "CheckBoxNiveau3Tab1").Checked = True
+        st.TabCouche.SelectedTab = st.Tab2
+        Ctl(st, "ComboBoxGranulaireTab2").SelectedIndex = 0
+        Ctl(st, "CheckBoxNiveau3GranulaireTab2").Checked = True
+        Ctl(st, "NumericUpDownNiveau3GranulaireTab2").Value = 250
+    End Sub
 
     ''' <summary>Opens the conditions, visits the three tabs as the form asks, and validates.</summary>
     Friend Function FillConditions(d As frmMain) As frmConditions

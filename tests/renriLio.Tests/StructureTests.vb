@@ -31,6 +31,53 @@ Public Class StructureTests
     End Sub
 
     <Fact>
+    Public Sub J5_OtherLayerInsulatingWantsItsGranularCoverDrainingLeavesTheStructure()
+        Session(Sub(s, d)
+                    d.btnPavement.PerformClick()
+                    Dim st = renriLio.My.MyProject.Forms.frmStructure
+                    Ctl(st, "ComboBoxCouche1").SelectedIndex = 0
+                    Ctl(st, "ComboBoxCouche2").SelectedIndex = 1
+                    Ctl(st, "ComboBoxCouche3").SelectedIndex = 3
+                    Ctl(st, "ComboBoxCouche4").SelectedIndex = 2
+                    Assert.Equal("Other layer", Ctl(st, "ComboBoxCouche3").Text)
+                    FillAsphaltAndGranular(st)
+                    st.TabCouche.SelectedTab = st.Tab3
+                    Ctl(st, "RadioButtonCoucheIsolanteTab3").Checked = True
+                    Ctl(st, "ComboBoxAutreMateriauTab3").SelectedIndex = 0
+                    Assert.NotEqual("", Ctl(st, "TextBoxResistanceCTab3").Text)
+                    Ctl(st, "RadioButtonMethode1Tab3").Checked = True
+                    Ctl(st, "NumericUpDownEpaisseur3").Value = 50D
+                    Assert.Equal(50D, Ctl(st, "NumericUpDownEpaisseurIsolantTab3").Value)
+                    st.TabCouche.SelectedTab = st.Tab4
+                    Ctl(st, "ComboBoxSolTab4").SelectedIndex = 0
+                    Ctl(st, "CheckBoxNiveau3SolTab4").Checked = True
+
+                    ' Method 1 wants 450 mm of granular material above the insulation.
+                    st.btnValidate.PerformClick()
+                    Dim info = CType(Ctl(st, "GroupBoxInformation"), GroupBox)
+                    Assert.Contains(info.Controls.OfType(Of Label)(), Function(l) l.Visible AndAlso l.Text = "- Couche 3- Insufficient granular protection thickness")
+                    Assert.Equal(Color.Yellow, d.pnlPavement.BackColor)
+
+                    Ctl(st, "NumericUpDownEpaisseur2").Value = 450D
+                    st.btnValidate.PerformClick()
+                    Assert.Equal(Color.LightGreen, d.pnlPavement.BackColor)
+                    Assert.Equal({"Asphalt mixture", "Granular material", "Insulating Layer", "Soil"}, d.tablePavement.Rows.Cast(Of DataGridViewRow)().Where(Function(r) Not r.IsNewRow).Select(Function(r) CStr(r.Cells(1).Value)))
+
+                    ' A draining layer only scales the seasonal factors (25 % of spring saturated,
+                    ' Sr ref 0.90: 0.82 x 1.039) and is left out of the structure.
+                    d.btnPavement.PerformClick()
+                    Ctl(st, "RadioButtonCoucheDrainanteTab3").Checked = True
+                    Assert.Equal("0.852", Ctl(st, "Text_FactorS_dr_FPTab3").Text)
+                    st.btnValidate.PerformClick()
+                    Assert.Equal(Color.LightGreen, d.pnlPavement.BackColor)
+                    Assert.Equal({"Asphalt mixture", "Granular material", "Soil"}, d.tablePavement.Rows.Cast(Of DataGridViewRow)().Where(Function(r) Not r.IsNewRow).Select(Function(r) CStr(r.Cells(1).Value)))
+                    st.NouveauToolStripMenuItem.PerformClick()
+                    Assert.Equal(0D, Ctl(st, "NumericUpDownEpaisseur3").Value)
+                    Assert.Empty(Messages)
+                End Sub)
+    End Sub
+
+    <Fact>
     Public Sub J6_PavementSavedAndReopenedFromItsM3File()
         Session(Sub(s, d)
                     Dim st = FillPavement(d, 90)

@@ -204,6 +204,16 @@ Namespace My.Resources
         '''<summary>
         '''  Looks up a localized resource of type System.Drawing.Bitmap.
         '''</summary>
+        Friend ReadOnly Property TravauxEnCours() As System.Drawing.Bitmap
+            Get
+                Dim obj As Object = ResourceManager.GetObject("TravauxEnCours", resourceCulture)
+                Return CType(obj, System.Drawing.Bitmap)
+            End Get
+        End Property
+
+        '''<summary>
+        '''  Looks up a localized resource of type System.Drawing.Bitmap.
+        '''</summary>
         Friend ReadOnly Property Zallafen_logo0() As System.Drawing.Bitmap
             Get
                 Dim obj As Object = ResourceManager.GetObject("Zallafen_logo0", resourceCulture)
