@@ -266,7 +266,7 @@ Public Class HomeTests
         Application.DoEvents()
         Cursor.Position = menu.PointToScreen(New Point(menu.Width \ 2, menu.Height \ 2))
         h.Activate()
-        For i = 1 To 50
+        For i = 1 To 250
             Application.DoEvents()
             If Form.ActiveForm Is h Then Exit For
             Threading.Thread.Sleep(20)
