@@ -376,13 +376,11 @@ Friend Class FCharge
                 FHome.PictureBoxFeuxCharge.Image = My.Resources.FeuVert
 
                 ' Indicator 1 derives the frequency from the speed. For example, 0.46 * 90 km/h =
-                ' 41.4. Any other value takes the frequency set in FFrequenceSollicitation.
+                ' 41.4. Any other value keeps the frequency FFrequenceSollicitation stored.
                 If StructureModule3.IndicateurFrequenceSollicitation = 1 Then
                     Dim f As Double
                     f = 0.46 * NumericUpDownVitesseCharge.Value
                     StructureModule3.FrequenceSollicitation = f
-                Else
-                    StructureModule3.FrequenceSollicitation = FFrequenceSollicitation.NumericUpDownFrequence.Value
                 End If
 
 

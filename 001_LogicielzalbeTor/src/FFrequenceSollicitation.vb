@@ -100,6 +100,7 @@ Public Class FFrequenceSollicitation
         StructureModule3.IndicateurFrequenceSollicitation = 2
         RadioButtonImposerFrequence.Checked = True
         NumericUpDownFrequence.Value = Frequence
+        StructureModule3.FrequenceSollicitation = Frequence
     End Sub
     Public Function language()
         If FHome.ChangeToFrancais.Checked = True Then

@@ -321,18 +321,15 @@ Partial Public Class FNbEcas
                                                                     NumericUpDownS0.ValueChanged, NumericUpDownR.ValueChanged
         'Prompt Reliability analysis
         Dim EcasMedian, EcasAdjust, EcasReliability As Double
-        Dim strCalculTotalCheck As String
         Dim ZR, So As Double
         Dim ZValues(,) As Double
         Dim i As Integer
 
         If Me.CheckBoxCalculEcas.Checked = True Then
 
-            strCalculTotalCheck = Me.LabelCalculTotal.Text
-            ' Strips every whitespace character, including spaces between digit groups, before the
-            ' total is read as a number.
-            strCalculTotalCheck = RemoveWhitespace(strCalculTotalCheck)
-            EcasMedian = Val(strCalculTotalCheck)
+            ' The unformatted total CalculNecas kept, not the label with its digit grouping; no
+            ' total (the underscores) gives 0.
+            EcasMedian = If(Me.LabelCalculTotal.Text = "______________", 0, EcasSauvegarde)
         Else
             ' Direct entry is typed in millions of ÉCAS. The calculated total is already a count
             ' of axle loads, so both sources are brought to the same unit here.

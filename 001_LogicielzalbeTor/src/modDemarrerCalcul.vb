@@ -128,7 +128,7 @@ Module modDemarrerCalcul
                     CallAC(CallIndex).TireX(PneuCount) = DistanceBetweenAxel - 2 * radioTires
                 ElseIf FCharge.CheckPneuDouble.Checked = True Then ' --8 roues duales (4 pneu par essieu)
                     ' Dual tires on a full axle, with spacing 1800, radius 150 and dual spacing
-                    ' 340, give X = 0, 340, 1310 and 1500.
+                    ' 340, give X = 0, 340, 1160 and 1500.
                     PneuCount = PneuCount + 1
                     CallAC(CallIndex).TirePress(PneuCount) = FCharge.TextBoxPression.Text / 1000
                     CallAC(CallIndex).TireY(PneuCount) = TireYBases
@@ -140,7 +140,7 @@ Module modDemarrerCalcul
                     PneuCount = PneuCount + 1
                     CallAC(CallIndex).TirePress(PneuCount) = FCharge.TextBoxPression.Text / 1000
                     CallAC(CallIndex).TireY(PneuCount) = TireYBases
-                    CallAC(CallIndex).TireX(PneuCount) = DistanceBetweenAxel - radioTires - DistanceBetweenTires1
+                    CallAC(CallIndex).TireX(PneuCount) = DistanceBetweenAxel - 2 * radioTires - DistanceBetweenTires1
                     PneuCount = PneuCount + 1
                     CallAC(CallIndex).TirePress(PneuCount) = FCharge.TextBoxPression.Text / 1000
                     CallAC(CallIndex).TireY(PneuCount) = TireYBases

@@ -142,6 +142,44 @@ Public Class CalculationTests
         End Try
     End Sub
 
+    ''' <summary>Module 3's Tools › frequency: 25 Hz imposed there is the frequency module 3 stores (issue 19).</summary>
+    <Fact>
+    Public Sub ImposedFrequencyIsStoredByModule3()
+        NewProject()
+        Click(Ui.Home(False).PictureBoxModuleCharge)
+        Forms.FCharge.OptionsToolStripMenuItem.PerformClick()
+        With Forms.FFrequenceSollicitation
+            .RadioButtonImposerFrequence.Checked = True
+            .NumericUpDownFrequence.Value = 25
+            .BoutonValider.PerformClick()
+        End With
+        Forms.FCharge.BoutonValiderCharge.PerformClick()
+        Assert.Equal(25.0, CalculSetup.StructureModule3.FrequenceSollicitation)
+        NewProject()
+    End Sub
+
+    ''' <summary>11R22.5 duals 34 cm apart on a 250 cm full axle: the right pair mirrors the left (issue 19).</summary>
+    <Fact>
+    Public Sub DualTiresOfAFullAxleReachTheSolverSymmetric()
+        Dim h = Home(100)
+        Try
+            Click(h.PictureBoxModuleCharge)
+            With Forms.FCharge
+                .CheckEssieuComplet.Checked = True
+                .TextDistTires1.Value = 34
+                .TextDistAxle.Value = 250
+                .BoutonValiderCharge.PerformClick()
+            End With
+            MouseEnter(h.TableLayoutPanelAccueil)
+            Calculate(h)
+            Dim x = CalculSetup.CallAC(1).TireX
+            Assert.Equal({0.0, 340.0}, {x(1), x(2)})
+            Assert.Equal(x(4) - 340.0, x(3))
+        Finally
+            Done(h)
+        End Try
+    End Sub
+
     <Fact>
     Public Sub J19_ExportWritesTheResultsToTheChosenTextFile()
         Dim h = Home(100)

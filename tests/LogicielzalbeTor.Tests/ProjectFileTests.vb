@@ -45,6 +45,38 @@ Public Class ProjectFileTests
         IO.File.Delete(path)
     End Sub
 
+    ''' <summary>
+    ''' Module 2 by calculation (issue 19): National rural road, DJMA 12000, D 55 %, 2 lanes, C 18 %,
+    ''' default CA, J 300, 20 years, 2.5 %; the design ESALs, as typed and from its saved file.
+    ''' </summary>
+    <Fact>
+    Public Sub CalculatedTrafficGivesItsDesignEsals()
+        NewProject()
+        Dim f = Objectives()
+        Dim path = TempFile(".zalbetorM2")
+        f.CheckBoxCalculEcas.Checked = True
+        Ctl(Of ComboBox)(f, "ComboBoxClasseRoute").SelectedIndex = 1
+        f.TextBoxDJMA.Text = "12000" : f.TextBoxProportionD.Text = "55"
+        Ctl(Of ComboBox)(f, "ComboBoxNbVoies").SelectedIndex = 1
+        f.TextBoxProportionC.Text = "18" : f.RadioButtonValeurDefault.Checked = True
+        f.TextBoxNbJourJ.Text = "300" : f.TextBoxDureeVie.Text = "20" : f.TextBoxTauxAccr.Text = "2.5"
+        FileDialog(path, Sub() f.EnregistrersousToolStripMenuItem.PerformClick())
+        f.BoutonValiderNbEcas.PerformClick()
+        Dim typed = CalculSetup.StructureObjectifConception.ParametreNBECAS
+        Assert.InRange(typed, 26.7, 26.8)
+
+        ' File, New; module 2 opens the file.
+        NewProject()
+        Click(Home().PictureBoxModuleObjectifs)
+        f = Logiciel_zalbeTor.My.MyProject.Forms.FNbEcas
+        FileDialog(path, Sub() f.OuvrirToolStripMenuItem.PerformClick())
+        f.BoutonValiderNbEcas.PerformClick()
+        Assert.Equal(typed, CalculSetup.StructureObjectifConception.ParametreNBECAS)
+        ' File, New keeps module 2's calculated-traffic flag for the next save: direct entry again.
+        f.CheckBoxSaisieEcas.Checked = True
+        IO.File.Delete(path)
+    End Sub
+
     ''' <summary>Modules 1 to 5 filled and validated from their tiles.</summary>
     Private Shared Sub FiveModules(nom As String)
         Dim h = Home(False)
