@@ -242,8 +242,9 @@ Partial Public Class FClimat
                 Me.Hide()
             End If
         End If
-        ' The flag serves this one close: Mono shows this same form again when the editor closes.
-        ModificationClimat = False
+        ' Mono validates every bound box on closing, and one left empty vetoes the close: the
+        ' editor's close goes through, so that the next FClimat reads the saved rows.
+        If ModificationClimat Then eventArgs.Cancel = False
     End Sub
 
     ''' <summary>

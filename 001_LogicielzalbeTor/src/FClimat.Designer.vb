@@ -1544,7 +1544,7 @@ Partial Class FClimat
         Me.TableAdapterManager.AutreMateriauTableAdapter = Nothing
         Me.TableAdapterManager.BackupDataSetBeforeUpdate = False
         Me.TableAdapterManager.ClassesVehiculeTableAdapter = Nothing
-        Me.TableAdapterManager.ConditionClimatique1TableAdapter = Nothing
+        Me.TableAdapterManager.ConditionClimatique1TableAdapter = Me.ConditionClimatique1TableAdapter1
         Me.TableAdapterManager.ConditionClimatiqueTableAdapter = Me.ConditionClimatiqueTableAdapter
         Me.TableAdapterManager.EnrobeTableAdapter = Nothing
         Me.TableAdapterManager.FacteurSaisonnierTableAdapter = Nothing

@@ -62,7 +62,7 @@ Public Class FFacteurSaisonnier
 
         ' verifie que les données sont entrée dans chaque colonne avant d'enregistrer la base de données
 
-        Dim lignes As Integer = DataGridViewFAS.RowCount
+        Dim lignes As Integer = FacteurSaisonnierBindingSource.Count
         Dim colonnes As Integer = DataGridViewFAS.ColumnCount
         Dim i As Integer
         Dim j As Integer
@@ -70,8 +70,9 @@ Public Class FFacteurSaisonnier
         ' Moving the current cell ends any edit in progress, so a value still being typed is in
         ' the cell before the checks read it.
         DataGridViewFAS.CurrentCell = DataGridViewFAS.Rows(0).Cells(0)
-        ' The grid has no new-row line (rows are added with the navigator), so every row is
-        ' checked.
+        ' The grid has no new-row line (rows are added with the navigator), so every row of the
+        ' table is checked; under Mono, the move above leaves an empty extra line after a row just
+        ' added, which is not counted.
         For i = 0 To lignes - 1
             If IsNothing(DataGridViewFAS.Rows(i).Cells(0).Value) Then
                 erreur = 1
@@ -128,7 +129,7 @@ Public Class FFacteurSaisonnier
             ' written, with inserts first, then updates, then deletes.
             Me.TableAdapterManager.UpdateAll(Me.Donnee_logicielDataSet)
             ' Redraws the grid from the table: under Mono, a row added with the navigator leaves an
-            ' empty extra line in the grid once saved, which would stop the next save.
+            ' empty extra line in the grid once saved.
             Me.FacteurSaisonnierBindingSource.ResetBindings(False)
             ' This is reset only after a successful write, so a failed save still leads to the
             ' prompt on closing.

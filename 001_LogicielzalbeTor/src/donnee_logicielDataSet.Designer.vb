@@ -1353,6 +1353,7 @@ Partial Public Class donnee_logicielDataSet
             Me.columnCle.AllowDBNull = false
             Me.columnCle.Unique = true
             Me.columnCle.MaxLength = 255
+            Me.columnDonneeEnrobé.DefaultValue = CType(false,Boolean)
         End Sub
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _

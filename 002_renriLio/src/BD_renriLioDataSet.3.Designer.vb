@@ -1382,6 +1382,7 @@ Partial Public Class BD_renriLioDataSet
             Me.columnCle.AllowDBNull = false
             Me.columnCle.Unique = true
             Me.columnCle.MaxLength = 255
+            Me.columnDonneeEnrobé.DefaultValue = CType(false,Boolean)
         End Sub
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
@@ -3358,6 +3359,7 @@ Partial Public Class BD_renriLioDataSet
             Me.columnMaterial.AllowDBNull = false
             Me.columnMaterial.Unique = true
             Me.columnMaterial.MaxLength = 255
+            Me.columnDefaut.DefaultValue = CType(false,Boolean)
             Me.columnNomLoi.MaxLength = 255
         End Sub
         

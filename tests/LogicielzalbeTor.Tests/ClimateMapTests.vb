@@ -60,6 +60,35 @@ Public Class ClimateMapTests
     End Sub
 
     <Fact>
+    Public Sub ManualClimateSavedInTheDatabaseIsFoundByTheSearch()
+        Dim c = Form()
+        Try
+            ' Manual tab, air temperatures, "save in the database" ticked.
+            c.TabControlTemperature.SelectTab("TabPageManuel")
+            c.RadioButtonAir.Checked = True
+            c.NumericUpDownHivers.Value = 120 : c.TextBoxTHivers.Text = "-15"
+            c.CheckBoxSauvegardeBaseDonnee.Checked = True
+            Dim nom = "Essai " & Guid.NewGuid().ToString("N").Substring(0, 8)
+            c.TextBoxNomSauvegarde.Text = nom
+            ' Away from every station (and from the test's earlier ones).
+            Dim lat = Math.Round(53 + New Random().NextDouble(), 3)
+            c.TextBoxLatSauvegarde.Text = CStr(lat) : c.TextBoxLonSauvegarde.Text = "-58.3" : c.TextBoxElevSauvegarde.Text = "10"
+            Assert.Empty(Messages(Sub() c.BoutonValider.PerformClick()))
+
+            ' Module 4 again: it is the map's nearest station to a search 0.05° from it, and it
+            ' shows when picked in the list.
+            c = Form()
+            c.TextBox1.Text = CStr(lat + 0.05) : c.TextBox2.Text = "-58.3"
+            c.Button1.PerformClick()
+            Assert.Equal(nom, c.DataGridView2.Rows.Cast(Of DataGridViewRow)().OrderBy(Function(r) CDbl(r.Cells(4).Value)).First().Cells(1).Value)
+            c.CleComboBox.SelectedIndex = c.CleComboBox.FindStringExact(nom)
+            AssertShows(c, nom)
+        Finally
+            c.Hide()
+        End Try
+    End Sub
+
+    <Fact>
     Public Sub SearchWithoutCoordinatesAsksForThem()
         Dim c = Form()
         Try

@@ -16,6 +16,8 @@ Public Class DatabaseFormsTests
     <Fact>
     Public Sub ClimateRowsAreChangedAndAddedInTheDatabase()
         Dim ds = Db()
+        ' Module 4 opened afresh: no station picked yet.
+        Logiciel_zalbeTor.My.MyProject.Forms.FClimat.Dispose()
         Dim c = Logiciel_zalbeTor.My.MyProject.Forms.FClimat
         c.Show()
         ' Tools › Modify the database: FClimat closes and the editor opens.
@@ -26,15 +28,16 @@ Public Class DatabaseFormsTests
             Dim g = m.ConditionClimatiqueDataGridView
             Dim nom = CStr(g.Rows(2).Cells(0).Value)
             g.Rows(2).Cells(12).Value = 222
-            ' A new station typed in the grid's last row.
+            ' A new station typed in the grid's last row, its asphalt-temperature box left unticked.
             m.BindingNavigatorAddNewItem.PerformClick()
             Dim n = g.RowCount - 1
             g.CurrentCell = g.Rows(n).Cells(0)
             Dim nouveau = "Essai " & Guid.NewGuid().ToString("N").Substring(0, 8)
-            Dim valeurs As Object() = {nouveau, 1.5, 90, -12.5, 120, 0.5, 30, 8, 60, 17, 65, True, 150, 47.0, -71.0}
-            For j = 0 To 12
+            Dim valeurs As Object() = {nouveau, 1.5, 90, -12.5, 120, 0.5, 30, 8, 60, 17, 65}
+            For j = 0 To 10
                 g.Rows(n).Cells(j).Value = valeurs(j)
             Next
+            g.Rows(n).Cells(12).Value = 150
             Assert.Empty(Messages(Sub() m.EnregistrerToolStripButton.PerformClick()))
 
             Call New ConditionClimatiqueTableAdapter().Fill(ds.ConditionClimatique)
@@ -42,7 +45,15 @@ Public Class DatabaseFormsTests
             Dim r = ds.ConditionClimatique.FindByCle(nouveau)
             Assert.Equal(-12.5, r.TemperatureHiver)
             Assert.Equal(120, r.DureeHiver)
-            Assert.True(r.DonneeEnrobé)
+            Assert.False(r.DonneeEnrobé)
+
+            ' Back in module 4, its list holds the saved rows.
+            m.BoutonValider.PerformClick()
+            c = Logiciel_zalbeTor.My.MyProject.Forms.FClimat
+            Assert.True(c.Visible)
+            c.CleComboBox.SelectedIndex = c.CleComboBox.FindStringExact(nouveau)
+            Assert.Equal(120D, c.DureeHiversNumericUpDown.Value)
+            Assert.Equal("-12.5", c.TextBoxTHiversAirTab2.Text)
         Finally
             m.Close()
             c.Hide()
@@ -50,7 +61,7 @@ Public Class DatabaseFormsTests
     End Sub
 
     <Fact>
-    Public Sub SeasonalFactorIsChangedAndAZeroFactorRefused()
+    Public Sub SeasonalFactorsRefusedThenCorrectedAreSaved()
         Dim ds = Db()
         ' Module 5 › Seasonal parameter › Seasonal factor.
         Dim s = Logiciel_zalbeTor.My.MyProject.Forms.FStructure
@@ -64,25 +75,27 @@ Public Class DatabaseFormsTests
             Dim classe = CStr(g.Rows(1).Cells(0).Value)
             Dim hiver = Math.Round(CDbl(g.Rows(1).Cells(2).Value) + 0.25, 2)
 
-            ' A new class, added with the navigator, is saved; so is a change made after it.
+            ' A zero winter factor and a new class, added with the navigator, whose thaw-start
+            ' factor is left empty: the save is refused, with a message for each.
+            g.Rows(1).Cells(2).Value = 0
             f.BindingNavigatorAddNewItem.PerformClick()
             Dim n = g.RowCount - 1
             g.CurrentCell = g.Rows(n).Cells(0)
             Dim nouveau = "Essai " & Guid.NewGuid().ToString("N").Substring(0, 8)
-            Dim valeurs As Object() = {nouveau, 1.1, 2.2, 3.3, 4.4, 1}
+            Dim valeurs As Object() = {nouveau, 1.1, 2.2, DBNull.Value, 4.4, 1}
             For j = 0 To 5
                 g.Rows(n).Cells(j).Value = valeurs(j)
             Next
-            Assert.Empty(Messages(Sub() f.EnregistrerToolStripButton.PerformClick()))
+            Assert.Equal({"Entrer un facteur non nul à la colonne 3 et à ligne 2", "Entrer un facteur non nul à la colonne 4 et à ligne " & n + 1},
+                         Messages(Sub() f.EnregistrerToolStripButton.PerformClick()))
 
-            g.Rows(1).Cells(2).Value = 0
-            Assert.Single(Messages(Sub() f.EnregistrerToolStripButton.PerformClick()))
+            ' Corrected, the grid is saved.
             g.Rows(1).Cells(2).Value = hiver
+            g.Rows(n).Cells(3).Value = 3.3
             Assert.Empty(Messages(Sub() f.EnregistrerToolStripButton.PerformClick()))
-
             Call New FacteurSaisonnierTableAdapter().Fill(ds.FacteurSaisonnier)
             Assert.Equal(hiver, ds.FacteurSaisonnier.FindByClasseMateriau(classe).FASHiver)
-            Assert.Equal(4.4, ds.FacteurSaisonnier.FindByClasseMateriau(nouveau).FASFinDegel)
+            Assert.Equal(3.3, ds.FacteurSaisonnier.FindByClasseMateriau(nouveau).FASDebutDegel)
         Finally
             f.Close()
             s.Hide()

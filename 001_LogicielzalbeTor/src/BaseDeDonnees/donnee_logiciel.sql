@@ -16,7 +16,7 @@ CREATE TABLE [ConditionClimatique] (
   [DureeFinPrintemps] INTEGER,
   [TemperatureEte] DOUBLE,
   [DureeEte] INTEGER,
-  [DonneeEnrobé] BOOLEAN,
+  [DonneeEnrobé] BOOLEAN NOT NULL DEFAULT 0,
   [EcartTypeIG] DOUBLE,
   [Lat] DOUBLE,
   [Long] DOUBLE,

@@ -6,7 +6,7 @@
 
 CREATE TABLE [PerezBilodeauDore] (
   [Material] VARCHAR(255) NOT NULL,
-  [Defaut] BOOLEAN,
+  [Defaut] BOOLEAN NOT NULL DEFAULT 0,
   [NomLoi] VARCHAR(255),
   [b1_PC] DOUBLE,
   [c1_PC] DOUBLE,
