@@ -20,6 +20,15 @@ Partial Public Class FGel
         myEncoder.GetBytes(Clipboard.GetText())
         oFileStream.Write(GetEncodedDataChar, 0, GetEncodedDataChar.Length)
         oFileStream.Close()
-        Process.Start(strFilePath)
+        ' Where no viewer can open the file, a message tells where it was written.
+        Try
+            Process.Start(strFilePath)
+        Catch ex As Exception
+            If FHome.ChangeToFrancais.Checked Then
+                MsgBox("Le fichier SSR a été enregistré dans : " & strFilePath, MsgBoxStyle.Information, "SSR")
+            Else
+                MsgBox("The SSR file was saved in: " & strFilePath, MsgBoxStyle.Information, "SSR")
+            End If
+        End Try
     End Sub
 End Class

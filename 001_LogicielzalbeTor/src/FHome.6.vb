@@ -170,7 +170,16 @@ Partial Public Class FHome
     Private Sub OuvrirLaBaseDeDonnéesI3cmeToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs) Handles OuvrirLaBaseDeDonnéesI3cmeToolStripMenuItem.Click
 
         ' The data file is opened through its Windows file association, not read by this program.
-        Process.Start(My.Application.Info.DirectoryPath + "\donnee_logiciel.mdb")
+        ' Where no program can open it, a message tells where it is.
+        Try
+            Process.Start(My.Application.Info.DirectoryPath + "\donnee_logiciel.mdb")
+        Catch ex As Exception
+            If ChangeToFrancais.Checked Then
+                MsgBox("La base de données se trouve dans : " & My.Application.Info.DirectoryPath + "\donnee_logiciel.mdb", MsgBoxStyle.Information, "Base de données")
+            Else
+                MsgBox("The database is in: " & My.Application.Info.DirectoryPath + "\donnee_logiciel.mdb", MsgBoxStyle.Information, "Database")
+            End If
+        End Try
 
     End Sub
 

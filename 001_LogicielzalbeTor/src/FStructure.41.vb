@@ -94,10 +94,10 @@ Partial Class FStructure
                         ' This assumes the file name is at least six characters long. A shorter
                         ' name gives Left a negative length.
                         Dim Largo As Integer = Names(NID - 1).Length
-                        Dim AcabaZalbetor As String = Microsoft.VisualBasic.Right(Names(NID - 1), 6)
+                        Dim AcabaZalbetor As String = Microsoft.VisualBasic.Right(Names(NID - 1), 11)
                         Dim Archivo As String = Microsoft.VisualBasic.Left(Names(NID - 1), Largo - 6)
 
-                        ' Under Option Compare Text this test ignores case, so ".I3CM5" is kept as
+                        ' Under Option Compare Text this test ignores case, so ".ZALBETORM5" is kept as
                         ' it is. Any other ending loses its last six characters, and ".zalbetorM5" is
                         ' appended in their place.
                         If AcabaZalbetor <> ".zalbetorM5" Then
@@ -200,7 +200,7 @@ Partial Class FStructure
                     Next I
 
                     Dim Largo As Integer = Names(NID - 1).Length
-                    Dim AcabaZalbetor As String = Microsoft.VisualBasic.Right(Names(NID - 1), 6)
+                    Dim AcabaZalbetor As String = Microsoft.VisualBasic.Right(Names(NID - 1), 11)
                     Dim Archivo As String = Microsoft.VisualBasic.Left(Names(NID - 1), Largo - 6)
 
                     If AcabaZalbetor <> ".zalbetorM5" Then

@@ -99,13 +99,9 @@ Public Class FrostTests
         Dim g = Frost()
         Dim file = IO.Path.Combine(IO.Path.GetTempPath(), "SSR.txt")
         IO.File.Delete(file)
-        Try
-            g.ButtonExport.PerformClick()
-        Catch ex As ComponentModel.Win32Exception
-            ' Under Mono, Process.Start refuses a document that is not executable: the table is
-            ' written and handed on.
-        End Try
-        Dim lines = IO.File.ReadAllLines(file)
+        ' Under Mono, Process.Start refuses a document that is not executable: the table is
+        ' written and its place told.
+        Dim lines = IO.File.ReadAllLines(Messages(Sub() g.ButtonExport.PerformClick()).Single().Replace("The SSR file was saved in: ", ""))
         Assert.Equal({"Jour", "Tp", "Z", "h", "ThBal"}, lines(0).Split(ControlChars.Tab).Where(Function(x) x <> "").ToArray())
         Assert.Equal(g.DataGridView1.Rows.Cast(Of DataGridViewRow).Count(Function(r) Not r.IsNewRow), lines.Length - 1)
         g.Hide()

@@ -229,6 +229,20 @@ Public Class HomeTests
         Next
         Assert.True(IO.File.Exists(IO.Path.Combine(guides, "(FRA) 2019-12-20-Guide de l utilisateur- zalbeTor-ME.pdf")))
         Assert.Single(Messages(Sub() h.SommaireToolStripMenuItem.PerformClick()))
+        ' Nor the database: the handler tells where it is.
+        Dim base = Messages(Sub() h.OuvrirLaBaseDeDonnéesI3cmeToolStripMenuItem.PerformClick()).Single()
+        Assert.True(IO.File.Exists(base.Replace("La base de données se trouve dans : ", "")), base)
+    End Sub
+
+    <Fact>
+    Public Sub DamageAndFrostStepsStartDisabled()
+        ' FHome as the program starts it, before module 5 is validated.
+        Using h As New FHome()
+            Assert.False(h.PictureBoxModuleEndommagement.Enabled)
+            Assert.False(h.PictureBoxModuleGel.Enabled)
+            Assert.False(h.ModèlesDendommagementToolStripMenuItem.Enabled)
+            Assert.False(h.VérificationAuGelToolStripMenuItem.Enabled)
+        End Using
     End Sub
 
     <Fact>
@@ -259,18 +273,23 @@ Public Class HomeTests
         Assert.False(h.ChangeToFrancais.Enabled)
         info.Hide()
         NewProject()
-        ' The French item names the active form: FHome, once the user's pointer is on its menu
-        ' (the window manager gives the focus to the window under the pointer).
+        ' The French item names the active form: FHome, once it is on top with the user's pointer
+        ' on its menu (the window manager gives the focus to the window under the pointer, and a
+        ' form an earlier test left shown may lie there). Done again each second until it is so.
         Dim menu = h.FichierToolStripMenuItem.Owner
-        Cursor.Position = Point.Empty
-        Application.DoEvents()
-        Cursor.Position = menu.PointToScreen(New Point(menu.Width \ 2, menu.Height \ 2))
-        h.Activate()
-        For i = 1 To 250
+        For i = 0 To 1500
+            If i Mod 50 = 0 Then
+                h.BringToFront()
+                Cursor.Position = Point.Empty
+                Application.DoEvents()
+                Cursor.Position = menu.PointToScreen(New Point(menu.Width \ 2, menu.Height \ 2))
+                h.Activate()
+            End If
             Application.DoEvents()
             If Form.ActiveForm Is h Then Exit For
             Threading.Thread.Sleep(20)
         Next
+        Assert.Same(h, Form.ActiveForm)
         Assert.True(h.ChangeToFrancais.Enabled)
         h.ChangeToFrancais.PerformClick()
         Assert.Equal("&Fichier", h.FichierToolStripMenuItem.Text)

@@ -78,18 +78,21 @@ Public Class StructureModule5Tests
     End Sub
 
     <Fact>
-    Public Sub StructureFileIsReadBack()
-        Form()
-        ValidStructure()
-        Dim path = IO.Path.Combine(IO.Path.GetTempPath(), "j10-" & Guid.NewGuid().ToString("N") & ".zalbetorM5")
-        EnregistrementFichierText.SauvegarderModule5_Structure(path, "")
-
+    Public Sub StructureFileIsSavedAndOpenedThroughTheMenu()
         Dim s = Form()
-        s.abrir_estructura_Zalreno(IO.File.ReadAllLines(path).ToList())
+        s.NouveauToolStripMenuItem.PerformClick()
+        ValidStructure()
+        Dim path = IO.Path.Combine(IO.Path.GetTempPath(), "j10-" & Guid.NewGuid().ToString("N"))
+        FileDialog(path & "a.zalbetorM5", Sub() s.EnregistrerToolStripMenuItem.PerformClick())
+        FileDialog(path & "b.zalbetorM5", Sub() s.EnregistrersousToolStripMenuItem.PerformClick())
+        Assert.True(IO.File.Exists(path & "a.zalbetorM5"))
+
+        s = Form()
+        FileDialog(path & "b.zalbetorM5", Sub() s.OuvrirToolStripMenuItem.PerformClick())
         AssertThreeLayers(s)
         Assert.True(s.ValidarEstructura(), Errors(s))
         s.Hide()
-        IO.File.Delete(path)
+        IO.File.Delete(path & "a.zalbetorM5") : IO.File.Delete(path & "b.zalbetorM5")
     End Sub
 
     <Fact>
