@@ -129,6 +129,7 @@ Partial Class FStructure
         GroupBoxProprieteMecaniqueGranulaireTab.Controls.Add(TextBoxNiveau1GranulaireK1DonneeTab)
         GroupBoxProprieteMecaniqueGranulaireTab.Controls.Add(ComboBoxNiveau1GranulaireTab)
         GroupBoxProprieteMecaniqueGranulaireTab.Controls.Add(RadioButtonNiveau1DonneeGranulaireTab)
+        GroupBoxProprieteMecaniqueGranulaireTab.Controls.Add(RadioButtonNiveau1LabGranulaireTab)
         GroupBoxProprieteMecaniqueGranulaireTab.Controls.Add(TextBoxNiveau1GranulaireK3LabTab)
         GroupBoxProprieteMecaniqueGranulaireTab.Controls.Add(TextBoxNiveau1GranulaireK2LabTab)
         GroupBoxProprieteMecaniqueGranulaireTab.Controls.Add(TextBoxNiveau1GranulaireK1LabTab)
@@ -790,6 +791,22 @@ Partial Class FStructure
         End If
         RadioButtonNiveau1DonneeGranulaireTab.UseVisualStyleBackColor = True
         RadioButtonNiveau1DonneeGranulaireTab.Visible = False
+        '
+        ' RadioButtonNiveau1LabGranulaire
+        '
+        RadioButtonNiveau1LabGranulaireTab.AutoSize = True
+        RadioButtonNiveau1LabGranulaireTab.Location = New System.Drawing.Point(18, 40)
+        RadioButtonNiveau1LabGranulaireTab.Name = "RadioButtonNiveau1LabGranulaire" + IndiceCoucheTab
+        RadioButtonNiveau1LabGranulaireTab.Size = New System.Drawing.Size(132, 17)
+        RadioButtonNiveau1LabGranulaireTab.TabIndex = 133
+        RadioButtonNiveau1LabGranulaireTab.TabStop = True
+        If My.Forms.FHome.ChangeToFrancais.Checked = True Then
+            RadioButtonNiveau1LabGranulaireTab.Text = "Mesures de laboratoire"
+        ElseIf My.Forms.FHome.ChangeToAnglais.Checked = True Then
+            RadioButtonNiveau1LabGranulaireTab.Text = "Laboratory measurements"
+        End If
+        RadioButtonNiveau1LabGranulaireTab.UseVisualStyleBackColor = True
+        RadioButtonNiveau1LabGranulaireTab.Visible = False
         '
         ' TextBoxNiveau1GranulaireK3Lab
         '

@@ -278,7 +278,7 @@ Partial Friend Class frmLoad
         Ntires21.SelectedIndexChanged, Ntires22.SelectedIndexChanged, Ntires23.SelectedIndexChanged, Ntires24.SelectedIndexChanged, _
         Inflation1.ValueChanged, Inflation2.ValueChanged, Inflation3.ValueChanged, Inflation4.ValueChanged, Inflation5.ValueChanged, _
         Inflation6.ValueChanged, Inflation7.ValueChanged, Inflation8.ValueChanged, Inflation9.ValueChanged, Inflation10.ValueChanged, _
-        Inflation11.ValueChanged, Inflation12.ValueChanged, Inflation14.ValueChanged, Inflation15.ValueChanged, _
+        Inflation11.ValueChanged, Inflation12.ValueChanged, Inflation13.ValueChanged, Inflation14.ValueChanged, Inflation15.ValueChanged, _
         Inflation16.ValueChanged, Inflation17.ValueChanged, Inflation18.ValueChanged, Inflation19.ValueChanged, Inflation20.ValueChanged, _
         Inflation21.ValueChanged, Inflation22.ValueChanged, Inflation23.ValueChanged, Inflation24.ValueChanged
 

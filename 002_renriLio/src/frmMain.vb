@@ -1182,7 +1182,8 @@ Public Class frmMain
     ''' <summary>
     ''' Analysis parameters need the pavement structure, so the form opens only once the pavement
     ''' panel is LightGreen. The first opening builds the granular and soil lists; later openings
-    ''' only switch the paved or unpaved view.
+    ''' only switch the paved or unpaved view. The station and model lists are filled by the form's
+    ''' Load, or by an opened project, whose choices they keep.
     ''' </summary>
     Private Sub Button4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnConditions.Click
         frmConditions.TabControl1.SelectedIndex = 0
@@ -1192,7 +1193,6 @@ Public Class frmMain
             frmConditions.language_Conditions()
             If FirstTime_Conditions = True Then
                 Call frmConditions.update_GranularesAndSoil()
-                Call frmConditions.updateConditions()
                 FirstTime_Conditions = False
             Else
                 Call frmConditions.show_unpaved_paved()

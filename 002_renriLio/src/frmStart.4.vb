@@ -922,9 +922,9 @@ Partial Public Class frmStart
 
                     ' The plot model is rendered to a PNG file, overwriting any earlier one, and
                     ' then loaded back as a PDF image.
-                    ExporterExtensions.ExportToFile(New PngExporter(), frmResults.PlotDeformTransv_Total.Model, tempFolder & "Pic.png")
+                    ExporterExtensions.ExportToFile(New PngExporter(), frmResults.PlotDeformTransv_Total.Model, IO.Path.Combine(tempFolder, "Pic.png"))
 
-                    Dim Caratula As iTextSharp.text.Image = iTextSharp.text.Image.GetInstance(tempFolder & "Pic.png")
+                    Dim Caratula As iTextSharp.text.Image = iTextSharp.text.Image.GetInstance(IO.Path.Combine(tempFolder, "Pic.png"))
                     ' With fit set to True, the image is scaled to the cell. The middle column is
                     ' 7 of 11 parts of 95% of 582 points, about 352 points wide.
                     Dim pc As New iTextSharp.text.pdf.PdfPCell(Caratula, True)

@@ -48,7 +48,7 @@ Partial Class frmStructure
             ' Material names must match exactly, in French or English. Asphalt at level 1 or 2 and
             ' granular material at level 1 are split; every other layer is copied as a single
             ' layer.
-            If (MateriauCoucheTemporaire(IndiceCapaItem) = "Enrobé Bitumineux" Or MateriauCoucheTemporaire(IndiceCapaItem) = "Asphalt mixture") And (NiveauCoucheTemporaire(IndiceCapaItem) = 1 Or NiveauCoucheTemporaire(IndiceCapaItem) = 2) Then
+            If (MateriauCoucheTemporaire(IndiceCapaItem) = "Enrobé bitumineux" Or MateriauCoucheTemporaire(IndiceCapaItem) = "Asphalt mixture") And (NiveauCoucheTemporaire(IndiceCapaItem) = 1 Or NiveauCoucheTemporaire(IndiceCapaItem) = 2) Then
                 Subdiviserune = 1
                 'si ENROBE avec niveau 1et 2
             ElseIf (MateriauCoucheTemporaire(IndiceCapaItem) = "Matériaux granulaire" Or MateriauCoucheTemporaire(IndiceCapaItem) = "Granular material") And NiveauCoucheTemporaire(IndiceCapaItem) = 1 Then

@@ -120,6 +120,7 @@ Partial Class frmStructure
         GroupBoxProprieteMecaniqueGranulaireTab.Controls.Add(TextBoxNiveau1GranulaireK1DonneeTab)
         GroupBoxProprieteMecaniqueGranulaireTab.Controls.Add(ComboBoxNiveau1GranulaireTab)
         GroupBoxProprieteMecaniqueGranulaireTab.Controls.Add(RadioButtonNiveau1DonneeGranulaireTab)
+        GroupBoxProprieteMecaniqueGranulaireTab.Controls.Add(RadioButtonNiveau1LabGranulaireTab)
         GroupBoxProprieteMecaniqueGranulaireTab.Controls.Add(TextBoxNiveau1GranulaireK3LabTab)
         GroupBoxProprieteMecaniqueGranulaireTab.Controls.Add(TextBoxNiveau1GranulaireK2LabTab)
         GroupBoxProprieteMecaniqueGranulaireTab.Controls.Add(TextBoxNiveau1GranulaireK1LabTab)
@@ -754,6 +755,22 @@ Partial Class frmStructure
         End If
         RadioButtonNiveau1DonneeGranulaireTab.UseVisualStyleBackColor = True
         RadioButtonNiveau1DonneeGranulaireTab.Visible = False
+        ' 
+        ' RadioButtonNiveau1LabGranulaireTab
+        ' 
+        RadioButtonNiveau1LabGranulaireTab.AutoSize = True
+        RadioButtonNiveau1LabGranulaireTab.Location = New System.Drawing.Point(18, 40)
+        RadioButtonNiveau1LabGranulaireTab.Name = "RadioButtonNiveau1LabGranulaire" & Tabname
+        RadioButtonNiveau1LabGranulaireTab.Size = New System.Drawing.Size(132, 17)
+        RadioButtonNiveau1LabGranulaireTab.TabIndex = 133
+        RadioButtonNiveau1LabGranulaireTab.TabStop = True
+        If General.French Then
+            RadioButtonNiveau1LabGranulaireTab.Text = "Mesures de laboratoire"
+        ElseIf General.English Then
+            RadioButtonNiveau1LabGranulaireTab.Text = "Laboratory measurements"
+        End If
+        RadioButtonNiveau1LabGranulaireTab.UseVisualStyleBackColor = True
+        RadioButtonNiveau1LabGranulaireTab.Visible = False
         ' 
         ' TextBoxNiveau1GranulaireK3LabTab
         ' 

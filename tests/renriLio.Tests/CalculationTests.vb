@@ -101,4 +101,49 @@ Public Class CalculationTests
                     Assert.Empty(Messages)
                 End Sub)
     End Sub
+
+    <Fact>
+    Public Sub J4_Axle13InflationChangesItsContactArea()
+        Session(Sub(s, d)
+                    d.btnLoad.PerformClick()
+                    Dim ld = renriLio.My.MyProject.Forms.frmLoad
+                    ld.TrackBar1.Value = 14 : ld.TrackBar1_Scroll()
+                    ' "Same pressure" is ticked: axle 1's pressure goes to every axle.
+                    Dim before = ld.TireSurface13.Text
+                    ld.Inflation1.Value = 450
+                    Assert.Equal(450D, ld.Inflation13.Value)
+                    Assert.NotEqual(before, ld.TireSurface13.Text)
+                    Assert.Equal({ld.TireSurface12.Text, ld.TireSurface14.Text}, {ld.TireSurface13.Text, ld.TireSurface13.Text})
+                End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub J14_OpenedProjectKeepsItsAnalysisParametersAndLevelOneGranularLayer()
+        Session(Sub(s, d)
+                    FillInformation(d)
+                    FillTruck(d)
+                    FillPavement(d, 90)
+                    GranularAtLevel1(d)
+                    d.btnConditions.PerformClick()
+                    Dim c = renriLio.My.MyProject.Forms.frmConditions
+                    c.cbStation.SelectedIndex = 10 : c.cbAC_Fatigue.SelectedIndex = 1 : c.cbSoil_PD.SelectedIndex = 1
+                    FillConditions(d)
+                    Dim project = TempFile("g1.renriLio")
+                    ChooseFile(project)
+                    s.SaveToolStripMenuItem1.PerformClick()
+
+                    s.NewToolStripMenuItem1.PerformClick()
+                    d = CType(s.MdiChildren.Single(), frmMain)
+                    ChooseFile(project)
+                    s.OpenToolStripMenuItem1.PerformClick()
+                    d.btnPavement.PerformClick()
+                    Dim st = renriLio.My.MyProject.Forms.frmStructure
+                    Assert.Equal("900", Ctl(st, "TextBoxNiveau1GranulaireK1LabTab2").Text)
+                    st.btnValidate.PerformClick()
+                    c = FillConditions(d)
+                    Assert.Equal({10, 1, 1}, {c.cbStation.SelectedIndex, c.cbAC_Fatigue.SelectedIndex, c.cbSoil_PD.SelectedIndex})
+                    Assert.Equal(Color.LightGreen, d.pnlCondition.BackColor)
+                    Assert.Empty(Messages)
+                End Sub)
+    End Sub
 End Class

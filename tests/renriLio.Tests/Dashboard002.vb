@@ -162,6 +162,18 @@ Friend Module Dashboard002
         Ctl(st, "NumericUpDownNiveau3GranulaireTab2").Value = 250
     End Sub
 
+    ''' <summary>Layer 2 at level 1 from laboratory K1 to K3, then the pavement validated again.</summary>
+    Friend Sub GranularAtLevel1(d As frmMain)
+        d.btnPavement.PerformClick()
+        Dim st = renriLio.My.MyProject.Forms.frmStructure
+        st.TabCouche.SelectedTab = st.Tab2
+        Ctl(st, "CheckBoxNiveau1GranulaireTab2").Checked = True
+        Ctl(st, "TextBoxNiveau1GranulaireK1LabTab2").Text = "900"
+        Ctl(st, "TextBoxNiveau1GranulaireK2LabTab2").Text = "0.6"
+        Ctl(st, "TextBoxNiveau1GranulaireK3LabTab2").Text = "-0.1"
+        st.btnValidate.PerformClick()
+    End Sub
+
     ''' <summary>Opens the conditions, visits the three tabs as the form asks, and validates.</summary>
     Friend Function FillConditions(d As frmMain) As frmConditions
         d.btnConditions.PerformClick()

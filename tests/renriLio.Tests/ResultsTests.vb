@@ -195,6 +195,8 @@ Public Class ResultsTests
     <Fact>
     Public Sub J13_PrintPdfWritesTheReport()
         Dim pdf = TempFile("renriLio_report_test.pdf")
+        ' The cross-section chart's picture, made inside the temporary folder.
+        Dim picture = TempFile("Pic.png")
         Session(Sub(s, d)
                     Dim r = Calculate(d, True)
                     ' The save dialog: the file name is typed and Save pressed.
@@ -202,6 +204,7 @@ Public Class ResultsTests
                     r.PrintPreviewToolStripMenuItem.PerformClick()
                     ' Only the "open it?" question, answered No.
                     Assert.Equal({"The report was successfully created." & vbCrLf & "Would you like to open it?"}, Messages)
+                    Assert.True(File.Exists(picture))
                 End Sub)
         Dim reader As New iTextSharp.text.pdf.PdfReader(pdf)
         Try

@@ -101,4 +101,40 @@ Public Class StructureTests
                     Assert.Empty(Messages)
                 End Sub)
     End Sub
+
+    <Fact>
+    Public Sub J5_FrenchAsphaltAtLevel2IsSplitIntoSubLayers()
+        Session(Sub(s, d)
+                    Dim st = FillPavement(d, 90)
+                    d.btnPavement.PerformClick()
+                    st.TabCouche.SelectedTab = st.Tab1
+                    Ctl(st, "CheckBoxNiveau2Tab1").Checked = True
+                    Ctl(st, "RadioButtonNiveau2WitTab1").Checked = True
+                    Ctl(st, "ComboBoxNiveau2NomEnrobeTab1").SelectedIndex = 0
+                    st.btnValidate.PerformClick()
+                    ' The dashboard lists the sub-layers 1.1 to 1.4 with their thicknesses.
+                    Assert.Equal({"15.0", "20.0", "25.0", "30.0"}, d.tablePavement.Rows.Cast(Of DataGridViewRow)().Where(Function(r) CStr(r.Cells(1).Value) = "Enrobé bitumineux").Select(Function(r) CStr(r.Cells(3).FormattedValue)))
+                End Sub, english:=False)
+    End Sub
+
+    <Fact>
+    Public Sub J6_LevelOneGranularLayerReopensFromItsM3File()
+        Session(Sub(s, d)
+                    Dim st = FillPavement(d, 90)
+                    GranularAtLevel1(d)
+                    Dim m3 = TempFile("g1.renriLio_M3")
+                    ChooseFile(m3)
+                    st.EnregistrerToolStripMenuItem.PerformClick()
+
+                    d.btnPavement.PerformClick()
+                    st.NouveauToolStripMenuItem.PerformClick()
+                    ChooseFile(m3)
+                    st.OuvrirToolStripMenuItem.PerformClick()
+                    Assert.True(Ctl(st, "RadioButtonNiveau1LabGranulaireTab2").Checked)
+                    Assert.Equal({"900", "0.6", "-0.1"}, {1, 2, 3}.Select(Function(k) Ctl(st, "TextBoxNiveau1GranulaireK" & k & "LabTab2").Text))
+                    st.btnValidate.PerformClick()
+                    Assert.Equal(Color.LightGreen, d.pnlPavement.BackColor)
+                    Assert.Empty(Messages)
+                End Sub)
+    End Sub
 End Class
