@@ -68,9 +68,9 @@ Partial Public Class frmStart
         Next
         'couches
         Dim m As Integer
-        ' Layers are indexed 1 to m. NuevaCapa(n) = 1 marks the first index of a saved layer.
-        m = Ncapas                           'sauvegarde du nombre de couches           (22)
-        file = file & vbNewLine & Ncapas
+        ' Layers and their sub-layers are indexed 1 to m. NuevaCapa(n) = 1 marks the first index of a saved layer.
+        m = NuevaCapa.Length - 1
+        file = file & vbNewLine & Ncapas     'sauvegarde du nombre de couches           (22)
         'boucle couches 
         Dim nTab As Integer = 0
         ' Index 0 is never read. Only marked indices produce a record. Unmarked indices only add

@@ -26,7 +26,7 @@ Partial Friend Class frmStructure
         If CType(frmStart.ActiveMdiChild, frmMain).pnlPavement.BackColor = Color.LightGreen Then
             Ch = ""
 
-            n = Ncapas
+            n = NuevaCapa.Length - 1
             ' Every value is preceded by a line break, so the file starts with an empty line, then
             ' the layer count.
             Ch = Ch & vbNewLine & CStr(Ncapas)

@@ -124,6 +124,7 @@ Public Class CalculationTests
                     FillTruck(d)
                     FillPavement(d, 90)
                     GranularAtLevel1(d)
+                    Dim h = Ctl(renriLio.My.MyProject.Forms.frmStructure, "NumericUpDownEpaisseur2").Value
                     d.btnConditions.PerformClick()
                     Dim c = renriLio.My.MyProject.Forms.frmConditions
                     c.cbStation.SelectedIndex = 10 : c.cbAC_Fatigue.SelectedIndex = 1 : c.cbSoil_PD.SelectedIndex = 1
@@ -139,6 +140,7 @@ Public Class CalculationTests
                     d.btnPavement.PerformClick()
                     Dim st = renriLio.My.MyProject.Forms.frmStructure
                     Assert.Equal("900", Ctl(st, "TextBoxNiveau1GranulaireK1LabTab2").Text)
+                    Assert.Equal(h, Ctl(st, "NumericUpDownEpaisseur2").Value)
                     st.btnValidate.PerformClick()
                     c = FillConditions(d)
                     Assert.Equal({10, 1, 1}, {c.cbStation.SelectedIndex, c.cbAC_Fatigue.SelectedIndex, c.cbSoil_PD.SelectedIndex})

@@ -122,6 +122,7 @@ Public Class StructureTests
         Session(Sub(s, d)
                     Dim st = FillPavement(d, 90)
                     GranularAtLevel1(d)
+                    Dim h = Ctl(st, "NumericUpDownEpaisseur2").Value
                     Dim m3 = TempFile("g1.renriLio_M3")
                     ChooseFile(m3)
                     st.EnregistrerToolStripMenuItem.PerformClick()
@@ -130,6 +131,8 @@ Public Class StructureTests
                     st.NouveauToolStripMenuItem.PerformClick()
                     ChooseFile(m3)
                     st.OuvrirToolStripMenuItem.PerformClick()
+                    ' The layer split into sub-layers is saved whole.
+                    Assert.Equal(h, Ctl(st, "NumericUpDownEpaisseur2").Value)
                     Assert.True(Ctl(st, "RadioButtonNiveau1LabGranulaireTab2").Checked)
                     Assert.Equal({"900", "0.6", "-0.1"}, {1, 2, 3}.Select(Function(k) Ctl(st, "TextBoxNiveau1GranulaireK" & k & "LabTab2").Text))
                     st.btnValidate.PerformClick()
