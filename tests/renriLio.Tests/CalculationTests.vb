@@ -81,7 +81,12 @@ Public Class CalculationTests
                     FillInformation(d)
                     FillTruck(d)
                     FillPavement(d, 90)
-                    Dim c = FillConditions(d)
+                    GranularAtLevel1(d)
+                    Dim h = Ctl(renriLio.My.MyProject.Forms.frmStructure, "NumericUpDownEpaisseur2").Value
+                    d.btnConditions.PerformClick()
+                    Dim c = renriLio.My.MyProject.Forms.frmConditions
+                    c.cbStation.SelectedIndex = 10 : c.cbAC_Fatigue.SelectedIndex = 1 : c.cbSoil_PD.SelectedIndex = 1
+                    FillConditions(d)
                     Dim project = TempFile("c002.renriLio")
                     ChooseFile(project)
                     s.SaveToolStripMenuItem1.PerformClick()
@@ -94,10 +99,17 @@ Public Class CalculationTests
                     Assert.Equal("Route 132", renriLio.My.MyProject.Forms.frmInfo.TextBoxNomProjet.Text)
                     Assert.Equal("3", renriLio.My.MyProject.Forms.frmLoad.NAxles.Text)
                     Assert.Equal(90D, Ctl(st, "NumericUpDownEpaisseur1").Value)
+                    Assert.Equal(h, Ctl(st, "NumericUpDownEpaisseur2").Value)
+                    Assert.Equal("900", Ctl(st, "TextBoxNiveau1GranulaireK1LabTab2").Text)
                     Assert.Equal("Soil", Ctl(st, "ComboBoxCouche3").Text)
                     Assert.Equal("15", Ctl(st, "TextBoNiveau2SolParametreBSotoTab3").Text)
-                    Assert.Equal(80, renriLio.My.MyProject.Forms.frmConditions.cbStation.SelectedIndex)
                     Assert.Equal(Color.Yellow, d.pnlPavement.BackColor)
+                    ' The opened analysis parameters are the ones validated.
+                    d.btnPavement.PerformClick()
+                    st.btnValidate.PerformClick()
+                    c = FillConditions(d)
+                    Assert.Equal({10, 1, 1}, {c.cbStation.SelectedIndex, c.cbAC_Fatigue.SelectedIndex, c.cbSoil_PD.SelectedIndex})
+                    Assert.Equal(Color.LightGreen, d.pnlCondition.BackColor)
                     Assert.Empty(Messages)
                 End Sub)
     End Sub
@@ -114,38 +126,6 @@ Public Class CalculationTests
                     Assert.Equal(450D, ld.Inflation13.Value)
                     Assert.NotEqual(before, ld.TireSurface13.Text)
                     Assert.Equal({ld.TireSurface12.Text, ld.TireSurface14.Text}, {ld.TireSurface13.Text, ld.TireSurface13.Text})
-                End Sub)
-    End Sub
-
-    <Fact>
-    Public Sub J14_OpenedProjectKeepsItsAnalysisParametersAndLevelOneGranularLayer()
-        Session(Sub(s, d)
-                    FillInformation(d)
-                    FillTruck(d)
-                    FillPavement(d, 90)
-                    GranularAtLevel1(d)
-                    Dim h = Ctl(renriLio.My.MyProject.Forms.frmStructure, "NumericUpDownEpaisseur2").Value
-                    d.btnConditions.PerformClick()
-                    Dim c = renriLio.My.MyProject.Forms.frmConditions
-                    c.cbStation.SelectedIndex = 10 : c.cbAC_Fatigue.SelectedIndex = 1 : c.cbSoil_PD.SelectedIndex = 1
-                    FillConditions(d)
-                    Dim project = TempFile("g1.renriLio")
-                    ChooseFile(project)
-                    s.SaveToolStripMenuItem1.PerformClick()
-
-                    s.NewToolStripMenuItem1.PerformClick()
-                    d = CType(s.MdiChildren.Single(), frmMain)
-                    ChooseFile(project)
-                    s.OpenToolStripMenuItem1.PerformClick()
-                    d.btnPavement.PerformClick()
-                    Dim st = renriLio.My.MyProject.Forms.frmStructure
-                    Assert.Equal("900", Ctl(st, "TextBoxNiveau1GranulaireK1LabTab2").Text)
-                    Assert.Equal(h, Ctl(st, "NumericUpDownEpaisseur2").Value)
-                    st.btnValidate.PerformClick()
-                    c = FillConditions(d)
-                    Assert.Equal({10, 1, 1}, {c.cbStation.SelectedIndex, c.cbAC_Fatigue.SelectedIndex, c.cbSoil_PD.SelectedIndex})
-                    Assert.Equal(Color.LightGreen, d.pnlCondition.BackColor)
-                    Assert.Empty(Messages)
                 End Sub)
     End Sub
 End Class
