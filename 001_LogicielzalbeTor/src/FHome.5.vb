@@ -343,6 +343,7 @@ Partial Public Class FHome
         ' Both unpaved flags start as False for every new or opened project.
         Unpaved = False
         BD_Unpaved = False
+        EnregistrementFichierText.EcritureObjectifConception.CheckboxCalcul = False
     End Sub
 
     ''' <summary>

@@ -436,7 +436,7 @@ Partial Public Class FNbEcas
         ' Any one of them blanks the total and clears the saved value. Each handler must reset its
         ' label to that letter whenever its input turns invalid, because the text boxes below are
         ' converted with no further checks.
-        If lencasdjma = "DJMA" Or Lencasd = "D" Or lencasv = "V" Or lencasc = "C" Or lencasca = "CA" Or lencasj = "J" Or lencasfa = "FA" Then
+        If lencasdjma = "DJMA" Or lencasdjma = "AADT" Or Lencasd = "D" Or lencasv = "V" Or lencasc = "C" Or lencasca = "CA" Or lencasj = "J" Or lencasfa = "FA" Then
             LabelCalculTotal.Text = "______________"
 
             LabelCalculTotal.ForeColor = SystemColors.ControlText

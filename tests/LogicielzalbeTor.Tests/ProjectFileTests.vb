@@ -64,6 +64,7 @@ Public Class ProjectFileTests
         f.BoutonValiderNbEcas.PerformClick()
         Dim typed = CalculSetup.StructureObjectifConception.ParametreNBECAS
         Assert.InRange(typed, 26.7, 26.8)
+        f.TextBoxDJMA.Text = "" : Assert.Equal("______________", f.LabelCalculTotal.Text)
 
         ' File, New; module 2 opens the file.
         NewProject()
@@ -72,8 +73,11 @@ Public Class ProjectFileTests
         FileDialog(path, Sub() f.OuvrirToolStripMenuItem.PerformClick())
         f.BoutonValiderNbEcas.PerformClick()
         Assert.Equal(typed, CalculSetup.StructureObjectifConception.ParametreNBECAS)
-        ' File, New keeps module 2's calculated-traffic flag for the next save: direct entry again.
-        f.CheckBoxSaisieEcas.Checked = True
+        ' File, New, then direct entry: module 2 saves its direct-entry branch.
+        NewProject()
+        IO.File.Delete(path)
+        FileDialog(path, Sub() Objectives().EnregistrersousToolStripMenuItem.PerformClick())
+        Assert.Equal("UnChecked", IO.File.ReadAllLines(path)(4))
         IO.File.Delete(path)
     End Sub
 
