@@ -171,13 +171,14 @@ Partial Public Class FHome
 
         ' The data file is opened through its Windows file association, not read by this program.
         ' Where no program can open it, a message tells where it is.
+        Dim fichier As String = My.Application.Info.DirectoryPath + "\donnee_logiciel.mdb"
         Try
-            Process.Start(My.Application.Info.DirectoryPath + "\donnee_logiciel.mdb")
+            Process.Start(fichier)
         Catch ex As Exception
             If ChangeToFrancais.Checked Then
-                MsgBox("La base de données se trouve dans : " & My.Application.Info.DirectoryPath + "\donnee_logiciel.mdb", MsgBoxStyle.Information, "Base de données")
+                MsgBox("La base de données se trouve dans : " & fichier, MsgBoxStyle.Information, "Base de données")
             Else
-                MsgBox("The database is in: " & My.Application.Info.DirectoryPath + "\donnee_logiciel.mdb", MsgBoxStyle.Information, "Database")
+                MsgBox("The database is in: " & fichier, MsgBoxStyle.Information, "Database")
             End If
         End Try
 

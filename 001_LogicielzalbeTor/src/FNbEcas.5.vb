@@ -421,15 +421,6 @@ Partial Public Class FNbEcas
 
     End Function
     ''' <summary>
-    ''' Removes all whitespace, not just leading and trailing whitespace.
-    ''' </summary>
-    Function RemoveWhitespace(ByVal fullString As String) As String
-        Dim NewString As String
-        NewString = CStr(New String(fullString.Where(Function(x) Not Char.IsWhiteSpace(x)).ToArray))
-        Return NewString
-    End Function
-
-    ''' <summary>
     ''' Setting NumericUpDownR here raises its ValueChanged event, which runs Fiabilite again, but
     ''' only when the value actually changes.
     ''' </summary>
