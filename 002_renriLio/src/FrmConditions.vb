@@ -20,7 +20,8 @@ Partial Public Class frmConditions
     End Sub
     ''' <summary>
     ''' Builds the granular layer rows from the new layers of StrChaussee, loads the default and
-    ''' material parameters for each row, and sets NGranulares to the number of rows shown.
+    ''' material parameters for each row, sets NGranulares to the number of rows shown, and takes
+    ''' the asphalt volumes of the structure.
     ''' </summary>
     Sub update_GranularesAndSoil()
         Dim ngComparer As Integer = 0
@@ -125,6 +126,9 @@ Partial Public Class frmConditions
         Next
         'Nombre de couche sélectionées
         NGranulares = ngComparer
+        ' The asphalt volumes, and the Kf1 they give, come from the validated structure, also under
+        ' the model that an opened project chose before its structure was validated.
+        cbAC_Fatigue_SelectedIndexChanged(cbAC_Fatigue, EventArgs.Empty)
     End Sub
 #End Region
 

@@ -85,11 +85,13 @@ Public Class CalculationTests
                     Dim h = Ctl(renriLio.My.MyProject.Forms.frmStructure, "NumericUpDownEpaisseur2").Value
                     d.btnConditions.PerformClick()
                     Dim c = renriLio.My.MyProject.Forms.frmConditions
-                    c.cbStation.SelectedIndex = 10 : c.cbAC_Fatigue.SelectedIndex = 1 : c.cbSoil_PD.SelectedIndex = 1
+                    c.cbStation.SelectedIndex = 10 : c.cbAC_Fatigue.SelectedIndex = 2 : c.cbSoil_PD.SelectedIndex = 1
                     FillConditions(d)
                     Dim project = TempFile("c002.renriLio")
                     ChooseFile(project)
                     s.SaveToolStripMenuItem1.PerformClick()
+                    d.btnCalcul.PerformClick()
+                    Dim life = Damage()(0)
 
                     s.NewToolStripMenuItem1.PerformClick()
                     d = CType(s.MdiChildren.Single(), frmMain)
@@ -104,12 +106,21 @@ Public Class CalculationTests
                     Assert.Equal("Soil", Ctl(st, "ComboBoxCouche3").Text)
                     Assert.Equal("15", Ctl(st, "TextBoNiveau2SolParametreBSotoTab3").Text)
                     Assert.Equal(Color.Yellow, d.pnlPavement.BackColor)
-                    ' The opened analysis parameters are the ones validated.
+                    ' The opened analysis parameters are the ones validated, with the asphalt volumes
+                    ' of the validated structure: the asphalt fatigue life is the first run's.
+                    d.btnInfo.PerformClick()
+                    renriLio.My.MyProject.Forms.frmInfo.btnValidate.PerformClick()
+                    ' The project file holds no axle spacings: they are typed again.
+                    d.btnLoad.PerformClick()
+                    renriLio.My.MyProject.Forms.frmLoad.AxleDist1.Text = "500" : renriLio.My.MyProject.Forms.frmLoad.AxleDist2.Text = "130"
+                    renriLio.My.MyProject.Forms.frmLoad.btnValidate.PerformClick()
                     d.btnPavement.PerformClick()
                     st.btnValidate.PerformClick()
                     c = FillConditions(d)
-                    Assert.Equal({10, 1, 1}, {c.cbStation.SelectedIndex, c.cbAC_Fatigue.SelectedIndex, c.cbSoil_PD.SelectedIndex})
+                    Assert.Equal({10, 2, 1}, {c.cbStation.SelectedIndex, c.cbAC_Fatigue.SelectedIndex, c.cbSoil_PD.SelectedIndex})
                     Assert.Equal(Color.LightGreen, d.pnlCondition.BackColor)
+                    d.btnCalcul.PerformClick()
+                    Assert.Equal(life, Damage()(0))
                     Assert.Empty(Messages)
                 End Sub)
     End Sub
