@@ -108,12 +108,12 @@ Public Class CalculationTests
                     Assert.Equal(Color.Yellow, d.pnlPavement.BackColor)
                     ' The opened analysis parameters are the ones validated, with the asphalt volumes
                     ' of the validated structure: the asphalt fatigue life is the first run's.
-                    d.btnInfo.PerformClick()
-                    renriLio.My.MyProject.Forms.frmInfo.btnValidate.PerformClick()
+                    FillInformation(d)
                     ' The project file holds no axle spacings: they are typed again.
                     d.btnLoad.PerformClick()
-                    renriLio.My.MyProject.Forms.frmLoad.AxleDist1.Text = "500" : renriLio.My.MyProject.Forms.frmLoad.AxleDist2.Text = "130"
-                    renriLio.My.MyProject.Forms.frmLoad.btnValidate.PerformClick()
+                    Dim ld = renriLio.My.MyProject.Forms.frmLoad
+                    ld.AxleDist1.Text = "500" : ld.AxleDist2.Text = "130"
+                    ld.btnValidate.PerformClick()
                     d.btnPavement.PerformClick()
                     st.btnValidate.PerformClick()
                     c = FillConditions(d)
