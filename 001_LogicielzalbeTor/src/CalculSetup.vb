@@ -385,7 +385,7 @@ Module CalculSetup
                         LEAFf = LEAFf & "                       Load condition                " & vbCrLf
                         LEAFf = LEAFf & "-----------------------------------------------------------------------" & vbCrLf
                         LEAFf = LEAFf + "Axle load is : " & Format(.GearLoad * Multiple / 1000, "0.00") & " KN" & vbCrLf
-                        LEAFf = LEAFf + "The load is evenly distributed between " & Format(.NTires, "0") & "  tires." & vbCrLf
+                        LEAFf = LEAFf + "The load is evenly distributed between " & Format(NTires, "0") & "  tires." & vbCrLf
                         If FCharge.CheckDemiEssieu.Checked = True Then
                             LEAFf = LEAFf + " - The analysis is performed considering half-axle." & vbCrLf
                         Else
@@ -809,12 +809,12 @@ Module CalculSetup
                                 LEAFf = LEAFf + "The applied stress must be less than or equal to 10% of compressive strength" & vbCrLf
                             End If
 
-                            ' Flags the season when the absolute compressive stress reaches one
-                            ' tenth of the insulation strength, equality included. Abs removes the
+                            ' Flags the season when the absolute compressive stress exceeds one
+                            ' tenth of the insulation strength, equality excluded. Abs removes the
                             ' sign of the compressive stress. Both values must be in the same
                             ' unit. Example: strength 300 gives a limit of 30; a stress of -32.5
                             ' is flagged, -29.9 is not.
-                            If (Abs(StructureLoiEndommagement.ContrainteIsolant(j, II)) >= (StructureLoiEndommagement.ResistanceIsolant(j) / 10)) Then
+                            If (Abs(StructureLoiEndommagement.ContrainteIsolant(j, II)) > (StructureLoiEndommagement.ResistanceIsolant(j) / 10)) Then
                                 If FHome.ChangeToFrancais.Checked = True Then
                                     ' The first failing season follows the colon; later ones are
                                     ' added after ", ". The name is appended once per failing
