@@ -1053,11 +1053,12 @@ Module EnregistrementFichierText
             If Lignes(11) = "No Data" Then
                 FInformationGenerale.TextBoxNote.Text = ""
             Else
-                ' The loop starts at the note's first line and stops one line before the end of
-                ' the section list, joining the lines with CRLF. For a 16-line list this takes
-                ' indexes 11 to 14.
-                For i = 11 To (NbLigneDisponible - 2)
-                    TexteNote = TexteNote + Lignes(i) & (Chr(13) & Chr(10))
+                ' The loop starts at the note's first line and stops before the two blank lines
+                ' that end the section list, joining the lines with CRLF. For a 16-line list this
+                ' takes indexes 11 to 13.
+                For i = 11 To (NbLigneDisponible - 3)
+                    If i > 11 Then TexteNote = TexteNote & (Chr(13) & Chr(10))
+                    TexteNote = TexteNote + Lignes(i)
                 Next
                 FInformationGenerale.TextBoxNote.Text = TexteNote
             End If

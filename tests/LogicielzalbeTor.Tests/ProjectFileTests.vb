@@ -112,6 +112,7 @@ Public Class ProjectFileTests
         Dim info = Logiciel_zalbeTor.My.MyProject.Forms.FInformationGenerale
         info.Show()
         info.TextBoxNomProjet.Text = "Route 133"
+        info.TextBoxNote.Text = "Chaussée neuve"
         info.BoutonValiderInformation.PerformClick()
         Dim m = Messages(Sub() h.QuitterToolStripMenuItem.PerformClick(), "Yes")
         Assert.Equal(1, m.Count)
@@ -131,6 +132,7 @@ Public Class ProjectFileTests
         info = Logiciel_zalbeTor.My.MyProject.Forms.FInformationGenerale
         Assert.Equal("Route 133", info.TextBoxNomProjet.Text)
         Assert.Equal("Québec", info.TextBoxVille.Text)
+        Assert.Equal("Chaussée neuve", info.TextBoxNote.Text)
         Dim f = Logiciel_zalbeTor.My.MyProject.Forms.FNbEcas
         Assert.Equal(1, f.ComboBoxTypeRoute.SelectedIndex)
         Assert.Equal("5", f.TextBoxSaisieEcas.Text)
