@@ -33,10 +33,10 @@ Public Class FBaseDonneeClimat
             ' Width follows the same rule, with a floor of 800.
             If WorkingAreaRectangle.Width < MyWindowsSize.Width Then
                 If WorkingAreaRectangle.Width < 800 Then
-                    Me.Size = New Size(800, MyWindowsSize.Height)
+                    Me.Size = New Size(800, Me.Size.Height)
 
                 Else
-                    Me.Size = New Size(WorkingAreaRectangle.Width, MyWindowsSize.Height)
+                    Me.Size = New Size(WorkingAreaRectangle.Width, Me.Size.Height)
                 End If
             End If
         Catch ex As Exception

@@ -43,9 +43,9 @@ Partial Friend Class frmLoad
             ' The form is shrunk to the working-area width, with a floor of 800 px.
             If (l_t < l_u) Then
                 If (l_t < 800) Then
-                    Me.Size = New Size(800, h_u)
+                    Me.Size = New Size(800, Me.Size.Height)
                 Else
-                    Me.Size = New Size(l_t, h_u)
+                    Me.Size = New Size(l_t, Me.Size.Height)
                 End If
             End If
 
