@@ -6,8 +6,8 @@ Option Compare Text
 ''' </summary>
 Public Class FBaseDonneeClimatModifier
     ''' <summary>
-    ''' 0 means no edit since the last save, 1 means the grid was edited; only Sauverbasedonnee
-    ''' resets it.
+    ''' 0 means no edit since the last save, 1 means the grid was edited; Sauverbasedonnee
+    ''' resets it, as does declining to save on validate.
     ''' </summary>
     Dim verificationenregistrement As Integer
     ''' <summary>
@@ -16,8 +16,8 @@ Public Class FBaseDonneeClimatModifier
     Dim erreur As Integer = 0
 
     ''' <summary>
-    ''' The close is never cancelled here: whatever the answer, or if the save is skipped by
-    ''' validation, the form closes and FClimat is shown.
+    ''' The close is cancelled only when the answer is Yes and the save is skipped by
+    ''' validation or fails; otherwise the form closes and FClimat is shown.
     ''' </summary>
     Private Sub FBaseDonneeClimatModifier_FormClosing(sender As Object, e As FormClosingEventArgs) Handles Me.FormClosing
 
@@ -34,7 +34,11 @@ Public Class FBaseDonneeClimatModifier
             End If
             If reponse = MsgBoxResult.Yes Then
                 EnregistrerToolStripButton_Click(sender, e)
-                FClimat.Show()
+                If verificationenregistrement <> 0 Then
+                    e.Cancel = True
+                Else
+                    FClimat.Show()
+                End If
             Else
                 FClimat.Show()
             End If
@@ -66,9 +70,9 @@ Public Class FBaseDonneeClimatModifier
             End If
             If WorkingDim.Width < FormDim.Width Then
                 If WorkingDim.Width < 800 Then
-                    Me.Size = New Size(800, FormDim.Height)
+                    Me.Size = New Size(800, Me.Size.Height)
                 Else
-                    Me.Size = New Size(WorkingDim.Width, FormDim.Height)
+                    Me.Size = New Size(WorkingDim.Width, Me.Size.Height)
                 End If
             End If
         Catch ex As Exception
@@ -95,10 +99,10 @@ Public Class FBaseDonneeClimatModifier
             ConditionClimatiqueTableAdapter.Connection.Close()
             ' Commits the edit still pending in the current row so UpdateAll sees it.
             Me.ConditionClimatiqueBindingSource.EndEdit()
-            ' Cleared before UpdateAll, so if UpdateAll throws the flag stays 0 and closing no
-            ' longer asks to save.
-            verificationenregistrement = 0
+            ' Cleared only after UpdateAll succeeds, so if UpdateAll throws the flag stays 1 and
+            ' closing still asks to save.
             Me.TableAdapterManager.UpdateAll(Donnee_logicielDataSet)
+            verificationenregistrement = 0
         Catch ex As Exception
             If FHome.ChangeToFrancais.Checked Then
                 MsgBox("Un problème est survenu lors de l'enregistrement des données. Vérifier que vous avez les autorisations pour modifier la base de données", MsgBoxStyle.Critical, "Erreur lors de l'enregistrement")
@@ -227,6 +231,7 @@ suite:
                 FClimat.Show()
                 Me.Close()
             Else
+                verificationenregistrement = 0
                 FClimat.Show()
                 Me.Close()
             End If
