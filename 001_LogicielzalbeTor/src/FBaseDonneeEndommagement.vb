@@ -20,9 +20,9 @@ Public Class FBaseDonneeEndommagement
             If screen_working_size.Width < form_size.Width Then
                 ' Same rule for width, with an 800 floor.
                 If screen_working_size.Width < 800 Then
-                    Me.Size = New Size(800, form_size.Height)
+                    Me.Size = New Size(800, Me.Size.Height)
                 Else
-                    Me.Size = New Size(screen_working_size.Width, form_size.Height)
+                    Me.Size = New Size(screen_working_size.Width, Me.Size.Height)
                 End If
             End If
         Catch ex As Exception
