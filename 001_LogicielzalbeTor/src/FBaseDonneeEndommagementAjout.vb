@@ -140,8 +140,8 @@ Public Class FBaseDonneeEndommagementAjout
         End If
 
         ' A red ForeColor is the only per-box error marker, and it is set by VerifierSiNumerique.
-        ' A visible warning label also blocks saving, whatever message it currently shows.
-        If LabelAttention.Visible = True Or TextBoxFatigueC.ForeColor = Color.Red Or TextBoxFatigueKF1.ForeColor = Color.Red Or TextBoxFatigueKF2.ForeColor = Color.Red Or TextBoxFatigueKF3.ForeColor = Color.Red Then
+        ' The warning label alone does not block saving, since it may still show an earlier message.
+        If TextBoxFatigueC.ForeColor = Color.Red Or TextBoxFatigueKF1.ForeColor = Color.Red Or TextBoxFatigueKF2.ForeColor = Color.Red Or TextBoxFatigueKF3.ForeColor = Color.Red Then
             LabelAttention.Visible = True
             LabelAttention.Text = "Attention: Corriger les erreurs avant de valider"
         Else
@@ -150,6 +150,9 @@ Public Class FBaseDonneeEndommagementAjout
                 If TextBoxNomLoi.Text = "" Then
                     LabelAttention.Visible = True
                     LabelAttention.Text = "Attention: Entrer un nom pour la loi."
+                ElseIf Not (IsNumeric(TextBoxFatigueC.Text) And IsNumeric(TextBoxFatigueKF1.Text) And IsNumeric(TextBoxFatigueKF2.Text) And IsNumeric(TextBoxFatigueKF3.Text)) Then
+                    LabelAttention.Visible = True
+                    LabelAttention.Text = "Attention: Entrer une valeur numérique."
                 Else
                     NomLoi = TextBoxNomLoi.Text
                     Mecanisme = "Fatigue"
@@ -163,6 +166,9 @@ Public Class FBaseDonneeEndommagementAjout
                 If TextBoxNomLoi.Text = "" Then
                     LabelAttention.Visible = True
                     LabelAttention.Text = "Attention: Entrer un nom pour la loi."
+                ElseIf Not (IsNumeric(TextBoxFatigueC.Text) And IsNumeric(TextBoxFatigueKF1.Text) And IsNumeric(TextBoxFatigueKF2.Text)) Then
+                    LabelAttention.Visible = True
+                    LabelAttention.Text = "Attention: Entrer une valeur numérique."
                 Else
                     NomLoi = TextBoxNomLoi.Text
                     Mecanisme = "Ornierage"
@@ -184,13 +190,17 @@ Public Class FBaseDonneeEndommagementAjout
                     LoiEndommagementTableAdapter.Connection.Close()
 
                     'Telechargement du tableau dans visual
-                    i = Donnee_logicielDataSet.LoiEndommagement.Count
+                    i = Donnee_logicielDataSet.LoiEndommagement.Count + 2
+                    For Each LigneExistante As DataRow In Donnee_logicielDataSet.LoiEndommagement.Rows
+                        If CInt(LigneExistante(0)) >= i Then i = CInt(LigneExistante(0)) + 1
+                    Next
 
 
-                    ' The new ID is the number of rows loaded plus two. For example, 5 rows loaded
-                    ' gives ID 7. The count comes from the Fill done when the form loads, so that
-                    ' Fill must run before this point.
-                    Nouvelle_ligne(0) = i + 2  'ID a la fin de la table sql
+                    ' The new ID is the number of rows loaded plus two, raised above any existing
+                    ' ID. For example, 5 rows loaded gives ID 7 unless an ID of 7 or more exists.
+                    ' The rows come from the Fill done when the form loads, so that Fill must run
+                    ' before this point.
+                    Nouvelle_ligne(0) = i  'ID a la fin de la table sql
                     Nouvelle_ligne(1) = NomLoi
 
                     Nouvelle_ligne(2) = Mecanisme
@@ -254,9 +264,9 @@ Public Class FBaseDonneeEndommagementAjout
             End If
             If WorkingArea.Width < FormDimension.Width Then
                 If WorkingArea.Width < 800 Then
-                    Me.Size = New Size(800, FormDimension.Height)  'largeur minimal de 800
+                    Me.Size = New Size(800, Me.Size.Height)  'largeur minimal de 800
                 Else
-                    Me.Size = New Size(WorkingArea.Width, FormDimension.Height)
+                    Me.Size = New Size(WorkingArea.Width, Me.Size.Height)
                 End If
             End If
         Catch ex As Exception

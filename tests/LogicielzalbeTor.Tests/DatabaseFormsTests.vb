@@ -120,6 +120,9 @@ Public Class DatabaseFormsTests
         a.TextBoxFatigueC.Text = "1"
         a.TextBoxFatigueKF1.Text = "0.0796"
         a.TextBoxFatigueKF2.Text = "3.291"
+        ' KF3 still empty: a warning, and the form stays open.
+        a.ButtonValider.PerformClick()
+        Assert.True(a.Visible)
         a.TextBoxFatigueKF3.Text = "0.854"
         Assert.Empty(Messages(Sub() a.ButtonValider.PerformClick()))
         Assert.False(a.Visible)
