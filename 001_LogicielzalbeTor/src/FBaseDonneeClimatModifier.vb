@@ -228,6 +228,7 @@ suite:
         Else
             If MsgBox("Voulez vous enregistrer les données avant de quitter?", MsgBoxStyle.YesNo, "Enregistrement des données") = vbYes Then
                 EnregistrerToolStripButton_Click(sender, e)
+                If verificationenregistrement <> 0 Then Exit Sub
                 FClimat.Show()
                 Me.Close()
             Else

@@ -73,6 +73,12 @@ Public Class FBaseDonneeVehicule
             If reponse = vbYes Then
                 EnregistrerToolStripButton_Click(sender, e)
 
+                If verificationenregistrement <> 0 Then
+                    e.Cancel = True
+                    OuvrirNouveauVehicule = False
+                    Return
+                End If
+
                 If OuvrirNouveauVehicule = False Then
                     FECAS.Show()
 
@@ -104,10 +110,10 @@ Public Class FBaseDonneeVehicule
 
             ' EndEdit commits the cell still being edited, so its value is part of the update.
             Me.ClassesVehiculeBindingSource.EndEdit()
-            verificationenregistrement = 0
             ' Only ClassesVehiculeTableAdapter is set on the manager, so only this table is
             ' written. Inserts go first, then updates, then deletes.
             Me.TableAdapterManager.UpdateAll(Me.Donnee_logicielDataSet)
+            verificationenregistrement = 0
 
         Catch ex As Exception
             If FHome.ChangeToFrancais.Checked Then
@@ -170,9 +176,9 @@ Public Class FBaseDonneeVehicule
         'open the window to add a vehicul
         OuvrirNouveauVehicule = True
         ' Close runs FormClosing first, which may ask to save pending edits. The add window is
-        ' shown afterwards.
+        ' shown afterwards, unless a failed save cancelled the close.
         Me.Close()
-        FBaseDonneeVehiculeAjout.Show()
+        If OuvrirNouveauVehicule Then FBaseDonneeVehiculeAjout.Show()
     End Sub
 
     ''' <summary>
@@ -243,10 +249,15 @@ Public Class FBaseDonneeVehicule
             If reponse = vbYes Then
                 EnregistrerToolStripButton_Click(sender, e)
 
+                If verificationenregistrement <> 0 Then
+                    Exit Sub
+                End If
+
                 FECAS.Show()
 
                 Me.Close()
             Else
+                verificationenregistrement = 0
                 FECAS.Show()
 
                 Me.Close()
