@@ -51,9 +51,9 @@ Public Class FBaseDonneeVehiculeAjout
 
             If MyWorkingArea.Width < tailleform.Width Then
                 If MyWorkingArea.Width < 800 Then
-                    Me.Size = New Size(800, tailleform.Height)
+                    Me.Size = New Size(800, Me.Size.Height)
                 Else
-                    Me.Size = New Size(MyWorkingArea.Width, tailleform.Height)
+                    Me.Size = New Size(MyWorkingArea.Width, Me.Size.Height)
                 End If
             End If
 
