@@ -607,7 +607,7 @@ Friend Class FCharge
             ' Math.Round rounds halves to even. For example, 50 kN gives 2.5, which rounds to 2,
             ' so the result is 20 kN and not 25. 150 kN gives 7.5, which rounds to 8, so the
             ' result is 80 kN.
-            NumericLoad.Value = CInt(Math.Round(NumericLoad.Value / 2 / 10, 0) * 10)
+            NumericLoad.Value = Math.Max(NumericLoad.Minimum, CInt(Math.Round(NumericLoad.Value / 2 / 10, 0) * 10))
             NumericLoad.Maximum = 90
 
             If CheckDemiEssieu.Checked = True Then
@@ -859,6 +859,7 @@ Friend Class FCharge
             TextDistTires1.Minimum = CInt(2 * Val(Me.radioPneu.Text))
 
         End If
+        TextDistTires2.Minimum = TextDistTires1.Minimum
 
         actualizarAdvertencias()
 

@@ -158,6 +158,21 @@ Public Class CalculationTests
         NewProject()
     End Sub
 
+    ''' <summary>Module 3: single tires at the least load, 10 kN, then dual tires keep 10 kN.</summary>
+    <Fact>
+    Public Sub DualTiresKeepTheLeastLoad()
+        NewProject()
+        Click(Ui.Home(False).PictureBoxModuleCharge)
+        With Forms.FCharge
+            .ComboBox1.SelectedIndex = 1
+            .CheckPneuSimple.Checked = True
+            .NumericLoad.Value = 10
+            .CheckPneuDouble.Checked = True
+            Assert.Equal(10D, .NumericLoad.Value)
+        End With
+        NewProject()
+    End Sub
+
     ''' <summary>11R22.5 duals 34 cm apart on a 250 cm full axle: the right pair mirrors the left (issue 19).</summary>
     <Fact>
     Public Sub DualTiresOfAFullAxleReachTheSolverSymmetric()
