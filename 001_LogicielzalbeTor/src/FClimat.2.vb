@@ -57,7 +57,11 @@ Partial Public Class FClimat
         DureeFinPrintempsNumericUpDown.DataBindings.Clear()
         DureeEteNumericUpDown.DataBindings.Clear()
         NumericUpDownEcartTypeIGSauvegardeTab2.DataBindings.Clear()
+        TextBoxLat.DataBindings.Clear()
+        TextBoxLon.DataBindings.Clear()
 
+        TextBoxLat.Text = ""
+        TextBoxLon.Text = ""
         TextBoxTAutomneAirTab2.Text = ""
         TextBoxTHiversAirTab2.Text = ""
         TextBoxTPrintemps1AirTab2.Text = ""
