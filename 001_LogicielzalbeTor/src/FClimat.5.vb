@@ -66,7 +66,8 @@ Partial Public Class FClimat
     ''' </summary>
     Private Sub Button1_Click(sender As Object, e As EventArgs) Handles Button1.Click
         ' Vérifier si les coordonnées du projet sont valides
-        If TextBox1.Text = "" Or TextBox2.Text = "" Then
+        Dim valeur As Double
+        If Not Double.TryParse(TextBox1.Text, valeur) Or Not Double.TryParse(TextBox2.Text, valeur) Then
             ' The message language follows the checkbox on FHome.
             If FHome.ChangeToFrancais.Checked Then
                 MsgBox("Vous devez indiquer des coordonnées valides pour le projet.", MsgBoxStyle.Information, "Coordonnées du projet non valides")
@@ -207,7 +208,7 @@ Partial Public Class FClimat
         For i = 0 To nbstation - 1
             Dim el As Double
             ' on rÃ©cupÃ¨re 3 infos sur le point
-            Me.Name = Donnee_logicielDataSet.ConditionClimatique1.Rows(i).Item(0)
+            Dim nom As String = Donnee_logicielDataSet.ConditionClimatique1.Rows(i).Item(0)
             lat = Val(Donnee_logicielDataSet.ConditionClimatique1.Rows(i).Item(1))
             lon = Val(Donnee_logicielDataSet.ConditionClimatique1.Rows(i).Item(2))
             ' Only the elevation read is guarded; if it fails, the tooltip shows 0 m.
@@ -222,7 +223,7 @@ Partial Public Class FClimat
             ' Keeps the dataset row index with the station so it survives the distance sort and
             ' can drive CleComboBox.SelectedIndex.
             DataGridView2.Rows(i).Cells(0).Value = i
-            DataGridView2.Rows(i).Cells(1).Value = Me.Name
+            DataGridView2.Rows(i).Cells(1).Value = nom
             DataGridView2.Rows(i).Cells(2).Value = lat
             DataGridView2.Rows(i).Cells(3).Value = lon
 
@@ -242,7 +243,7 @@ Partial Public Class FClimat
 
             ' - on met le tooltip.
             ' - noter ici la gestion du CR-LF, le formatage des dÃ©cimales
-            Dim T As String = Me.Name & vbCrLf &
+            Dim T As String = nom & vbCrLf &
                               Format(lat, "f") & "º N" & vbCrLf &
                               Format(lon, "f") & "º E" & vbCrLf &
                               "Elv.: " & Format(el, "f") & " m"
@@ -262,6 +263,8 @@ Partial Public Class FClimat
             GMapControl1.Overlays(0).Markers(i).Tag = i
 
         Next
+        GMapControl1.HoldInvalidation = False
+        GMapControl1.Refresh()
     End Sub
 #End Region
 
