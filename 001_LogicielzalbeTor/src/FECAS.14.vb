@@ -5,7 +5,7 @@ Partial Public Class FECAS
 
     ''' <summary>
     ''' ForeColor is the validity flag for a quantity box. Black means empty or a whole number, and
-    ''' red means not numeric. EffectuerCalcul and the TextChanged handlers read the colour, so
+    ''' red means not numeric or negative. EffectuerCalcul and the TextChanged handlers read the colour, so
     ''' changing these colours changes the logic.
     ''' </summary>
     Private Sub VerifierSiNumeric(TextboxEntree As TextBox)
@@ -17,7 +17,7 @@ Partial Public Class FECAS
             GoTo fin
         End If
 
-        If Not IsNumeric(TextboxEntree.Text) Then
+        If Not IsNumeric(TextboxEntree.Text) OrElse CDbl(TextboxEntree.Text) < 0 Then
             LabelWarningQuantite.Visible = True
             TextboxEntree.ForeColor = Color.Red
             GoTo fin
@@ -47,9 +47,9 @@ fin:
         Dim CAM As Double
 
 
-        ' If either the quantity or the CAM is missing, valeur1 and CAM both stay 0, so the row
-        ' total becomes "0".
-        If TextBoxEntree.Text = "" Or textboxCAM.Text = "" Then
+        ' If either the quantity or the CAM is missing, or the quantity is red, valeur1 and CAM
+        ' both stay 0, so the row total becomes "0".
+        If TextBoxEntree.Text = "" Or textboxCAM.Text = "" Or TextBoxEntree.ForeColor = Color.Red Then
             valeur1 = 0
         Else
             valeur1 = CDbl(TextBoxEntree.Text)
@@ -229,9 +229,9 @@ fin:
         If TextBoxQ1.ForeColor = Color.Black Then
             EffectuerCalcul(TextBoxQ1, TextBoxCAM1, TextBoxCAT1)
         Else
-            ' Only this row's total is reset. TextBoxCAMT keeps its value until EffectuerCalcul
-            ' runs again.
+            ' This row's total is reset and TextBoxCAMT is recomputed without it.
             TextBoxCAT1.Text = "0"
+            EffectuerCalcul(TextBoxQ1, TextBoxCAM1, TextBoxCAT1)
         End If
     End Sub
 
@@ -242,6 +242,7 @@ fin:
             EffectuerCalcul(TextBoxQ2, TextBoxCAM2, TextBoxCAT2)
         Else
             TextBoxCAT2.Text = "0"
+            EffectuerCalcul(TextBoxQ2, TextBoxCAM2, TextBoxCAT2)
         End If
 
     End Sub
@@ -252,6 +253,7 @@ fin:
             EffectuerCalcul(TextBoxQ3, TextBoxCAM3, TextBoxCAT3)
         Else
             TextBoxCAT3.Text = "0"
+            EffectuerCalcul(TextBoxQ3, TextBoxCAM3, TextBoxCAT3)
         End If
     End Sub
 
@@ -261,6 +263,7 @@ fin:
             EffectuerCalcul(TextBoxQ4, TextBoxCAM4, TextBoxCAT4)
         Else
             TextBoxCAT4.Text = "0"
+            EffectuerCalcul(TextBoxQ4, TextBoxCAM4, TextBoxCAT4)
         End If
     End Sub
 
@@ -270,6 +273,7 @@ fin:
             EffectuerCalcul(TextBoxQ5, TextBoxCAM5, TextBoxCAT5)
         Else
             TextBoxCAT5.Text = "0"
+            EffectuerCalcul(TextBoxQ5, TextBoxCAM5, TextBoxCAT5)
         End If
     End Sub
 
@@ -279,6 +283,7 @@ fin:
             EffectuerCalcul(TextBoxQ6, TextBoxCAM6, TextBoxCAT6)
         Else
             TextBoxCAT6.Text = "0"
+            EffectuerCalcul(TextBoxQ6, TextBoxCAM6, TextBoxCAT6)
         End If
     End Sub
 
@@ -288,6 +293,7 @@ fin:
             EffectuerCalcul(TextBoxQ7, TextBoxCAM7, TextBoxCAT7)
         Else
             TextBoxCAT7.Text = "0"
+            EffectuerCalcul(TextBoxQ7, TextBoxCAM7, TextBoxCAT7)
         End If
     End Sub
 
@@ -297,6 +303,7 @@ fin:
             EffectuerCalcul(TextBoxQ8, TextBoxCAM8, TextBoxCAT8)
         Else
             TextBoxCAT8.Text = "0"
+            EffectuerCalcul(TextBoxQ8, TextBoxCAM8, TextBoxCAT8)
         End If
     End Sub
 
@@ -306,6 +313,7 @@ fin:
             EffectuerCalcul(TextBoxQ9, TextBoxCAM9, TextBoxCAT9)
         Else
             TextBoxCAT9.Text = "0"
+            EffectuerCalcul(TextBoxQ9, TextBoxCAM9, TextBoxCAT9)
         End If
     End Sub
 
@@ -315,6 +323,7 @@ fin:
             EffectuerCalcul(TextBoxQ10, TextBoxCAM10, TextBoxCAT10)
         Else
             TextBoxCAT10.Text = "0"
+            EffectuerCalcul(TextBoxQ10, TextBoxCAM10, TextBoxCAT10)
         End If
     End Sub
 

@@ -50,6 +50,10 @@ Public Class VehicleAggressivenessTests
 
             Dim mean = Math.Round((10 * v(0).ECAS + 5 * v(2).ECAS) / 15, 2)
             Assert.Equal(mean, CDbl(f.TextBoxCAMT.Text))
+            ' A negative count is refused and leaves the mean as it was.
+            f.TextBoxQ3.Text = "-5"
+            Assert.Equal(mean, CDbl(f.TextBoxCAMT.Text))
+            f.TextBoxQ3.Text = "0"
             f.BoutonValider.PerformClick()
             Assert.False(f.Visible)
             Dim n = Logiciel_zalbeTor.My.MyProject.Forms.FNbEcas
