@@ -67,9 +67,9 @@ Partial Public Class FECAS
             ' working area becomes 1024 wide.
             If zoneTravail.Width < tailleFenetre.Width Then
                 If zoneTravail.Width < 800 Then
-                    Me.Size = New Size(800, tailleFenetre.Height)
+                    Me.Size = New Size(800, Me.Height)
                 Else
-                    Me.Size = New Size(zoneTravail.Width, tailleFenetre.Height)
+                    Me.Size = New Size(zoneTravail.Width, Me.Height)
                 End If
             End If
         Catch ex As Exception
