@@ -72,8 +72,8 @@ Partial Public Class FECAS
             ' renaming a ComboBox makes it match itself and always warn.
             If indexSelectionne = ComboBox1.SelectedIndex AndAlso Not ComboxEntree.Name = "ComboBox1" Then
                 Labelwarningvehicule.Visible = True
-                ' Only the label of the list just changed turns red. The label of the earlier
-                ' duplicate keeps its colour.
+                ' Only the label of the list checked here turns red. The label of the other
+                ' duplicate turns red when its own list is checked.
                 labelEntree.ForeColor = Color.Red
             End If
             If indexSelectionne = ComboBox2.SelectedIndex AndAlso Not ComboxEntree.Name = "ComboBox2" Then
@@ -114,6 +114,29 @@ Partial Public Class FECAS
             End If
         End If
     End Sub
+    Private Sub VerifierTousLesVehicules()
+        Label1.ForeColor = Color.Black
+        Label2.ForeColor = Color.Black
+        Label3.ForeColor = Color.Black
+        Label4.ForeColor = Color.Black
+        Label5.ForeColor = Color.Black
+        Label6.ForeColor = Color.Black
+        Label7.ForeColor = Color.Black
+        Label8.ForeColor = Color.Black
+        Label9.ForeColor = Color.Black
+        Label10.ForeColor = Color.Black
+        Labelwarningvehicule.Visible = False
+        VerifierVehicule(ComboBox1, Label1)
+        VerifierVehicule(ComboBox2, Label2)
+        VerifierVehicule(ComboBox3, Label3)
+        VerifierVehicule(ComboBox4, Label4)
+        VerifierVehicule(ComboBox5, Label5)
+        VerifierVehicule(ComboBox6, Label6)
+        VerifierVehicule(ComboBox7, Label7)
+        VerifierVehicule(ComboBox8, Label8)
+        VerifierVehicule(ComboBox9, Label9)
+        VerifierVehicule(ComboBox10, Label10)
+    End Sub
     Private Sub ComboBox1_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ComboBox1.SelectedIndexChanged
         ' Nothing happens until initialisation is 2, so selection events raised while the lists
         ' are being bound are ignored. Here -1 also skips the whole handler. Lists 2 to 10 skip
@@ -132,10 +155,10 @@ Partial Public Class FECAS
             ' Colour and warning are reset before the check so it starts from a clean state.
             ' Swapping these lines with the check would hide a warning it had just raised.
             Label1.ForeColor = Color.Black
-            ' Labelwarningvehicule is shared by all ten lists. After any change it reflects only
-            ' this list's check, so a duplicate between two other lists is no longer shown.
+            ' Labelwarningvehicule is shared by all ten lists. After any change every list is
+            ' checked again, so a duplicate between two other lists is still shown.
             Labelwarningvehicule.Visible = False
-            VerifierVehicule(ComboBox1, Label1)
+            VerifierTousLesVehicules()
             ' Every accepted change resets TextBoxQ1 to "0", so a value entered for the previous
             ' vehicle is dropped.
             TextBoxQ1.Text = "0"
@@ -157,7 +180,7 @@ Partial Public Class FECAS
             TextBoxQ2.Enabled = True
             Label2.ForeColor = Color.Black
             Labelwarningvehicule.Visible = False
-            VerifierVehicule(ComboBox2, Label2)
+            VerifierTousLesVehicules()
             TextBoxQ2.Text = "0"
         End If
     End Sub
@@ -177,7 +200,7 @@ Partial Public Class FECAS
             TextBoxQ3.Enabled = True
             Label3.ForeColor = Color.Black
             Labelwarningvehicule.Visible = False
-            VerifierVehicule(ComboBox3, Label3)
+            VerifierTousLesVehicules()
             TextBoxQ3.Text = "0"
         End If
     End Sub
@@ -193,7 +216,7 @@ Partial Public Class FECAS
             TextBoxQ4.Enabled = True
             Label4.ForeColor = Color.Black
             Labelwarningvehicule.Visible = False
-            VerifierVehicule(ComboBox4, Label4)
+            VerifierTousLesVehicules()
             TextBoxQ4.Text = "0"
         End If
     End Sub
@@ -209,7 +232,7 @@ Partial Public Class FECAS
             TextBoxQ5.Enabled = True
             Label5.ForeColor = Color.Black
             Labelwarningvehicule.Visible = False
-            VerifierVehicule(ComboBox5, Label5)
+            VerifierTousLesVehicules()
             TextBoxQ5.Text = "0"
         End If
     End Sub
@@ -225,7 +248,7 @@ Partial Public Class FECAS
             TextBoxQ6.Enabled = True
             Label6.ForeColor = Color.Black
             Labelwarningvehicule.Visible = False
-            VerifierVehicule(ComboBox6, Label6)
+            VerifierTousLesVehicules()
             TextBoxQ6.Text = "0"
         End If
     End Sub
@@ -242,7 +265,7 @@ Partial Public Class FECAS
             TextBoxQ7.Enabled = True
             Label7.ForeColor = Color.Black
             Labelwarningvehicule.Visible = False
-            VerifierVehicule(ComboBox7, Label7)
+            VerifierTousLesVehicules()
             TextBoxQ7.Text = "0"
         End If
     End Sub
@@ -258,7 +281,7 @@ Partial Public Class FECAS
             TextBoxQ8.Enabled = True
             Label8.ForeColor = Color.Black
             Labelwarningvehicule.Visible = False
-            VerifierVehicule(ComboBox8, Label8)
+            VerifierTousLesVehicules()
             TextBoxQ8.Text = "0"
         End If
     End Sub
@@ -274,7 +297,7 @@ Partial Public Class FECAS
             TextBoxQ9.Enabled = True
             Label9.ForeColor = Color.Black
             Labelwarningvehicule.Visible = False
-            VerifierVehicule(ComboBox9, Label9)
+            VerifierTousLesVehicules()
             TextBoxQ9.Text = "0"
         End If
     End Sub
@@ -291,7 +314,7 @@ Partial Public Class FECAS
             TextBoxQ10.Enabled = True
             Label10.ForeColor = Color.Black
             Labelwarningvehicule.Visible = False
-            VerifierVehicule(ComboBox10, Label10)
+            VerifierTousLesVehicules()
             TextBoxQ10.Text = "0"
         End If
     End Sub
