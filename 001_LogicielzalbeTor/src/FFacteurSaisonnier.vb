@@ -38,9 +38,9 @@ Public Class FFacteurSaisonnier
             ' Width follows the same rule with a floor of 800.
             If rect.Width < originalFormSize.Width Then
                 If rect.Width < 800 Then
-                    Me.Size = New Size(800, originalFormSize.Height)
+                    Me.Size = New Size(800, Me.Size.Height)
                 Else
-                    Me.Size = New Size(rect.Width, originalFormSize.Height)
+                    Me.Size = New Size(rect.Width, Me.Size.Height)
                 End If
             End If
 
@@ -227,7 +227,7 @@ Public Class FFacteurSaisonnier
         Else
             If MsgBox("Voulez vous enregistrer les données avant de quitter?", MsgBoxStyle.YesNo, "Enregistrement des données") = MsgBoxResult.Yes Then
                 EnregistrerToolStripButton_Click(sender, e)
-                Me.Close()
+                If verificationenregistrement = 0 Then Me.Close()
             Else
                 Me.Close()
             End If
