@@ -64,8 +64,7 @@ Partial Public Class FFeuilleResultat
         If SaveFileD.ShowDialog() = System.Windows.Forms.DialogResult.OK Then
             filepath = SaveFileD.FileName
             Try
-                ' Errors while deleting or creating the file are ignored, so the steps below still
-                ' run on whatever state the path is left in.
+                ' Errors while deleting or creating the file are shown and stop the export.
                 If IO.File.Exists(filepath) Then
                     IO.File.Delete(filepath)
                     IO.File.Create(filepath).Close()
@@ -73,6 +72,8 @@ Partial Public Class FFeuilleResultat
                     IO.File.Create(filepath).Close()
                 End If
             Catch ex As Exception
+                MessageBox.Show(ex.Message)
+                Exit Sub
             End Try
 
             'Ajoute les valeurs à la fin du fichier existant
