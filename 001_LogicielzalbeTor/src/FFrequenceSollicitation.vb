@@ -32,8 +32,8 @@ Public Class FFrequenceSollicitation
             'Determine the primary scren size 
             Dim resolution As Size = SystemInformation.PrimaryMonitorSize
             Dim workingArea As Rectangle = SystemInformation.WorkingArea
-            ' Both checks below read this size taken before any change, so the width step resizes
-            ' from the original height.
+            ' Both checks below compare against this size taken before any change; the width step
+            ' keeps the height already set.
             Dim formSize As Size = Me.Size
 
             'Adjust our form height
@@ -56,10 +56,10 @@ Public Class FFrequenceSollicitation
                 'Correction needed, is the screen wider than 800?
                 If (workingArea.Width < 800) Then
                     'Yes, then the size will equal 800
-                    Me.Size = New Size(800, formSize.Height)
+                    Me.Size = New Size(800, Me.Size.Height)
                 Else
                     'No, then we'll adjust our form to the working area
-                    Me.Size = New Size(workingArea.Width, formSize.Height)
+                    Me.Size = New Size(workingArea.Width, Me.Size.Height)
                 End If
             End If
 
