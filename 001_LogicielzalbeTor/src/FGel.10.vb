@@ -14,6 +14,7 @@ Partial Public Class FGel
         ' Points are cleared first so that repeated refreshes do not accumulate.
         ChartGraphique.Series(0).Points.Clear()
         For ligne = 0 To NbreligneDatagrid - 1
+            gel = 0
             VerificateurChangementCase = 1
             DataGridViewMethode3.Rows(ligne).Cells(0).Value = FormatNumber(ligne + 1, 0, TriState.False)
             VerificateurChangementCase = 0
