@@ -19,7 +19,7 @@ Partial Public Class FGel
 
         If VerificationErreur = 0 Then
 
-            ChartGraphique.Series(1).Points.Clear()
+            ChartGraphique.Series(0).Points.Clear()
             Dim i As Integer
             For i = 1 To ChartGraphique.Series.Count - 1
                 ChartGraphique.Series(i).Points.Clear()
