@@ -7,7 +7,8 @@ Partial Public Class FGel
         ' Set before GetClipboardContent so the copied text includes column headers.
         DataGridView1.ClipboardCopyMode = DataGridViewClipboardCopyMode.EnableAlwaysIncludeHeaderText
         DataGridView1.SelectAll()
-        Clipboard.SetDataObject(DataGridView1.GetClipboardContent())
+        Dim gridContent As DataObject = DataGridView1.GetClipboardContent()
+        If gridContent IsNot Nothing Then Clipboard.SetDataObject(gridContent)
 
         Dim get_temp_path = My.Computer.FileSystem.SpecialDirectories.Temp
         ' Fixed name, so each export overwrites the previous file.
