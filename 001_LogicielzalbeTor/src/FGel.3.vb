@@ -257,12 +257,13 @@ Partial Public Class FGel
         KuNUD.Maximum = 10000
         KuNUD.DecimalPlaces = 2
         ' NumericUpDown.Value throws outside Minimum..Maximum, and the Double-to-Decimal
-        ' conversion throws for NaN or infinity. The empty Catch then leaves the previous value
-        ' and colour in the box, because BackColor is reset only after a successful assignment.
+        ' conversion throws for NaN or infinity. The Catch then leaves the previous value in the
+        ' box, marks it red and shows a warning.
         Try
             KuNUD.Value = Ku
             KuNUD.BackColor = SystemColors.Control
         Catch ex As Exception
+            SignalerCaseRouge(KuNUD)
         End Try
 
         KfNUD.Minimum = 0
@@ -272,8 +273,19 @@ Partial Public Class FGel
             KfNUD.Value = Kf
             KfNUD.BackColor = SystemColors.Control
         Catch ex As Exception
+            SignalerCaseRouge(KfNUD)
         End Try
 
+    End Sub
+
+    Private Sub SignalerCaseRouge(nud As NumericUpDownNoArrow)
+        nud.BackColor = Color.Red
+        If FHome.ChangeToFrancais.Checked Then
+            LabelWarningNumeriqueStructure.Text = "Attention: Veuillez corriger les cases en rouge"
+        Else
+            LabelWarningNumeriqueStructure.Text = "Attention: Please correct the red boxes"
+        End If
+        LabelWarningNumeriqueStructure.Visible = True
     End Sub
 
     Private Sub CalculSrLfCouche(i As Integer)
