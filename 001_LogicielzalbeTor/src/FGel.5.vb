@@ -531,7 +531,7 @@ Partial Public Class FGel
                 ChartGraphique.ChartAreas(0).AxisY.Maximum = FormatNumber(Tmax, 0)
 
                 TextBoxIGSolMethode1.Text = Math.Round(ACTICE, 2)
-                TextBoxDureeGelMethode1.Text = Math.Round(Tmac, 0)
+                TextBoxDureeGelMethode1.Text = Math.Round(Tmac, 1)
                 TextBoxAmplitudeSinMethode1.Text = Math.Round(AMPceffondre, 2)
                 TextBoxIGSolMethode1Simule.Text = Math.Round(Jceffondre, 2)
 
