@@ -87,13 +87,13 @@ Partial Public Class FGel
         ' The coefficient is read once per rebuild and applied to every month.
         Coefficientn = NumericUpDownCoefficientN.Value
 
-        If TextBoxDureeMois1.Text = "" Then
+        If Not IsNumeric(TextBoxDureeMois1.Text) OrElse Not IsNumeric(TextBoxIGairMois1.Text) Then
             Dureemois1 = 0
         Else
-            Dureemois1 = CDbl(TextBoxDureeMois1.Text)
+            Dureemois1 = CInt(CDbl(TextBoxDureeMois1.Text))
 
             ' A duration of "0" gives an empty range, so the month adds no rows and no division
-            ' runs. A non-empty duration with an empty or non-numeric IG text makes CDbl throw.
+            ' runs. A month whose duration or IG text is not numeric is skipped like an empty one.
             For j = 1 To Dureemois1
                 TableauValeur.Rows.Add()
                 ' Rows(j) is the row just added only while j equals the row count minus one; this
@@ -107,16 +107,16 @@ Partial Public Class FGel
                 TableauValeur.Rows(j).Item("Tair") = (-(CDbl(TextBoxIGairMois1.Text) / CDbl(TextBoxDureeMois1.Text)))
                 ChartGraphique.Series(0).Points.AddXY(TableauValeur.Rows(j).Item("jour"), TableauValeur.Rows(j).Item("Tp"))
                 ' After the last month with rows, this holds the highest day number, which is the
-                ' total frost duration; if every duration is empty it keeps its previous text.
+                ' total frost duration; after all six months it is set again from the row count.
                 TextBoxDureeGelTotalMethode2.Text = CStr(j) ' durée du gel total
             Next
         End If
 
         'Verification de la grandeur du texte dans la zone 2
-        If TextBoxDureeMois2.Text = "" Then
+        If Not IsNumeric(TextBoxDureeMois2.Text) OrElse Not IsNumeric(TextBoxIGairMois2.Text) Then
             Dureemois2 = 0
         Else
-            Dureemois2 = CDbl(TextBoxDureeMois2.Text)
+            Dureemois2 = CInt(CDbl(TextBoxDureeMois2.Text))
 
             ' Month 2 days continue right after month 1; an empty month 1 counts as 0 days, so
             ' month 2 then starts at day 1.
@@ -132,10 +132,10 @@ Partial Public Class FGel
         End If
 
         'Verifications de la grandeur du texte dans la zone 3
-        If TextBoxDureeMois3.Text = "" Then
+        If Not IsNumeric(TextBoxDureeMois3.Text) OrElse Not IsNumeric(TextBoxIGairMois3.Text) Then
             Dureemois3 = 0
         Else
-            Dureemois3 = CDbl(TextBoxDureeMois3.Text)
+            Dureemois3 = CInt(CDbl(TextBoxDureeMois3.Text))
 
             For j = Dureemois1 + Dureemois2 + 1 To Dureemois1 + Dureemois2 + Dureemois3
                 TableauValeur.Rows.Add()
@@ -149,10 +149,10 @@ Partial Public Class FGel
         End If
 
         'Verifications de la grandeur du texte dans la zone 4
-        If TextBoxDureeMois4.Text = "" Then
+        If Not IsNumeric(TextBoxDureeMois4.Text) OrElse Not IsNumeric(TextBoxIGairMois4.Text) Then
             Dureemois4 = 0
         Else
-            Dureemois4 = CDbl(TextBoxDureeMois4.Text)
+            Dureemois4 = CInt(CDbl(TextBoxDureeMois4.Text))
 
             For j = Dureemois1 + Dureemois2 + Dureemois3 + 1 To Dureemois1 + Dureemois2 + Dureemois3 + Dureemois4
                 TableauValeur.Rows.Add()
@@ -166,10 +166,10 @@ Partial Public Class FGel
         End If
 
         'Verifications de la grandeur du texte dans la zone 5
-        If TextBoxDureeMois5.Text = "" Then
+        If Not IsNumeric(TextBoxDureeMois5.Text) OrElse Not IsNumeric(TextBoxIGairMois5.Text) Then
             Dureemois5 = 0
         Else
-            Dureemois5 = CDbl(TextBoxDureeMois5.Text)
+            Dureemois5 = CInt(CDbl(TextBoxDureeMois5.Text))
             For j = Dureemois1 + Dureemois2 + Dureemois3 + Dureemois4 + 1 To Dureemois1 + Dureemois2 + Dureemois3 + Dureemois4 + Dureemois5
                 TableauValeur.Rows.Add()
                 TableauValeur.Rows(j).Item("jour") = j
@@ -182,7 +182,7 @@ Partial Public Class FGel
         End If
 
         'Verifications de la grandeur du texte dans la zone 6
-        If TextBoxDureeMois6.Text = "" Then
+        If Not IsNumeric(TextBoxDureeMois6.Text) OrElse Not IsNumeric(TextBoxIGairMois6.Text) Then
             Dureemois6 = 0
         Else
             Dureemois6 = CDbl(TextBoxDureeMois6.Text)
@@ -197,15 +197,17 @@ Partial Public Class FGel
             Next
         End If
 
+        TextBoxDureeGelTotalMethode2.Text = CStr(TableauValeur.Rows.Count - 1) ' durée du gel total
+
         'Revérification des maximums et nimimums du graphique pour mieux le visualiser
         ChartGraphique.ChartAreas(0).AxisX.Minimum = FormatNumber(0, 0)
 
         ' The row count is the total number of days plus one for the day-0 row.
         Dureetotalengelderegionetude = TableauValeur.Rows.Count
-        ' The count includes the day-0 row, so more than 3 rows means at least 3 entered days; the
-        ' scan covers rows 1 to Count-2, leaving out day 0 and the last day.
-        If Dureetotalengelderegionetude > (3) Then
-            For i = 1 To Dureetotalengelderegionetude - 2
+        ' The count includes the day-0 row, so more than 1 row means at least 1 entered day; the
+        ' scan covers rows 1 to Count-1, leaving out only day 0.
+        If Dureetotalengelderegionetude > (1) Then
+            For i = 1 To Dureetotalengelderegionetude - 1
                 ' Both bounds start at 0 and the comparisons run opposite to their names: Minimumy
                 ' keeps the highest Tp and Maximumy the lowest, so 0 always stays inside the axis
                 ' range.
@@ -255,11 +257,12 @@ Partial Public Class FGel
                 CreerFonctionMensuelle() 'On créer les nouvelles courbes de températures
             End If
         Else
-            ' An empty field is not an error: it clears the warning and the red colour, but the
-            ' curve is not rebuilt.
+            ' An empty field is not an error: it clears the warning and the red colour, and the
+            ' curve is rebuilt without that month.
             If TextBoxIGairMois1.Text = "" Then
                 TextWarningTemperatureMethode2.Visible = False
                 TextBoxIGairMois1.ForeColor = Color.Black
+                CreerFonctionMensuelle()
             Else
                 TextWarningTemperatureMethode2.Visible = True
                 TextBoxIGairMois1.ForeColor = Color.Red
@@ -283,6 +286,7 @@ Partial Public Class FGel
             If TextBoxDureeMois1.Text = "" Then
                 TextWarningTemperatureMethode2.Visible = False
                 TextBoxDureeMois1.ForeColor = Color.Black
+                CreerFonctionMensuelle()
             Else
                 TextWarningTemperatureMethode2.Visible = True
                 TextBoxDureeMois1.ForeColor = Color.Red
@@ -303,6 +307,7 @@ Partial Public Class FGel
             If TextBoxIGairMois2.Text = "" Then
                 TextWarningTemperatureMethode2.Visible = False
                 TextBoxIGairMois2.ForeColor = Color.Black
+                CreerFonctionMensuelle()
             Else
                 TextWarningTemperatureMethode2.Visible = True
                 TextBoxIGairMois2.ForeColor = Color.Red
@@ -323,6 +328,7 @@ Partial Public Class FGel
             If TextBoxDureeMois2.Text = "" Then
                 TextWarningTemperatureMethode2.Visible = False
                 TextBoxDureeMois2.ForeColor = Color.Black
+                CreerFonctionMensuelle()
             Else
                 TextWarningTemperatureMethode2.Visible = True
                 TextBoxDureeMois2.ForeColor = Color.Red
@@ -343,6 +349,7 @@ Partial Public Class FGel
             If TextBoxIGairMois3.Text = "" Then
                 TextWarningTemperatureMethode2.Visible = False
                 TextBoxIGairMois3.ForeColor = Color.Black
+                CreerFonctionMensuelle()
             Else
                 TextWarningTemperatureMethode2.Visible = True
                 TextBoxIGairMois3.ForeColor = Color.Red
@@ -364,6 +371,7 @@ Partial Public Class FGel
             If TextBoxDureeMois3.Text = "" Then
                 TextWarningTemperatureMethode2.Visible = False
                 TextBoxDureeMois3.ForeColor = Color.Black
+                CreerFonctionMensuelle()
             Else
                 TextWarningTemperatureMethode2.Visible = True
                 TextBoxDureeMois3.ForeColor = Color.Red
@@ -384,6 +392,7 @@ Partial Public Class FGel
             If TextBoxIGairMois4.Text = "" Then
                 TextWarningTemperatureMethode2.Visible = False
                 TextBoxIGairMois4.ForeColor = Color.Black
+                CreerFonctionMensuelle()
             Else
                 TextWarningTemperatureMethode2.Visible = True
                 TextBoxIGairMois4.ForeColor = Color.Red
@@ -404,6 +413,7 @@ Partial Public Class FGel
             If TextBoxDureeMois4.Text = "" Then
                 TextWarningTemperatureMethode2.Visible = False
                 TextBoxDureeMois4.ForeColor = Color.Black
+                CreerFonctionMensuelle()
             Else
                 TextWarningTemperatureMethode2.Visible = True
                 TextBoxDureeMois4.ForeColor = Color.Red
@@ -423,6 +433,7 @@ Partial Public Class FGel
             If TextBoxIGairMois5.Text = "" Then
                 TextWarningTemperatureMethode2.Visible = False
                 TextBoxIGairMois5.ForeColor = Color.Black
+                CreerFonctionMensuelle()
             Else
                 TextWarningTemperatureMethode2.Visible = True
                 TextBoxIGairMois5.ForeColor = Color.Red
@@ -443,6 +454,7 @@ Partial Public Class FGel
             If TextBoxDureeMois5.Text = "" Then
                 TextWarningTemperatureMethode2.Visible = False
                 TextBoxDureeMois5.ForeColor = Color.Black
+                CreerFonctionMensuelle()
             Else
                 TextWarningTemperatureMethode2.Visible = True
                 TextBoxDureeMois5.ForeColor = Color.Red

@@ -15,6 +15,7 @@ Partial Public Class FGel
             If Me.TextBoxIGairMois6.Text = "" Then
                 Me.TextWarningTemperatureMethode2.Visible = False
                 Me.TextBoxIGairMois6.ForeColor = Color.Black
+                Call CreerFonctionMensuelle()
             Else
                 Me.TextWarningTemperatureMethode2.Visible = True
                 Me.TextBoxIGairMois6.ForeColor = Color.Red
@@ -37,6 +38,7 @@ Partial Public Class FGel
             If Me.TextBoxDureeMois6.Text = "" Then
                 Me.TextWarningTemperatureMethode2.Visible = False
                 Me.TextBoxDureeMois6.ForeColor = Color.Black
+                Call CreerFonctionMensuelle()
             Else
                 Me.TextWarningTemperatureMethode2.Visible = True
                 Me.TextBoxDureeMois6.ForeColor = Color.Red

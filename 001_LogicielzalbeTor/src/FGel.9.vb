@@ -118,30 +118,30 @@ Partial Public Class FGel
             ajout = 0
 
             'Verifie si le TextBox ne contient pas de valeur
-            If TextBoxIGairMois1.Text = "" Then
+            If Not IsNumeric(TextBoxIGairMois1.Text) Then
                 ajout = 0
             Else
-                ' Adding Text to a Single relies on implicit string conversion. Blank boxes are
-                ' skipped, but text that is not a number throws.
+                ' Adding Text to a Single relies on implicit string conversion. Blank or
+                ' non-numeric boxes are skipped, as CreerFonctionMensuelle skips them.
                 ajout = ajout + TextBoxIGairMois1.Text
             End If
-            If TextBoxIGairMois2.Text = "" Then
+            If Not IsNumeric(TextBoxIGairMois2.Text) Then
             Else
                 ajout = ajout + TextBoxIGairMois2.Text
             End If
-            If TextBoxIGairMois3.Text = "" Then
+            If Not IsNumeric(TextBoxIGairMois3.Text) Then
             Else
                 ajout = ajout + TextBoxIGairMois3.Text
             End If
-            If TextBoxIGairMois4.Text = "" Then
+            If Not IsNumeric(TextBoxIGairMois4.Text) Then
             Else
                 ajout = ajout + TextBoxIGairMois4.Text
             End If
-            If TextBoxIGairMois5.Text = "" Then
+            If Not IsNumeric(TextBoxIGairMois5.Text) Then
             Else
                 ajout = ajout + TextBoxIGairMois5.Text
             End If
-            If TextBoxIGairMois6.Text = "" Then
+            If Not IsNumeric(TextBoxIGairMois6.Text) Then
             Else
                 ajout = ajout + TextBoxIGairMois6.Text
             End If

@@ -71,6 +71,9 @@ Public Class FrostTests
         Dim z2 = Depth(g)
         Assert.InRange(z1, 0.2, 3.0)
         Assert.True(z2 > z1, z2 & " <= " & z1)
+        ' A month of 30.5 days counts 30 whole days, and the next month follows on.
+        Ctl(Of TextBox)(g, "TextBoxDureeMois1").Text = (30.5).ToString()
+        Assert.Equal("181", Ctl(Of TextBox)(g, "TextBoxDureeGelTotalMethode2").Text)
         g.Hide()
     End Sub
 
