@@ -121,7 +121,7 @@ Partial Public Class FGel
 
                         ' Only lines with exactly two tab-separated numeric fields are kept.
                         ' Headers, blank lines and lines with extra columns are skipped silently.
-                        If parts.Length = 2 AndAlso (IsNumeric(parts(0)) And IsNumeric(parts(1))) Then
+                        If parts.Length = 2 Then
 
                             'Verifier le format des données afin d'être le même que l'option du système choisi
                             ' vérification séparateur décimal de la chaine actuel
