@@ -296,8 +296,9 @@ Partial Public Class FGel
                     End If
 
 
-                    ' Reached only when nothing above threw. The empty Catch leaves Valide, the
-                    ' labels and the results sheet as they were.
+                    ' Reached only when nothing above threw. The Catch clears
+                    ' Valide, leaving the labels and the results sheet as they were.
+                    If CalculSetup.StructureChaussee.Valide = 1 Then
                     CalculSetup.StructureGel.Valide = 1
                     If My.Forms.FHome.ChangeToFrancais.Checked = True Then
                         My.Forms.FFeuilleResultat.LabelResultatPenetration.Text = CStr(Math.Round(CalculSetup.StructureGel.ResultatProfondeur, 3)) & " (en m)"
@@ -308,8 +309,12 @@ Partial Public Class FGel
                         My.Forms.FFeuilleResultat.LabelResultatPenetration.Text = CStr(Math.Round(CalculSetup.StructureGel.ResultatProfondeur, 3)) & " (in m)"
                         My.Forms.FFeuilleResultat.LabelResultatSoulevement.Text = CStr(Math.Round(CalculSetup.StructureGel.ResultatSoulevement, 3)) & " (in m)"
                     End If
+                    Else
+                        CalculSetup.StructureGel.Valide = 0
+                    End If
 
                 Catch ex As Exception
+                    CalculSetup.StructureGel.Valide = 0
                 End Try
 
             End If
