@@ -209,10 +209,10 @@ Partial Public Class FGel
                     End If
 
                     TableauValeur.Rows.Add()
-                    TableauValeur.Rows(i)("jour") = DataGridViewMethode3.Rows(i).Cells(0).Value
-                    TableauValeur.Rows(i)("heure") = DataGridViewMethode3.Rows(i).Cells(1).Value
-                    TableauValeur.Rows(i)("Tair") = DataGridViewMethode3.Rows(i).Cells(2).Value
-                    TableauValeur.Rows(i)("Tp") = DataGridViewMethode3.Rows(i).Cells(3).Value
+                    TableauValeur.Rows(TableauValeur.Rows.Count - 1)("jour") = DataGridViewMethode3.Rows(i).Cells(0).Value
+                    TableauValeur.Rows(TableauValeur.Rows.Count - 1)("heure") = DataGridViewMethode3.Rows(i).Cells(1).Value
+                    TableauValeur.Rows(TableauValeur.Rows.Count - 1)("Tair") = DataGridViewMethode3.Rows(i).Cells(2).Value
+                    TableauValeur.Rows(TableauValeur.Rows.Count - 1)("Tp") = DataGridViewMethode3.Rows(i).Cells(3).Value
                 End If
             Next
         End If
@@ -241,13 +241,10 @@ Partial Public Class FGel
         nc = StructureGel.NCouche
 
         ' Scans layers from the surface down, looking only at layers where NuevaCapa flags the
-        ' next index, and at the last layer. On index nc - 1 the counter is moved to nc so the
-        ' bottom layer is checked too, and the loop then ends.
-        For i = 1 To nc - 1
-            If NuevaCapa(i + 1) = 1 Or i = nc - 1 Then
-                If i = nc - 1 Then
-                    i = nc
-                End If
+        ' next index, and at the last layer. The loop runs to nc so the bottom layer is checked
+        ' too.
+        For i = 1 To nc
+            If i = nc OrElse NuevaCapa(i + 1) = 1 Then
                 Materiau = StructureGel.MateriauCouche(i)
                 ' The first token keeps the space before the colon, which is why "Sol " and "Soil
                 ' " are tested with a trailing space.
