@@ -143,7 +143,7 @@ Partial Public Class FHome
     End Sub
 
     Private Sub verificarCapaDrenante()
-        For i As Integer = 1 To StructureChaussee.NCouche
+        For i As Integer = StructureChaussee.NCouche To 1 Step -1
             ' Both the French and the English material names are matched.
             If StructureChaussee.MateriauCouche(i) = "Couche drainante" Or StructureChaussee.MateriauCouche(i) = "Draining layer" Then
                 removerCapa(i)
@@ -170,9 +170,20 @@ Partial Public Class FHome
         Next
         StructureChaussee.NCouche -= 1
 
-        ReDim Preserve StructureChaussee.MateriauCouche(StructureChaussee.NCouche - 1), StructureChaussee.EpaisseurCouche(StructureChaussee.NCouche - 1), StructureChaussee.InterfaceCouche(StructureChaussee.NCouche - 1)
-        ReDim Preserve StructureChaussee.EpaisseurCouche(StructureChaussee.NCouche - 1), StructureChaussee.NiveauCouche(StructureChaussee.NCouche - 1), StructureChaussee.SousNiveauCouche(StructureChaussee.NCouche - 1)
-        ReDim Preserve StructureChaussee.PoissonCouche(StructureChaussee.NCouche - 1, 5), StructureChaussee.PoissonCouche(StructureChaussee.NCouche - 1, 12)
+        ReDim Preserve StructureChaussee.MateriauCouche(StructureChaussee.NCouche), StructureChaussee.EpaisseurCouche(StructureChaussee.NCouche), StructureChaussee.InterfaceCouche(StructureChaussee.NCouche)
+        ReDim Preserve StructureChaussee.EpaisseurCouche(StructureChaussee.NCouche), StructureChaussee.NiveauCouche(StructureChaussee.NCouche), StructureChaussee.SousNiveauCouche(StructureChaussee.NCouche)
+        StructureChaussee.PoissonCouche = RedimCouches(StructureChaussee.PoissonCouche, StructureChaussee.NCouche)
+        StructureChaussee.Parametre = RedimCouches(StructureChaussee.Parametre, StructureChaussee.NCouche)
     End Sub
+
+    Private Function RedimCouches(Of T)(source As T(,), n As Integer) As T(,)
+        Dim result(n, source.GetUpperBound(1)) As T
+        For a As Integer = 0 To Math.Min(n, source.GetUpperBound(0))
+            For b As Integer = 0 To source.GetUpperBound(1)
+                result(a, b) = source(a, b)
+            Next
+        Next
+        Return result
+    End Function
 
 End Class

@@ -148,7 +148,7 @@ Partial Class FStructure
     ''' of the granular layers and take no part in the calculation.
     ''' </summary>
     Private Sub verificarCapaDrenante()
-        For i As Integer = 1 To CalculSetup.StructureChaussee.NCouche
+        For i As Integer = CalculSetup.StructureChaussee.NCouche To 1 Step -1
             Try
                 If CalculSetup.StructureChaussee.MateriauCouche(i) = "Couche drainante" Or CalculSetup.StructureChaussee.MateriauCouche(i) = "Draining layer" Then
                     Call removerCapa(i)
