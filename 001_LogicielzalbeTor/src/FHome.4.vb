@@ -293,6 +293,8 @@ Partial Public Class FHome
             Next
 
 
+            FFeuilleResultat.Chart_Perf.Series("Objectif").Points.Clear()
+            FFeuilleResultat.Chart_Perf.Series("Résultats").Points.Clear()
             FFeuilleResultat.Chart_Perf.Series("Objectif").Points.AddXY("Rutting (" & Math.Round(Nd_season(0), 1) & " %)", 100)   'graphique objectif
             FFeuilleResultat.Chart_Perf.Series("Résultats").Points.AddXY("Rutting (" & Math.Round(Nd_season(0), 1) & " %)", Nd_season(0)) 'graphique resultado
             If Unpaved = False Then 'pas route non revetu
@@ -314,6 +316,8 @@ Partial Public Class FHome
 
 
             '5) Graphique Rendement
+            FFeuilleResultat.Chart_session.Series("Orniérage").Points.Clear()
+            FFeuilleResultat.Chart_session.Series("Fatigue").Points.Clear()
             FFeuilleResultat.Chart_session.Series("Orniérage").Points.AddXY("Fall", Nd_season(1))
             FFeuilleResultat.Chart_session.Series("Orniérage").Points.AddXY("Winter", Nd_season(2))
             FFeuilleResultat.Chart_session.Series("Orniérage").Points.AddXY("Early spring", Nd_season(3))
@@ -423,11 +427,11 @@ Partial Public Class FHome
         ' bounds.
         If IRI_ECASda < 1000000 Then
             div = 1000
-            FFeuilleResultat.ECASa.Text = VB.Format(IRI_ECASda / div, "0.0")
+            FFeuilleResultat.ECASda.Text = VB.Format(IRI_ECASda / div, "0.0")
             form2.Rows(6).Cells(0).Value = "ECASda (1E+3)"
         Else
             div = 1000000
-            FFeuilleResultat.ECASa.Text = VB.Format(IRI_ECASda / div, "0.0")
+            FFeuilleResultat.ECASda.Text = VB.Format(IRI_ECASda / div, "0.0")
             form2.Rows(6).Cells(0).Value = "ECASda (1E+6)"
         End If
         form2.Rows(6).Cells(1).Value = VB.Format(IRI_ECASda / div, "f") 'ECASda
@@ -521,6 +525,8 @@ Partial Public Class FHome
             sader = 5
         End If
 
+        FFeuilleResultat.Chart_IRI.Series("Déficience mineure").Points.Clear()
+        FFeuilleResultat.Chart_IRI.Series("Déficience majeure").Points.Clear()
         'Minima
         FFeuilleResultat.Chart_IRI.Series("Déficience mineure").Points.AddXY(0, norn) 'x=0
         FFeuilleResultat.Chart_IRI.Series("Déficience mineure").Points.AddXY(IRI_age, norn)
