@@ -230,13 +230,23 @@ Partial Public Class FHome
 
     Private Sub OuvrirToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs) Handles OuvrirToolStripMenuItem.Click
 
-        ' The project is reset before the dialog is shown, so cancelling the dialog leaves an
-        ' empty project rather than the previous one.
+        Dim ouvrirProjet As New OpenFileDialog
+
+        ouvrirProjet.InitialDirectory = My.Application.Info.DirectoryPath & "\Projets zalbeTor"
+        ouvrirProjet.Filter = "zalbetor-me project files (*.zalbetor)|*.zalbetor"
+        ouvrirProjet.FilterIndex = 1
+        ' RestoreDirectory puts the process current directory back after the dialog, so the
+        ' directory set by ChDir in the help handlers is not changed by browsing.
+        ouvrirProjet.RestoreDirectory = True
+
+        If ouvrirProjet.ShowDialog() <> DialogResult.OK Then Return
+
+        ' The project is reset only after a file has been chosen, so cancelling the dialog keeps
+        ' the current project.
         reiniciarModulo()
 
 
-        ' OuvrirNouveau stays True across the reset and the file load, and is lowered at the end
-        ' whether or not a file was chosen.
+        ' OuvrirNouveau stays True across the reset and the file load, and is lowered at the end.
         CalculSetup.StructureHome.OuvrirNouveau = True
 
 
@@ -272,7 +282,7 @@ Partial Public Class FHome
         FParametreb.Close()
         FStructure.Close()
 
-        ' This flag is lowered before the dialog, so the file loads with only OuvrirNouveau
+        ' This flag is lowered before the file is loaded, so the file loads with only OuvrirNouveau
         ' raised.
         CalculSetup.StructureHome.NouveauProjet = False
 
@@ -289,20 +299,7 @@ Partial Public Class FHome
         PictureBoxFeuxEndommagement.Image = My.Resources.FeuxRouge
         PictureBoxFeuxGel.Image = My.Resources.FeuxRouge
 
-        Dim ouvrirProjet As New OpenFileDialog
-
-        ouvrirProjet.InitialDirectory = My.Application.Info.DirectoryPath & "\Projets zalbeTor"
-        ouvrirProjet.Filter = "zalbetor-me project files (*.zalbetor)|*.zalbetor"
-        ouvrirProjet.FilterIndex = 1
-        ' RestoreDirectory puts the process current directory back after the dialog, so the
-        ' directory set by ChDir in the help handlers is not changed by browsing.
-        ouvrirProjet.RestoreDirectory = True
-
-        If ouvrirProjet.ShowDialog() = DialogResult.OK Then
-
-            EnregistrementFichierText.OuvrirProjetEntier(ouvrirProjet.FileName)
-
-        End If
+        EnregistrementFichierText.OuvrirProjetEntier(ouvrirProjet.FileName)
 
         CalculSetup.StructureHome.OuvrirNouveau = False
 
@@ -425,9 +422,10 @@ Partial Public Class FHome
 
             Else
 
-                ' If the save dialog opened here is cancelled, the close still goes ahead, because
-                ' e.Cancel is not set on this path.
+                ' If the save dialog opened here is cancelled or the save fails, e.Cancel is set
+                ' so the application stays open.
                 EnregistrersousToolStripMenuItem_Click(sender, e)
+                If EnregistrementFichierText.StructureInformationSauvegardeProjet.InformationValide <> 1 Then e.Cancel = True
 
             End If
         ElseIf MsgBoxResults = MsgBoxResult.No Then
@@ -507,7 +505,7 @@ Partial Public Class FHome
 
             NombreDeCarac = (NomProjetTableauSplit(NbDossierComposantNomProjet - 1)).Length
 
-            NomProjet = Strings.Left(NomProjetTableauSplit(NbDossierComposantNomProjet - 1), NombreDeCarac - 4)
+            NomProjet = Strings.Left(NomProjetTableauSplit(NbDossierComposantNomProjet - 1), NombreDeCarac - 9)
 
             ' Both branches leave an empty file at the chosen path, which also checks that the
             ' folder can be written to. The project content itself is written by the call to
