@@ -600,5 +600,6 @@ Partial Public Class FHome
         LabelDamage.Text = "MODÈLES" & vbNewLine & "D'ENDOMMAGEMENT"
         LabelGel.Text = "VÉRIFICATION" & vbNewLine & "AU GEL"
         LabelCalcul.Text = "DÉMARRER " & vbNewLine & "LES CALCULS"
+        TableLayoutPanelAccueil.ResumeLayout()
     End Sub
 End Class

@@ -45,6 +45,7 @@ Partial Public Class FHome
         Me.LabelDamage.Text = "PERFORMANCE" & vbCrLf & "MODELS"
         Me.LabelGel.Text = "FROST" & vbCrLf & "ANALYSIS"
         Me.LabelCalcul.Text = "START" & vbCrLf & "CALCULATIONS"
+        TableLayoutPanelAccueil.ResumeLayout()
     End Sub
 
 
