@@ -697,7 +697,7 @@ Public Class FInformationGenerale
             FGel.TextBoxEpaisseur6.Maximum = 999999999
             FGel.NumericUpDownVolumique6.Increment = 1
             FGel.NumericUpDownVolumique6.Minimum = 0
-            FGel.NumericUpDownVolumique6.Maximum = 50000
+            FGel.NumericUpDownVolumique6.Maximum = 999999999
             FGel.NumericUpDownVolumiqueS6.Increment = 1
             FGel.NumericUpDownVolumiqueS6.Minimum = 0
             FGel.NumericUpDownVolumiqueS6.Maximum = 999999999
