@@ -72,15 +72,15 @@ Partial Public Class FNbEcas
             CategorieRoute = ComboBoxClasseRoute.Text
 
             Dim C As Integer
-            If TextBoxProportionC.Text = "" Then
+            If Not IsNumeric(TextBoxProportionC.Text) Then
 
                 TextBoxValeurDefault.Text = ""
                 LabelCalculCA.Text = "CA"
                 EnregistrementFichierText.EcritureObjectifConception.CAValeurDefault = ""
 
             Else
-                ' Only an empty C is screened here. The conversion to Integer expects numeric
-                ' text.
+                ' An empty or non-numeric C is screened above. The conversion to Integer expects
+                ' numeric text.
                 C = TextBoxProportionC.Text
 
                 'Calcul de la valeur de CA selon le type de route, la categorie de la route et le pourcentage de trafic lourd
@@ -392,7 +392,7 @@ Partial Public Class FNbEcas
         Else
             ' Every index other than 0 needs a DJMA. With no selection (index -1) and a DJMA
             ' entered, no branch below matches and V keeps its previous value.
-            If TextBoxDJMA.Text = "" Then
+            If Not IsNumeric(TextBoxDJMA.Text) Then
                 TextBoxProportionV.Text = ""
                 LabelCalculV.Text = "V"
 
@@ -403,7 +403,7 @@ Partial Public Class FNbEcas
                 Dim VolumeDjma As Integer
                 Dim ProportionV As Double
 
-                ' Only an empty DJMA is screened in this branch. The conversion to Integer expects
+                ' An empty or non-numeric DJMA is screened above. The conversion to Integer expects
                 ' numeric text.
                 VolumeDjma = TextBoxDJMA.Text
                 ' Above 60 000 only the warning changes. The V text box, its label and the saved V
