@@ -183,14 +183,14 @@ Partial Public Class FNbEcas
                                     ' stores "True" in CAoutilCalcul. Setting the text box also
                                     ' runs its numeric check before the label copies the value.
                                     RadioButtonOutilCalcul.Checked = True
-                                    TextBoxOutilCalcul.Text = lignes(10)
+                                    If 10 < n Then TextBoxOutilCalcul.Text = lignes(10)
                                     LabelCalculCA.Text = TextBoxOutilCalcul.Text
                                 ElseIf lignes(9) = "CA Niveau 2" Or lignes(9) = "CA Level 2" Then
                                     RadioButtonValeurDefault.Checked = True
-                                    TextBoxValeurDefault.Text = lignes(10)
+                                    If 10 < n Then TextBoxValeurDefault.Text = lignes(10)
                                 ElseIf lignes(9) = "CA Niveau 3" Or lignes(9) = "CA Level 3" Then
                                     RadioButtonSaisieDirecte.Checked = True
-                                    TextBoxSaisieDirecte.Text = lignes(10)
+                                    If 10 < n Then TextBoxSaisieDirecte.Text = lignes(10)
                                 Else
                                     If FHome.ChangeToFrancais.Checked Then
                                         TexteErreur = TexteErreur + "Erreur: Coefficient d'agressivité (CA)" + vbNewLine
@@ -373,14 +373,14 @@ Partial Public Class FNbEcas
                                 indexBiais = 0
                                 If Lignes(10) = "CA Niveau 1" Or Lignes(10) = "CA Level 1" Then
                                     RadioButtonOutilCalcul.Checked = True
-                                    TextBoxOutilCalcul.Text = Lignes(11)
+                                    If 11 < n Then TextBoxOutilCalcul.Text = Lignes(11)
                                     LabelCalculCA.Text = TextBoxOutilCalcul.Text
                                 ElseIf Lignes(10) = "CA Niveau 2" Or Lignes(10) = "CA Level 2" Then
                                     RadioButtonValeurDefault.Checked = True
-                                    TextBoxValeurDefault.Text = Lignes(11)
+                                    If 11 < n Then TextBoxValeurDefault.Text = Lignes(11)
                                 ElseIf Lignes(10) = "CA Niveau 3" Or Lignes(10) = "CA Level 3" Then
                                     RadioButtonSaisieDirecte.Checked = True
-                                    TextBoxSaisieDirecte.Text = Lignes(11)
+                                    If 11 < n Then TextBoxSaisieDirecte.Text = Lignes(11)
                                 Else
                                     If Logiciel_zalbeTor.FHome.ChangeToFrancais.Checked Then
                                         TexteErreur = TexteErreur + "Erreur à la ligne 10 sur la saisie du CA" + vbNewLine
@@ -438,6 +438,13 @@ Partial Public Class FNbEcas
                     End If
                 End If
 
+                If TexteErreur <> "" Then
+                    If Langue_Francais Then
+                        MsgBox(TexteErreur, MsgBoxStyle.Exclamation, "Erreur survenue lors du chargement du fichier")
+                    Else
+                        MsgBox(TexteErreur, MsgBoxStyle.Exclamation, "Error when loading the file")
+                    End If
+                End If
             Else
                 If Logiciel_zalbeTor.FHome.ChangeToFrancais.Checked Then
                     TexteErreur = "Le fichier doit commencer par la ligne: Module 2_Objectif de conception"
