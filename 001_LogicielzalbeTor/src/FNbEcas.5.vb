@@ -17,9 +17,9 @@ Partial Public Class FNbEcas
         ' Clears an orange highlight left by an earlier failed attempt before the form is checked
         ' again.
         Me.TextBoxDureeVie.BackColor = Color.White
-        ' Option Strict is off, so the text is converted to a number for this test. A service life
-        ' of 0 counts as an incomplete form.
-        If Me.TextBoxDureeVie.Text = 0.0 Then
+        ' The text is checked and converted to a number for this test. A service life that is
+        ' empty, not numeric or 0 counts as an incomplete form.
+        If Not IsNumeric(Me.TextBoxDureeVie.Text) OrElse CDbl(Me.TextBoxDureeVie.Text) = 0.0 Then
             'Globalization labels
             If FHome.ChangeToFrancais.Checked = True Then
                 Me.LabelAlerte.Text = "L'ensemble du formulaire n'est pas complet."
@@ -367,6 +367,8 @@ Partial Public Class FNbEcas
         Do Until ZValues(i, 0) >= ZR Or i = 18
             i = i + 1
         Loop
+        ' Steps back to the row below R, so rows i and i + 1 bracket it.
+        If i > 1 Then i = i - 1
 
 
         Dim Zqt As Double = 0
@@ -389,10 +391,10 @@ Partial Public Class FNbEcas
         If EcasMedian = 0 Then
             EcasReliability = 0
         ElseIf Me.CheckBox1.Checked = True Then
-            ' With reliability analysis on, the result is the median plus (factor − 1) million,
-            ' not the median times the factor. Example: median 5,000,000, Z = −1.282 and So = 0.45
-            ' give a factor of about 3.78, so the result is about 7,780,000.
-            EcasReliability = EcasMedian + 1000000.0 * (System.Math.Abs((EcasReliability)) - 1.0)
+            ' With reliability analysis on, the result is the median times the factor.
+            ' Example: median 5,000,000, Z = −1.282 and So = 0.45
+            ' give a factor of about 3.78, so the result is about 18,900,000.
+            EcasReliability = EcasMedian * System.Math.Abs((EcasReliability))
         Else
             EcasReliability = EcasMedian
         End If

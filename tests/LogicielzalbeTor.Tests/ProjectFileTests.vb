@@ -63,7 +63,7 @@ Public Class ProjectFileTests
         FileDialog(path, Sub() f.EnregistrersousToolStripMenuItem.PerformClick())
         f.BoutonValiderNbEcas.PerformClick()
         Dim typed = CalculSetup.StructureObjectifConception.ParametreNBECAS
-        Assert.InRange(typed, 26.7, 26.8)
+        Assert.InRange(typed, 90.5, 90.6)
         f.TextBoxDJMA.Text = "" : Assert.Equal("______________", f.LabelCalculTotal.Text)
 
         ' File, New; module 2 opens the file.
@@ -78,6 +78,10 @@ Public Class ProjectFileTests
         IO.File.Delete(path)
         FileDialog(path, Sub() Objectives().EnregistrersousToolStripMenuItem.PerformClick())
         Assert.Equal("UnChecked", IO.File.ReadAllLines(path)(4))
+        ' A local road's R of 65 lies between the rows 60 and 70: Z -0.3885, so 5 x 10^(0.3885 x 0.45).
+        Logiciel_zalbeTor.My.MyProject.Forms.FNbEcas.ComboBoxTypeRoute.SelectedIndex = 4
+        Logiciel_zalbeTor.My.MyProject.Forms.FNbEcas.BoutonValiderNbEcas.PerformClick()
+        Assert.InRange(CalculSetup.StructureObjectifConception.ParametreNBECAS, 7.47, 7.49)
         IO.File.Delete(path)
     End Sub
 
