@@ -58,8 +58,8 @@ Partial Public Class FNbEcas
             EnregistrementFichierText.EcritureObjectifConception.CAValeurDefault = ""
 
         Else
-            LabelClasseRoute.Visible = True
-            LabelTypeRoute.Visible = False
+            LabelClasseRoute.Visible = False
+            LabelTypeRoute.Visible = True
             ComboBoxClasseRoute.Visible = False
 
             'Vide la comboBox

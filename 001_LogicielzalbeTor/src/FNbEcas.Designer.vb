@@ -691,7 +691,7 @@ Partial Class FNbEcas
         '
         Me.LabelClasseRoute.AutoSize = True
         Me.LabelClasseRoute.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.LabelClasseRoute.Location = New System.Drawing.Point(12, 26)
+        Me.LabelClasseRoute.Location = New System.Drawing.Point(12, 53)
         Me.LabelClasseRoute.Name = "LabelClasseRoute"
         Me.LabelClasseRoute.Size = New System.Drawing.Size(130, 17)
         Me.LabelClasseRoute.TabIndex = 161
@@ -712,7 +712,7 @@ Partial Class FNbEcas
         '
         Me.LabelTypeRoute.AutoSize = True
         Me.LabelTypeRoute.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.LabelTypeRoute.Location = New System.Drawing.Point(30, 53)
+        Me.LabelTypeRoute.Location = New System.Drawing.Point(30, 26)
         Me.LabelTypeRoute.Name = "LabelTypeRoute"
         Me.LabelTypeRoute.Size = New System.Drawing.Size(105, 17)
         Me.LabelTypeRoute.TabIndex = 159
