@@ -218,6 +218,12 @@ Public Class FParametreb
                         TextBoxY2.Text = ""
                         TextBoxX2.Enabled = False
                         TextBoxY2.Enabled = False
+                        Chart1.Series(2).Points(0).XValue = 0
+                        Chart1.Series(2).Points(0).YValues(0) = 0
+                        Chart1.Series(2).Points(1).XValue = 0
+                        Chart1.Series(2).Points(1).YValues(0) = 0
+                        LabelCoefficienta.Text = ""
+                        LabelCoefficientb.Text = ""
                     Else
                         TextBoxX2.Text = ""
                         TextBoxY2.Text = ""
@@ -265,6 +271,12 @@ Public Class FParametreb
                         TextBoxY2.Text = ""
                         TextBoxX2.Enabled = False
                         TextBoxY2.Enabled = False
+                        Chart1.Series(2).Points(0).XValue = 0
+                        Chart1.Series(2).Points(0).YValues(0) = 0
+                        Chart1.Series(2).Points(1).XValue = 0
+                        Chart1.Series(2).Points(1).YValues(0) = 0
+                        LabelCoefficienta.Text = ""
+                        LabelCoefficientb.Text = ""
                     Else
                         TextBoxX2.Text = ""
                         TextBoxY2.Text = ""
@@ -284,8 +296,8 @@ Public Class FParametreb
 
     ''' <summary>
     ''' Pair 2, index 1. Clearing both boxes removes every point from index 2 upward and empties and
-    ''' locks the matching pairs. When any point was removed, point 2's slot is zeroed instead of
-    ''' removed, since Series(1) keeps two slots.
+    ''' locks the matching pairs. Point 2's slot is then zeroed instead of removed, since Series(1)
+    ''' keeps two slots, and the line is refitted.
     ''' </summary>
     Private Sub TextBoxX2_TextChanged(sender As Object, e As EventArgs) Handles TextBoxX2.TextChanged
 
@@ -322,6 +334,13 @@ Public Class FParametreb
                             TextBoxX2.Enabled = True
                             TextBoxY2.Enabled = True
                         Next
+                        Chart1.Series(1).Points.Item(1).XValue = 0
+                        Chart1.Series(1).Points.Item(1).YValues(0) = 0
+                        TextBoxX3.Text = ""
+                        TextBoxY3.Text = ""
+                        TextBoxX3.Enabled = False
+                        TextBoxY3.Enabled = False
+                        InterpolationLineaire()
                     Else
                         TextBoxX3.Text = ""
                         TextBoxY3.Text = ""
@@ -370,6 +389,13 @@ Public Class FParametreb
                                 TextBoxY2.Enabled = True
                             End With
                         Next
+                        Chart1.Series(1).Points.Item(1).XValue = 0
+                        Chart1.Series(1).Points.Item(1).YValues(0) = 0
+                        TextBoxX3.Text = ""
+                        TextBoxY3.Text = ""
+                        TextBoxX3.Enabled = False
+                        TextBoxY3.Enabled = False
+                        InterpolationLineaire()
                     Else
                         TextBoxX3.Text = ""
                         TextBoxY3.Text = ""
@@ -415,11 +441,10 @@ Public Class FParametreb
                             With CType(GroupBoxDonnee.Controls("TextBoxY" & CStr(i + 1)), TextBox)
                                 .Text = ""
                                 .Enabled = False
-                                ' Sending point 2 back through AjouterPoint is what runs
-                                ' InterpolationLineaire again after a removal. The line and the
-                                ' coefficients are then fitted over the points that remain. This
+                                ' InterpolationLineaire runs again after a removal, so the line and
+                                ' the coefficients are fitted over the points that remain. This
                                 ' repeats on each pass of the loop.
-                                AjouterPoint(1, TextBoxX2.Text, TextBoxY2.Text)
+                                InterpolationLineaire()
 
                                 ' The last pass of the loop (index 2, which maps to box 3)
                                 ' disables pair 3 itself, so it is reopened here for new input.
@@ -468,7 +493,7 @@ Public Class FParametreb
                             With CType(GroupBoxDonnee.Controls("TextBoxY" & CStr(i + 1)), TextBox)
                                 .Text = ""
                                 .Enabled = False
-                                AjouterPoint(1, TextBoxX2.Text, TextBoxY2.Text)
+                                InterpolationLineaire()
 
                                 TextBoxX3.Enabled = True
                                 TextBoxY3.Enabled = True
@@ -517,7 +542,7 @@ Public Class FParametreb
                             With CType(GroupBoxDonnee.Controls("TextBoxY" & CStr(i + 1)), TextBox)
                                 .Text = ""
                                 .Enabled = False
-                                AjouterPoint(1, TextBoxX2.Text, TextBoxY2.Text)
+                                InterpolationLineaire()
 
                                 TextBoxX4.Enabled = True
                                 TextBoxY4.Enabled = True
@@ -562,7 +587,7 @@ Public Class FParametreb
                             With CType(GroupBoxDonnee.Controls("TextBoxY" & CStr(i + 1)), TextBox)
                                 .Text = ""
                                 .Enabled = False
-                                AjouterPoint(1, TextBoxX2.Text, TextBoxY2.Text)
+                                InterpolationLineaire()
 
                                 TextBoxX4.Enabled = True
                                 TextBoxY4.Enabled = True
@@ -610,7 +635,7 @@ Public Class FParametreb
                             With CType(GroupBoxDonnee.Controls("TextBoxY" & CStr(i + 1)), TextBox)
                                 .Text = ""
                                 .Enabled = False
-                                AjouterPoint(1, TextBoxX2.Text, TextBoxY2.Text)
+                                InterpolationLineaire()
 
                                 TextBoxX5.Enabled = True
                                 TextBoxY5.Enabled = True
@@ -655,7 +680,7 @@ Public Class FParametreb
                             With CType(GroupBoxDonnee.Controls("TextBoxY" & CStr(i + 1)), TextBox)
                                 .Text = ""
                                 .Enabled = False
-                                AjouterPoint(1, TextBoxX2.Text, TextBoxY2.Text)
+                                InterpolationLineaire()
 
                                 TextBoxX5.Enabled = True
                                 TextBoxY5.Enabled = True
@@ -703,7 +728,7 @@ Public Class FParametreb
                             With CType(GroupBoxDonnee.Controls("TextBoxY" & CStr(i + 1)), TextBox)
                                 .Text = ""
                                 .Enabled = False
-                                AjouterPoint(1, TextBoxX2.Text, TextBoxY2.Text)
+                                InterpolationLineaire()
 
                                 TextBoxX6.Enabled = True
                                 TextBoxY6.Enabled = True
@@ -748,7 +773,7 @@ Public Class FParametreb
                             With CType(GroupBoxDonnee.Controls("TextBoxY" & CStr(i + 1)), TextBox)
                                 .Text = ""
                                 .Enabled = False
-                                AjouterPoint(1, TextBoxX2.Text, TextBoxY2.Text)
+                                InterpolationLineaire()
 
                                 TextBoxX6.Enabled = True
                                 TextBoxY6.Enabled = True
@@ -796,7 +821,7 @@ Public Class FParametreb
                             With CType(GroupBoxDonnee.Controls("TextBoxY" & CStr(i + 1)), TextBox)
                                 .Text = ""
                                 .Enabled = False
-                                AjouterPoint(1, TextBoxX2.Text, TextBoxY2.Text)
+                                InterpolationLineaire()
 
                                 TextBoxX7.Enabled = True
                                 TextBoxY7.Enabled = True
@@ -841,7 +866,7 @@ Public Class FParametreb
                             With CType(GroupBoxDonnee.Controls("TextBoxY" & CStr(i + 1)), TextBox)
                                 .Text = ""
                                 .Enabled = False
-                                AjouterPoint(1, TextBoxX2.Text, TextBoxY2.Text)
+                                InterpolationLineaire()
 
                                 TextBoxX7.Enabled = True
                                 TextBoxY7.Enabled = True
@@ -889,7 +914,7 @@ Public Class FParametreb
                             With CType(GroupBoxDonnee.Controls("TextBoxY" & CStr(i + 1)), TextBox)
                                 .Text = ""
                                 .Enabled = False
-                                AjouterPoint(1, TextBoxX2.Text, TextBoxY2.Text)
+                                InterpolationLineaire()
 
                                 TextBoxX8.Enabled = True
                                 TextBoxY8.Enabled = True
@@ -934,7 +959,7 @@ Public Class FParametreb
                             With CType(GroupBoxDonnee.Controls("TextBoxY" & CStr(i + 1)), TextBox)
                                 .Text = ""
                                 .Enabled = False
-                                AjouterPoint(1, TextBoxX2.Text, TextBoxY2.Text)
+                                InterpolationLineaire()
 
                                 TextBoxX8.Enabled = True
                                 TextBoxY8.Enabled = True
@@ -982,7 +1007,7 @@ Public Class FParametreb
                             With CType(GroupBoxDonnee.Controls("TextBoxY" & CStr(i + 1)), TextBox)
                                 .Text = ""
                                 .Enabled = False
-                                AjouterPoint(1, TextBoxX2.Text, TextBoxY2.Text)
+                                InterpolationLineaire()
 
                                 TextBoxX9.Enabled = True
                                 TextBoxY9.Enabled = True
@@ -1027,7 +1052,7 @@ Public Class FParametreb
                             With CType(GroupBoxDonnee.Controls("TextBoxY" & CStr(i + 1)), TextBox)
                                 .Text = ""
                                 .Enabled = False
-                                AjouterPoint(1, TextBoxX2.Text, TextBoxY2.Text)
+                                InterpolationLineaire()
 
                                 TextBoxX9.Enabled = True
                                 TextBoxY9.Enabled = True
@@ -1050,8 +1075,8 @@ Public Class FParametreb
     End Sub
 
     ''' <summary>
-    ''' Last pair: there is no following pair to open or lock, and emptying these boxes changes
-    ''' nothing on the chart.
+    ''' Last pair: there is no following pair to open or lock. Emptying both boxes removes point 10
+    ''' and refits the line.
     ''' </summary>
     Private Sub TextBoxX10_TextChanged(sender As Object, e As EventArgs) Handles TextBoxX10.TextChanged
 
@@ -1060,6 +1085,11 @@ Public Class FParametreb
                 LabelAlerte.Visible = False
                 If IsNumeric(TextBoxY10.Text) And TextBoxY10.Text <> "" Then
                     AjouterPoint(9, TextBoxX10.Text, TextBoxY10.Text)
+                End If
+            ElseIf .Text = "" Then
+                If TextBoxY10.Text = "" And Chart1.Series(1).Points.Count > 9 Then
+                    Chart1.Series(1).Points.RemoveAt(9)
+                    InterpolationLineaire()
                 End If
             ElseIf .Text <> "" Then
                 LabelAlerte.Text = "Entrer une valeur numérique pour la coordonnée X du point N°10"
@@ -1075,6 +1105,11 @@ Public Class FParametreb
                 LabelAlerte.Visible = False
                 If IsNumeric(TextBoxX10.Text) And TextBoxX10.Text <> "" Then
                     AjouterPoint(9, TextBoxX10.Text, TextBoxY10.Text)
+                End If
+            ElseIf .Text = "" Then
+                If TextBoxX10.Text = "" And Chart1.Series(1).Points.Count > 9 Then
+                    Chart1.Series(1).Points.RemoveAt(9)
+                    InterpolationLineaire()
                 End If
             ElseIf .Text <> "" Then
                 LabelAlerte.Text = "Entrer une valeur numérique pour la coordonnée Y du point N°10"
@@ -1114,9 +1149,9 @@ Public Class FParametreb
             If workArea.Width < FormSize.Width Then
                 'definie une nouvelle taille pour les ecrans inferieur à 800 pixel
                 If workArea.Width < 800 Then
-                    Me.Size = New Size(800, FormSize.Height)
+                    Me.Size = New Size(800, Me.Size.Height)
                 Else
-                    Me.Size = New Size(workArea.Width, FormSize.Height)
+                    Me.Size = New Size(workArea.Width, Me.Size.Height)
                 End If
             End If
         Catch ex As Exception

@@ -23,6 +23,10 @@ Public Class StructureTests
                     FillPavement(d, 60)
                     Assert.Equal("Determination of parameter b", renriLio.My.MyProject.Forms.FParametreb.Text)
                     Assert.Equal("15", Ctl(st, "TextBoNiveau2SolParametreBSotoTab3").Text)
+                    ' Point 2's X emptied, then point 3 cleared: the line is refitted over points 1 and 2.
+                    Dim b = renriLio.My.MyProject.Forms.FParametreb
+                    b.TextBoxX2.Text = "" : b.TextBoxX3.Text = "" : b.TextBoxY3.Text = ""
+                    Assert.Equal("15", b.LabelCoefficientb.Text)
                     Assert.Equal(Color.LightGreen, d.pnlPavement.BackColor)
                     Assert.Equal({"Asphalt mixture", "Granular material", "Soil"}, d.tablePavement.Rows.Cast(Of DataGridViewRow)().Where(Function(r) Not r.IsNewRow).Select(Function(r) CStr(r.Cells(1).Value)))
                     Assert.False(st.Visible)
