@@ -36,7 +36,7 @@ Partial Class FStructure
             SR_de_Rinaldi = 10 ^ (A + ((B - A) / (1 + Math.Exp(C + D * (sdefFP - TauxFP)))))
             Dim Text_Gain_FP = CType(GroupBoxProprieteCoucheAutre.Controls("Text_Gain_FP" + NomTab), TextBox)
             Text_Gain_FP.Text = Math.Round(((SR_de_Rinaldi - 1) * 100), 1)
-            Dim GainFP = Val(Text_Gain_FP.Text)
+            Dim GainFP = CDbl(Text_Gain_FP.Text)
 
             sdefEte = CDbl(CType(GroupBoxProprieteCoucheAutre.Controls("Text_SRdef_Ete" + NomTab), TextBox).Text)
             TauxEte = CDbl(CType(GroupBoxProprieteCoucheAutre.Controls("Text_SRref_Ete" + NomTab), NumericUpDown).Value)
