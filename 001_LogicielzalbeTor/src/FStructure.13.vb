@@ -17,7 +17,11 @@ Partial Class FStructure
         ' Empties the tab before the chosen material's controls are built, so controls from the
         ' previous material do not stay alongside the new ones. The tab is looked up by the name
         ' "Tab1". If no control has that name, the lookup returns Nothing and this line throws.
-        CType(TabCouche.Controls("Tab1"), TabPage).Controls.Clear()
+        Dim pageCouche As TabPage = CType(TabCouche.Controls("Tab1"), TabPage)
+        For i As Integer = pageCouche.Controls.Count - 1 To 0 Step -1
+            pageCouche.Controls(i).Dispose()
+        Next
+        pageCouche.Controls.Clear()
 
 
         ' Brings the first layer's tab to the front for every selection, including when nothing is
@@ -210,10 +214,12 @@ Partial Class FStructure
             ' CreerTabEnrobe.
             DeterminerParametretypeEnrobeEtGrade("Tab1", Donnee_logicielDataSet1)
 
-            ' This branch does not reset the thickness range, so 60 must lie within whatever
-            ' Minimum and Maximum the previous choice left. For example, after "Other layer" the
-            ' range is 25 to 100, and 60 fits. A value outside the range makes NumericUpDown throw
-            ' ArgumentOutOfRangeException.
+            ' Restores the range 0 to 3000 and whole-number display left changed by a previous
+            ' choice such as "Other layer", before 60 is set. Minimum is lowered before Maximum
+            ' is raised, so no intermediate range excludes the current value.
+            NumericUpDownEpaisseur1.DecimalPlaces = 0
+            NumericUpDownEpaisseur1.Minimum = 0
+            NumericUpDownEpaisseur1.Maximum = 3000
             NumericUpDownEpaisseur1.Value = 60
             NumericUpDownEpaisseur1.ReadOnly = False
             NumericUpDownEpaisseur1.ForeColor = Color.Black
@@ -601,10 +607,12 @@ Partial Class FStructure
 
         End If
 
-        ' Runs after every branch for every selection, including no selection. These two lines
-        ' therefore set the background the boxes keep when the handler ends.
-        NumericUpDownEpaisseur1.BackColor = SystemColors.Window
-        NumericUpDownPoisson1.BackColor = SystemColors.Window
+        ' Runs after every branch when a material is selected. With no selection the grey
+        ' background set above is kept.
+        If ComboBoxCouche1.SelectedIndex <> -1 Then
+            NumericUpDownEpaisseur1.BackColor = SystemColors.Window
+            NumericUpDownPoisson1.BackColor = SystemColors.Window
+        End If
 
     End Sub
 

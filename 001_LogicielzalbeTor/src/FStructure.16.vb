@@ -449,9 +449,11 @@ Partial Class FStructure
             NumericUpDownPoisson4.DecimalPlaces = 2
         End If
 
-        ' Every path ends with both boxes on the window colour, overriding the Control and White
-        ' back colours set above. Only the fore colour differs between paths.
-        NumericUpDownEpaisseur4.BackColor = SystemColors.Window
-        NumericUpDownPoisson4.BackColor = SystemColors.Window
+        ' With a material selected, both boxes end on the window colour, overriding the White
+        ' back colour set above. With no selection the Control colour set above is kept.
+        If ComboBoxCouche4.SelectedIndex <> -1 Then
+            NumericUpDownEpaisseur4.BackColor = SystemColors.Window
+            NumericUpDownPoisson4.BackColor = SystemColors.Window
+        End If
     End Sub
 End Class

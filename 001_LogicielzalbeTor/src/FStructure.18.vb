@@ -36,9 +36,8 @@ Partial Class FStructure
             ' Else further down runs only after this line.
             Me.NumericUpDownEpaisseur6.Value = 0 ' On met l'yaura plus la valeur 100
             Me.NumericUpDownEpaisseur6.BackColor = SystemColors.Control
-            ' The foreground takes the control colour. The back colour set beside it is replaced
-            ' by Window at the end of the handler, so the zero shows in the control colour on a
-            ' window background.
+            ' The foreground takes the control colour, as the back colour set beside it, so the
+            ' zero is hidden.
             Me.NumericUpDownEpaisseur6.ForeColor = SystemColors.Control
             Me.NumericUpDownPoisson6.Value = 0 ' On met l'yaura plus la valeur 100
             Me.NumericUpDownPoisson6.BackColor = SystemColors.Control
@@ -446,10 +445,12 @@ Partial Class FStructure
             Me.NumericUpDownInterface6.ForeColor = Color.Black
             Me.NumericUpDownPoisson6.DecimalPlaces = 2
         End If
-        ' Runs on every path, so the final back colour is always Window, whatever the branches
-        ' above set.
-        Me.NumericUpDownEpaisseur6.BackColor = SystemColors.Window
-        Me.NumericUpDownPoisson6.BackColor = SystemColors.Window
+        ' Runs for every selected material, so the final back colour is then Window. With no
+        ' selection the Control colour set above is kept.
+        If ComboBoxCouche6.SelectedIndex <> -1 Then
+            Me.NumericUpDownEpaisseur6.BackColor = SystemColors.Window
+            Me.NumericUpDownPoisson6.BackColor = SystemColors.Window
+        End If
     End Sub
 
 End Class

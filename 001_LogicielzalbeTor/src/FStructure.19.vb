@@ -554,10 +554,12 @@ Partial Class FStructure
 
         End If
 
-        ' This runs for every choice and replaces the back colours set at the top. The fore
-        ' colours keep whatever the branches gave them.
-        NumericUpDownEpaisseur7.BackColor = SystemColors.Window
-        NumericUpDownPoisson7.BackColor = SystemColors.Window
+        ' This runs for every selected material and replaces the back colours set at the top.
+        ' The fore colours keep whatever the branches gave them.
+        If ComboBoxCouche7.SelectedIndex <> -1 Then
+            NumericUpDownEpaisseur7.BackColor = SystemColors.Window
+            NumericUpDownPoisson7.BackColor = SystemColors.Window
+        End If
 
     End Sub
 

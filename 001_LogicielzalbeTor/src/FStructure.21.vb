@@ -567,9 +567,11 @@ Partial Class FStructure
             NumericUpDownInterface9.ForeColor = Color.Black
             NumericUpDownPoisson9.DecimalPlaces = 2
         End If
-        ' This runs on every path, including no selection, so it replaces the back colours set in
-        ' the -1 and Else branches at the top. Only the fore colours chosen there remain.
-        NumericUpDownEpaisseur9.BackColor = SystemColors.Window
-        NumericUpDownPoisson9.BackColor = SystemColors.Window
+        ' This runs for every selected material, so it replaces the back colours set in the Else
+        ' branch at the top. With no selection the colours of the -1 branch remain.
+        If ComboBoxCouche9.SelectedIndex <> -1 Then
+            NumericUpDownEpaisseur9.BackColor = SystemColors.Window
+            NumericUpDownPoisson9.BackColor = SystemColors.Window
+        End If
     End Sub
 End Class

@@ -472,10 +472,12 @@ Partial Class FStructure
 
         End If
 
-        ' These lines run after whichever branch matched, and also when none did, so both boxes
-        ' always end with the standard window background.
-        NumericUpDownEpaisseur10.BackColor = SystemColors.Window
-        NumericUpDownPoisson10.BackColor = SystemColors.Window
+        ' These lines run after whichever branch matched when a material is selected, so both
+        ' boxes then end with the standard window background.
+        If ComboBoxCouche10.SelectedIndex <> -1 Then
+            NumericUpDownEpaisseur10.BackColor = SystemColors.Window
+            NumericUpDownPoisson10.BackColor = SystemColors.Window
+        End If
 
     End Sub
 

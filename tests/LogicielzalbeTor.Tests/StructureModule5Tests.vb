@@ -155,6 +155,17 @@ Public Class StructureModule5Tests
     End Sub
 
     <Fact>
+    Public Sub AnOtherLayerBecomesAsphaltOfAnyThickness()
+        Dim s = Form()
+        For i = 1 To 10
+            Couche(s, i).SelectedIndex = 3
+            Couche(s, i).SelectedIndex = 0
+            Ctl(Of NumericUpDown)(s, "NumericUpDownEpaisseur" & i).Value = 150
+        Next
+        s.Hide()
+    End Sub
+
+    <Fact>
     Public Sub LaboratoryAndCbrValuesAreReadBack()
         Dim s = Form()
         Couche(s, 1).SelectedIndex = 0 : s.NumericUpDownEpaisseur1.Value = 100
