@@ -16,7 +16,11 @@ Partial Class FStructure
         ' The page is found by its Name, so the tab control must hold a page named "Tab3";
         ' otherwise the cast yields Nothing and the Controls access throws. Every selection change
         ' starts from an empty page.
-        DirectCast(TabCouche.Controls("Tab3"), TabPage).Controls.Clear()
+        Dim pageTab3 As TabPage = DirectCast(TabCouche.Controls("Tab3"), TabPage)
+        For i As Integer = pageTab3.Controls.Count - 1 To 0 Step -1
+            pageTab3.Controls(i).Dispose()
+        Next
+        pageTab3.Controls.Clear()
         ' The index is zero-based, so this shows the third page, which must be the same page as
         ' "Tab3" above.
         TabCouche.SelectTab(2)
@@ -458,11 +462,12 @@ Partial Class FStructure
 
         End If
         'Sinon blanc
-        NumericUpDownEpaisseur3.BackColor = SystemColors.Window
-        ' This pair runs for every selection, including none, so the Control or White backgrounds
-        ' chosen at the top never remain. The ForeColor set there does remain, so with nothing
-        ' selected the field shows grey text on a window-coloured background.
-        NumericUpDownPoisson3.BackColor = SystemColors.Window
+        If ComboBoxCouche3.SelectedIndex <> -1 Then
+            NumericUpDownEpaisseur3.BackColor = SystemColors.Window
+            ' This pair runs for every actual selection, so the White backgrounds chosen at the
+            ' top never remain. With nothing selected, the Control colours set there remain.
+            NumericUpDownPoisson3.BackColor = SystemColors.Window
+        End If
     End Sub
 
 End Class
