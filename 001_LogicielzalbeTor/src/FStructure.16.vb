@@ -19,7 +19,13 @@ Partial Class FStructure
         ' Clearing first keeps the previous material's controls from staying on the tab next to
         ' the new set. TabCouche must hold a TabPage named "Tab4". Otherwise the lookup returns
         ' Nothing and the Controls access throws, or the cast fails.
-        DirectCast(TabCouche.Controls("Tab4"), TabPage).Controls.Clear()
+        Dim tab4Page As TabPage = DirectCast(TabCouche.Controls("Tab4"), TabPage)
+        Dim anciensControles(tab4Page.Controls.Count - 1) As Control
+        tab4Page.Controls.CopyTo(anciensControles, 0)
+        tab4Page.Controls.Clear()
+        For Each ancienControle As Control In anciensControles
+            ancienControle.Dispose()
+        Next
         ' The index is zero-based, so this selects the fourth tab. It relies on Tab4 being in that
         ' position; with fewer than four tabs SelectTab throws ArgumentOutOfRangeException.
         TabCouche.SelectTab(3)
@@ -173,9 +179,11 @@ Partial Class FStructure
             NumericUpDownInterface4.ReadOnly = False
             NumericUpDownInterface4.ForeColor = Color.Black
             NumericUpDownPoisson4.DecimalPlaces = 2
-            ' Asphalt thickness steps by 5. Minimum and Maximum are not reset in this branch, so
-            ' they keep whatever range was last set.
+            ' Asphalt thickness steps by 5, over the same 0 to 3000 range as the other materials.
             NumericUpDownEpaisseur4.Increment = 5
+            NumericUpDownEpaisseur4.DecimalPlaces = 0
+            NumericUpDownEpaisseur4.Minimum = 0
+            NumericUpDownEpaisseur4.Maximum = 3000
             ' Only the asphalt branch creates this check box, and it is checked only after
             ' CreerTabEnrobe has received it.
             CheckBoxPoissonTab4.Checked = True
