@@ -14,7 +14,12 @@ Partial Class FStructure
         ' Clearing detaches every control the previous material built in this tab. The fields
         ' below are then pointed at new instances, so no control from the earlier material is
         ' placed again.
+        Dim anciensControlesTab5(CType(TabCouche.Controls("Tab5"), TabPage).Controls.Count - 1) As Control
+        CType(TabCouche.Controls("Tab5"), TabPage).Controls.CopyTo(anciensControlesTab5, 0)
         CType(TabCouche.Controls("Tab5"), TabPage).Controls.Clear() ' efface le contenu qui pourrait etre dans l'onglet associe a la couche 5
+        For Each ancienControle As Control In anciensControlesTab5
+            ancienControle.Dispose()
+        Next
 
         ' Index 4 is the fifth tab, since tab indices start at 0.
         TabCouche.SelectTab(4)
@@ -159,9 +164,11 @@ Partial Class FStructure
             ' Runs after the builder, so the controls of the new tab already exist when the
             ' parameters for "Tab5" are determined from Donnee_logicielDataSet5.
             Call DeterminerParametretypeEnrobeEtGrade("Tab5", Donnee_logicielDataSet5)
-            ' The asphalt branch does not set Minimum or Maximum, so the limits from the previous
-            ' choice stay in force. 100 lies inside both the 0 to 3000 range of the Else below and
-            ' the 25 to 100 range set for another layer.
+            ' The asphalt branch sets the same 0 to 3000 range as the Else below, so limits from
+            ' the previous choice do not stay in force.
+            NumericUpDownEpaisseur5.Minimum = CDec(0)
+            NumericUpDownEpaisseur5.Maximum = CDec(3000)
+            NumericUpDownEpaisseur5.DecimalPlaces = 0
             NumericUpDownEpaisseur5.Value = CDec(100)
             NumericUpDownEpaisseur5.ReadOnly = False
             NumericUpDownEpaisseur5.ForeColor = Color.Black
@@ -494,10 +501,12 @@ Partial Class FStructure
 
         End If
 
-        ' Runs last for every choice and replaces the background set at the top of the method. The
+        ' Runs last for every selected material and replaces the background set at the top of the method. The
         ' foreground colour chosen earlier is kept, so a hidden value stays hidden.
-        NumericUpDownEpaisseur5.BackColor = SystemColors.Window
-        NumericUpDownPoisson5.BackColor = SystemColors.Window
+        If ComboBoxCouche5.SelectedIndex <> -1 Then
+            NumericUpDownEpaisseur5.BackColor = SystemColors.Window
+            NumericUpDownPoisson5.BackColor = SystemColors.Window
+        End If
     End Sub
 
 End Class
