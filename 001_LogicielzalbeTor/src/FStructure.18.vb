@@ -22,6 +22,10 @@ Partial Class FStructure
         ' returns Nothing and this line throws NullReferenceException. Clearing first keeps the
         ' previous material's controls from staying beside the new ones. With no selection the
         ' page is left empty.
+        Dim pageTab6 As System.Windows.Forms.TabPage = CType(TabCouche.Controls.Item("Tab6"), System.Windows.Forms.TabPage)
+        Do While pageTab6.Controls.Count > 0
+            pageTab6.Controls(0).Dispose()
+        Loop
         CType(TabCouche.Controls.Item("Tab6"), System.Windows.Forms.TabPage).Controls.Clear() 'On efface tous les contrôles du tabPage6 en fonction du choix déjà réalisait
         ' Index 5 is the sixth page, counting from zero. TabCouche needs at least six pages or
         ' SelectTab throws ArgumentOutOfRangeException.
@@ -153,9 +157,12 @@ Partial Class FStructure
             ' Called after CreerTabEnrobe, so the controls built for Tab6 already exist when it
             ' runs. "Tab6" here is the same page name looked up at the top.
             DeterminerParametretypeEnrobeEtGrade("Tab6", Donnee_logicielDataSet6)
-            ' This block sets no Minimum or Maximum, so 100 must lie within the limits left by the
-            ' previous material. After Other layer those are 25 to 100, so 100 still fits.
+            ' The limits and decimal places left by the previous material are reset here before
+            ' 100 is assigned.
             ' Increment 5 is set below and replaces the step of 10 used by the other materials.
+            Me.NumericUpDownEpaisseur6.Minimum = 0
+            Me.NumericUpDownEpaisseur6.Maximum = 3000
+            Me.NumericUpDownEpaisseur6.DecimalPlaces = 0
             Me.NumericUpDownEpaisseur6.Value = 100
             Me.NumericUpDownEpaisseur6.ReadOnly = False
             Me.NumericUpDownEpaisseur6.ForeColor = Color.Black
