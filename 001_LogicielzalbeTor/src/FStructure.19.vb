@@ -14,7 +14,13 @@ Partial Class FStructure
     Private Sub ComboBoxCouche7_SelectedIndexChanged(sender As Object, e As EventArgs) Handles ComboBoxCouche7.SelectedIndexChanged
 
         'Supression du contenu de l'ancien comboBox de choix de la couche 7
-        CType(TabCouche.Controls("Tab7"), TabPage).Controls.Clear()
+        Dim pageCouche7 As TabPage = CType(TabCouche.Controls("Tab7"), TabPage)
+        Dim anciensControles(pageCouche7.Controls.Count - 1) As Control
+        pageCouche7.Controls.CopyTo(anciensControles, 0)
+        pageCouche7.Controls.Clear()
+        For Each ancienControle As Control In anciensControles
+            ancienControle.Dispose()
+        Next
 
         ' SelectTab is zero-based, so index 6 is the seventh page, the one being rebuilt.
         TabCouche.SelectTab(6)
@@ -163,8 +169,11 @@ Partial Class FStructure
             ' This runs after CreerTabEnrobe, once the new controls exist. The tab is named by the
             ' string "Tab7", so renaming the TabPage breaks this call without a compile error.
             DeterminerParametretypeEnrobeEtGrade("Tab7", Donnee_logicielDataSet7)
-            ' The asphalt branch never sets Minimum or Maximum, so 100 must fit whatever range the
-            ' previous choice left. It does for both 0 to 3000 and 25 to 100.
+            ' The asphalt branch sets the 0 to 3000 range itself, so any range left by the
+            ' previous choice is replaced before the default of 100 is assigned.
+            NumericUpDownEpaisseur7.Minimum = 0
+            NumericUpDownEpaisseur7.Maximum = 3000
+            NumericUpDownEpaisseur7.DecimalPlaces = 0
             NumericUpDownEpaisseur7.Value = 100
             NumericUpDownEpaisseur7.ReadOnly = False
             NumericUpDownEpaisseur7.ForeColor = Color.Black
@@ -536,9 +545,8 @@ Partial Class FStructure
             NumericUpDownEpaisseur7.Increment = 12.5
             NumericUpDownEpaisseur7.DecimalPlaces = 1
             NumericUpDownEpaisseur7.Minimum = 25
-            ' This range outlives the choice. The asphalt branch sets no Minimum or Maximum, so
-            ' after switching from here to asphalt the range stays 25 to 100, and the asphalt
-            ' default of 100 still fits it.
+            ' This range outlives the choice until another branch sets its own Minimum and
+            ' Maximum, as the asphalt branch and the Else branch above both do.
             NumericUpDownEpaisseur7.Maximum = 100
 
             ' The Poisson ratio stays editable here, although the thickness is read-only.
