@@ -16,7 +16,12 @@ Partial Class FStructure
         ' them. The tab must be a direct child of TabCouche named "Tab9". If the lookup finds
         ' nothing, DirectCast yields Nothing and the access to Controls throws
         ' NullReferenceException.
+        Dim anciensControlesTab9(TabCouche.Controls("Tab9").Controls.Count - 1) As Control
+        TabCouche.Controls("Tab9").Controls.CopyTo(anciensControlesTab9, 0)
         DirectCast(TabCouche.Controls("Tab9"), TabPage).Controls.Clear()
+        For Each ancienControleTab9 As Control In anciensControlesTab9
+            ancienControleTab9.Dispose()
+        Next
         ' Index 8 is the ninth tab, counted from zero. It throws ArgumentOutOfRangeException if
         ' TabCouche has fewer than nine tabs.
         TabCouche.SelectTab(8)
@@ -188,9 +193,11 @@ Partial Class FStructure
             ' tab by name, so the string must match the "Tab9" looked up at the top. It also
             ' receives the same data set that was passed above.
             DeterminerParametretypeEnrobeEtGrade("Tab9", Donnee_logicielDataSet9)
-            ' The asphalt branch does not reset Minimum or Maximum. 100 lies inside both ranges
-            ' this method sets (0..3000 and 25..100), so this assignment holds whichever type was
-            ' chosen before.
+            ' The asphalt branch resets the range to 0..3000, so 100 holds and larger thicknesses
+            ' stay reachable whichever type was chosen before.
+            NumericUpDownEpaisseur9.Minimum = 0
+            NumericUpDownEpaisseur9.Maximum = 3000
+            NumericUpDownEpaisseur9.DecimalPlaces = 0
             Me.NumericUpDownEpaisseur9.Value = 100
             NumericUpDownEpaisseur9.ReadOnly = False
             NumericUpDownEpaisseur9.ForeColor = Color.Black
