@@ -14,6 +14,10 @@ Partial Class FStructure
         ' Controls("Tab10") looks the page up by name, so TabCouche must hold a page named "Tab10"
         ' for this cast to give a page. Each branch below creates new controls for this tab.
         ' Clearing first keeps the new panel from being stacked over the previous one.
+        Dim pageTab10 As TabPage = CType(TabCouche.Controls("Tab10"), TabPage)
+        While pageTab10.Controls.Count > 0
+            pageTab10.Controls(0).Dispose()
+        End While
         CType(TabCouche.Controls("Tab10"), TabPage).Controls.Clear() 'Supprime tout ce qui a pu être mis antérieurement dans le tab
 
         ' SelectTab takes a zero-based index, so 9 is the tenth tab.
@@ -152,9 +156,11 @@ Partial Class FStructure
             ' tenth layer's tab and data.
             DeterminerParametretypeEnrobeEtGrade("Tab10", Donnee_logicielDataSet10) 'On associe les valeurs trouvés dans la DB
 
-            ' This branch sets no Minimum, Maximum or DecimalPlaces, so those keep whatever the
-            ' previous selection left. A value of 100 fits both the 0–3000 range left by granular
-            ' or soil and the 25–100 range left by "Other layer".
+            ' This branch resets Minimum, Maximum and DecimalPlaces so that the range left by a
+            ' previous selection does not carry over. A value of 100 fits the 0–3000 range.
+            NumericUpDownEpaisseur10.Minimum = 0
+            NumericUpDownEpaisseur10.Maximum = 3000
+            NumericUpDownEpaisseur10.DecimalPlaces = 0
             NumericUpDownEpaisseur10.Value = 100 'Permet de remettre une épaisseur en cas de passage de couche autre couche à couche enrobé et de passer de CBR à KR
             NumericUpDownEpaisseur10.ReadOnly = False
             NumericUpDownEpaisseur10.ForeColor = Color.Black
