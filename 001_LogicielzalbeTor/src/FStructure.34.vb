@@ -151,7 +151,7 @@ Partial Friend Class FStructure
                     LabelErreur.Visible = True
                     LabelErreurTest.Visible = True
                     If FHome.ChangeToFrancais.Checked = True Then
-                        LabelErreurTest.Text = "- " & Couche & "-Sélectionner un élément parmi la liste (niveau 2) ou changer de niveau [ESTE ES EL ERRROR]"
+                        LabelErreurTest.Text = "- " & Couche & "-Sélectionner un élément parmi la liste (niveau 2) ou changer de niveau"
                     ElseIf FHome.ChangeToAnglais.Checked = True Then
                         LabelErreurTest.Text = "- " & Couche & "-Select an item from the list (level 2) or change level"
                     End If
@@ -502,8 +502,12 @@ Partial Friend Class FStructure
                     LabelErreurTest = CType(Me.Controls("GroupBoxInformation"), GroupBox).Controls("LabelErreur" & NumeroLabelErreur)
                     LabelErreur.Visible = True
                     LabelErreurTest.Visible = True
-                    ' This message is written in French whatever the language option.
-                    LabelErreurTest.Text = "- " & Couche & "- " & "Sélectionner au moins un niveau de précision"
+                    ' This message follows the language option, like the others.
+                    If FHome.ChangeToFrancais.Checked = True Then
+                        LabelErreurTest.Text = "- " & Couche & "- " & "Sélectionner au moins un niveau de précision"
+                    ElseIf FHome.ChangeToAnglais.Checked = True Then
+                        LabelErreurTest.Text = "- " & Couche & "- " & "Select at least one level of accuracy"
+                    End If
                     LabelErreurTest.ForeColor = Color.Red
                     NumeroLabelErreur = NumeroLabelErreur + 1
                     If NumeroLabelErreur = 9 Then NumeroLabelErreur = 1
