@@ -445,10 +445,10 @@ Partial Friend Class FStructure
                             End Try
                         End If
                     ElseIf NiveauCoucheTemporaire(CRHL5) = 2 Then
-                        ' The two lookups of this sub-level are not inside a Try. A name or class
-                        ' with no matching row in MateriauxGranulaire makes ElementAt(0) throw out
-                        ' of this method instead of falling back to the defaults.
+                        ' The two lookups of this sub-level are inside a Try. A name or class with
+                        ' no matching row in MateriauxGranulaire leaves the fixed defaults in use.
                         If SousNiveauCoucheTemporaire(CRHL5) = 1 Then
+                            Try
                             ComboBoxGranulaireDonnee = CType(CType(TabStructure.Controls("GroupBoxProprieteMecaniqueGranulaireTab" & cmptCoucheVisible), GroupBox).Controls("ComboBoxNiveau2GranulaireDonneeTab" & cmptCoucheVisible), ComboBox)
                             If ComboBoxGranulaireDonnee.SelectedIndex = -1 Then
                                 ComboBoxGranulaire = CType(CType(TabStructure.Controls("GroupBoxPropriétéGranulaireTab" & cmptCoucheVisible), GroupBox).Controls("ComboBoxGranulaireTab" & cmptCoucheVisible), ComboBox)
@@ -483,6 +483,9 @@ Partial Friend Class FStructure
                                 WillieFromClass = DataSetGel.MateriauxGranulaire.ElementAt(0).GelaSP
                                 SPoFromClass = DataSetGel.MateriauxGranulaire.ElementAt(0).GelSPo
                             End If
+                            Catch ex As Exception
+
+                            End Try
                         ElseIf SousNiveauCoucheTemporaire(CRHL5) = 2 Then
                             Try
                                 ComboBoxGranulaire = CType(CType(TabStructure.Controls("GroupBoxPropriétéGranulaireTab" & cmptCoucheVisible), GroupBox).Controls("ComboBoxGranulaireTab" & cmptCoucheVisible), ComboBox)
@@ -893,7 +896,7 @@ Partial Friend Class FStructure
                                         ComboBoxSolLab = CType(CType(TabStructure.Controls("GroupBoxProprieteMecaniqueSolTab" & cmptCoucheVisible), GroupBox).Controls("ComboBoxNiveau1SolLabTab" & cmptCoucheVisible), ComboBox)
 
                                         DataSetGel = Donnee_logicielDataSetGEL
-                                        MateriauxSolTableAdapter.FillByNomCompletGel(DataSetGel.MateriauxSol, ComboBoxSolLab.Text)
+                                        MateriauxSolTableAdapter.FillByNomCompletGel(DataSetGel.MateriauxSol, ComboBoxSolDonnee.Text)
                                         mvSecheFromClass = DataSetGel.MateriauxSol.ElementAt(0).GelMvSeche
                                         mvSolideFromClass = DataSetGel.MateriauxSol.ElementAt(0).GelMvSolide
                                         wFromClass = DataSetGel.MateriauxSol.ElementAt(0).Gelw
@@ -939,7 +942,7 @@ Partial Friend Class FStructure
                                         ComboBoxSolLab = CType(CType(TabStructure.Controls("GroupBoxProprieteMecaniqueSolTab" & cmptCoucheVisible), GroupBox).Controls("ComboBoxNiveau1SolLabTab" & cmptCoucheVisible), ComboBox)
 
                                         DataSetGel = Donnee_logicielDataSetGEL
-                                        MateriauxSolTableAdapter.FillByNomCompletGel(DataSetGel.MateriauxSol, ComboBoxSolLab.Text)
+                                        MateriauxSolTableAdapter.FillByNomCompletGel(DataSetGel.MateriauxSol, ComboBoxSolDonnee.Text)
                                         mvSecheFromClass = DataSetGel.MateriauxSol.ElementAt(0).GelMvSeche
                                         mvSolideFromClass = DataSetGel.MateriauxSol.ElementAt(0).GelMvSolide
                                         wFromClass = DataSetGel.MateriauxSol.ElementAt(0).Gelw
