@@ -495,7 +495,7 @@ Partial Public Class FHome
             NomProjetTableauSplit = NomProjetComplet.Split(NomProjetSplit, StringSplitOptions.RemoveEmptyEntries)
             NbDossierComposantNomProjet = NomProjetTableauSplit.Length
 
-            DossierSauvegarde = NomProjetTableauSplit(0)
+            DossierSauvegarde = NomProjetComplet.Substring(0, NomProjetComplet.Length - NomProjetComplet.TrimStart("\"c).Length) & NomProjetTableauSplit(0)
 
             For i = 1 To NbDossierComposantNomProjet - 2
 

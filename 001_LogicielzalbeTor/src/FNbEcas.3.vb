@@ -570,7 +570,7 @@ Partial Public Class FNbEcas
                 ' "route"}. The folder is rebuilt as "C:\Etudes" from every piece except the last.
                 result = AdressFichier.Split(words, StringSplitOptions.RemoveEmptyEntries)
                 id = result.Length
-                letitre = result(0)
+                letitre = AdressFichier.Substring(0, AdressFichier.Length - AdressFichier.TrimStart("\"c).Length) & result(0)
                 'for all the path tout name folder
                 For i = 1 To id - 2
                     letitre &= "\" & result(i)
@@ -636,7 +636,7 @@ Partial Public Class FNbEcas
             result = AdressFichier.Split(words, StringSplitOptions.RemoveEmptyEntries)
             'id is the number of information cut
             id = result.Length
-            letitre = result(0)
+            letitre = AdressFichier.Substring(0, AdressFichier.Length - AdressFichier.TrimStart("\"c).Length) & result(0)
             'for all the path tout name folder
             For i = 1 To id - 2
                 letitre &= "\" & result(i)

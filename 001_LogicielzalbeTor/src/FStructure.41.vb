@@ -86,7 +86,7 @@ Partial Class FStructure
                         ' {"C:", "Projets", "route.zalbetorM5"}, NID = 3 and Fli = "C:\Projets".
                         Names = AdressFichier.Split(Chars, StringSplitOptions.RemoveEmptyEntries)
                         NID = Names.Length
-                        Fli = Names(0)
+                        Fli = AdressFichier.Substring(0, AdressFichier.Length - AdressFichier.TrimStart("\"c).Length) & Names(0)
                         For I = 1 To NID - 2
                             Fli = Fli & "\" & Names(I)
                         Next I
@@ -194,7 +194,7 @@ Partial Class FStructure
 
                     Names = AdressFichier.Split(Chars, StringSplitOptions.RemoveEmptyEntries)
                     NID = Names.Length
-                    Fli = Names(0)
+                    Fli = AdressFichier.Substring(0, AdressFichier.Length - AdressFichier.TrimStart("\"c).Length) & Names(0)
                     For I = 1 To NID - 2
                         Fli = Fli & "\" & Names(I)
                     Next I
