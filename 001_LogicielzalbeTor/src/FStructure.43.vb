@@ -272,9 +272,9 @@ Partial Class FStructure
                 TextEcriture = TextEcriture + Chr(13) + Chr(10)
                 TextEcriture = TextEcriture + "-----------------------------------------------------------------------" + Chr(13) + Chr(10)
                 TextEcriture = TextEcriture + " Layer N° " & ii & ": " + MateriauCoucheTemporaire(ii) + Chr(13) + Chr(10)
-                ' In English the thickness is indexed by ii and written inside every entry's own
-                ' block, unlike the French loop.
-                TextEcriture = TextEcriture + " The thickness of the layer is : " & EpaisseurCoucheTemporaire(ii) & " mm" + Chr(13) + Chr(10)
+                ' In English the thickness is indexed by jj, the tab number, and written inside
+                ' every entry's own block, unlike the French loop.
+                TextEcriture = TextEcriture + " The thickness of the layer is : " & EpaisseurCoucheTemporaire(jj) & " mm" + Chr(13) + Chr(10)
                 TextEcriture = TextEcriture + " The Poisson ratio is : " & PoissonCoucheTemporaire(ii, 1) & Chr(13) + Chr(10)
                 TextEcriture = TextEcriture + " The interface condition is : " & InterfaceCoucheTemporaire(ii) & Chr(13) + Chr(10)
                 TextEcriture = TextEcriture + Chr(13) + Chr(10)
@@ -450,11 +450,11 @@ Partial Class FStructure
                         End If
                     End If
                 ElseIf MateriauCoucheTemporaire(ii) = "Couche drainante" Or MateriauCoucheTemporaire(ii) = "Draining layer" Then
-                    TextEcriture = TextEcriture + " La couche est de type: Couche drainante " + Chr(13) + Chr(10)
-                    TextEcriture = TextEcriture + "La couche drainante va générer les augmentations de rigidité suivantes dans les couches granulaires :" + Chr(13) + Chr(10)
-                    TextEcriture = TextEcriture + " - Fin du printemps : " & FAS_Drenaje(1) & Chr(13) + Chr(10)
-                    TextEcriture = TextEcriture + " - Été : " & FAS_Drenaje(2) & Chr(13) + Chr(10)
-                    TextEcriture = TextEcriture + " - Automne : " & FAS_Drenaje(3) & Chr(13) + Chr(10)
+                    TextEcriture = TextEcriture + " The layer is of the type: Draining layer " + Chr(13) + Chr(10)
+                    TextEcriture = TextEcriture + "The draining layer will generate the following stiffness increases in the granular layers :" + Chr(13) + Chr(10)
+                    TextEcriture = TextEcriture + " - Late spring : " & FAS_Drenaje(1) & Chr(13) + Chr(10)
+                    TextEcriture = TextEcriture + " - Summer : " & FAS_Drenaje(2) & Chr(13) + Chr(10)
+                    TextEcriture = TextEcriture + " - Autumn : " & FAS_Drenaje(3) & Chr(13) + Chr(10)
                 End If
                 ii = ii + 1
                 ' Same jj advance as the French loop, but no thickness is written here.
