@@ -280,7 +280,7 @@ Partial Class FStructure
 
                             End If
                             ' Both the French and the English name select a soil layer. The
-                            ' recovery search only matches "Sol".
+                            ' recovery search matches both.
                             If Lignes(ModuleLigne) = "Sol" Or Lignes(ModuleLigne) = "Soil" Then
                                 TypePropriete = CType(TabPageCouche.Controls("GroupBoxPropriétéSolTab" & FieldCouche), GroupBox)
                                 TypeCombobox = CType(TypePropriete.Controls("ComboBoxSolTab" & FieldCouche), ComboBox)
@@ -458,13 +458,13 @@ Partial Class FStructure
 
 
                     Catch ex As Exception
-                        MessageErreur = "Erreur lors du chargement de la couche n°" & FieldCouche & ". Vérifier l'ensemble de votre structure"
+                        MessageErreur &= "Erreur lors du chargement de la couche n°" & FieldCouche & ". Vérifier l'ensemble de votre structure" & vbNewLine
 
                         ' The search starts one line after the failed record's name and stops at
-                        ' the first known layer name. "Soil" and "Couche isolante" are not restart
-                        ' points. If no name is found, ModuleLigne is not moved here.
+                        ' the first known layer name, including "Soil" and "Couche isolante".
+                        ' If no name is found, ModuleLigne is not moved here.
                         For IndexRecherche As Integer = ModuleLigne + 1 To Lignes.Count - 1
-                            If Lignes(IndexRecherche) = "Sol" Or Lignes(IndexRecherche) = "Matériaux granulaire" Or Lignes(IndexRecherche) = "Enrobé bitumineux" Then
+                            If Lignes(IndexRecherche) = "Sol" Or Lignes(IndexRecherche) = "Soil" Or Lignes(IndexRecherche) = "Couche isolante" Or Lignes(IndexRecherche) = "Matériaux granulaire" Or Lignes(IndexRecherche) = "Enrobé bitumineux" Then
                                 ModuleLigne = IndexRecherche
                                 Saut_ligne = 0
                                 Exit For
@@ -475,6 +475,10 @@ Partial Class FStructure
                     ModuleLigne += Saut_ligne
 
                 Next
+
+                If MessageErreur <> "" Then
+                    MessageBox.Show(MessageErreur)
+                End If
             End If
         End If
     End Sub

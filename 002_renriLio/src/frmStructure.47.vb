@@ -393,11 +393,10 @@ Partial Class frmStructure
 
                     End If
                 Catch ex As Exception
-                    ' This assignment replaces any earlier message, including the layer-count one,
-                    ' so only the last failing layer is reported. Failures include a missing
+                    ' Each failing layer adds its line to the earlier messages. Failures include a missing
                     ' control (Nothing), an unparsable number, too few tokens on the module line,
                     ' and a NumericUpDown value outside its Minimum/Maximum.
-                    ErreurInitialisation = "Erreur lors du chargement de la couche n°" + CStr(NumeroCouche) + ". Vérifier l'ensemble de votre structure"
+                    ErreurInitialisation &= "Erreur lors du chargement de la couche n°" + CStr(NumeroCouche) + ". Vérifier l'ensemble de votre structure" & vbNewLine
                     ' Resynchronise after a damaged layer by scanning forward for a line naming a
                     ' layer type. Only "Sol", "Matériaux granulaire" and "Enrobé bitumineux" are
                     ' recognised here, so a following "Soil" or "Couche isolante" record is not
