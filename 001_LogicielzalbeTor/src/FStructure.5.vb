@@ -26,6 +26,7 @@ Partial Class FStructure
         Dim NumeroCouche As Integer = CInt(Mid(Tab, 4))
         Dim Groupbox As System.Windows.Forms.GroupBox
         Dim Granulaire As String
+        Dim LimitesLues As Boolean = True
 
 
 
@@ -57,7 +58,7 @@ Partial Class FStructure
                 Me.EpaisseurCoucheMini(NumeroCouche) = Base_donnee.MateriauxGranulaire.ElementAt(0).Hmin
 
             Catch ex As Exception
-
+                LimitesLues = False
             End Try
             ' This sits after the Try, so it runs even when the filtered query failed. It puts
             ' every granular row back into the table that FillByEpaisseur had reduced to the
@@ -74,13 +75,13 @@ Partial Class FStructure
                 Me.EpaisseurCoucheMini(NumeroCouche) = Base_donnee.MateriauxGranulaire.ElementAt(0).Hmin
 
             Catch ex As Exception
-
+                LimitesLues = False
             End Try
             Me.MateriauxGranulaireTableAdapter.Fill(Base_donnee.MateriauxGranulaire)
         End If
 
-        ' This runs after every branch, whether or not new limits were read.
-        VerifierEpaisseurLimiteCouche(Tab)
+        ' This runs after every branch, unless the granular limits could not be read.
+        If LimitesLues Then VerifierEpaisseurLimiteCouche(Tab)
 
     End Sub
 

@@ -28,6 +28,7 @@ Partial Friend Class frmStructure
         Dim NuméroTab As Integer = Mid(Tab, 4)
 
         Dim NomMateriau As String
+        Dim LimitesLues As Boolean = True
 
         Dim GroupBoxProprieteMecaniqueGranulaire As GroupBox = DirectCast(DirectCast(TabCouche.Controls.Item(Tab), TabPage).Controls("GroupBoxProprieteMecaniqueGranulaire" & Tab), GroupBox)
         ' The level-1 radio is tested first, then the level-2 and level-3 check boxes, so when
@@ -51,13 +52,13 @@ Partial Friend Class frmStructure
             Try
                 MateriauxGranulaireTableAdapter.FillByEpaisseur(Base_donnee.MateriauxGranulaire, NomMateriau)
                 ' If no catalogue row matches NomMateriau, ElementAt(0) throws and the empty Catch
-                ' keeps this layer's previous Hmax and Hmin, so the final check runs on the old
-                ' range. Hmax is stored before Hmin is read. If reading Hmin throws, for example
-                ' on a null column in the typed row, the new maximum sits alongside the old
-                ' minimum.
+                ' keeps this layer's previous Hmax and Hmin, so the final check is skipped. Hmax is
+                ' stored before Hmin is read. If reading Hmin throws, for example on a null column
+                ' in the typed row, the new maximum sits alongside the old minimum.
                 EpaisseurCoucheMax(NuméroTab) = Base_donnee.MateriauxGranulaire.ElementAt(0).Hmax
                 EpaisseurCoucheMini(NuméroTab) = Base_donnee.MateriauxGranulaire.ElementAt(0).Hmin
             Catch ex As Exception
+                LimitesLues = False
             End Try
 
             ' FillByEpaisseur loaded rows for a single material name into the shared table. Fill
@@ -74,13 +75,14 @@ Partial Friend Class frmStructure
                 EpaisseurCoucheMax(NuméroTab) = Base_donnee.MateriauxGranulaire.ElementAt(0).Hmax
                 EpaisseurCoucheMini(NuméroTab) = Base_donnee.MateriauxGranulaire.ElementAt(0).Hmin
             Catch ex As Exception
+                LimitesLues = False
             End Try
 
             MateriauxGranulaireTableAdapter.Fill(Base_donnee.MateriauxGranulaire)
         End If
-        ' This runs for every branch, including levels 1 and 2, with whatever range the arrays
-        ' hold for this layer.
-        Call VerifierEpaisseurLimiteCouche(Tab)
+        ' This runs for every branch, including levels 1 and 2, unless the granular limits could
+        ' not be read.
+        If LimitesLues Then Call VerifierEpaisseurLimiteCouche(Tab)
 
     End Sub
 
