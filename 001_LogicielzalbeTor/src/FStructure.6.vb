@@ -350,7 +350,7 @@ Partial Class FStructure
             ' Option Compare Text is on for this file, so this match ignores case ("sable" or
             ' "SABLE" also counts). Only the first row returned by the fill decides which controls
             ' are shown.
-            If Base_donnee.MateriauxSol.ElementAt(0).Type_Cheminement = "Sable" Then
+            If Base_donnee.MateriauxSol.Count >= 1 AndAlso Base_donnee.MateriauxSol.ElementAt(0).Type_Cheminement = "Sable" Then
                 With DirectCast(TabCouchePage.Controls("GroupBoxProprieteMecaniqueSol" & Tab), GroupBox)
                     DirectCast(.Controls("LabelNiveau2SolbSoto" & Tab), Label).Visible = True
                     ' Only the label and button are revealed here. The parameter label and text

@@ -419,7 +419,7 @@ Partial Class frmStructure
             MateriauxSolTableAdapter.FillByTypeCheminement(Base_donnee.MateriauxSol, ComboBoxNomMateriau.Text)
 
             ' Only the first row is checked. The comparison with "Sable" is exact.
-            If Base_donnee.MateriauxSol.ElementAt(0).Type_Cheminement = "Sable" Then
+            If Base_donnee.MateriauxSol.Count >= 1 AndAlso Base_donnee.MateriauxSol.ElementAt(0).Type_Cheminement = "Sable" Then
 
                 'Changer les contrôles
                 GrpProprieteMecanique = CType(Onglet.Controls("GroupBoxProprieteMecaniqueSol" + Tab), GroupBox)
