@@ -12,7 +12,12 @@ Partial Class FStructure
     Private Sub ComboBoxCouche8_SelectedIndexChanged(sender As System.Object, e As System.EventArgs) Handles ComboBoxCouche8.SelectedIndexChanged
 
         'Clear du control de la page concernée
+        Dim anciensControlesTab8(CType(Me.TabCouche.Controls("Tab8"), TabPage).Controls.Count - 1) As Control
+        CType(Me.TabCouche.Controls("Tab8"), TabPage).Controls.CopyTo(anciensControlesTab8, 0)
         CType(Me.TabCouche.Controls("Tab8"), TabPage).Controls.Clear()
+        For Each ancienControle As Control In anciensControlesTab8
+            ancienControle.Dispose()
+        Next
         'Selectionner automatique la nouvelle page
         Me.TabCouche.SelectTab(7)
 
@@ -152,9 +157,12 @@ Partial Class FStructure
             'End Methode_Appel
 
             'Initialisation des champs utilisateur 
+            Me.NumericUpDownEpaisseur8.Minimum = 0
+            Me.NumericUpDownEpaisseur8.Maximum = 3000
+            Me.NumericUpDownEpaisseur8.DecimalPlaces = 0
             Me.NumericUpDownEpaisseur8.Value = 100
-            ' The 100 just assigned fits both ranges the other branches leave behind, 0..3000 and
-            ' 25..100, because this branch does not set Minimum or Maximum. ReadOnly is switched
+            ' The range is first set back to 0..3000, as in the Else, so the 25..100 range of the
+            ' other-layer branch does not remain. ReadOnly is switched
             ' back off because the other-layer branch turns it on.
             Me.NumericUpDownEpaisseur8.ReadOnly = False
             Me.NumericUpDownEpaisseur8.ForeColor = System.Drawing.Color.Black
@@ -495,9 +503,11 @@ Partial Class FStructure
 
 
         End If
-        ' This runs for every selection, so the BackColor set in the first If is always replaced
-        ' by Window. Only the ForeColor chosen earlier lasts to the end of the method.
-        NumericUpDownEpaisseur8.BackColor = System.Drawing.SystemColors.Window
-        NumericUpDownPoisson8.BackColor = System.Drawing.SystemColors.Window 'utilser pour mettre en mode actifou ecriture
+        ' With a material selected, both boxes end on the window colour. With no selection the
+        ' Control colour set in the first If is kept.
+        If ComboBoxCouche8.SelectedIndex <> -1 Then
+            NumericUpDownEpaisseur8.BackColor = System.Drawing.SystemColors.Window
+            NumericUpDownPoisson8.BackColor = System.Drawing.SystemColors.Window 'utilser pour mettre en mode actifou ecriture
+        End If
     End Sub
 End Class
