@@ -85,6 +85,7 @@ Module SSR_zalbeTor
 
                     Dim Dt As Double = 0.5
                     MaxIter = 1
+                    Dim stepRecorded As Boolean = False
 
                     Do
                         ' Once MaxIter reaches 20 the day is left with Continue For, which skips
@@ -120,6 +121,7 @@ Module SSR_zalbeTor
                             refresh_output(index, SSR_res)
                             'end of the previous heating phase
 
+                            redimSSR(SSR_res)
                             index = index + 1
 
                             'compute the end of the day with a positive gradient
@@ -142,6 +144,7 @@ Module SSR_zalbeTor
 
                             'end of the heating phase start front move 
                             MaxIter = MaxIter + 1
+                            stepRecorded = True
 
                         ElseIf .Z(index) > .Zinf Then
                             Try
@@ -234,6 +237,7 @@ Module SSR_zalbeTor
                             refresh_output(index, SSR_res)
 
                             MaxIter = MaxIter + 1 'op limited by global Maxiteration test
+                            stepRecorded = True
 
                         ElseIf .Zsup > .Z(index) Then
                             Try
@@ -321,10 +325,12 @@ Module SSR_zalbeTor
                             If frostHeave(index) > SoulevementTotal Then SoulevementTotal = frostHeave(index)
 
                             refresh_output(index, SSR_res)
+                            stepRecorded = True
 
                         Else
                             ' The front stays inside the current layer, so the day's step stands
                             ' as solved.
+                            If stepRecorded Then Continue For
                             Exit Do
                         End If
 
@@ -535,7 +541,7 @@ Module SSR_zalbeTor
 
         ReDim Resultados(nbTp, 16)
 
-        If FGel.TabMethodeCalculGel.TabIndex = 3 Then
+        If FGel.TabMethodeCalculGel.SelectedIndex = 2 Then
             Tma = 0.0
         Else
             Tma = CDbl(FGel.NumericUpDownTma.Value)
@@ -571,7 +577,7 @@ Module SSR_zalbeTor
             End If
 
             .dz(index) = dz0
-            .dt(index) = Math.Round(dt, 4)
+            .dt(index) = If(Math.Round(dt, 4) = 0, dt, Math.Round(dt, 4))
 
             ' t is an Integer, so the elapsed time is rounded to a whole day before qp uses it;
             ' for example 10.6 days becomes 11.
@@ -705,7 +711,7 @@ Module SSR_zalbeTor
             fa = fb
             fb = fx
         Next
-        If n = 50 Then result = bestx
+        If n >= 50 Then result = bestx
         Return (result)
     End Function
 

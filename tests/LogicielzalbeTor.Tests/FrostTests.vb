@@ -54,6 +54,16 @@ Public Class FrostTests
     End Sub
 
     <Fact>
+    Public Sub EachStepIsListedOnce()
+        Dim g = Frost()
+        ' The front crosses two layer bottoms; each step is one row, none repeated as the day's end.
+        Dim rows = g.DataGridView1.Rows.Cast(Of DataGridViewRow).Where(Function(r) Not r.IsNewRow).Select(Function(r) String.Join("|", r.Cells.Cast(Of DataGridViewCell).Select(Function(c) CStr(c.Value)))).ToList()
+        Assert.NotEmpty(rows)
+        Assert.Empty(rows.Skip(1).Where(Function(r, i) r = rows(i)))
+        g.Hide()
+    End Sub
+
+    <Fact>
     Public Sub MonthlyMethodFreezesDeeperWithALargerIndex()
         Dim g = Frost()
         g.TabMethodeCalculGel.SelectedTab = g.TabMethode2
