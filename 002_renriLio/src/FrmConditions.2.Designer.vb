@@ -1194,7 +1194,7 @@ Partial Class frmConditions
         '
         'b2_5
         '
-        Me.b2_5.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Perezmodelo_BS_5, "b2_SS", True))
+        Me.b2_5.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Perezmodelo_BS_5, "b2_PC", True))
         Me.b2_5.Location = New System.Drawing.Point(525, 176)
         Me.b2_5.Name = "b2_5"
         Me.b2_5.Size = New System.Drawing.Size(80, 30)
