@@ -16,8 +16,9 @@ Partial Public Class frmConditions
         ReDim CalculSetup.StrLoiEndommagement.ParametreOrniere(3) 'Rutting distress model parameters
         ReDim CalculSetup.StrLoiEndommagement.ParametreFatigue(4) 'Fatigue cracking distress model parameters
         ReDim CalculSetup.StrLoiEndommagement.ParametreVolume(2) 'Volume calculation for dry fatigue criteria
+        CalculSetup.StrLoiEndommagement.Valide = 0
 
-        ' The OK/Cancel result is not read. Either button leaves Valide as it was.
+        ' The OK/Cancel result is not read. Either button leaves Valide at 0.
         If cbSoil_PD.Text = "" Or cbAC_Fatigue.Text = "" Or cbAC_PD.Text = "" Or cbGranular_PD.Text = "" Then
             If General.French = True Then
                 MsgBox("Vérifiez les paramètres sélectionnés avant de continuer", MsgBoxStyle.Critical + MsgBoxStyle.OkCancel)
@@ -65,7 +66,7 @@ Partial Public Class frmConditions
                 End Select
             End If
 
-            ' Valide is set only on this path, after every check has passed.
+            ' Valide is set to 1 only on this path, after every check has passed.
             If cont = 0 Then
                 If ckSoil.Checked = True Then 'Verification of soil parameter
                     CalculSetup.StrLoiEndommagement.LoiOrniere = cbSoil_PD.Text
@@ -266,8 +267,8 @@ Partial Public Class frmConditions
         n = 1
 
         Temperature(n) = AirTemp.Value
-        ' Index −1, when nothing is selected, falls into the last branch.
-        If cbSeason.SelectedIndex = 0 Then
+        ' Index −1, when nothing is selected, is stored as summer, like the air temperature binding.
+        If cbSeason.SelectedIndex <= 0 Then
             NomSaison(n) = "Été"
         ElseIf cbSeason.SelectedIndex = 1 Then
             NomSaison(n) = "Automne"
