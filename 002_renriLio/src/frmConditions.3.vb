@@ -5,6 +5,7 @@ Partial Public Class frmConditions
 
         ' Every comparison on cbAC_Fatigue.Text must match the combo box item text exactly.
         ' Otherwise no branch runs and both panels keep their state.
+        LabelWarning.Visible = False
         If cbAC_Fatigue.Text = "Homsi et al. (2012)" Then
             pnlKF1.Visible = False
             pnlHomsi.Visible = True
