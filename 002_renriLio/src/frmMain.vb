@@ -877,11 +877,11 @@ Public Class frmMain
                                 ParametrePermDef_5(Isolvedlayer + i_layer) = StrLoiEndommagement.ParametrePermDefGranular(iAC_count, 5)
                                 i_layer = i_layer + 1
                             End While
-                            ' iAC_count advances only for accepted layers. A layer skipped above
-                            ' does not use up a parameter row, and its own parameters stay 0.
-                            iAC_count = iAC_count + 1
 
                         End If
+                        ' iAC_count advances for every granular group. A group skipped above
+                        ' still uses up its parameter row, and its own parameters stay 0.
+                        iAC_count = iAC_count + 1
                     End If
 
                 Next
@@ -1218,7 +1218,7 @@ Public Class frmMain
 
     ''' <summary>
     ''' Fills the results form from the solved model. Rows are addressed from index 0 in both grids,
-    ''' so both must be empty on entry.
+    ''' so both are cleared on entry.
     ''' </summary>
     Sub TablaPavement_Results()
         Dim lastLayerDepth As Double
@@ -1231,6 +1231,8 @@ Public Class frmMain
         Dim cumulativeDepthString As String
         'Fatigue, permanent deformation - superheavy vehicle
         Dim NumberOfLayers As Integer = frStructureRules.NCouche
+        frmResults.tablePavement.Rows.Clear()
+        frmResults.DataGridView1.Rows.Clear()
         For i As Integer = 1 To NumberOfLayers 'Nombre de couche
             layerLevel = i
             ' The last layer has no thickness, so its depth prints as ∞ and its thickness as 0.0.
@@ -1294,6 +1296,8 @@ Public Class frmMain
                 frmResults.DataGridView1.Rows(row).Cells(0).Value = "Enrobé bitumineux (fatigue), Nf (1E-6)"
             ElseIf English = True Then
                 frmResults.DataGridView1.Rows(row).Cells(0).Value = "Asphalt concrete (fatigue), Nf (1E-6)"
+            ElseIf Spanish = True Then
+                frmResults.DataGridView1.Rows(row).Cells(0).Value = "Mezcla asfáltica (fatiga), Nf (1E-6)"
             End If
 
             Dim Nf As Double = FinalResp.Nf / 1000000
@@ -1322,6 +1326,8 @@ Public Class frmMain
                 frmResults.DataGridView1.Rows(row).Cells(0).Value = "Enrobé bitumineux (déformation permanente), (microstrain)"
             ElseIf English Then
                 frmResults.DataGridView1.Rows(row).Cells(0).Value = "Asphalt concrete (permanent deformation), (microstrain)"
+            ElseIf Spanish Then
+                frmResults.DataGridView1.Rows(row).Cells(0).Value = "Mezcla asfáltica (deformación permanente), (microdeformación)"
             End If
             ' Critical strain × IRI_Hbb × 1000. A strain of 0.0005 with IRI_Hbb = 0.1 gives 0.05.
             Dim defm_AC_mm As Double = FinalResp.criticalStrain(3) * IRI_Hbb * 1000
@@ -1344,6 +1350,8 @@ Public Class frmMain
                 frmResults.DataGridView1.Rows(row).Cells(0).Value = "Matériaux granulaires (déformation permanente), (1E-6 m)"
             ElseIf English Then
                 frmResults.DataGridView1.Rows(row).Cells(0).Value = "Granular materials (permanent deformation), (1E-6 m)"
+            ElseIf Spanish Then
+                frmResults.DataGridView1.Rows(row).Cells(0).Value = "Materiales granulares (deformación permanente), (1E-6 m)"
             End If
             ' Sign flipped for display, so max_def_JALVETRA = -0.0125 shows 12.500. The ratio uses the
             ' raw values, so the signs cancel.
@@ -1370,6 +1378,8 @@ Public Class frmMain
                 frmResults.DataGridView1.Rows(row).Cells(0).Value = "Sol (déformation permanente), Nr (1E-6)"
             ElseIf English Then
                 frmResults.DataGridView1.Rows(row).Cells(0).Value = "Subgrade soil (permanent deformation), Nr (1E-6)"
+            ElseIf Spanish Then
+                frmResults.DataGridView1.Rows(row).Cells(0).Value = "Suelo de la subrasante (deformación permanente), Nr (1E-6)"
             End If
             Dim Nr_JALVETRA As Double = FinalResp.Nr / 1000000
             Dim Nr_REF As Double = FinalResp_Reference.Nr / 1000000
@@ -1392,6 +1402,8 @@ Public Class frmMain
                 frmResults.DataGridView1.Rows(row).Cells(0).Value = "Sol (déformation permanente), Nr (1E-6)"
             ElseIf English Then
                 frmResults.DataGridView1.Rows(row).Cells(0).Value = "Subgrade soil (permanent deformation), (1E-6 m)"
+            ElseIf Spanish Then
+                frmResults.DataGridView1.Rows(row).Cells(0).Value = "Suelo de la subrasante (deformación permanente), (1E-6 m)"
             End If
 
             Dim defSoil_JALVETRA As Double = -max_def_JALVETRA_Soil * 1000
