@@ -137,6 +137,7 @@ Partial Public Class frmResults
         'ordeno los valores en función de Zeval  de menor a mayor 
 
         'creo un vector temporal
+        vec_PosZero = k
         ReDim Zeval_temp(vec_PosZero - 1)
         ' Sorting works on a separate copy because FinalResp.Zeval must stay in its unsorted
         ' order. That order still lines up with the rows of the result arrays that the lookup
@@ -152,6 +153,7 @@ Partial Public Class frmResults
         ReDim StrainZtemp(vec_PosZero - 1, NElementosVectPrincipal)
 
         ReDim StressPrin1Temp(vec_PosZero - 1, NElementosVectPrincipal)
+        ReDim StressPrin2Temp(vec_PosZero - 1, NElementosVectPrincipal)
         ReDim StressPrin3Temp(vec_PosZero - 1, NElementosVectPrincipal)
 
 
@@ -331,6 +333,7 @@ Partial Public Class frmResults
         'ordeno los valores en función de Zeval  de menor a mayor 
 
         'creo un vector temporal
+        vec_PosZero = k
         ReDim Zeval_temp(vec_PosZero - 1)
         ' The copy is sorted so that FinalResp_Reference.Zeval keeps the row order used by the
         ' lookup below.
@@ -345,6 +348,7 @@ Partial Public Class frmResults
         ReDim StrainZtemp(vec_PosZero - 1, NElementosVectPrincipal)
 
         ReDim StressPrin1Temp(vec_PosZero - 1, NElementosVectPrincipal)
+        ReDim StressPrin2Temp(vec_PosZero - 1, NElementosVectPrincipal)
         ReDim StressPrin3Temp(vec_PosZero - 1, NElementosVectPrincipal)
 
 
