@@ -551,10 +551,9 @@ Partial Public Class frmResults
                 Dim serieLine_ReferenceStressPath_Civil As New LineSeries()
 
                 If pos + 1 >= 0 And pos + 1 < FinalResp_Reference.q_limite_Soil.GetLength(0) - 1 Then
-                    ' The count comes from FinalResp_Reference.StressPath_q.GetLength(0), the row
-                    ' count of the layer array. The points come from StressPath_p_Soil and
-                    ' StressPath_q_Soil, which must have at least that many entries.
-                    For j As Integer = 0 To FinalResp_Reference.StressPath_q.GetLength(0) - 1
+                    ' The count follows StressPath_q_Soil's own length, so StressPath_p_Soil
+                    ' must be at least as long.
+                    For j As Integer = 0 To FinalResp_Reference.StressPath_q_Soil.GetLength(0) - 1
                         serieLine_ReferenceStressPath_Civil.Points.Add(New DataPoint(FinalResp_Reference.StressPath_p_Soil(j), FinalResp_Reference.StressPath_q_Soil(j)))
                     Next
                 End If
