@@ -513,9 +513,9 @@ Partial Public Class frmResults
 
         Dim M_DeformSol As Double = Val(Me.DPadm.Text)
 
-        ' Val returns a Double, and assigning it to an Integer rounds it, so a fractional design
-        ' ECAS is lost here.
-        Dim Nsh As Integer = Val(Me.TextBoxECASconcep.Text)
+        ' Val returns a Double, and it is kept as a Double, so a fractional design ECAS is
+        ' preserved here.
+        Dim Nsh As Double = Val(Me.TextBoxECASconcep.Text)
 
         Dim S0 As Double = Val(Me.NumericUpDownS0.Text)
         ' Zr is negative for R above 50, so St * S0 lowers the traffic in series 1 and raises it
@@ -647,10 +647,11 @@ Partial Public Class frmResults
         TRP(18, 1) = -3.75000000000000000
 
 
-        Dim i As Integer = 1
+        Dim i As Integer = 2
 
 
-        ' Stops at the first row whose reliability is not below R. An exact table value therefore
+        ' Stops at the first row, from row 2 on, whose reliability is not below R, and
+        ' interpolates between it and the row before it. An exact table value therefore
         ' comes back unchanged: R = 90 stops at row 7 and returns -1.282, and R = 95 returns
         ' -1.645.
         Do While (TRP(i, 0) < R And i < 18)
@@ -661,7 +662,7 @@ Partial Public Class frmResults
 
         ' R = 0 skips the table and returns 0.
         If R <> 0 Then
-            Zr = Interpolate(TRP(i, 0), TRP(i, 1), TRP(i + 1, 0), TRP(i + 1, 1), R, True)
+            Zr = Interpolate(TRP(i - 1, 0), TRP(i - 1, 1), TRP(i, 0), TRP(i, 1), R, True)
         End If
 
         Zr = CDbl(Zr)
@@ -725,15 +726,19 @@ Partial Public Class frmResults
 
         Anneeconstr = Val(TextBoxDureeVie.Value)
 
-        ' A growth rate of 0 makes both sums 0/0, so the result written to the box is NaN.
+        ' A growth rate of 0 uses the year counts directly, which gives the linear share.
         yx = ((1 + i) ^ Anneeconstr) - 1
 
         yy = (1 + i) ^ Anneepassmi - 1
 
         ' Example: i = 2 % over 20 years gives (1.02^20 - 1) / 0.02 = 24.297.
-        Nconstr = yx / i
-
-        Npassmi = yy / i
+        If i = 0 Then
+            Nconstr = Anneeconstr
+            Npassmi = Anneepassmi
+        Else
+            Nconstr = yx / i
+            Npassmi = yy / i
+        End If
 
         ' Example: Nsh = 10 with a passage 5 years after construction gives 10 / 24.297 * 5.204 =
         ' 2.142.

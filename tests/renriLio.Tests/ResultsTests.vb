@@ -183,6 +183,9 @@ Public Class ResultsTests
 
                     r.TextBoxTauxAccr.Text = "4"
                     Assert.Equal("1.114", r.TextBoxECASconsom.Text)
+                    ' No growth: the linear share, 5 / 20 × 6.
+                    r.TextBoxTauxAccr.Text = "0"
+                    Assert.Equal("1.5", r.TextBoxECASconsom.Text)
 
                     ' A passage before construction is moved to the construction year.
                     r.NumericUpDownAnneePass.Value = r.NumericUpDownAnneeConstr.Value - 1
