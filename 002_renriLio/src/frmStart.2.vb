@@ -3,6 +3,12 @@ Partial Public Class frmStart
 
     Private r As Single
 
+    Private Function SecondsSince(start As Single) As Double
+        Dim d As Double = DateAndTime.Timer - start
+        If d < -43200.0 Then d += 86400.0
+        Return d
+    End Function
+
     ''' <summary>
     ''' Rewrites visible texts for the language whose flag in General is set. English is tested
     ''' first, so it wins if several flags are true; if none is true, nothing changes. The English
@@ -173,7 +179,7 @@ Partial Public Class frmStart
         ' Timer is the number of seconds since midnight. For example, r = 36000.5 at 10:00:00.5,
         ' so the loop ends once Timer reaches 36002.5.
         r = CSng(DateAndTime.Timer)
-        While DateAndTime.Timer < r + 2.0F
+        While SecondsSince(r) < 2.0F
             ' This is a busy wait of about 2 seconds. DoEvents keeps the message queue pumping so
             ' the splash screen paints and the window stays responsive; a Sleep here would freeze
             ' both.
