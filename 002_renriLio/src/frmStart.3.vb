@@ -18,7 +18,10 @@ Partial Public Class frmStart
         Dim MyActiveMdiChild As frmMain = CType(Me.ActiveMdiChild, frmMain)
         ' A red or yellow pavement panel means the structure is not validated. Saving is refused
         ' in every language. This needs an active frmMain child; with none, CType yields Nothing
-        ' and reading pnlPavement throws.
+        ' and saving is refused.
+        If MyActiveMdiChild Is Nothing Then
+            Exit Sub
+        End If
         If MyActiveMdiChild.pnlPavement.BackColor = Color.Red Or MyActiveMdiChild.pnlPavement.BackColor = Color.Yellow Then
             If English Then
                 MsgBox("You need to validate the pavement structure before saving the project", vbInformation, "Saving file")

@@ -18,6 +18,10 @@ Public Class StartTests
                     Assert.Equal("  Démarrer le calcul", d.btnCalcul.Text)
                     Assert.True(s.StatusStrip1.Items.Contains(s.ToolStripProgressBar))
                     Assert.True(s.StatusStrip1.Items.Contains(s.ToolStripProgressBar1))
+                    ' With the dashboard closed, Save has no project to write and does nothing.
+                    d.Close()
+                    s.SaveToolStripMenuItem1.PerformClick()
+                    Assert.Empty(s.MdiChildren)
                 End Sub, english:=False)
     End Sub
 
