@@ -44,12 +44,14 @@ Partial Public Class frmStart
             ' US Letter is 612 by 792 points. The margins are 15 points left and right and 30
             ' points top and bottom.
             Dim document As New Document(PageSize.LETTER, 15, 15, 30, 30)
+            Dim pdfStream As FileStream = Nothing
 
             Try
 
                 ' FileMode.Create overwrites an existing file of the same name. The writer must be
                 ' attached before document.Open so the content goes to this stream.
-                pdfWrite = PdfWriter.GetInstance(document, New FileStream(im_Document, FileMode.Create))
+                pdfStream = New FileStream(im_Document, FileMode.Create)
+                pdfWrite = PdfWriter.GetInstance(document, pdfStream)
 
                 ' Sizes are in points: 8 for body text, 10 for section titles, and 12 and 16 for
                 ' the header and title.
@@ -1035,6 +1037,10 @@ Partial Public Class frmStart
                 End If
 
             Catch ex As Exception
+
+                If pdfStream IsNot Nothing Then
+                    pdfStream.Close()
+                End If
 
                 ' Any exception in the Try, whether from the file, a cast or a grid with too few
                 ' columns, ends in this same message, and the exception details are not shown.
