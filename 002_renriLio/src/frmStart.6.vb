@@ -353,6 +353,7 @@ Partial Public Class frmStart
                         ElseIf StrChaussee.SousNiveauCouche(Couche) = 2 Then 'By user
                             m_groupbox = DirectCast(Tab.Controls("GroupBoxProprieteMecaniqueSolTab" & Couche), GroupBox)
                             CType(m_groupbox.Controls("RadioButtonNiveau1TerrainSolTab" & Couche), RadioButton).Checked = True
+                            comboBoxSol = DirectCast(m_groupbox.Controls("ComboBoxNiveau1SolTerrainDonneeTab" & Couche), ComboBox)
                             comboBoxSol.SelectedIndex = SplitStr(A) : A = A + 1
                             If comboBoxSol.SelectedIndex = -1 Then
                                 Dim TextBoxParam As TextBox
