@@ -21,8 +21,8 @@ Partial Class frmStructure
         Dim gr As GroupBox = CType(CType(TabCouche.Controls(NomTab), TabPage).Controls.Item("GroupBoxProprieteCoucheAutre" & NomTab), GroupBox)
 
         Try
-            ' Val gives 0 for non-numeric text, which makes every SRdef 0.
-            Avg = Val(CType(gr.Controls.Item("TextAvgSR_SRref" & NomTab), TextBox).Text)
+            ' CDbl reads the text in the culture it was written in.
+            Avg = CDbl(CType(gr.Controls.Item("TextAvgSR_SRref" & NomTab), TextBox).Text)
 
             ' ----------------------------
             SRref = Val(CType(gr.Controls.Item("Text_SRref_FP" & NomTab), NumericUpDown).Value)
@@ -43,7 +43,7 @@ Partial Class frmStructure
             Dim Gamma As Double = 6.8157
             ' Reads back the SRdef just shown, rounded to 3 decimals, so the gain matches what the
             ' user sees.
-            SRdef = Val(CType(gr.Controls.Item("Text_SRdef_FP" & NomTab), TextBox).Text)
+            SRdef = CDbl(CType(gr.Controls.Item("Text_SRdef_FP" & NomTab), TextBox).Text)
             SRref = Val(CType(gr.Controls.Item("Text_SRref_FP" & NomTab), NumericUpDown).Value)
             ' Logistic curve in log10 space, so Flux stays between 10^c (about 0.487) and 10^d
             ' (about 1.995), a gain of roughly -51% to +100%. When SRdef equals SRref, Flux is
@@ -52,28 +52,28 @@ Partial Class frmStructure
             Dim TxtGain As TextBox = CType(gr.Controls.Item("Text_Gain_FP" & NomTab), TextBox) : TxtGain.Text = Math.Round((Flux - 1) * 100, 1)
             ' Uses the gain after rounding to 1 decimal, so the factors below follow the displayed
             ' gain.
-            Gain = Val(TxtGain.Text)
+            Gain = CDbl(TxtGain.Text)
             ' ----------------------------
-            SRdef = Val(CType(gr.Controls.Item("Text_SRdef_Ete" & NomTab), TextBox).Text)
+            SRdef = CDbl(CType(gr.Controls.Item("Text_SRdef_Ete" & NomTab), TextBox).Text)
             SRref = Val(CType(gr.Controls.Item("Text_SRref_Ete" & NomTab), NumericUpDown).Value)
             Flux = 10 ^ (c + (d - c) / (1 + Math.Exp(Beta + Gamma * (SRdef - SRref))))
             Dim TxtGaine As TextBox = CType(gr.Controls.Item("Text_Gain_Ete" & NomTab), TextBox) : TxtGaine.Text = Math.Round((Flux - 1) * 100, 1)
-            Dim Ggain As Double = Val(TxtGaine.Text)
+            Dim Ggain As Double = CDbl(TxtGaine.Text)
             ' ----------------------------
-            SRdef = Val(CType(gr.Controls.Item("Text_SRdef_Aut" & NomTab), TextBox).Text)
+            SRdef = CDbl(CType(gr.Controls.Item("Text_SRdef_Aut" & NomTab), TextBox).Text)
             SRref = Val(CType(gr.Controls.Item("Text_SRref_Aut" & NomTab), NumericUpDown).Value)
             Flux = 10 ^ (c + (d - c) / (1 + Math.Exp(Beta + Gamma * (SRdef - SRref))))
             Dim TxtGaina As TextBox = CType(gr.Controls.Item("Text_Gain_Aut" & NomTab), TextBox) : TxtGaina.Text = Math.Round((Flux - 1) * 100, 1)
-            Dim Ggaina As Double = Val(TxtGaina.Text)
+            Dim Ggaina As Double = CDbl(TxtGaina.Text)
 
             ' ---------------------------------------------------------------------------------------------------------------------------------------
             ' ----------------------------
             Dim TxtFactorSFP As TextBox = CType(gr.Controls.Item("Text_FactorS_sdr_FP" & NomTab), TextBox) : TxtFactorSFP.Text = Format(0.82, "0.00")
-            Dim FactorSFP As Double = Val(TxtFactorSFP.Text)
+            Dim FactorSFP As Double = CDbl(TxtFactorSFP.Text)
             Dim TxtFactorSete As TextBox = CType(gr.Controls.Item("Text_FactorS_sdr_Ete" & NomTab), TextBox) : TxtFactorSete.Text = Format(1, "0.00")
-            Dim FactorSEte As Double = Val(TxtFactorSete.Text)
+            Dim FactorSEte As Double = CDbl(TxtFactorSete.Text)
             Dim TxtFactorSaut As TextBox = CType(gr.Controls.Item("Text_FactorS_sdr_Aut" & NomTab), TextBox) : TxtFactorSaut.Text = Format(1.17, "0.00")
-            Dim FactorSAut As Double = Val(TxtFactorSaut.Text)
+            Dim FactorSAut As Double = CDbl(TxtFactorSaut.Text)
             ' ----------------------------
             Dim TxtFactorFP As TextBox = CType(gr.Controls.Item("Text_FactorS_dr_FP" & NomTab), TextBox)
             TxtFactorFP.Text = Math.Round(FactorSFP * (1 + (Gain / 100 * Convert.ToDouble(CType(gr.Controls.Item("Text_Temps_FP" & NomTab), NumericUpDown).Value / 100))), 3)
