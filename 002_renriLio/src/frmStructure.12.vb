@@ -27,7 +27,7 @@ Partial Friend Class frmStructure
             NumericUpDownEpaisseur1.Value = 0
             NumericUpDownEpaisseur1.BackColor = SystemColors.Control
             ' Grey text on a grey field hides the zero written below. This only holds while
-            ' BackColor stays Control, and the lines at the end of the handler reset it.
+            ' BackColor stays Control, which the lines at the end of the handler leave as it is.
             NumericUpDownEpaisseur1.ForeColor = SystemColors.Control
             NumericUpDownPoisson1.Value = 0
             NumericUpDownPoisson1.BackColor = SystemColors.Control
@@ -395,11 +395,13 @@ Partial Friend Class frmStructure
             CreerTabAutre(Tab1, GroupBoxTypeCoucheAutreTab1, GroupBoxProprieteCoucheAutreTab1, LabelAVenirTab1, PictureBoxAVenirTab1, RadioButtonCoucheRenforcementTab1, RadioButtonCoucheDrainanteTab1, RadioButtonCoucheIsolanteTab1, GroupBoxInformationTab1, LabelInformationLigne2Tab1, LabelInformationLigne1Tab1, LabelInformationDrenajeLigne1Tab1, ComboBoxAutreMateriauTab1, LabelAutreCoucheSelectionTab1, TextBoxKfTab1, TextBoxResistanceCTab1, LabelKfTab1, LabelResistanceCTab1, TextBoxKuTab1, TextBoxModuleCTab1, LabelKuTab1, LabelModuleCTab1, NumericUpDownEpaisseurIsolantTab1, LabelEpaisseurIsolantTab1, RadioButtonMethode1Tab1, RadioButtonMethode2Tab1, LabelMethodeProtectionTab1, TextBoxWTab1, TextBoxMasseVolumiqueTab1, TextBoxFineTab1, TextBoxSp0Tab1, TextBoxKsTab1, LabelAvgSR_SRrefTab1, TextAvgSR_SRrefTab1, Label_FPTab1, Label_EteTab1, Label_AutTab1, Label_TempsTab1, Label_SRrefTab1, Label_SRdefTab1, Label_GainTab1, Label_FactorS_sdrTab1, Label_FactorS_drTab1, Text_Temps_FPTab1, Text_Temps_EteTab1, Text_Temps_AutTab1, Text_SRref_FPTab1, Text_SRref_EteTab1, Text_SRref_AutTab1, Text_SRdef_FPTab1, Text_SRdef_EteTab1, Text_SRdef_AutTab1, Text_Gain_FPTab1, Text_Gain_EteTab1, Text_Gain_AutTab1, Text_FactorS_sdr_FPTab1, Text_FactorS_sdr_EteTab1, Text_FactorS_sdr_AutTab1, Text_FactorS_dr_FPTab1, Text_FactorS_dr_EteTab1, Text_FactorS_dr_AutTab1)
             ProprieteCoucheAutre(NumericUpDownEpaisseur1, NumericUpDownPoisson1, NumericUpDownInterface1)
         End If
-        ' This runs after every selection, removal included, so the final background is always
-        ' Window. The Control grey set in the removal branch does not survive to the end of the
+        ' This runs after every selection except removal, so the final background is Window for
+        ' an enabled layer. The Control grey set in the removal branch survives to the end of the
         ' handler.
-        NumericUpDownEpaisseur1.BackColor = SystemColors.Window
-        NumericUpDownPoisson1.BackColor = SystemColors.Window
+        If NumericUpDownEpaisseur1.Enabled Then
+            NumericUpDownEpaisseur1.BackColor = SystemColors.Window
+            NumericUpDownPoisson1.BackColor = SystemColors.Window
+        End If
     End Sub
 
 End Class

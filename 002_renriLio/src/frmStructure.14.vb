@@ -388,10 +388,12 @@ Partial Class frmStructure
             ProprieteCoucheAutre(NumericUpDownEpaisseur3, NumericUpDownPoisson3, NumericUpDownInterface3)
         End If
 
-        ' Runs for every selection, including removal. It replaces the BackColor set in either
-        ' branch above, so a removed layer's values are hidden only by their ForeColor.
-        NumericUpDownEpaisseur3.BackColor = SystemColors.Window
-        NumericUpDownPoisson3.BackColor = SystemColors.Window
+        ' Runs for every selection except removal, so a removed layer keeps the Control
+        ' background that hides its values.
+        If NumericUpDownEpaisseur3.Enabled Then
+            NumericUpDownEpaisseur3.BackColor = SystemColors.Window
+            NumericUpDownPoisson3.BackColor = SystemColors.Window
+        End If
 
     End Sub
 

@@ -435,11 +435,12 @@ Partial Class frmStructure
             ProprieteCoucheAutre(NumericUpDownEpaisseur4, NumericUpDownPoisson4, NumericUpDownInterface4)
         End If
 
-        ' These two lines run on every path, removal included, so the Window background replaces
-        ' the Control or White background set in the first If. In the removal case only the
-        ' ForeColor set there remains.
-        NumericUpDownEpaisseur4.BackColor = SystemColors.Window
-        NumericUpDownPoisson4.BackColor = SystemColors.Window
+        ' These two lines run on every path except removal, so the Window background replaces
+        ' the White background set in the first If, and a removed layer keeps Control.
+        If NumericUpDownEpaisseur4.Enabled Then
+            NumericUpDownEpaisseur4.BackColor = SystemColors.Window
+            NumericUpDownPoisson4.BackColor = SystemColors.Window
+        End If
 
     End Sub
 

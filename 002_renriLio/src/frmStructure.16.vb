@@ -651,10 +651,11 @@ Partial Friend Class frmStructure
             ProprieteCoucheAutre(NumericUpDownEpaisseur5, NumericUpDownPoisson5, NumericUpDownInterface5)
         End If
 
-        ' This runs on every path, the removal path included, so the BackColor values set above
-        ' never outlast this handler. Only their ForeColor choices remain, and on removal the zero
-        ' is drawn in the Control color over a Window background.
-        NumericUpDownEpaisseur5.BackColor = SystemColors.Window
-        NumericUpDownPoisson5.BackColor = SystemColors.Window
+        ' This runs on every path except removal, so on removal the zero stays drawn in the
+        ' Control color over a Control background.
+        If NumericUpDownEpaisseur5.Enabled Then
+            NumericUpDownEpaisseur5.BackColor = SystemColors.Window
+            NumericUpDownPoisson5.BackColor = SystemColors.Window
+        End If
     End Sub
 End Class

@@ -419,10 +419,12 @@ Partial Class frmStructure
             CreerTabAutre(Tab6, GroupBoxTypeCoucheAutreTab6, GroupBoxProprieteCoucheAutreTab6, LabelAVenirTab6, PictureBoxAVenirTab6, RadioButtonCoucheRenforcementTab6, RadioButtonCoucheDrainanteTab6, RadioButtonCoucheIsolanteTab6, GroupBoxInformationTab6, LabelInformationLigne2Tab6, LabelInformationLigne1Tab6, LabelInformationDrenajeLigne1Tab6, ComboBoxAutreMateriauTab6, LabelAutreCoucheSelectionTab6, TextBoxKfTab6, TextBoxResistanceCTab6, LabelKfTab6, LabelResistanceCTab6, TextBoxKuTab6, TextBoxModuleCTab6, LabelKuTab6, LabelModuleCTab6, NumericUpDownEpaisseurIsolantTab6, LabelEpaisseurIsolantTab6, RadioButtonMethode1Tab6, RadioButtonMethode2Tab6, LabelMethodeProtectionTab6, TextBoxWTab6, TextBoxMasseVolumiqueTab6, TextBoxFineTab6, TextBoxSp0Tab6, TextBoxKsTab6, LabelAvgSR_SRrefTab6, TextAvgSR_SRrefTab6, Label_FPTab6, Label_EteTab6, Label_AutTab6, Label_TempsTab6, Label_SRrefTab6, Label_SRdefTab6, Label_GainTab6, Label_FactorS_sdrTab6, Label_FactorS_drTab6, Text_Temps_FPTab6, Text_Temps_EteTab6, Text_Temps_AutTab6, Text_SRref_FPTab6, Text_SRref_EteTab6, Text_SRref_AutTab6, Text_SRdef_FPTab6, Text_SRdef_EteTab6, Text_SRdef_AutTab6, Text_Gain_FPTab6, Text_Gain_EteTab6, Text_Gain_AutTab6, Text_FactorS_sdr_FPTab6, Text_FactorS_sdr_EteTab6, Text_FactorS_sdr_AutTab6, Text_FactorS_dr_FPTab6, Text_FactorS_dr_EteTab6, Text_FactorS_dr_AutTab6)
             ProprieteCoucheAutre(NumericUpDownEpaisseur6, NumericUpDownPoisson6, NumericUpDownInterface6)
         End If
-        ' These run after every branch, removal included, so the final background is always
-        ' Window. The Control and White backgrounds set above never remain.
-        NumericUpDownEpaisseur6.BackColor = System.Drawing.SystemColors.Window
-        NumericUpDownPoisson6.BackColor = System.Drawing.SystemColors.Window
+        ' These run after every branch except removal, so the final background is Window for
+        ' an enabled layer. The Control background set on removal remains.
+        If NumericUpDownEpaisseur6.Enabled Then
+            NumericUpDownEpaisseur6.BackColor = System.Drawing.SystemColors.Window
+            NumericUpDownPoisson6.BackColor = System.Drawing.SystemColors.Window
+        End If
     End Sub
 
 End Class

@@ -444,10 +444,12 @@ Partial Class frmStructure
             ProprieteCoucheAutre(NumericUpDownEpaisseur7, NumericUpDownPoisson7, NumericUpDownInterface7)
         End If
 
-        ' Runs on every path, removal included, so it replaces the back colours set in both
-        ' branches of the first If. Only the fore colours set there remain.
-        NumericUpDownEpaisseur7.BackColor = System.Drawing.SystemColors.Window
-        NumericUpDownPoisson7.BackColor = System.Drawing.SystemColors.Window
+        ' Runs on every path except removal, so it replaces the White back colours set in the
+        ' first If, and a removed layer keeps Control.
+        If NumericUpDownEpaisseur7.Enabled Then
+            NumericUpDownEpaisseur7.BackColor = System.Drawing.SystemColors.Window
+            NumericUpDownPoisson7.BackColor = System.Drawing.SystemColors.Window
+        End If
 
     End Sub
 

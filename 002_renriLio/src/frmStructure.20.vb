@@ -404,11 +404,12 @@ Partial Friend Class frmStructure
             ProprieteCoucheAutre(NumericUpDownEpaisseur9, NumericUpDownPoisson9, NumericUpDownInterface9)
         End If
 
-        ' This runs for every selection, including removal, so these are the backgrounds the boxes
-        ' finally show. In the removal case they replace the Control colour set above, while the
-        ' text keeps the Control colour.
-        NumericUpDownEpaisseur9.BackColor = SystemColors.Window
-        NumericUpDownPoisson9.BackColor = SystemColors.Window
+        ' This runs for every selection except removal, so a removed layer keeps the Control
+        ' colour set above for both background and text.
+        If NumericUpDownEpaisseur9.Enabled Then
+            NumericUpDownEpaisseur9.BackColor = SystemColors.Window
+            NumericUpDownPoisson9.BackColor = SystemColors.Window
+        End If
     End Sub
 
 End Class
