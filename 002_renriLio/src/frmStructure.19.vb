@@ -11,6 +11,10 @@ Partial Friend Class frmStructure
 
         ' Everything on the page is removed first. Values typed into the previous material's panel
         ' are lost on each change.
+        Dim pageTab8 As TabPage = CType(TabCouche.Controls("Tab8"), TabPage)
+        While pageTab8.Controls.Count > 0
+            pageTab8.Controls(0).Dispose()
+        End While
         CType(TabCouche.Controls("Tab8"), TabPage).Controls.Clear()
         ' The index is zero based, so 7 is the eighth tab, the one that belongs to
         ' ComboBoxCouche8.
@@ -417,10 +421,12 @@ Partial Friend Class frmStructure
             ProprieteCoucheAutre(NumericUpDownEpaisseur8, NumericUpDownPoisson8, NumericUpDownInterface8)
         End If
 
-        ' This runs on every path, including removal. The back color set in the removal branch
-        ' therefore ends as Window.
-        NumericUpDownEpaisseur8.BackColor = SystemColors.Window
-        NumericUpDownPoisson8.BackColor = SystemColors.Window
+        ' This runs on every path except removal, so the back color set in the removal branch
+        ' keeps matching the fore color.
+        If ComboBoxCouche8.SelectedIndex <> -1 Then
+            NumericUpDownEpaisseur8.BackColor = SystemColors.Window
+            NumericUpDownPoisson8.BackColor = SystemColors.Window
+        End If
 
     End Sub
 
