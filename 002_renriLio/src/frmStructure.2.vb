@@ -69,9 +69,9 @@ Partial Class frmStructure
             If WorkingArea.Width < Size.Width Then
                 ' Width follows the same rule with an 800 floor.
                 If WorkingArea.Width < 800 Then
-                    Me.Size = New Size(800, Size.Height)
+                    Me.Size = New Size(800, Me.Size.Height)
                 Else
-                    Me.Size = New Size(WorkingArea.Width, Size.Height)
+                    Me.Size = New Size(WorkingArea.Width, Me.Size.Height)
                 End If
 
             End If
