@@ -10,6 +10,9 @@ Partial Class frmStructure
 
         ' The previous material's panel is removed before any new one is built. Without this, the
         ' new controls would be added on top of the old ones on the same tab.
+        For i As Integer = CType(TabCouche.Controls("Tab10"), TabPage).Controls.Count - 1 To 0 Step -1
+            CType(TabCouche.Controls("Tab10"), TabPage).Controls(i).Dispose()
+        Next
         CType(TabCouche.Controls("Tab10"), TabPage).Controls.Clear()
         TabCouche.SelectTab(9)
 
@@ -428,9 +431,12 @@ Partial Class frmStructure
             ProprieteCoucheAutre(NumericUpDownEpaisseur10, NumericUpDownPoisson10, NumericUpDownInterface10)
         End If
 
-        ' Runs after every branch, including removal, so the back colour always ends as Window.
-        NumericUpDownEpaisseur10.BackColor = SystemColors.Window
-        NumericUpDownPoisson10.BackColor = SystemColors.Window
+        ' Runs after every material branch, so the back colour ends as Window. Removal keeps
+        ' Control.
+        If NumericUpDownEpaisseur10.Enabled Then
+            NumericUpDownEpaisseur10.BackColor = SystemColors.Window
+            NumericUpDownPoisson10.BackColor = SystemColors.Window
+        End If
 
     End Sub
 
