@@ -158,7 +158,7 @@ Partial Friend Class frmStructure
                     LabelErreur.Visible = True
                     GroupBoxInformation.Visible = True
                     If General.French = True Then
-                        GroupBoxInformation.Text = "- " + Couche + "-Sélectionner un élément parmi la liste (niveau 2) ou changer de niveau [ESTE ES EL ERRROR]"
+                        GroupBoxInformation.Text = "- " + Couche + "-Sélectionner un élément parmi la liste (niveau 2) ou changer de niveau"
                     ElseIf General.English = True Then
                         GroupBoxInformation.Text = "- " + Couche + "-Select an item from the list (level 2) or change level"
                     End If
@@ -499,9 +499,13 @@ Partial Friend Class frmStructure
                     GroupBoxInformation = Me.Controls.Item("GroupBoxInformation").Controls.Item("LabelErreur" & NumeroLabelErreur)
                     LabelErreur.Visible = True
                     GroupBoxInformation.Visible = True
-                    ' Unlike the other messages, this text is assigned without testing the
+                    ' Like the other messages, this text is chosen according to the
                     ' language flags.
-                    GroupBoxInformation.Text = "- " + Couche + "- Sélectionner au moins un niveau de précision"
+                    If General.French = True Then
+                        GroupBoxInformation.Text = "- " + Couche + "- Sélectionner au moins un niveau de précision"
+                    ElseIf General.English = True Then
+                        GroupBoxInformation.Text = "- " + Couche + "- Select at least one level of accuracy"
+                    End If
                     GroupBoxInformation.ForeColor = Color.Red
                     NumeroLabelErreur = NumeroLabelErreur + 1
                     If NumeroLabelErreur = 9 Then NumeroLabelErreur = 1
