@@ -227,7 +227,7 @@ Partial Friend Class frmStructure
                         TextBox.Text = StrChaussee.Parametre(Ncouche, 3)
 
                     ElseIf StrChaussee.SousNiveauCouche(Ncouche) = 2 Then
-                        CType(GroupBox.Controls("CheckBoxNiveau2GranulaireTab" & Ncouche), CheckBox).Checked = True
+                        CType(GroupBox.Controls("CheckBoxNiveau1GranulaireTab" & Ncouche), CheckBox).Checked = True
                         CType(GroupBox.Controls("RadioButtonNiveau1DonneeGranulaireTab" & Ncouche), RadioButton).Checked = True
                         GroupBox = PageTab.Controls("GroupBoxProprieteMecaniqueGranulaireTab" & Ncouche)
                         Combo = GroupBox.Controls("ComboBoxNiveau1GranulaireTab" & Ncouche)
@@ -361,6 +361,7 @@ Partial Friend Class frmStructure
                     ElseIf StrChaussee.SousNiveauCouche(Ncouche) = 2 Then
                         GroupBox = PageTab.Controls("GroupBoxProprieteMecaniqueSolTab" & Ncouche)
                         CType(GroupBox.Controls("RadioButtonNiveau1TerrainSolTab" & Ncouche), RadioButton).Checked = True
+                        Combo = GroupBox.Controls("ComboBoxNiveau1SolTerrainDonneeTab" & Ncouche)
                         Combo.SelectedIndex = Separing(n)
                         n = n + 1
 
@@ -383,7 +384,9 @@ Partial Friend Class frmStructure
                     If StrChaussee.SousNiveauCouche(Ncouche) = 1 Then
                         GroupBox = PageTab.Controls("GroupBoxProprieteMecaniqueSolTab" & Ncouche)
                         CType(GroupBox.Controls("RadioButtonNiveau2GeorgeSolTab" & Ncouche), RadioButton).Checked = True
-                        If Combo.SelectedIndex = -1 Then
+                        ' No index line is written here: the marker tells a preset from the seven
+                        ' parameters.
+                        If Separing(n) <> "Base de Donnees" Then
 
                             StrChaussee.Parametre(Ncouche, 1) = Separing(n)
                             n = n + 1

@@ -359,7 +359,7 @@ Partial Friend Class frmStructure
                         If CalculSetup.StrChaussee.SousNiveauCouche(i) = 1 Then
                             k_groupBox = CType(tb.Controls("GroupBoxProprieteMecaniqueSolTab" & i), GroupBox)
                             CType(k_groupBox.Controls("RadioButtonNiveau2GeorgeSolTab" & i), RadioButton).Checked = True
-                            If k_Combobox.SelectedIndex = -1 Then
+                            If ToolStripItems(i_Ligne) <> "Base de Donnees" Then
                                 CalculSetup.StrChaussee.Parametre(i, 1) = CDbl(ToolStripItems(i_Ligne))
                                 i_Ligne += 1
                                 CalculSetup.StrChaussee.Parametre(i, 2) = CDbl(ToolStripItems(i_Ligne))
