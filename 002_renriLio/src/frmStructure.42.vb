@@ -48,7 +48,7 @@ Partial Friend Class frmStructure
                     ' Splits the path on "\" to rebuild its folder. For example,
                     ' "C:\data\road.txt" gives {"C:", "data", "road.txt"}, so mots = 3 and Address
                     ' becomes "C:\data".
-                    Adress1 = AdressFichier.Split(words, StringSplitOptions.RemoveEmptyEntries)
+                    Adress1 = AdressFichier.Split(words, StringSplitOptions.None)
                     mots = Adress1.Length
 
                     Address = Adress1(0)
@@ -60,7 +60,7 @@ Partial Friend Class frmStructure
                     Next
 
                     Dim NombreLettre As Integer = Adress1(mots - 1).Length
-                    Dim ExtensionFichier As String = Strings.Right(Adress1(mots - 1), 12)
+                    Dim ExtensionFichier As String = Strings.Right(Adress1(mots - 1), 11)
                     Dim Name_ As String = Strings.Left(Adress1(mots - 1), NombreLettre - 6)
 
                     If ExtensionFichier <> ".zalbetorM5" Then
