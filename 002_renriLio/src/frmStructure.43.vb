@@ -210,7 +210,7 @@ Partial Friend Class frmStructure
                             k_TextBox.Text = CalculSetup.StrChaussee.Parametre(i, 3)
 
                         ElseIf CalculSetup.StrChaussee.SousNiveauCouche(i) = 2 Then
-                            CType(k_groupBox.Controls("CheckBoxNiveau2GranulaireTab" & i), CheckBox).Checked = True
+                            CType(k_groupBox.Controls("CheckBoxNiveau1GranulaireTab" & i), CheckBox).Checked = True
                             CType(k_groupBox.Controls("RadioButtonNiveau1DonneeGranulaireTab" & i), RadioButton).Checked = True
                             k_groupBox = CType(tb.Controls("GroupBoxProprieteMecaniqueGranulaireTab" & i), GroupBox)
                             k_Combobox = CType(k_groupBox.Controls("ComboBoxNiveau1GranulaireTab" & i), ComboBox)
@@ -337,6 +337,7 @@ Partial Friend Class frmStructure
                         ElseIf CalculSetup.StrChaussee.SousNiveauCouche(i) = 2 Then
                             k_groupBox = CType(tb.Controls("GroupBoxProprieteMecaniqueSolTab" & i), GroupBox)
                             CType(k_groupBox.Controls("RadioButtonNiveau1TerrainSolTab" & i), RadioButton).Checked = True
+                            k_Combobox = CType(k_groupBox.Controls("ComboBoxNiveau1SolTerrainDonneeTab" & i), ComboBox)
                             k_Combobox.SelectedIndex = CInt(ToolStripItems(i_Ligne))
                             i_Ligne += 1
                             Dim k_text As Windows.Forms.TextBox
