@@ -57,6 +57,7 @@ Partial Friend Class frmStructure
                     Catch ex As Exception
                         type = 10 ' nombre de couche par defaut: 10
                         NomFicStr += "Le nombre de couche n'a pu être déterminé" + vbNewLine
+                        MsgBox(NomFicStr, MsgBoxStyle.Exclamation, sTitre)
                     End Try
                 End If
 
