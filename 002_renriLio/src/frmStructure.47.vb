@@ -398,11 +398,10 @@ Partial Class frmStructure
                     ' and a NumericUpDown value outside its Minimum/Maximum.
                     ErreurInitialisation &= "Erreur lors du chargement de la couche n°" + CStr(NumeroCouche) + ". Vérifier l'ensemble de votre structure" & vbNewLine
                     ' Resynchronise after a damaged layer by scanning forward for a line naming a
-                    ' layer type. Only "Sol", "Matériaux granulaire" and "Enrobé bitumineux" are
-                    ' recognised here, so a following "Soil" or "Couche isolante" record is not
-                    ' found as a restart point.
+                    ' layer type. "Sol", "Soil", "Couche isolante", "Matériaux granulaire" and
+                    ' "Enrobé bitumineux" are recognised here as restart points.
                     For j = IndexLigne + 1 To NbrCoucheTotal - 1 ' Indice j est arreté à la ligne precedent la ligne couche.
-                        If Lignes(j) = "Sol" Or Lignes(j) = "Matériaux granulaire" Or Lignes(j) = "Enrobé bitumineux" Then
+                        If Lignes(j) = "Sol" Or Lignes(j) = "Soil" Or Lignes(j) = "Couche isolante" Or Lignes(j) = "Matériaux granulaire" Or Lignes(j) = "Enrobé bitumineux" Then
                             IndexLigne = j ' indice de ligne est enregistré au debut d'une nouvelle couche.
                             JumpLine = 0
                             Exit For
@@ -414,6 +413,10 @@ Partial Class frmStructure
                 ' start, JumpLine is 0, so reading resumes exactly on that start line.
                 IndexLigne = CDbl(IndexLigne + JumpLine)
             Next
+
+            If ErreurInitialisation <> "" Then
+                MessageBox.Show(ErreurInitialisation)
+            End If
         End If
 
     End Sub
