@@ -166,6 +166,7 @@ Partial Class frmStructure
             Try
                 If StrChaussee.MateriauCouche(i) = "Couche drainante" Or StrChaussee.MateriauCouche(i) = "Draining layer" Then
                     Call removerCapa(i)
+                    i -= 1
                 End If
             Catch ex As Exception
 
@@ -181,7 +182,11 @@ Partial Class frmStructure
             StrChaussee.InterfaceCouche(j) = StrChaussee.InterfaceCouche(j + 1)
             StrChaussee.NiveauCouche(j) = StrChaussee.NiveauCouche(j + 1)
             StrChaussee.SousNiveauCouche(j) = StrChaussee.SousNiveauCouche(j + 1)
+            StrChaussee.typeMaterial(j) = StrChaussee.typeMaterial(j + 1)
             NuevaCapa(j) = NuevaCapa(j + 1)
+            For m As Integer = 0 To UBound(StrChaussee.FAS, 2)
+                StrChaussee.FAS(j, m) = StrChaussee.FAS(j + 1, m)
+            Next
             For m As Integer = 1 To 5
                 StrChaussee.PoissonCouche(j, m) = StrChaussee.PoissonCouche(j + 1, m)
             Next
@@ -197,6 +202,7 @@ Partial Class frmStructure
         ReDim Preserve StrChaussee.NiveauCouche(w - 1)
         ReDim Preserve StrChaussee.SousNiveauCouche(w - 1)
         ReDim Preserve NuevaCapa(w - 1)
+        ReDim Preserve StrChaussee.typeMaterial(w - 1)
         ' ReDim Preserve can only resize the last dimension of a two-dimensional array. The first
         ' dimension is therefore shrunk by copying from a saved reference.
         Dim t(,) As Double
@@ -212,7 +218,7 @@ Partial Class frmStructure
         t2 = StrChaussee.Parametre
         ReDim StrChaussee.Parametre(w - 1, 12)
         For k = 1 To w - 1
-            For kl = 1 To 12
+            For kl = 0 To 12
                 StrChaussee.Parametre(k, kl) = t2(k, kl)
             Next kl
         Next k
@@ -239,12 +245,11 @@ Partial Class frmStructure
         StrChaussee.SousNiveauCouche = SousNiveauCoucheTemporaire
         StrChaussee.Parametre = ParametreTemporaire
         StrChaussee.typeMaterial = TypecoucheTemporaire
+        StrChaussee.FAS = FASTemporaire
         ' Drainage layers are removed after the copy and before NBCouche is read back. The layer
         ' count, the ModuleE size and the NbcoucheGel sum then all use the reduced structure.
         verificarCapaDrenante()
         NBCouche = StrChaussee.NCouche
-        ReDim StrChaussee.FAS(NBCouche, 5)
-        StrChaussee.FAS = FASTemporaire
 
         ReDim StrChaussee.ModuleE(NBCouche, 5, 0)
         ' This must run after the removal because it reads layer names and thicknesses from

@@ -82,6 +82,29 @@ Public Class StructureTests
     End Sub
 
     <Fact>
+    Public Sub J5_TwoAdjacentDrainingLayersBothLeaveTheStructure()
+        Session(Sub(s, d)
+                    d.btnPavement.PerformClick()
+                    Dim st = renriLio.My.MyProject.Forms.frmStructure
+                    Ctl(st, "ComboBoxCouche1").SelectedIndex = 0
+                    Ctl(st, "ComboBoxCouche2").SelectedIndex = 1
+                    Ctl(st, "ComboBoxCouche3").SelectedIndex = 3
+                    Ctl(st, "ComboBoxCouche4").SelectedIndex = 3
+                    Ctl(st, "ComboBoxCouche5").SelectedIndex = 2
+                    FillAsphaltAndGranular(st)
+                    st.TabCouche.SelectedTab = st.Tab3
+                    Ctl(st, "RadioButtonCoucheDrainanteTab3").Checked = True
+                    st.TabCouche.SelectedTab = st.Tab4
+                    Ctl(st, "RadioButtonCoucheDrainanteTab4").Checked = True
+                    st.TabCouche.SelectedTab = st.Tab5
+                    Ctl(st, "ComboBoxSolTab5").SelectedIndex = 0
+                    Ctl(st, "CheckBoxNiveau3SolTab5").Checked = True
+                    st.btnValidate.PerformClick()
+                    Assert.Equal({"Asphalt mixture", "Granular material", "Soil"}, d.tablePavement.Rows.Cast(Of DataGridViewRow)().Where(Function(r) Not r.IsNewRow).Select(Function(r) CStr(r.Cells(1).Value)))
+                End Sub)
+    End Sub
+
+    <Fact>
     Public Sub J6_PavementSavedAndReopenedFromItsM3File()
         Session(Sub(s, d)
                     Dim st = FillPavement(d, 90)
