@@ -361,7 +361,7 @@ Module modDemarrerCalcul
                         CtrlTextBox = CType(CType(frmStructure.TabCouche.Controls("Tab" & NCoucheSol).Controls("GroupBoxProprieteMecaniqueSolTab" & NCoucheSol), GroupBox).Controls("TextBoNiveau2SolParametreBSotoTab" & NCoucheSol), TextBox)
                         ' Soto variant 1 is used when the parameter-B box is shown and holds a
                         ' positive value; otherwise variant 2.
-                        If CtrlTextBox.Visible And CtrlTextBox.Text > 0.0# Then
+                        If CtrlTextBox.Visible AndAlso CtrlTextBox.Text > 0.0# Then
                             ModuleSoto(i, j, 0, 1)
 
                         Else
@@ -406,7 +406,7 @@ Module modDemarrerCalcul
                                 StrChaussee.ModuleE(i, j, 0) = 500
                             End If
                         End If
-                    ElseIf (FnameTemp = "Fin Printemps") Or (FnameTemp = "Later Spring") Then
+                    ElseIf (FnameTemp = "Fin Printemps") Or (FnameTemp = "Late Spring") Then
                         fas = StrChaussee.FAS(i, 4)
                         StrChaussee.ModuleE(i, j, 0) = CtrlNumericUpDown.Value * fas
                     ElseIf (FnameTemp = "Été") Or (FnameTemp = "Summer") Then
@@ -1174,7 +1174,7 @@ Module modDemarrerCalcul
                         StrChaussee.ModuleE(i, j, k) = 500 '500 MPa dans le cas dans le cas des couches au dessus de la couche isolante
                     End If
                 End If
-            ElseIf (FNameTemp = "Fin Printemps") Or (FNameTemp = "Later Spring") Then
+            ElseIf (FNameTemp = "Fin Printemps") Or (FNameTemp = "Late Spring") Then
                 fas = StrChaussee.FAS(i, 4)
                 StrChaussee.ModuleE(i, j, k) = Mr * fas
             ElseIf (FNameTemp = "Été") Or (FNameTemp = "Summer") Then
@@ -1228,7 +1228,7 @@ Module modDemarrerCalcul
                 End If
             End If
 
-            If (FNameTemp = "Fin Printemps") Or (FNameTemp = "Later spring") Then
+            If (FNameTemp = "Fin Printemps") Or (FNameTemp = "Late Spring") Then
                 fas = StrChaussee.FAS(i, 4)
                 StrChaussee.ModuleE(i, j, k) = Mr * fas
             End If
@@ -1380,7 +1380,7 @@ Module modDemarrerCalcul
             ' cette section permet de trouver la deformation critique des AC par rapport à la direction X pour le calcul de la fatigue
             permDef = FinalResp.StrainX(i_AC, p)
             If (Math.Abs(permDef) > FinalResp.criticalStrain(1)) Then
-                FinalResp.criticalStrain(1) = permDef
+                FinalResp.criticalStrain(1) = Math.Abs(permDef)
             End If
 
             ' cette section permet de trouver la deformation critique du sol par rapport à la direction Z pour l'orniérage
@@ -1852,8 +1852,8 @@ Module modDemarrerCalcul
             FinalResp.q_minimo(k) = 9999 'Initialisation de la multiplication de chaque elemants de la distribution
             For p = 1 To NEvalPoints
                 ConfinStress(k, p) = Math.Abs(1000 * FinalResp.StressPrin1(i_AC + k, p))
-                LateralStress(k, p) = Math.Abs(1000 * (FinalResp.StressPrin2(i_AC + k, p) - 0.5 * (StrChaussee.ContrainteStatiqueSol(k))))
-                AxialStress(k, p) = Math.Abs(1000 * (FinalResp.StressPrin3(i_AC + k, p) - 0.5 * (StrChaussee.ContrainteStatiqueSol(k))))
+                LateralStress(k, p) = Math.Abs(1000 * (FinalResp.StressPrin2(i_AC + k, p) - 0.5 * (StrChaussee.ContrainteStatiqueSol(i_AC + k))))
+                AxialStress(k, p) = Math.Abs(1000 * (FinalResp.StressPrin3(i_AC + k, p) - 0.5 * (StrChaussee.ContrainteStatiqueSol(i_AC + k))))
                 DeviatorStress(k, p) = ConfinStress(k, p) - AxialStress(k, p)
                 OctahedStress(k, p) = (ConfinStress(k, p) + LateralStress(k, p) + AxialStress(k, p)) / 3
                 ' The deviator stress at the first critical point becomes the baseline q_minimo,
