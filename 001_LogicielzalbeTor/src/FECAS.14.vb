@@ -57,7 +57,7 @@ fin:
         End If
 
         Dim A As Double
-        A = CDbl(valeur1) * CDbl(CAM)
+        A = valeur1 * CAM
         TextBoxResultat.Text = Math.Round(A, 2)
         '---------------------------------------------------------
         Dim Dim1 As Double
@@ -548,7 +548,7 @@ fin:
             FNbEcas.LabelCalculCA.Text = FNbEcas.TextBoxOutilCalcul.Text
 
             'EcritureObjectifConception.CAoutilCalcul: donner à cette variable dans le fichier d'enregistrement la valeur CAT en sortir de ce module
-            EcritureObjectifConception.CAoutilCalcul = CStr(FNbEcas.TextBoxOutilCalcul.Text)
+            EcritureObjectifConception.CAoutilCalcul = FNbEcas.TextBoxOutilCalcul.Text
 
 
         End If

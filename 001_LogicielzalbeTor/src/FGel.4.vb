@@ -629,12 +629,12 @@ Partial Public Class FGel
             'Insertion d'une ligne
             TableauValeur.Rows.Add()
             'Initialisation des valeurs par défaut
-            TableauValeur.Rows(0)("jour") = CInt(0)
+            TableauValeur.Rows(0)("jour") = 0
             ' Integer values are written into Double columns and are converted on assignment. The
             ' single seed row is jour 0, heure 24, Tair 0, Tp 0.
-            TableauValeur.Rows(0)("heure") = CInt(24)
-            TableauValeur.Rows(0)("Tair") = CInt(0)
-            TableauValeur.Rows(0)("Tp") = CInt(0)
+            TableauValeur.Rows(0)("heure") = 24
+            TableauValeur.Rows(0)("Tair") = 0
+            TableauValeur.Rows(0)("Tp") = 0
 
             ' This call is made only after the new table exists and holds its seed row, so the
             ' monthly handler works on this fresh table. The table is rebuilt each time the

@@ -290,7 +290,7 @@ Partial Friend Class frmLoad
         ' were.
         Try
             ' The name is read through late binding, which only works with Option Strict Off.
-            Dim tagName As String = CType(sender, Object).name
+            Dim tagName As String = sender.name
             Dim nAxle, n, pos As Integer
 
             ' Control names end in a one- or two-digit axle number. For "axleLoad7" the last two

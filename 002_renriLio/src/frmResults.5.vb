@@ -665,8 +665,6 @@ Partial Public Class frmResults
             Zr = Interpolate(TRP(i - 1, 0), TRP(i - 1, 1), TRP(i, 0), TRP(i, 1), R, True)
         End If
 
-        Zr = CDbl(Zr)
-
     End Function
 
     ''' <summary>
