@@ -1,7 +1,7 @@
 Imports Logiciel_zalbeTor
 
 ''' <summary>
-''' J17-J19: modules 1 to 6 filled through their forms, the calculation started from FHome's tile,
+''' Modules 1 to 6 filled through their forms, the calculation started from FHome's tile,
 ''' the results sheet with its charts, its text export and its report.
 ''' </summary>
 Public Class CalculationTests
@@ -84,14 +84,14 @@ Public Class CalculationTests
     End Function
 
     <Fact>
-    Public Sub J17_CalculationFillsTheResultsSheetWithFiniteLivesAndCharts()
+    Public Sub CalculationFillsTheResultsSheetWithFiniteLivesAndCharts()
         Dim h = Home(100)
         Try
             Assert.Equal(1, CalculSetup.StructureLoiEndommagement.Valide)
             Dim r = Calculate(h)
             Assert.True(r.Visible)
             Assert.False(Application.OpenForms.OfType(Of FCalculEnCours)().Any(Function(f) f.Visible))
-            ' English captions (issue 8).
+            ' English captions.
             Assert.Equal("Calculation results", r.Text)
             Assert.Equal("Generate a report", r.ButtonReport.Text)
 
@@ -120,7 +120,7 @@ Public Class CalculationTests
     End Sub
 
     <Fact>
-    Public Sub J17_ThickerAsphaltGivesLongerLives()
+    Public Sub ThickerAsphaltGivesLongerLives()
         Dim h = Home(100)
         Try
             Dim r = Calculate(h)
@@ -142,7 +142,7 @@ Public Class CalculationTests
         End Try
     End Sub
 
-    ''' <summary>Module 3's Tools › frequency: 25 Hz imposed there is the frequency module 3 stores (issue 19).</summary>
+    ''' <summary>Module 3's Tools › frequency: 25 Hz imposed there is the frequency module 3 stores.</summary>
     <Fact>
     Public Sub ImposedFrequencyIsStoredByModule3()
         NewProject()
@@ -173,7 +173,7 @@ Public Class CalculationTests
         NewProject()
     End Sub
 
-    ''' <summary>11R22.5 duals 34 cm apart on a 250 cm full axle: the right pair mirrors the left (issue 19).</summary>
+    ''' <summary>11R22.5 duals 34 cm apart on a 250 cm full axle: the right pair mirrors the left.</summary>
     <Fact>
     Public Sub DualTiresOfAFullAxleReachTheSolverSymmetric()
         Dim h = Home(100)
@@ -196,7 +196,7 @@ Public Class CalculationTests
     End Sub
 
     <Fact>
-    Public Sub J19_ExportWritesTheResultsToTheChosenTextFile()
+    Public Sub ExportWritesTheResultsToTheChosenTextFile()
         Dim h = Home(100)
         Dim path = IO.Path.Combine(IO.Path.GetTempPath(), "j19-" & Guid.NewGuid().ToString("N") & ".txt")
         Try

@@ -2,7 +2,7 @@ Imports GMap.NET
 Imports Logiciel_zalbeTor
 
 ''' <summary>
-''' J7 on module 4 (FClimat), database tab: the nearest station to the project coordinates, a
+''' Module 4 (FClimat), database tab: the nearest station to the project coordinates, a
 ''' click on a station's marker, and the search with empty coordinates.
 ''' </summary>
 Public Class ClimateMapTests

@@ -2,7 +2,7 @@ Imports Logiciel_zalbeTor
 Imports Logiciel_zalbeTor.donnee_logicielDataSetTableAdapters
 
 ''' <summary>
-''' J8, J12, J14 and J9: the climate, seasonal-factor and damage-law database forms save their
+''' The climate, seasonal-factor and damage-law database forms save their
 ''' rows (to the test folder's copy of the database, read back afresh), and the structure tabs
 ''' list their materials.
 ''' </summary>

@@ -1,7 +1,7 @@
 Imports Logiciel_zalbeTor
 
 ''' <summary>
-''' J15 and J16: module 7 (FGel) from FHome's frost tile, with each of its three climate methods,
+''' Module 7 (FGel) from FHome's frost tile, with each of its three climate methods,
 ''' and the export of the SSR table.
 ''' </summary>
 Public Class FrostTests

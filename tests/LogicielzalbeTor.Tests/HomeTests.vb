@@ -136,7 +136,7 @@ Friend Module Ui
 End Module
 
 ''' <summary>
-''' J1, J24-J26 and issue 6/9: FHome's tiles open the module forms, a module closed by its X
+''' FHome's tiles open the module forms, a module closed by its X
 ''' shows FMessageTemporaire and turns its light yellow, every form of 001 opens, the help icons
 ''' hand their guide, About, and the language menu.
 ''' </summary>

@@ -1,7 +1,7 @@
 Imports Logiciel_zalbeTor
 
 ''' <summary>
-''' J20-J22 and J27: the design-objectives file (.zalbetorM2) from FNbEcas's File menu, and the
+''' The design-objectives file (.zalbetorM2) from FNbEcas's File menu, and the
 ''' whole project (.zalbetor) saved through FHome's save prompt at exit, then opened again.
 ''' </summary>
 Public Class ProjectFileTests
@@ -46,7 +46,7 @@ Public Class ProjectFileTests
     End Sub
 
     ''' <summary>
-    ''' Module 2 by calculation (issue 19): National rural road, DJMA 12000, D 55 %, 2 lanes, C 18 %,
+    ''' Module 2 by calculation: National rural road, DJMA 12000, D 55 %, 2 lanes, C 18 %,
     ''' default CA, J 300, 20 years, 2.5 %; the design ESALs, as typed and from its saved file.
     ''' </summary>
     <Fact>

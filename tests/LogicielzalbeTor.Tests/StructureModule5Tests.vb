@@ -1,7 +1,7 @@
 Imports Logiciel_zalbeTor
 
 ''' <summary>
-''' J9 and J10 on module 5 (FStructure): layers chosen in the combos, a gap between layers,
+''' Module 5 (FStructure): layers chosen in the combos, a gap between layers,
 ''' the VALIDATE button, and a structure written by 001's own writers then read back.
 ''' </summary>
 Public Class StructureModule5Tests

@@ -2,7 +2,7 @@ Imports Logiciel_zalbeTor
 Imports Logiciel_zalbeTor.donnee_logicielDataSetTableAdapters
 
 ''' <summary>
-''' J4 and J5: module 2 › vehicle aggressiveness (FECAS) from a heavy-vehicle count, and its
+''' Module 2 › vehicle aggressiveness (FECAS) from a heavy-vehicle count, and its
 ''' vehicle database (FBaseDonneeVehicule, FBaseDonneeVehiculeAjout), saved to the test folder's
 ''' copy of the database.
 ''' </summary>

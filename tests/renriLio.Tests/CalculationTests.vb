@@ -1,10 +1,10 @@
 Imports renriLio
 
-''' <summary>J4, J7, J8, J14, J15: from the dashboard to frmResults, and the files of the load and the project.</summary>
+''' <summary>From the dashboard to frmResults, and the files of the load and the project.</summary>
 Public Class CalculationTests
 
     <Fact>
-    Public Sub J8_CalculRightAfterStartNamesTheFourFormsToFill()
+    Public Sub CalculRightAfterStartNamesTheFourFormsToFill()
         Session(Sub(s, d)
                     d.btnCalcul.PerformClick()
                     Application.DoEvents()
@@ -18,7 +18,7 @@ Public Class CalculationTests
     End Sub
 
     <Fact>
-    Public Sub J4_ThreeAxleTruckValidatesAndReopensFromItsM2File()
+    Public Sub ThreeAxleTruckValidatesAndReopensFromItsM2File()
         Session(Sub(s, d)
                     Dim ld = FillTruck(d)
                     Assert.Equal(Color.LightGreen, d.pnlLoad.BackColor)
@@ -39,7 +39,7 @@ Public Class CalculationTests
     End Sub
 
     <Fact>
-    Public Sub J7_J8_RunShowsFiniteDamageThatFallsUnderThickerAsphalt()
+    Public Sub RunShowsFiniteDamageThatFallsUnderThickerAsphalt()
         Session(Sub(s, d)
                     FillInformation(d)
                     FillTruck(d)
@@ -76,7 +76,7 @@ Public Class CalculationTests
     End Sub
 
     <Fact>
-    Public Sub J14_J15_ProjectSavedAndReopenedGivesBackEveryForm()
+    Public Sub ProjectSavedAndReopenedGivesBackEveryForm()
         Session(Sub(s, d)
                     FillInformation(d)
                     FillTruck(d)
@@ -126,7 +126,7 @@ Public Class CalculationTests
     End Sub
 
     <Fact>
-    Public Sub J4_Axle13InflationChangesItsContactArea()
+    Public Sub Axle13InflationChangesItsContactArea()
         Session(Sub(s, d)
                     d.btnLoad.PerformClick()
                     Dim ld = renriLio.My.MyProject.Forms.frmLoad

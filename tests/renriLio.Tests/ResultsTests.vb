@@ -1,7 +1,7 @@
 Imports renriLio
 
 ''' <summary>
-''' J9 to J13: the results of a calculation as a user sees them. Each test fills the dashboard
+''' The results of a calculation as a user sees them. Each test fills the dashboard
 ''' (information, axles, a three-layer pavement, analysis parameters), runs Begin calculation and
 ''' reads frmResults: damage and pavement tables, stress/strain maps, the Pérez limit-state plots,
 ''' the probable deformation against traffic, and the PDF report.
@@ -66,7 +66,7 @@ Public Class ResultsTests
     End Function
 
     <Fact>
-    Public Sub J9_ResultsShowDamageAndPavementTablesForTwoStructures()
+    Public Sub ResultsShowDamageAndPavementTablesForTwoStructures()
         Session(Sub(s, d)
                     Dim r = Calculate(d, False)
                     Assert.Equal({"Asphalt concrete (fatigue), Nf (1E-6)", "Asphalt concrete (permanent deformation), (microstrain)",
@@ -97,7 +97,7 @@ Public Class ResultsTests
     End Sub
 
     <Fact>
-    Public Sub J10_StressStrainMapAtAChosenDepth()
+    Public Sub StressStrainMapAtAChosenDepth()
         Session(Sub(s, d)
                     Dim r = Calculate(d, True)
                     ' Bottom of the asphalt, middle of the granular layer, top of the subgrade.
@@ -127,7 +127,7 @@ Public Class ResultsTests
     End Sub
 
     <Fact>
-    Public Sub J11_PerezLimitStatePlotsForTheGranularLayer()
+    Public Sub PerezLimitStatePlotsForTheGranularLayer()
         Session(Sub(s, d)
                     Dim r = Calculate(d, True)
                     r.TabControl1.SelectedTab = r.TabPage2
@@ -162,7 +162,7 @@ Public Class ResultsTests
     End Sub
 
     <Fact>
-    Public Sub J12_ProbableDeformationAgainstTraffic()
+    Public Sub ProbableDeformationAgainstTraffic()
         Session(Sub(s, d)
                     Dim r = Calculate(d, True)
                     r.TabControl1.SelectedTab = r.TabPage1
@@ -196,7 +196,7 @@ Public Class ResultsTests
     End Sub
 
     <Fact>
-    Public Sub J13_PrintPdfWritesTheReport()
+    Public Sub PrintPdfWritesTheReport()
         Dim pdf = TempFile("renriLio_report_test.pdf")
         ' The cross-section chart's picture, made inside the temporary folder.
         Dim picture = TempFile("Pic.png")

@@ -1,13 +1,13 @@
 Imports renriLio
 
 ''' <summary>
-''' J1, J2, J3, J16, J17: the MDI window frmStart with its dashboard, the language menu, general
+''' The MDI window frmStart with its dashboard, the language menu, general
 ''' information, a new project, Help and About, driven through the menus as a user would.
 ''' </summary>
 Public Class StartTests
 
     <Fact>
-    Public Sub J1_StartShowsTheDashboardInsideTheMdiWindow()
+    Public Sub StartShowsTheDashboardInsideTheMdiWindow()
         Session(Sub(s, d)
                     Assert.True(s.IsMdiContainer)
                     Assert.Same(s, d.MdiParent)
@@ -26,7 +26,7 @@ Public Class StartTests
     End Sub
 
     <Fact>
-    Public Sub J2_LanguageMenuSwitchesMenusAndDashboard()
+    Public Sub LanguageMenuSwitchesMenusAndDashboard()
         Session(Sub(s, d)
                     s.EnglishToolStripMenuItem2.PerformClick()
                     Assert.True(General.English)
@@ -51,7 +51,7 @@ Public Class StartTests
     End Sub
 
     <Fact>
-    Public Sub J17_HelpContentsAndAboutBoxInTheChosenLanguage()
+    Public Sub HelpContentsAndAboutBoxInTheChosenLanguage()
         Session(Sub(s, d)
                     s.ContentsToolStripMenuItem2.PerformClick()
                     Application.DoEvents()
@@ -70,7 +70,7 @@ Public Class StartTests
     End Sub
 
     <Fact>
-    Public Sub J3_GeneralInformationNeedsAProjectName()
+    Public Sub GeneralInformationNeedsAProjectName()
         Session(Sub(s, d)
                     d.btnInfo.PerformClick()
                     Dim info = renriLio.My.MyProject.Forms.frmInfo
@@ -94,7 +94,7 @@ Public Class StartTests
     End Sub
 
     <Fact>
-    Public Sub J16_NewProjectStartsEmpty()
+    Public Sub NewProjectStartsEmpty()
         Session(Sub(s, d)
                     Dim before = d
                     before.btnInfo.PerformClick()

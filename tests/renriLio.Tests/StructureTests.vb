@@ -1,10 +1,10 @@
 Imports renriLio
 
-''' <summary>J5, J6: the pavement form as a user fills it from the dashboard, and its .renriLio_M3 file.</summary>
+''' <summary>The pavement form as a user fills it from the dashboard, and its .renriLio_M3 file.</summary>
 Public Class StructureTests
 
     <Fact>
-    Public Sub J5_ThreeLayersWithSotoBValidateAndAGapShowsItsErrorLabel()
+    Public Sub ThreeLayersWithSotoBValidateAndAGapShowsItsErrorLabel()
         Session(Sub(s, d)
                     ' Asphalt, granular, then soil as layer 4: layer 3 is left empty.
                     d.btnPavement.PerformClick()
@@ -35,7 +35,7 @@ Public Class StructureTests
     End Sub
 
     <Fact>
-    Public Sub J5_OtherLayerInsulatingWantsItsGranularCoverDrainingLeavesTheStructure()
+    Public Sub OtherLayerInsulatingWantsItsGranularCoverDrainingLeavesTheStructure()
         Session(Sub(s, d)
                     d.btnPavement.PerformClick()
                     Dim st = renriLio.My.MyProject.Forms.frmStructure
@@ -82,7 +82,7 @@ Public Class StructureTests
     End Sub
 
     <Fact>
-    Public Sub J5_TwoAdjacentDrainingLayersBothLeaveTheStructure()
+    Public Sub TwoAdjacentDrainingLayersBothLeaveTheStructure()
         Session(Sub(s, d)
                     d.btnPavement.PerformClick()
                     Dim st = renriLio.My.MyProject.Forms.frmStructure
@@ -105,7 +105,7 @@ Public Class StructureTests
     End Sub
 
     <Fact>
-    Public Sub J6_PavementSavedAndReopenedFromItsM3File()
+    Public Sub PavementSavedAndReopenedFromItsM3File()
         Session(Sub(s, d)
                     Dim st = FillPavement(d, 90)
                     Dim m3 = TempFile("c002.renriLio_M3")
@@ -130,7 +130,7 @@ Public Class StructureTests
     End Sub
 
     <Fact>
-    Public Sub J5_FrenchAsphaltAtLevel2IsSplitIntoSubLayers()
+    Public Sub FrenchAsphaltAtLevel2IsSplitIntoSubLayers()
         Session(Sub(s, d)
                     Dim st = FillPavement(d, 90)
                     d.btnPavement.PerformClick()
@@ -145,7 +145,7 @@ Public Class StructureTests
     End Sub
 
     <Fact>
-    Public Sub J6_LevelOneGranularLayerReopensFromItsM3File()
+    Public Sub LevelOneGranularLayerReopensFromItsM3File()
         Session(Sub(s, d)
                     Dim st = FillPavement(d, 90)
                     GranularAtLevel1(d)
