@@ -8,6 +8,16 @@ Partial Class FStructure
 
 #Region "Fonctions permettant de manipuler la structure"
     ''' <summary>
+    ''' Empties a layer tab before its material's controls are built again. Each old control is
+    ''' disposed, which also takes it off the tab, so its window handle is released.
+    ''' </summary>
+    Private Sub ViderOnglet(Onglet As TabPage)
+        While Onglet.Controls.Count > 0
+            Onglet.Controls(0).Dispose()
+        End While
+    End Sub
+
+    ''' <summary>
     ''' Builds the controls of one extra layer tab. It puts the two group boxes on the tab, fills
     ''' them with the insulating, draining and drainage-factor controls, names each control after
     ''' the tab and sets French or English captions. Every property control is left hidden. It then

@@ -17,11 +17,8 @@ Partial Class FStructure
         ' Empties the tab before the chosen material's controls are built, so controls from the
         ' previous material do not stay alongside the new ones. The tab is looked up by the name
         ' "Tab1". If no control has that name, the lookup returns Nothing and this line throws.
-        Dim pageCouche As TabPage = CType(TabCouche.Controls("Tab1"), TabPage)
-        For i As Integer = pageCouche.Controls.Count - 1 To 0 Step -1
-            pageCouche.Controls(i).Dispose()
-        Next
-        pageCouche.Controls.Clear()
+        ViderOnglet(CType(TabCouche.Controls("Tab1"), TabPage))
+        CType(TabCouche.Controls("Tab1"), TabPage).Controls.Clear()
 
 
         ' Brings the first layer's tab to the front for every selection, including when nothing is

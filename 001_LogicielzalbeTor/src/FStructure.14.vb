@@ -25,11 +25,7 @@ Partial Class FStructure
         ' A page named "Tab2" must exist in TabCouche, otherwise Item returns Nothing and this
         ' line throws. Clearing it first keeps the previous material's controls from staying on
         ' the page beside the new ones.
-        With CType(TabCouche.Controls.Item("Tab2"), TabPage).Controls
-            For i As Integer = .Count - 1 To 0 Step -1
-                .Item(i).Dispose()
-            Next
-        End With
+        ViderOnglet(CType(TabCouche.Controls("Tab2"), TabPage))
         CType(TabCouche.Controls.Item("Tab2"), TabPage).Controls.Clear()
         ' Index 1 is the second page, so "Tab2" must stay at that position for the rebuilt page to
         ' be the one shown.

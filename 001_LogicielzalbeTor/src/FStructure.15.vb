@@ -16,11 +16,8 @@ Partial Class FStructure
         ' The page is found by its Name, so the tab control must hold a page named "Tab3";
         ' otherwise the cast yields Nothing and the Controls access throws. Every selection change
         ' starts from an empty page.
-        Dim pageTab3 As TabPage = DirectCast(TabCouche.Controls("Tab3"), TabPage)
-        For i As Integer = pageTab3.Controls.Count - 1 To 0 Step -1
-            pageTab3.Controls(i).Dispose()
-        Next
-        pageTab3.Controls.Clear()
+        ViderOnglet(CType(TabCouche.Controls("Tab3"), TabPage))
+        DirectCast(TabCouche.Controls("Tab3"), TabPage).Controls.Clear()
         ' The index is zero-based, so this shows the third page, which must be the same page as
         ' "Tab3" above.
         TabCouche.SelectTab(2)

@@ -19,13 +19,8 @@ Partial Class FStructure
         ' Clearing first keeps the previous material's controls from staying on the tab next to
         ' the new set. TabCouche must hold a TabPage named "Tab4". Otherwise the lookup returns
         ' Nothing and the Controls access throws, or the cast fails.
-        Dim tab4Page As TabPage = DirectCast(TabCouche.Controls("Tab4"), TabPage)
-        Dim anciensControles(tab4Page.Controls.Count - 1) As Control
-        tab4Page.Controls.CopyTo(anciensControles, 0)
-        tab4Page.Controls.Clear()
-        For Each ancienControle As Control In anciensControles
-            ancienControle.Dispose()
-        Next
+        ViderOnglet(CType(TabCouche.Controls("Tab4"), TabPage))
+        DirectCast(TabCouche.Controls("Tab4"), TabPage).Controls.Clear()
         ' The index is zero-based, so this selects the fourth tab. It relies on Tab4 being in that
         ' position; with fewer than four tabs SelectTab throws ArgumentOutOfRangeException.
         TabCouche.SelectTab(3)

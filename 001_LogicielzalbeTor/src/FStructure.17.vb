@@ -14,12 +14,8 @@ Partial Class FStructure
         ' Clearing detaches every control the previous material built in this tab. The fields
         ' below are then pointed at new instances, so no control from the earlier material is
         ' placed again.
-        Dim anciensControlesTab5(CType(TabCouche.Controls("Tab5"), TabPage).Controls.Count - 1) As Control
-        CType(TabCouche.Controls("Tab5"), TabPage).Controls.CopyTo(anciensControlesTab5, 0)
+        ViderOnglet(CType(TabCouche.Controls("Tab5"), TabPage))
         CType(TabCouche.Controls("Tab5"), TabPage).Controls.Clear() ' efface le contenu qui pourrait etre dans l'onglet associe a la couche 5
-        For Each ancienControle As Control In anciensControlesTab5
-            ancienControle.Dispose()
-        Next
 
         ' Index 4 is the fifth tab, since tab indices start at 0.
         TabCouche.SelectTab(4)

@@ -22,10 +22,7 @@ Partial Class FStructure
         ' returns Nothing and this line throws NullReferenceException. Clearing first keeps the
         ' previous material's controls from staying beside the new ones. With no selection the
         ' page is left empty.
-        Dim pageTab6 As System.Windows.Forms.TabPage = CType(TabCouche.Controls.Item("Tab6"), System.Windows.Forms.TabPage)
-        Do While pageTab6.Controls.Count > 0
-            pageTab6.Controls(0).Dispose()
-        Loop
+        ViderOnglet(CType(TabCouche.Controls("Tab6"), TabPage))
         CType(TabCouche.Controls.Item("Tab6"), System.Windows.Forms.TabPage).Controls.Clear() 'On efface tous les contrôles du tabPage6 en fonction du choix déjà réalisait
         ' Index 5 is the sixth page, counting from zero. TabCouche needs at least six pages or
         ' SelectTab throws ArgumentOutOfRangeException.

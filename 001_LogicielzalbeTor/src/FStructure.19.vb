@@ -14,13 +14,8 @@ Partial Class FStructure
     Private Sub ComboBoxCouche7_SelectedIndexChanged(sender As Object, e As EventArgs) Handles ComboBoxCouche7.SelectedIndexChanged
 
         'Supression du contenu de l'ancien comboBox de choix de la couche 7
-        Dim pageCouche7 As TabPage = CType(TabCouche.Controls("Tab7"), TabPage)
-        Dim anciensControles(pageCouche7.Controls.Count - 1) As Control
-        pageCouche7.Controls.CopyTo(anciensControles, 0)
-        pageCouche7.Controls.Clear()
-        For Each ancienControle As Control In anciensControles
-            ancienControle.Dispose()
-        Next
+        ViderOnglet(CType(TabCouche.Controls("Tab7"), TabPage))
+        CType(TabCouche.Controls("Tab7"), TabPage).Controls.Clear()
 
         ' SelectTab is zero-based, so index 6 is the seventh page, the one being rebuilt.
         TabCouche.SelectTab(6)

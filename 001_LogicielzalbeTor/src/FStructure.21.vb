@@ -16,12 +16,8 @@ Partial Class FStructure
         ' them. The tab must be a direct child of TabCouche named "Tab9". If the lookup finds
         ' nothing, DirectCast yields Nothing and the access to Controls throws
         ' NullReferenceException.
-        Dim anciensControlesTab9(TabCouche.Controls("Tab9").Controls.Count - 1) As Control
-        TabCouche.Controls("Tab9").Controls.CopyTo(anciensControlesTab9, 0)
+        ViderOnglet(CType(TabCouche.Controls("Tab9"), TabPage))
         DirectCast(TabCouche.Controls("Tab9"), TabPage).Controls.Clear()
-        For Each ancienControleTab9 As Control In anciensControlesTab9
-            ancienControleTab9.Dispose()
-        Next
         ' Index 8 is the ninth tab, counted from zero. It throws ArgumentOutOfRangeException if
         ' TabCouche has fewer than nine tabs.
         TabCouche.SelectTab(8)

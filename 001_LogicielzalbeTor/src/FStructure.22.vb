@@ -14,10 +14,7 @@ Partial Class FStructure
         ' Controls("Tab10") looks the page up by name, so TabCouche must hold a page named "Tab10"
         ' for this cast to give a page. Each branch below creates new controls for this tab.
         ' Clearing first keeps the new panel from being stacked over the previous one.
-        Dim pageTab10 As TabPage = CType(TabCouche.Controls("Tab10"), TabPage)
-        While pageTab10.Controls.Count > 0
-            pageTab10.Controls(0).Dispose()
-        End While
+        ViderOnglet(CType(TabCouche.Controls("Tab10"), TabPage))
         CType(TabCouche.Controls("Tab10"), TabPage).Controls.Clear() 'Supprime tout ce qui a pu être mis antérieurement dans le tab
 
         ' SelectTab takes a zero-based index, so 9 is the tenth tab.

@@ -12,12 +12,8 @@ Partial Class FStructure
     Private Sub ComboBoxCouche8_SelectedIndexChanged(sender As System.Object, e As System.EventArgs) Handles ComboBoxCouche8.SelectedIndexChanged
 
         'Clear du control de la page concernée
-        Dim anciensControlesTab8(CType(Me.TabCouche.Controls("Tab8"), TabPage).Controls.Count - 1) As Control
-        CType(Me.TabCouche.Controls("Tab8"), TabPage).Controls.CopyTo(anciensControlesTab8, 0)
+        ViderOnglet(CType(TabCouche.Controls("Tab8"), TabPage))
         CType(Me.TabCouche.Controls("Tab8"), TabPage).Controls.Clear()
-        For Each ancienControle As Control In anciensControlesTab8
-            ancienControle.Dispose()
-        Next
         'Selectionner automatique la nouvelle page
         Me.TabCouche.SelectTab(7)
 

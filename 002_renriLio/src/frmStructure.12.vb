@@ -8,9 +8,7 @@ Partial Friend Class frmStructure
     ''' <param name="e">les variables de l'évènement</param>
     Private Sub ComboBoxCouche1_SelectedIndexChanged(sender As Object, e As EventArgs) Handles ComboBoxCouche1.SelectedIndexChanged
         'Nettoie l'onglet
-        For i As Integer = CType(TabCouche.Controls.Item("Tab1"), TabPage).Controls.Count - 1 To 0 Step -1
-            CType(TabCouche.Controls.Item("Tab1"), TabPage).Controls(i).Dispose()
-        Next
+        ViderOnglet(CType(TabCouche.Controls("Tab1"), TabPage))
         CType(TabCouche.Controls.Item("Tab1"), TabPage).Controls.Clear()
         'Sélectionne le 1er onglet
         TabCouche.SelectTab(0)

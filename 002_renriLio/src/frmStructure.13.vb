@@ -15,11 +15,8 @@ Partial Friend Class frmStructure
         ' control is disposed, which also detaches it from the page. The page is found by its Name "Tab2" and must be the same
         ' page passed as Tab2 below. If no page has that name, CType yields Nothing and these lines
         ' throw.
-        Dim pageTab2 As TabPage = CType(TabCouche.Controls("Tab2"), TabPage)
-        For i As Integer = pageTab2.Controls.Count - 1 To 0 Step -1
-            pageTab2.Controls(i).Dispose()
-        Next
-        pageTab2.Controls.Clear()
+        ViderOnglet(CType(TabCouche.Controls("Tab2"), TabPage))
+        CType(TabCouche.Controls("Tab2"), TabPage).Controls.Clear()
         ' Index 1 is the second tab. It is selected even on removal, so the user sees the page go
         ' empty.
         TabCouche.SelectTab(1)

@@ -19,12 +19,8 @@ Partial Class frmStructure
 
         ' Drops the previous material's panel first. Every branch below then builds a fresh set of
         ' controls, and the removal path leaves the tab empty.
-        Dim anciensControles(CType(TabCouche.Controls.Item("Tab3"), TabPage).Controls.Count - 1) As Control
-        CType(TabCouche.Controls.Item("Tab3"), TabPage).Controls.CopyTo(anciensControles, 0)
+        ViderOnglet(CType(TabCouche.Controls("Tab3"), TabPage))
         CType(TabCouche.Controls.Item("Tab3"), TabPage).Controls.Clear()
-        For Each ancienControle As Control In anciensControles
-            ancienControle.Dispose()
-        Next
         ' Index 2 is the third tab, so the panel being rebuilt is the one shown.
         TabCouche.SelectTab(2)
         NumericUpDownPoisson3.Enabled = True

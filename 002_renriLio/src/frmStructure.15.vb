@@ -10,14 +10,8 @@ Partial Class frmStructure
 
         ' Each material branch below then builds new controls for this tab. The old instances are
         ' not reused: their fields are reassigned with New before each Creer call.
-        Dim pageTab4 As TabPage = CType(TabCouche.Controls("Tab4"), TabPage)
-        Dim anciensControlesTab4(pageTab4.Controls.Count - 1) As Control
-        pageTab4.Controls.CopyTo(anciensControlesTab4, 0)
-        pageTab4.Controls.Clear()   'Vide le tableau à chaque changement de matières.
-        ' Removed controls are disposed so their window handles are released.
-        For Each ancienControle As Control In anciensControlesTab4
-            ancienControle.Dispose()
-        Next
+        ViderOnglet(CType(TabCouche.Controls("Tab4"), TabPage))
+        CType(TabCouche.Controls("Tab4"), TabPage).Controls.Clear()   'Vide le tableau à chaque changement de matières.
 
         ' TabControl indexes start at 0, so index 3 is the fourth tab. Layer 4's tab is brought
         ' forward whether a material is chosen or removed.

@@ -19,13 +19,8 @@ Partial Friend Class frmStructure
     ''' </summary>
     Private Sub ComboBoxCouche5_SelectedIndexChanged(sender As Object, e As EventArgs) Handles ComboBoxCouche5.SelectedIndexChanged
         'Créer un composant pour montrer qu'on change de couche
-        Dim pageTab5 As TabPage = CType(Me.TabCouche.Controls("Tab5"), TabPage)
-        Dim anciensControlesTab5(pageTab5.Controls.Count - 1) As Control
-        pageTab5.Controls.CopyTo(anciensControlesTab5, 0)
-        pageTab5.Controls.Clear()
-        For Each ancienControle As Control In anciensControlesTab5
-            ancienControle.Dispose()
-        Next
+        ViderOnglet(CType(TabCouche.Controls("Tab5"), TabPage))
+        CType(Me.TabCouche.Controls("Tab5"), TabPage).Controls.Clear()
         ' Index 4 is the fifth page, counted from zero, and it must stay the position of the page
         ' named "Tab5" that was just emptied. The page is selected on removal too, so the emptied
         ' page is what the user sees.

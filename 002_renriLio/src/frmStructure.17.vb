@@ -27,12 +27,8 @@ Partial Class frmStructure
     ''' </summary>
     Private Sub ComboBoxCouche6_SelectedIndexChanged(sender As Object, e As EventArgs) Handles ComboBoxCouche6.SelectedIndexChanged
         'Libérer l'espace réserver à la couche (retirer les propiétés de construction et les controls)
-        Dim anciensControlesTab6(TabCouche.Controls("Tab6").Controls.Count - 1) As System.Windows.Forms.Control
-        TabCouche.Controls("Tab6").Controls.CopyTo(anciensControlesTab6, 0)
+        ViderOnglet(CType(TabCouche.Controls("Tab6"), TabPage))
         TabCouche.Controls("Tab6").Controls.Clear()
-        For Each ancienControle As System.Windows.Forms.Control In anciensControlesTab6
-            ancienControle.Dispose()
-        Next
         ' Index 5 is the sixth page, since TabControl indices start at 0. The page is brought
         ' forward before its contents are rebuilt.
         TabCouche.SelectTab(5)

@@ -25,10 +25,7 @@ Partial Class frmStructure
 
         ' Every selection starts from an empty seventh tab. Inputs built for a previous material
         ' never stay beside the new ones, and a removed layer leaves the tab blank.
-        Dim anciensControlesTab7 As System.Windows.Forms.Control.ControlCollection = CType(TabCouche.Controls("Tab7"), System.Windows.Forms.TabPage).Controls
-        For indexControle As Integer = anciensControlesTab7.Count - 1 To 0 Step -1
-            anciensControlesTab7(indexControle).Dispose()
-        Next
+        ViderOnglet(CType(TabCouche.Controls("Tab7"), TabPage))
         CType(TabCouche.Controls("Tab7"), System.Windows.Forms.TabPage).Controls.Clear()
         ' Tab indexes are zero-based, so 6 is the seventh tab, the one this combo box drives.
         TabCouche.SelectTab(6)

@@ -11,10 +11,7 @@ Partial Friend Class frmStructure
 
         ' Everything on the page is removed first. Values typed into the previous material's panel
         ' are lost on each change.
-        Dim pageTab8 As TabPage = CType(TabCouche.Controls("Tab8"), TabPage)
-        While pageTab8.Controls.Count > 0
-            pageTab8.Controls(0).Dispose()
-        End While
+        ViderOnglet(CType(TabCouche.Controls("Tab8"), TabPage))
         CType(TabCouche.Controls("Tab8"), TabPage).Controls.Clear()
         ' The index is zero based, so 7 is the eighth tab, the one that belongs to
         ' ComboBoxCouche8.

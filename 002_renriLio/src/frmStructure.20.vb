@@ -18,12 +18,8 @@ Partial Friend Class frmStructure
     Private Sub ComboBoxCouche9_SelectedIndexChanged(sender As Object, e As EventArgs) Handles ComboBoxCouche9.SelectedIndexChanged
         ' Removes the previous material's controls from the ninth tab, so every selection starts
         ' from an empty page that one of the material blocks below fills again.
-        Dim removedControlsTab9(CType(TabCouche.Controls.Item("Tab9"), TabPage).Controls.Count - 1) As System.Windows.Forms.Control
-        CType(TabCouche.Controls.Item("Tab9"), TabPage).Controls.CopyTo(removedControlsTab9, 0)
+        ViderOnglet(CType(TabCouche.Controls("Tab9"), TabPage))
         CType(TabCouche.Controls.Item("Tab9"), TabPage).Controls.Clear()
-        For Each removedControl As System.Windows.Forms.Control In removedControlsTab9
-            removedControl.Dispose()
-        Next
         ' Index 8 is the ninth tab (zero-based), which brings the layer being edited into view.
         TabCouche.SelectTab(8)
         ' Enabled for every selection; only the removal branch turns it back off.

@@ -10,9 +10,7 @@ Partial Class frmStructure
 
         ' The previous material's panel is removed before any new one is built. Without this, the
         ' new controls would be added on top of the old ones on the same tab.
-        For i As Integer = CType(TabCouche.Controls("Tab10"), TabPage).Controls.Count - 1 To 0 Step -1
-            CType(TabCouche.Controls("Tab10"), TabPage).Controls(i).Dispose()
-        Next
+        ViderOnglet(CType(TabCouche.Controls("Tab10"), TabPage))
         CType(TabCouche.Controls("Tab10"), TabPage).Controls.Clear()
         TabCouche.SelectTab(9)
 
