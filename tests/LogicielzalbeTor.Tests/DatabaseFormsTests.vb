@@ -145,6 +145,34 @@ Public Class DatabaseFormsTests
         Finally
             l.Hide()
         End Try
+
+        ' In the editor's grid, the new law's KF3 is emptied and saved.
+        l.Show()
+        l.OptionsToolStripMenuItem.PerformClick()
+        b = Logiciel_zalbeTor.My.MyProject.Forms.FBaseDonneeEndommagement
+        Application.DoEvents()
+        Dim g = b.DataGridViewLoiEndommagement
+        Dim ligne = Function(col As DataGridViewColumn, valeur As String) g.Rows.Cast(Of DataGridViewRow)().First(Function(x) CStr(x.Cells(col.Index).Value) = valeur)
+        Try
+            g.CurrentCell = ligne(b.NomLoiDataGridViewTextBoxColumn, nom).Cells(0)
+            g.CurrentRow.Cells(b.KF3DataGridViewTextBoxColumn.Index).Value = DBNull.Value
+            Assert.Empty(Messages(Sub() b.EnregistrerToolStripButton.PerformClick()))
+
+            ' Module 6 again, the law without KF3 picked: validating is refused with a warning,
+            ' and the form stays open.
+            b.ButtonValider.PerformClick()
+            l = Logiciel_zalbeTor.My.MyProject.Forms.FLoiEndommagement
+            l.ComboBoxFatigue.SelectedIndex = l.ComboBoxFatigue.FindStringExact(nom)
+            Assert.Equal("", l.TextBoxFatigueKF3.Text)
+            l.BoutonValider.PerformClick()
+            Assert.True(l.Visible)
+            Assert.Equal(" Please check that the model settings are correct.", l.LabelWarning.Text)
+            Assert.Equal(0, CalculSetup.StructureLoiEndommagement.Valide)
+        Finally
+            For Each f In Application.OpenForms.Cast(Of Form)().Where(Function(x) TypeOf x Is FLoiEndommagement OrElse TypeOf x Is FBaseDonneeEndommagement).ToList()
+                f.Hide()
+            Next
+        End Try
     End Sub
 
     <Fact>
