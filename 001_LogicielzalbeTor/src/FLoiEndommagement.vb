@@ -773,7 +773,7 @@ Public Class FLoiEndommagement
 
     ''' <summary>
     ''' Percentages map to IRI0 values: index 0 to 1.2, index 1 to 1.4, index 2 to 1.8. Index -1
-    ''' matches no case and leaves 0.
+    ''' (no preset, as set when the user types a value) leaves IRI0 as it is.
     ''' </summary>
     Private Sub ComboBox1_SelectedIndexChanged(sender As Object, e As EventArgs) Handles ComboBox1.SelectedIndexChanged
         Dim IRI0_value As Double
@@ -784,7 +784,7 @@ Public Class FLoiEndommagement
         ElseIf ComboBox1.SelectedIndex = 2 Then
             IRI0_value = 1.8
         End If
-        IRI0.Text = IRI0_value
+        If ComboBox1.SelectedIndex <> -1 Then IRI0.Text = IRI0_value
     End Sub
 
     Private Sub ComboBox2_SelectedIndexChanged(sender As Object, e As EventArgs) Handles ComboBox2.SelectedIndexChanged
@@ -875,8 +875,8 @@ Public Class FLoiEndommagement
         If Not Char.IsNumber(e.KeyChar) AndAlso Not Char.IsControl(e.KeyChar) AndAlso e.KeyChar <> "." Then
             e.Handled = True
         End If
-        ' Clearing the preset raises ComboBox1_SelectedIndexChanged, which writes 0 into IRI0
-        ' because no case matches -1.
+        ' Clearing the preset raises ComboBox1_SelectedIndexChanged, which leaves IRI0 alone at
+        ' -1, so the typed key goes into the value already there.
         ComboBox1.SelectedIndex = -1
     End Sub
 End Class

@@ -109,6 +109,23 @@ Public Class DatabaseFormsTests
         ValidStructure()
         Dim l = Logiciel_zalbeTor.My.MyProject.Forms.FLoiEndommagement
         l.Show()
+        ' IRI tab, 70 % preset: a 5 typed after its 1.2 gives 1.25.
+        Dim touche = Sub(c As Char)
+                         Dim k As New KeyPressEventArgs(c)
+                         GetType(Control).GetMethod("OnKeyPress", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(l.IRI0, {k})
+                         If Not k.Handled Then l.IRI0.SelectedText = c
+                     End Sub
+        Dim active = Sub() GetType(Form).GetMethod("OnActivated", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(l, {EventArgs.Empty})
+        l.TabControl1.SelectedIndex = 2
+        l.ComboBox1.SelectedIndex = 0
+        Assert.Equal("1.2", l.IRI0.Text)
+        l.IRI0.SelectionStart = l.IRI0.TextLength
+        touche("5"c)
+        Assert.Equal("1.25", l.IRI0.Text)
+        Assert.Equal(-1, l.ComboBox1.SelectedIndex)
+        active()
+        Assert.Equal(1.25, ModuleZalreno.IRI_IRI0)
+        l.TabControl1.SelectedIndex = 0
         ' Tools › Modify the database, then "Add new".
         l.OptionsToolStripMenuItem.PerformClick()
         Dim b = Logiciel_zalbeTor.My.MyProject.Forms.FBaseDonneeEndommagement
