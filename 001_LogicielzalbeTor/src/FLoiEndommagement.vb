@@ -784,7 +784,9 @@ Public Class FLoiEndommagement
         ElseIf ComboBox1.SelectedIndex = 2 Then
             IRI0_value = 1.8
         End If
-        If ComboBox1.SelectedIndex <> -1 Then IRI0.Text = IRI0_value
+        ' Written with a period, the one decimal mark IRI0_KeyPress lets through and Val reads in
+        ' refresh_IRI, whatever the culture.
+        If ComboBox1.SelectedIndex <> -1 Then IRI0.Text = IRI0_value.ToString(System.Globalization.CultureInfo.InvariantCulture)
     End Sub
 
     Private Sub ComboBox2_SelectedIndexChanged(sender As Object, e As EventArgs) Handles ComboBox2.SelectedIndexChanged
@@ -820,7 +822,8 @@ Public Class FLoiEndommagement
     ''' </summary>
     Public Sub refresh_IRI()
 
-        IRI_IRI0 = CDbl(IRI0.Text)
+        ' Val reads the period the box accepts under any culture, and gives 0 for an empty box.
+        IRI_IRI0 = Val(IRI0.Text)
         ' Heave is scaled by 1000 and kept to 2 decimals, so 0.0125 gives 12.5.
         IRI_h = Math.Round(CalculSetup.StructureGel.ResultatSoulevement * 1000, 2)
         IRI_CVg = CDbl(CVg.Text)

@@ -125,6 +125,26 @@ Public Class DatabaseFormsTests
         Assert.Equal(-1, l.ComboBox1.SelectedIndex)
         active()
         Assert.Equal(1.25, ModuleZalreno.IRI_IRI0)
+        ' IRI0 emptied, then the form activated again: IRI0 is read as 0.
+        l.IRI0.Text = ""
+        active()
+        Assert.Equal(0.0, ModuleZalreno.IRI_IRI0)
+        ' Under a comma culture (the variability chosen again there), a typed 1.5 and the 100 %
+        ' preset are read as they show.
+        Dim culture = Threading.Thread.CurrentThread.CurrentCulture
+        Threading.Thread.CurrentThread.CurrentCulture = New Globalization.CultureInfo("fr-CA")
+        Try
+            l.ComboBox2.SelectedIndex = -1
+            l.ComboBox2.SelectedIndex = 0
+            l.IRI0.Text = "1.5"
+            active()
+            Assert.Equal(1.5, ModuleZalreno.IRI_IRI0)
+            l.ComboBox1.SelectedIndex = 2
+            active()
+            Assert.Equal(1.8, ModuleZalreno.IRI_IRI0)
+        Finally
+            Threading.Thread.CurrentThread.CurrentCulture = culture
+        End Try
         l.TabControl1.SelectedIndex = 0
         ' Tools › Modify the database, then "Add new".
         l.OptionsToolStripMenuItem.PerformClick()
