@@ -87,17 +87,18 @@ Public Class FLoiEndommagement
         ComboBoxFatigue.DisplayMember = "NomLoi"
         ComboBoxFatigue.SelectedIndex = -1
         ' Going through -1 makes SelectedIndexChanged fire even when the index was already 0, so
-        ' the bindings are rebuilt after every refill. Setting 0 needs at least one law in the
-        ' category, because a combo with no items rejects index 0 with an exception.
-        ComboBoxFatigue.SelectedIndex = 0
+        ' the bindings are rebuilt after every refill. Index 0 is set only when the category has
+        ' a law, because a combo with no items rejects it with an exception; an empty category
+        ' leaves the combo at -1, which BoutonValider refuses.
+        If ComboBoxFatigue.Items.Count > 0 Then ComboBoxFatigue.SelectedIndex = 0
 
         ComboBoxOrniere.DataBindings.Clear()
         ComboBoxOrniere.DataSource = Donnee_logicielDataSetOrniere.LoiEndommagement
         ComboBoxOrniere.DisplayMember = "NomLoi"
         ComboBoxOrniere.SelectedIndex = -1
-        ' Same -1 then 0 step for the rutting combo. The category loaded in actualizarBD must
-        ' contain at least one row.
-        ComboBoxOrniere.SelectedIndex = 0
+        ' Same -1 then 0 step for the rutting combo, which also stays at -1 when the category
+        ' loaded above has no row.
+        If ComboBoxOrniere.Items.Count > 0 Then ComboBoxOrniere.SelectedIndex = 0
 
     End Sub
 

@@ -183,16 +183,21 @@ Public Class DatabaseFormsTests
             l.Hide()
         End Try
 
-        ' In the editor's grid, the new law's KF3 is emptied and saved.
+        ' In the editor's grid, the new law's KF3 is emptied and the only unpaved law is moved to
+        ' another category; both are saved.
         l.Show()
         l.OptionsToolStripMenuItem.PerformClick()
         b = Logiciel_zalbeTor.My.MyProject.Forms.FBaseDonneeEndommagement
         Application.DoEvents()
         Dim g = b.DataGridViewLoiEndommagement
         Dim ligne = Function(col As DataGridViewColumn, valeur As String) g.Rows.Cast(Of DataGridViewRow)().First(Function(x) CStr(x.Cells(col.Index).Value) = valeur)
+        Dim nonPavee = ligne(b.CategorieDataGridViewTextBoxColumn, "Unpaved")
+        Dim cle = CInt(nonPavee.Cells(b.NDataGridViewTextBoxColumn.Index).Value)
         Try
             g.CurrentCell = ligne(b.NomLoiDataGridViewTextBoxColumn, nom).Cells(0)
             g.CurrentRow.Cells(b.KF3DataGridViewTextBoxColumn.Index).Value = DBNull.Value
+            g.CurrentCell = nonPavee.Cells(0)
+            nonPavee.Cells(b.CategorieDataGridViewTextBoxColumn.Index).Value = "Essai"
             Assert.Empty(Messages(Sub() b.EnregistrerToolStripButton.PerformClick()))
 
             ' Module 6 again, the law without KF3 picked: validating is refused with a warning,
@@ -205,7 +210,30 @@ Public Class DatabaseFormsTests
             Assert.True(l.Visible)
             Assert.Equal(" Please check that the model settings are correct.", l.LabelWarning.Text)
             Assert.Equal(0, CalculSetup.StructureLoiEndommagement.Valide)
+
+            ' An unpaved structure, with no unpaved law left: module 6 opens through to its
+            ' English caption with no rutting law selected, and validating is refused.
+            ModuleZalreno.Unpaved = True
+            l.ComboBoxFatigue.SelectedIndex = 0
+            l.OptionsToolStripMenuItem.PerformClick()
+            Application.DoEvents()
+            b = Logiciel_zalbeTor.My.MyProject.Forms.FBaseDonneeEndommagement
+            Messages(Sub() b.ButtonValider.PerformClick())
+            l = Logiciel_zalbeTor.My.MyProject.Forms.FLoiEndommagement
+            Assert.True(l.Visible)
+            Assert.Equal("Selection of damage law parameters", l.Text)
+            Assert.Equal(0, l.ComboBoxOrniere.Items.Count)
+            Assert.Equal(-1, l.ComboBoxOrniere.SelectedIndex)
+            l.BoutonValider.PerformClick()
+            Assert.True(l.Visible)
+            Assert.True(l.LabelWarning.Visible)
+            Assert.Equal(0, CalculSetup.StructureLoiEndommagement.Valide)
         Finally
+            ModuleZalreno.Unpaved = False
+            Dim a2 As New LoiEndommagementTableAdapter()
+            a2.Fill(ds.LoiEndommagement)
+            ds.LoiEndommagement.FindBy_N_(cle).Categorie = "Unpaved"
+            a2.Update(ds.LoiEndommagement)
             For Each f In Application.OpenForms.Cast(Of Form)().Where(Function(x) TypeOf x Is FLoiEndommagement OrElse TypeOf x Is FBaseDonneeEndommagement).ToList()
                 f.Hide()
             Next
