@@ -196,7 +196,7 @@ Partial Public Class frmResults
 
             Dim ResponseDS_Soil = New LineSeries
             For i = 0 To General.Truck.disDx.Length - 1
-                ResponseDS_Soil.Points.Add(New DataPoint(General.Truck.disDx(i), (ScompactedLoaded_Suelo(0) * 0.16) - (ScompactedLoaded_Suelo(i) * 0.16)))
+                ResponseDS_Soil.Points.Add(New DataPoint(General.Truck.disDx(i), (ScompactedLoaded_Suelo(0) * 0.175) - (ScompactedLoaded_Suelo(i) * 0.175)))
             Next
             ResponseDS_Soil.InterpolationAlgorithm = InterpolationAlgorithms.CanonicalSpline
             ResponseDS_Soil.Title = "Shakedown state"

@@ -13,7 +13,7 @@ Public Class ResultsTests
     ''' 4000 kg, Montréal in summer) and runs the calculation: 100 mm GB-20 asphalt (level 3), 300 mm
     ''' MG-20 (level 3 at 250 MPa, or level 2 Mellizo from the database) and a sand subgrade.
     ''' </summary>
-    Private Shared Function Calculate(d As frmMain, mellizo As Boolean) As frmResults
+    Private Shared Function Calculate(d As frmMain, mellizo As Boolean, Optional soilPerez As Boolean = False) As frmResults
         FillInformation(d)
         d.btnLoad.PerformClick()
         renriLio.My.MyProject.Forms.frmLoad.btnValidate.PerformClick()
@@ -46,6 +46,11 @@ Public Class ResultsTests
         Ctl(st, "CheckBoxNiveau3SolTab3").Checked = True
         st.btnValidate.PerformClick()
 
+        If soilPerez Then
+            d.btnConditions.PerformClick()
+            Dim c = renriLio.My.MyProject.Forms.frmConditions
+            c.cbSoil_PD.SelectedIndex = c.cbSoil_PD.FindStringExact("Pérez-Bilodeau-Doré model")
+        End If
         FillConditions(d)
         Assert.Equal(Color.LightGreen, d.pnlPavement.BackColor)
         Assert.Equal(Color.LightGreen, d.pnlCondition.BackColor)
@@ -129,7 +134,17 @@ Public Class ResultsTests
     <Fact>
     Public Sub PerezLimitStatePlotsForTheGranularLayer()
         Session(Sub(s, d)
-                    Dim r = Calculate(d, True)
+                    Dim r = Calculate(d, True, soilPerez:=True)
+                    ' The subgrade's shakedown curve is the 0.175 of post-compaction that its table
+                    ' shows.
+                    Dim shakedown = r.DataGridXYZ_Suelo.Rows.Cast(Of DataGridViewRow)().Where(Function(row) Not row.IsNewRow).Select(Function(row) CDbl(row.Cells(2).Value)).ToArray()
+                    Dim curve = Points(r.PlotDeformTransv_Suelo, 1)
+                    Assert.Equal(shakedown.Length, curve.Count)
+                    Assert.Contains(shakedown, Function(v) v <> 0)
+                    For i = 0 To curve.Count - 1
+                        Assert.Equal(shakedown(i), curve(i).Y, Math.Abs(shakedown(i)) * 0.000001)
+                    Next
+
                     r.TabControl1.SelectedTab = r.TabPage2
                     r.ComboBoxTypeDamage.SelectedIndex = 2
                     Assert.True(r.pnlDeformGranulares.Visible)
