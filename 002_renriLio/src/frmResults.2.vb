@@ -410,9 +410,9 @@ Partial Public Class frmResults
         Dim beta3_NT As Double
         ECAS_Sub_Conc = Val(TextBoxECASconsom.Text) * (1 * 10 ^ 6)
         ECAS_Sub_Conc_def_constr = Val(TextBoxECASconcep.Text) * (1 * 10 ^ 6)
-        ' A negative design ECAS becomes 1e-6 before it divides the consumed ECAS in the ratio
-        ' below; zero is left as entered.
-        If ECAS_Sub_Conc_def_constr < 0 Then ECAS_Sub_Conc_def_constr = 0.000001
+        ' A design ECAS of zero or below (an empty box reads 0) becomes 1e-6 before it divides the
+        ' consumed ECAS in the ratio below, so nothing consumed gives a ratio of 0, not 0 / 0.
+        If ECAS_Sub_Conc_def_constr <= 0 Then ECAS_Sub_Conc_def_constr = 0.000001
         Dim NT As Double = 0
         Dim L As Double
         Dim Nb As Integer

@@ -206,6 +206,14 @@ Public Class ResultsTests
                     r.NumericUpDownAnneePass.Value = r.NumericUpDownAnneeConstr.Value - 1
                     Assert.Equal(r.NumericUpDownAnneeConstr.Value, r.NumericUpDownAnneePass.Value)
                     Assert.Equal("0", r.TextBoxECASconsom.Text)
+                    ' An empty design ECAS: nothing consumed, the same probability and critical
+                    ' deformation as for no traffic.
+                    Dim none = r.TextBoxDPcrit.Text
+                    r.TextBoxECASconcep.Text = ""
+                    Assert.Equal("0", r.TextBoxECASconsom.Text)
+                    Assert.Equal("Probability of shakedown state : 10.3 %", r.Label_pss.Text)
+                    Assert.Equal(none, r.TextBoxDPcrit.Text)
+                    Assert.All(Points(r.PlotViewDP_Prob, 0), Sub(p) Assert.False(Double.IsNaN(p.Y)))
                     Assert.Empty(Messages)
                 End Sub)
     End Sub
