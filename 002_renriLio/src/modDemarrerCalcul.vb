@@ -755,20 +755,8 @@ Module modDemarrerCalcul
         ' *** Calcul MOdule asphalte sans correction de poisson, dans (Mpa). Juste en fonction de la temperature spécifique par couche, et de ln([e20]*[aT]) ***
         ModuleAC = 10 ^ (DjkPara)
         ' *** Si la saison est l'hiver ---> On prend par defaut une couche asphatlique glacée ***
-        If (frmConditions.cbSeason.SelectedIndex = 0) Then
-            ' The season here comes from the form's cbSeason index, not from NomSaison(j). The
-            ' winter choice (index 2) sets 10000 MPa for every season j calculated while it is
-            ' selected.
-            Str = "Été"
-        ElseIf (frmConditions.cbSeason.SelectedIndex = 1) Then
-            Str = "Automne"
-        ElseIf (frmConditions.cbSeason.SelectedIndex = 2) Then
-            Str = "Hiver"
-        ElseIf (frmConditions.cbSeason.SelectedIndex = 3) Then
-            Str = "Début du printemps"
-        Else
-            Str = "Fin du printemps"
-        End If
+        ' The season is the one calculated, NomSaison(j), whatever the form's selector shows now.
+        Str = StrTemperature.NomSaison(j)
 
         'si on decide de corriger le coefficient Poisson
 

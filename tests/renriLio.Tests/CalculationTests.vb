@@ -126,6 +126,47 @@ Public Class CalculationTests
     End Sub
 
     <Fact>
+    Public Sub WitczakAsphaltFreezesInTheValidatedWinterOnly()
+        Session(Sub(s, d)
+                    FillInformation(d)
+                    FillTruck(d)
+                    Dim st = FillPavement(d, 90)
+                    d.btnPavement.PerformClick()
+                    st.TabCouche.SelectedTab = st.Tab1
+                    Ctl(st, "CheckBoxNiveau2Tab1").Checked = True
+                    Ctl(st, "RadioButtonNiveau2WitTab1").Checked = True
+                    Ctl(st, "ComboBoxNiveau2NomEnrobeTab1").SelectedIndex = 0
+                    st.btnValidate.PerformClick()
+
+                    ' Summer validated, then the selector moved to winter: summer is calculated,
+                    ' so the asphalt keeps its Witczak modulus.
+                    Dim c = FillConditions(d)
+                    c.cbSeason.SelectedIndex = 2
+                    d.btnCalcul.PerformClick()
+                    Assert.NotEqual(10000.0, CalculSetup.StrChaussee.ModuleE(1, 1, 0))
+
+                    ' Winter validated (every form confirmed again after a run), then the selector
+                    ' moved back to summer: winter is calculated, so the asphalt is frozen.
+                    FillInformation(d)
+                    d.btnLoad.PerformClick()
+                    renriLio.My.MyProject.Forms.frmLoad.btnValidate.PerformClick()
+                    d.btnPavement.PerformClick()
+                    st.btnValidate.PerformClick()
+                    d.btnConditions.PerformClick()
+                    c.cbSeason.SelectedIndex = 2
+                    For i = 0 To 2
+                        c.TabControl1.SelectedIndex = i
+                    Next
+                    c.btnValidate.PerformClick()
+                    Assert.Equal("Winter", d.txtSeason.Text)
+                    c.cbSeason.SelectedIndex = 0
+                    d.btnCalcul.PerformClick()
+                    Assert.Equal(10000.0, CalculSetup.StrChaussee.ModuleE(1, 1, 0))
+                    Assert.Empty(Messages)
+                End Sub)
+    End Sub
+
+    <Fact>
     Public Sub Axle13InflationChangesItsContactArea()
         Session(Sub(s, d)
                     d.btnLoad.PerformClick()
