@@ -1440,6 +1440,9 @@ Public Class frmMain
 
     ''' <summary>
     ''' Returns an array (2, 10) with one column per rank in tab_rank_limitstate; row 0 stays 0.
+    ''' The rank is the confining stress: row 1 is the deviator stress q of the limit state and
+    ''' row 2 the mean stress q / 3 + rank that goes with it, so the callers store row 1 as
+    ''' q_limite and row 2 as p_limite (the local p_limit holds q and q_limit holds p).
     ''' Callers loop 0 To 10, so the rank table must keep 11 entries.
     ''' </summary>
     Public Function LimitState_PerezModel(ep_rate As Double, b1 As Double, c1 As Double, b2 As Double, gd As Double, Sw As Double) As Double(,)
