@@ -275,9 +275,9 @@ Partial Public Class frmConditions
         ElseIf cbSeason.SelectedIndex = 2 Then
             NomSaison(n) = "Hiver"
         ElseIf cbSeason.SelectedIndex = 3 Then
-            NomSaison(n) = "Début du printemps"
+            NomSaison(n) = "Début Printemps"
         Else
-            NomSaison(n) = "Fin du printemps"
+            NomSaison(n) = "Fin Printemps"
         End If
 
         ' A single season here covers the whole year.

@@ -126,7 +126,7 @@ Public Class CalculationTests
     End Sub
 
     <Fact>
-    Public Sub WitczakAsphaltFreezesInTheValidatedWinterOnly()
+    Public Sub ModuliFollowTheValidatedSeason()
         Session(Sub(s, d)
                     FillInformation(d)
                     FillTruck(d)
@@ -162,6 +162,23 @@ Public Class CalculationTests
                     c.cbSeason.SelectedIndex = 0
                     d.btnCalcul.PerformClick()
                     Assert.Equal(10000.0, CalculSetup.StrChaussee.ModuleE(1, 1, 0))
+
+                    ' Early spring validated: the granular layer takes its early-spring factor.
+                    FillInformation(d)
+                    d.btnLoad.PerformClick()
+                    renriLio.My.MyProject.Forms.frmLoad.btnValidate.PerformClick()
+                    d.btnPavement.PerformClick()
+                    st.btnValidate.PerformClick()
+                    d.btnConditions.PerformClick()
+                    c.cbSeason.SelectedIndex = 3
+                    For i = 0 To 2
+                        c.TabControl1.SelectedIndex = i
+                    Next
+                    c.btnValidate.PerformClick()
+                    d.btnCalcul.PerformClick()
+                    Dim granular = CDbl(Ctl(st, "NumericUpDownNiveau3GranulaireTab2").Value)
+                    Dim g = Array.IndexOf(CalculSetup.StrChaussee.MateriauCouche, "Granular material")
+                    Assert.Equal(granular * CalculSetup.StrChaussee.FAS(g, 3), CalculSetup.StrChaussee.ModuleE(g, 1, 0), 6)
                     Assert.Empty(Messages)
                 End Sub)
     End Sub
