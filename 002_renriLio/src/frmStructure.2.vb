@@ -129,17 +129,21 @@ Partial Class frmStructure
         ' three names must end with the same tab name.
         Dim LabelWarning As Label = CType(CType(TabCouche.Controls.Item(Tab), System.Windows.Forms.TabPage).Controls("GroupBoxCommentaire" & Tab), System.Windows.Forms.GroupBox).Controls("LabelWarningNumeric" & Tab)
         ' An empty box is not flagged. Only non-empty text that IsNumeric rejects turns red and
-        ' shows the warning.
+        ' shows the warning. Tag keeps the same state, because Visible reads False while the
+        ' layer's tab is not the selected one; the layer checks read Tag.
         If Not IsNumeric(TextboxEntree.Text) Then
             If TextboxEntree.Text = "" Then
                 LabelWarning.Visible = False
+                LabelWarning.Tag = False
                 TextboxEntree.ForeColor = Color.Black
             Else
                 LabelWarning.Visible = True
+                LabelWarning.Tag = True
                 TextboxEntree.ForeColor = Color.Red
             End If
         Else
             LabelWarning.Visible = False
+            LabelWarning.Tag = False
             TextboxEntree.ForeColor = Color.Black
         End If
     End Sub

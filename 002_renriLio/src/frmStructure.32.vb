@@ -579,10 +579,11 @@ Partial Friend Class frmStructure
         End If
         'Erreur numérique
         Dim CommentaireEnrobe = DirectCast(TabCouche.Controls(Tab).Controls("GroupBoxCommentaire" & Tab), GroupBox)
-        ' Relays a warning that is already visible in the tab's comment group box as a single
-        ' message. The individual numeric errors are not copied, and this method does not decide
-        ' whether LabelWarningNumeric is shown.
-        If DirectCast(CommentaireEnrobe.Controls("LabelWarningNumeric" & Tab), Label).Visible = True Then
+        ' Relays a warning that is already shown in the tab's comment group box (its Tag, which
+        ' holds even while the tab is not selected) as a single message. The individual numeric
+        ' errors are not copied, and this method does not decide whether LabelWarningNumeric is
+        ' shown.
+        If DirectCast(CommentaireEnrobe.Controls("LabelWarningNumeric" & Tab), Label).Tag = True Then
             LabelErreurColor = DirectCast(DirectCast(Me.Controls("GroupBoxInformation"), GroupBox).Controls("LabelErreur" & NumeroLabelErreur), Label)
             LabelErreur.Visible = True
             LabelErreurColor.Visible = True

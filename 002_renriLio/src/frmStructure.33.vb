@@ -534,7 +534,7 @@ Partial Friend Class frmStructure
         GroupBoxGranulaire = TabCouche.Controls.Item(Tab).Controls.Item("GroupBoxCommentaire" + Tab)
         ' The detailed warnings are shown on the tab itself. This adds only one summary message,
         ' whatever number of warnings that label lists.
-        If CType(GroupBoxGranulaire.Controls.Item("LabelWarningNumeric" + Tab), Label).Visible = True Then
+        If CType(GroupBoxGranulaire.Controls.Item("LabelWarningNumeric" + Tab), Label).Tag = True Then
             GroupBoxInformation = Me.Controls.Item("GroupBoxInformation").Controls.Item("LabelErreur" & NumeroLabelErreur)
             LabelErreur.Visible = True
             GroupBoxInformation.Visible = True

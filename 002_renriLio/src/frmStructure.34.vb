@@ -703,9 +703,10 @@ Partial Class frmStructure
         'Vérifier Commentaire
         Dim GroupBoxCommentaire As GroupBox = CType(CType(TabCouche.Controls(Tab), TabPage).Controls("GroupBoxCommentaire" & Tab), GroupBox)
         ' The comment text itself is not re-validated here. The check relies only on whether
-        ' LabelWarningNumeric is already visible, so that label's state must be up to date before
-        ' this method runs. The message sends the user to that warning rather than repeating it.
-        If CType(GroupBoxCommentaire.Controls("LabelWarningNumeric" & Tab), Label).Visible = True Then
+        ' LabelWarningNumeric is shown, as its Tag records even while the tab is not selected, so
+        ' that label's state must be up to date before this method runs. The message sends the
+        ' user to that warning rather than repeating it.
+        If CType(GroupBoxCommentaire.Controls("LabelWarningNumeric" & Tab), Label).Tag = True Then
             LabelErreurCouche = CType(CType(Me.Controls("GroupBoxInformation"), GroupBox).Controls("LabelErreur" & NumeroLabelErreur), Label)
             LabelErreur.Visible = True
             LabelErreurCouche.Visible = True

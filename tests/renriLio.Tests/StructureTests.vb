@@ -30,6 +30,16 @@ Public Class StructureTests
                     Assert.Equal(Color.LightGreen, d.pnlPavement.BackColor)
                     Assert.Equal({"Asphalt mixture", "Granular material", "Soil"}, d.tablePavement.Rows.Cast(Of DataGridViewRow)().Where(Function(r) Not r.IsNewRow).Select(Function(r) CStr(r.Cells(1).Value)))
                     Assert.False(st.Visible)
+
+                    ' A letter in the soil's module, then validated from layer 1's tab: layer 3
+                    ' is still sent to the warning at the bottom of its tab.
+                    d.btnPavement.PerformClick()
+                    st.TabCouche.SelectedTab = st.Tab3
+                    Ctl(st, "TextBoxNiveau2SolModuleSotoTab3").Text = "6o"
+                    st.TabCouche.SelectedTab = st.Tab1
+                    st.btnValidate.PerformClick()
+                    Assert.Contains(info.Controls.OfType(Of Label)(), Function(l) l.Visible AndAlso l.Text = "- Couche 3- Correct the errors listed at the bottom of the tab")
+                    Assert.Equal(Color.Yellow, d.pnlPavement.BackColor)
                     Assert.Empty(Messages)
                 End Sub)
     End Sub
