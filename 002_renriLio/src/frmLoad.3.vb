@@ -468,8 +468,8 @@ Partial Friend Class frmLoad
     Private Sub SaveToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SaveToolStripMenuItem.Click
         Dim doc As String = ""
         ' Every value is prefixed with CRLF, so the file starts with an empty line. After it come
-        ' axle count, checkbox, speed, then four lines per axle for all 24 axles. The open routine
-        ' reads in exactly this order.
+        ' axle count, checkbox, speed, four lines per axle for all 24 axles, then the 23 axle
+        ' spacings. The open routine reads in exactly this order.
         doc += vbCrLf & TrackBar1.Value
         doc += vbCrLf & CheckBoxPresion.Checked
         doc += vbCrLf & NumericUpDownVitesseCharge.Value
@@ -484,6 +484,9 @@ Partial Friend Class frmLoad
             doc += vbCrLf & TireType.SelectedIndex
             doc += vbCrLf & Inflation.Text
             doc += vbCrLf & axleLoad.Text
+        Next
+        For i As Integer = 1 To 23
+            doc += vbCrLf & CType(Panel1.Controls("AxleDist" & i.ToString()), MaskedTextBox).Text
         Next
 
         SaveFileDialog1.InitialDirectory = My.Application.Info.DirectoryPath & "\" & "Projets zalbeTor"
@@ -553,6 +556,13 @@ Partial Friend Class frmLoad
 
                 ' / is floating-point division in VB, so axle 12 gives 50.
                 frmStart.ToolStripProgressBar1.Value = (i / 24) * 100
+            Next
+
+            ' The 23 axle spacings follow. A file saved before they were written ends after the
+            ' axles, and the spacings on the form are then left as they are.
+            For i As Integer = 1 To 23
+                If p < str.Length Then CType(Panel1.Controls("AxleDist" & i.ToString()), MaskedTextBox).Text = str(p)
+                p = p + 1
             Next
 
             Cursor = Cursors.Default

@@ -29,11 +29,21 @@ Public Class CalculationTests
 
                     ld.TrackBar1.Value = 5 : ld.TrackBar1_Scroll()
                     ld.axleLoad3.Text = "1000"
+                    ld.AxleDist1.Text = "300" : ld.AxleDist2.Text = ""
                     ChooseFile(m2)
                     ld.OpenToolStripMenuItem.PerformClick()
                     Assert.Equal("3", ld.NAxles.Text)
                     Assert.False(ld.axleLoad4.Visible)
                     Assert.Equal({"5500", "9000", "9000"}, {ld.axleLoad1.Text.Trim("_"c), ld.axleLoad2.Text.Trim("_"c), ld.axleLoad3.Text.Trim("_"c)})
+                    ' The axle spacings come back too, so the truck length is the saved one.
+                    Assert.Equal({"500", "130"}, {ld.AxleDist1.Text, ld.AxleDist2.Text})
+                    ' A file written before the spacings were saved still opens, its spacings untouched.
+                    Dim old = TempFile("old.renriLio_M2")
+                    IO.File.WriteAllText(old, String.Join(vbCrLf, IO.File.ReadAllText(m2).Split({vbCrLf}, StringSplitOptions.None).Take(100)))
+                    ld.axleLoad1.Text = "1000"
+                    ChooseFile(old)
+                    ld.OpenToolStripMenuItem.PerformClick()
+                    Assert.Equal({"5500", "500", "130"}, {ld.axleLoad1.Text.Trim("_"c), ld.AxleDist1.Text, ld.AxleDist2.Text})
                     Assert.Empty(Messages)
                 End Sub)
     End Sub
