@@ -61,7 +61,8 @@ Partial Friend Class frmStructure
 
                     Dim NombreLettre As Integer = Adress1(mots - 1).Length
                     Dim ExtensionFichier As String = Strings.Right(Adress1(mots - 1), 11)
-                    Dim Name_ As String = Strings.Left(Adress1(mots - 1), NombreLettre - 6)
+                    ' Only the chosen name's own extension is taken off, whatever its length.
+                    Dim Name_ As String = Strings.Left(Adress1(mots - 1), NombreLettre - IO.Path.GetExtension(Adress1(mots - 1)).Length)
 
                     If ExtensionFichier <> ".zalbetorM5" Then
 

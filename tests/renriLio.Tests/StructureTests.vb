@@ -135,6 +135,12 @@ Public Class StructureTests
                     Assert.Equal("15", Ctl(st, "TextBoNiveau2SolParametreBSotoTab3").Text)
                     st.btnValidate.PerformClick()
                     Assert.Equal(Color.LightGreen, d.pnlPavement.BackColor)
+
+                    ' Save as under a name typed with another extension: only that extension
+                    ' gives way to .zalbetorM5.
+                    ChooseFile(TempFile("route.txt"))
+                    GetType(frmStructure).GetMethod("EnregistrersousToolStripMenuItem_Click", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(st, {st, EventArgs.Empty})
+                    Assert.EndsWith("route.zalbetorM5", st.Text)
                     Assert.Empty(Messages)
                 End Sub)
     End Sub
