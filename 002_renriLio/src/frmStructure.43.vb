@@ -210,7 +210,9 @@ Partial Friend Class frmStructure
                             k_TextBox.Text = CalculSetup.StrChaussee.Parametre(i, 3)
 
                         ElseIf CalculSetup.StrChaussee.SousNiveauCouche(i) = 2 Then
-                            CType(k_groupBox.Controls("CheckBoxNiveau1GranulaireTab" & i), CheckBox).Checked = True
+                            ' The form offers the database choice under the level-2 box, and its validation
+                            ' stores level 2 with that choice as level 1, sub-level 2.
+                            CType(k_groupBox.Controls("CheckBoxNiveau2GranulaireTab" & i), CheckBox).Checked = True
                             CType(k_groupBox.Controls("RadioButtonNiveau1DonneeGranulaireTab" & i), RadioButton).Checked = True
                             k_groupBox = CType(tb.Controls("GroupBoxProprieteMecaniqueGranulaireTab" & i), GroupBox)
                             k_Combobox = CType(k_groupBox.Controls("ComboBoxNiveau1GranulaireTab" & i), ComboBox)

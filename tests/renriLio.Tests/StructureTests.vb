@@ -136,6 +136,26 @@ Public Class StructureTests
                     st.btnValidate.PerformClick()
                     Assert.Equal(Color.LightGreen, d.pnlPavement.BackColor)
 
+                    ' The granular layer from the database (level 1, sub-level 2) reopens with that
+                    ' choice, and validates again.
+                    d.btnPavement.PerformClick()
+                    st.TabCouche.SelectedTab = st.Tab2
+                    Ctl(st, "CheckBoxNiveau2GranulaireTab2").Checked = True
+                    Ctl(st, "RadioButtonNiveau1DonneeGranulaireTab2").Checked = True
+                    Ctl(st, "ComboBoxNiveau1GranulaireTab2").SelectedIndex = 0
+                    st.btnValidate.PerformClick()
+                    Dim database = TempFile("database.renriLio_M3")
+                    ChooseFile(database)
+                    st.EnregistrerToolStripMenuItem.PerformClick()
+                    d.btnPavement.PerformClick()
+                    st.NouveauToolStripMenuItem.PerformClick()
+                    ChooseFile(database)
+                    st.OuvrirToolStripMenuItem.PerformClick()
+                    Assert.True(Ctl(st, "RadioButtonNiveau1DonneeGranulaireTab2").Checked)
+                    st.btnValidate.PerformClick()
+                    Assert.Equal({1, 2}, {CalculSetup.StrChaussee.NiveauCouche(2), CalculSetup.StrChaussee.SousNiveauCouche(2)})
+                    Assert.Equal(Color.LightGreen, d.pnlPavement.BackColor)
+
                     ' Save as under a name typed with another extension: only that extension
                     ' gives way to .zalbetorM5.
                     ChooseFile(TempFile("route.txt"))
