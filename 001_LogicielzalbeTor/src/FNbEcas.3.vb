@@ -296,7 +296,7 @@ Partial Public Class FNbEcas
         If IsNumeric(TextBoxDureeVie.Text) Then
             Dim DureeVie As Double = TextBoxDureeVie.Text
             ' The service life is stored as soon as it is positive. FA is only recomputed when a
-            ' growth rate is also present.
+            ' positive growth rate is also present.
             If DureeVie > 0 Then
                 EcritureObjectifConception.DureeVie = TextBoxDureeVie.Text
                 Dim Top As String = TextBoxTauxAccr.Text
@@ -304,10 +304,10 @@ Partial Public Class FNbEcas
                     LabelAlerte.Visible = False
                     TextBoxFacAccr.Text = ""
                     EcritureObjectifConception.FA = ""
-                Else
+                ElseIf IsNumeric(Top) AndAlso Top > 0 Then
                     LabelAlerte.Visible = False
                     ' DureeVie is passed to a String parameter and converted back to a number
-                    ' inside.
+                    ' inside. A rate the growth-rate handler refuses leaves FA cleared.
                     CalculerFacteurAccroissement(Top, DureeVie)
                 End If
             Else

@@ -64,6 +64,15 @@ Public Class ProjectFileTests
         f.BoutonValiderNbEcas.PerformClick()
         Dim typed = CalculSetup.StructureObjectifConception.ParametreNBECAS
         Assert.InRange(typed, 90.5, 90.6)
+        ' A rate of 0, below 0 or of text, then a new life: no factor.
+        f.TextBoxTauxAccr.Text = "0" : f.TextBoxDureeVie.Text = "25"
+        Assert.Equal("FA", f.LabelCalculFA.Text)
+        f.TextBoxTauxAccr.Text = "-2" : f.TextBoxDureeVie.Text = "20"
+        Assert.Equal("FA", f.LabelCalculFA.Text)
+        f.TextBoxTauxAccr.Text = "x" : f.TextBoxDureeVie.Text = "25"
+        Assert.Equal("FA", f.LabelCalculFA.Text)
+        f.TextBoxDureeVie.Text = "20" : f.TextBoxTauxAccr.Text = "2.5"
+        Assert.Equal("25.54", f.LabelCalculFA.Text)
         f.TextBoxDJMA.Text = "" : Assert.Equal("______________", f.LabelCalculTotal.Text)
 
         ' File, New; module 2 opens the file.
