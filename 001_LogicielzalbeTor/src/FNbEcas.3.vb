@@ -349,7 +349,7 @@ Partial Public Class FNbEcas
                     LabelAlerte.Visible = False
                     TextBoxFacAccr.Text = ""
                     EcritureObjectifConception.FA = ""
-                Else
+                ElseIf IsNumeric(duree) AndAlso duree > 0 Then
                     LabelAlerte.Visible = False
                     CalculerFacteurAccroissement(Taux, duree)
                 End If
@@ -390,7 +390,7 @@ Partial Public Class FNbEcas
 
     ''' <summary>
     ''' FA = ((1 + t)^n − 1) / t, where t = g / 100. Example: g = 3 % and n = 20 years give (1.03^20
-    ''' − 1) / 0.03 ≈ 26.87. The growth-rate handler only calls this with a rate above zero.
+    ''' − 1) / 0.03 ≈ 26.87. Both handlers only call this with a rate and a life above zero.
     ''' </summary>
     Private Sub CalculerFacteurAccroissement(g As String, n As String)
         ' If either value is empty, TextBoxFacAccr and LabelCalculFA are left unchanged, but the

@@ -71,6 +71,9 @@ Public Class ProjectFileTests
         Assert.Equal("FA", f.LabelCalculFA.Text)
         f.TextBoxTauxAccr.Text = "x" : f.TextBoxDureeVie.Text = "25"
         Assert.Equal("FA", f.LabelCalculFA.Text)
+        ' A life of text, then a new rate: no factor either.
+        f.TextBoxDureeVie.Text = "x" : f.TextBoxTauxAccr.Text = "3"
+        Assert.Equal("FA", f.LabelCalculFA.Text)
         f.TextBoxDureeVie.Text = "20" : f.TextBoxTauxAccr.Text = "2.5"
         Assert.Equal("25.54", f.LabelCalculFA.Text)
         f.TextBoxDJMA.Text = "" : Assert.Equal("______________", f.LabelCalculTotal.Text)
