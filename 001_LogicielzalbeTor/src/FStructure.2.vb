@@ -124,17 +124,21 @@ Partial Friend Class FStructure
         ' and the next property access throws.
         Dim Labelwarning = CType(CType(CType(TabCouche.Controls.Item(Tab), TabPage).Controls.Item("GroupBoxCommentaire" + Tab), GroupBox).Controls.Item("LabelWarningNumeric" + Tab), Label)
         ' An empty box is not flagged. Only text that is present and non-numeric turns red and
-        ' shows the warning.
+        ' shows the warning. Tag keeps the same state, because Visible reads False while the
+        ' layer's tab is not the selected one; the layer checks read Tag.
         If Not IsNumeric(TextboxEntree.Text) Then
             If TextboxEntree.Text = "" Then
                 Labelwarning.Visible = False
+                Labelwarning.Tag = False
                 TextboxEntree.ForeColor = Drawing.Color.Black
             Else
                 Labelwarning.Visible = True
+                Labelwarning.Tag = True
                 TextboxEntree.ForeColor = Drawing.Color.Red
             End If
         Else
             Labelwarning.Visible = False
+            Labelwarning.Tag = False
             TextboxEntree.ForeColor = Drawing.Color.Black
         End If
 

@@ -639,10 +639,10 @@ Partial Friend Class FStructure
         End If
 
         GroupBoxTemp = CType(TabCouche.Controls(Tab).Controls("GroupBoxCommentaire" & Tab), GroupBox)
-        ' This check depends on LabelWarningNumeric having been made visible by the tab's own
-        ' input checks. Any warning there is reported as one general message, not repeated in
-        ' detail.
-        If CType(GroupBoxTemp.Controls("LabelWarningNumeric" & Tab), Label).Visible = True Then
+        ' This check depends on LabelWarningNumeric having been shown by the tab's own input
+        ' checks (its Tag, which holds even while the tab is not selected). Any warning there is
+        ' reported as one general message, not repeated in detail.
+        If CType(GroupBoxTemp.Controls("LabelWarningNumeric" & Tab), Label).Tag = True Then
             LabelNomErreur2 = CType(CType(Me.Controls("GroupBoxInformation"), GroupBox).Controls("LabelErreur" & NumeroLabelErreur), Label)
             LabelErreur.Visible = True
             LabelNomErreur2.Visible = True

@@ -533,11 +533,11 @@ Partial Friend Class FStructure
 
         'Warning numerique
         GroupBoxTest = TabCouche.Controls(Tab).Controls("GroupBoxCommentaire" & Tab)
-        ' Control.Visible reads False while any parent is hidden. A pending numeric warning is
-        ' therefore reported only when its tab page and comment group box are themselves visible
-        ' at the time of this check. Only the warning label is tested here, not the values that
-        ' raised it.
-        If CType(GroupBoxTest.Controls("LabelWarningNumeric" & Tab), Label).Visible = True Then
+        ' Control.Visible reads False while any parent is hidden, so the label's Tag, which the
+        ' numeric check keeps beside Visible, is read instead: a pending numeric warning is
+        ' reported whichever tab is selected. Only the warning label is tested here, not the
+        ' values that raised it.
+        If CType(GroupBoxTest.Controls("LabelWarningNumeric" & Tab), Label).Tag = True Then
             LabelErreurTest = CType(Me.Controls("GroupBoxInformation"), GroupBox).Controls("LabelErreur" & NumeroLabelErreur)
             LabelErreur.Visible = True
             LabelErreurTest.Visible = True

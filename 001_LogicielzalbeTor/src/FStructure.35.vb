@@ -779,9 +779,10 @@ Partial Class FStructure
 
         GroupBox = CType(TabCouche.Controls(Tab), TabPage).Controls("GroupBoxCommentaire" + Tab)
 
-        ' A visible LabelWarningNumeric in the comment group adds one summary message, whatever
-        ' number of errors it lists at the bottom of the tab.
-        If (CType(GroupBox.Controls("LabelWarningNumeric" + Tab), Label).Visible = True) Then
+        ' A shown LabelWarningNumeric in the comment group (its Tag, which holds even while the
+        ' tab is not selected) adds one summary message, whatever number of errors it lists at
+        ' the bottom of the tab.
+        If (CType(GroupBox.Controls("LabelWarningNumeric" + Tab), Label).Tag = True) Then
             Label1 = CType(CType(Controls("GroupBoxInformation"), GroupBox).Controls("LabelErreur" & NumeroLabelErreur), Label)
             LabelErreur.Visible = True
             Label1.Visible = True

@@ -150,6 +150,13 @@ Public Class StructureModule5Tests
         Couche(s, 2).SelectedIndex = 3
         Couche(s, 2).SelectedIndex = 1
         Assert.Equal(300D, s.NumericUpDownEpaisseur2.Value)
+        ' A letter in the asphalt's a2, then validated from layer 3's tab: layer 1 is still sent
+        ' to the warning at the bottom of its tab.
+        s.TabCouche.SelectedTab = s.Tab1
+        Ctl(Of TextBox)(s, "TextBoxNiveau1Coeffa2Tab1").Text = "1o"
+        s.TabCouche.SelectedTab = s.Tab3
+        Assert.False(s.ValidarEstructura())
+        Assert.Contains("Couche 1- Correct the errors listed at the bottom of the tab", Errors(s))
         s.Hide()
         IO.File.Delete(path)
     End Sub
@@ -199,6 +206,16 @@ Public Class StructureModule5Tests
         Assert.True(Ctl(Of RadioButton)(s, "RadioButtonNiveau2CBRSolTab3").Checked)
         Assert.Equal("8", Ctl(Of TextBox)(s, "TextBoxNiveau2SolCBRTab3").Text)
         Assert.True(s.ValidarEstructura(), Errors(s))
+        ' Letters in the granular k1 and in the soil's CBR, then validated from layer 1's tab:
+        ' layers 2 and 3 are still sent to the warning at the bottom of their tabs.
+        s.TabCouche.SelectedTab = s.Tab2
+        Ctl(Of TextBox)(s, "TextBoxNiveau1GranulaireK1LabTab2").Text = "15o0"
+        s.TabCouche.SelectedTab = s.Tab3
+        Ctl(Of TextBox)(s, "TextBoxNiveau2SolCBRTab3").Text = "8o"
+        s.TabCouche.SelectedTab = s.Tab1
+        Assert.False(s.ValidarEstructura())
+        Assert.Contains("Couche 2- Correct the errors listed at the bottom of the tab", Errors(s))
+        Assert.Contains("Couche 3- Correct the errors listed at the bottom of the tab", Errors(s))
         s.Hide()
         IO.File.Delete(path)
     End Sub
