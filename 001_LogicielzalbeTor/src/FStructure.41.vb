@@ -91,15 +91,14 @@ Partial Class FStructure
                             Fli = Fli & "\" & Names(I)
                         Next I
 
-                        ' This assumes the file name is at least six characters long. A shorter
-                        ' name gives Left a negative length.
+                        ' Only the chosen name's own extension is taken off, whatever its length.
                         Dim Largo As Integer = Names(NID - 1).Length
                         Dim AcabaZalbetor As String = Microsoft.VisualBasic.Right(Names(NID - 1), 11)
-                        Dim Archivo As String = Microsoft.VisualBasic.Left(Names(NID - 1), Largo - 6)
+                        Dim Archivo As String = Microsoft.VisualBasic.Left(Names(NID - 1), Largo - IO.Path.GetExtension(Names(NID - 1)).Length)
 
                         ' Under Option Compare Text this test ignores case, so ".ZALBETORM5" is kept as
-                        ' it is. Any other ending loses its last six characters, and ".zalbetorM5" is
-                        ' appended in their place.
+                        ' it is. Any other ending loses the name's own extension, and ".zalbetorM5" is
+                        ' appended in its place.
                         If AcabaZalbetor <> ".zalbetorM5" Then
                             AdressFichier = Fli & "\" & Archivo & ".zalbetorM5"
                         End If
@@ -201,7 +200,7 @@ Partial Class FStructure
 
                     Dim Largo As Integer = Names(NID - 1).Length
                     Dim AcabaZalbetor As String = Microsoft.VisualBasic.Right(Names(NID - 1), 11)
-                    Dim Archivo As String = Microsoft.VisualBasic.Left(Names(NID - 1), Largo - 6)
+                    Dim Archivo As String = Microsoft.VisualBasic.Left(Names(NID - 1), Largo - IO.Path.GetExtension(Names(NID - 1)).Length)
 
                     If AcabaZalbetor <> ".zalbetorM5" Then
                         AdressFichier = Fli & "\" & Archivo & ".zalbetorM5"

@@ -86,13 +86,17 @@ Public Class StructureModule5Tests
         FileDialog(path & "a.zalbetorM5", Sub() s.EnregistrerToolStripMenuItem.PerformClick())
         FileDialog(path & "b.zalbetorM5", Sub() s.EnregistrersousToolStripMenuItem.PerformClick())
         Assert.True(IO.File.Exists(path & "a.zalbetorM5"))
+        ' Save as under a name typed with another extension (a Windows path, as the dialog gives
+        ' it there): only that extension gives way to .zalbetorM5.
+        FileDialog((path & "c.txt").Replace("/", "\"), Sub() s.EnregistrersousToolStripMenuItem.PerformClick())
+        Assert.True(IO.File.Exists(path & "c.zalbetorM5"))
 
         s = Form()
         FileDialog(path & "b.zalbetorM5", Sub() s.OuvrirToolStripMenuItem.PerformClick())
         AssertThreeLayers(s)
         Assert.True(s.ValidarEstructura(), Errors(s))
         s.Hide()
-        IO.File.Delete(path & "a.zalbetorM5") : IO.File.Delete(path & "b.zalbetorM5")
+        IO.File.Delete(path & "a.zalbetorM5") : IO.File.Delete(path & "b.zalbetorM5") : IO.File.Delete(path & "c.zalbetorM5")
     End Sub
 
     <Fact>
