@@ -578,7 +578,7 @@ Partial Public Class FNbEcas
                 'for the file name (last information)
                 NameLenght = result(id - 1).Length
                 ext = Microsoft.VisualBasic.Right(result(id - 1), 11)
-                NomFichier = Microsoft.VisualBasic.Left(result(id - 1), NameLenght - 6)
+                NomFichier = Microsoft.VisualBasic.Left(result(id - 1), NameLenght - IO.Path.GetExtension(result(id - 1)).Length)
                 If ext <> ".zalbetorM2" Then
                     AdressFichier = letitre & "\" & NomFichier & ".zalbetorM2"
                 End If
@@ -644,7 +644,7 @@ Partial Public Class FNbEcas
             'for the file name (last information)
             NameLenght = result(id - 1).Length
             ext = Microsoft.VisualBasic.Right(result(id - 1), 11)
-            NomFichier = Microsoft.VisualBasic.Left(result(id - 1), NameLenght - 6)
+            NomFichier = Microsoft.VisualBasic.Left(result(id - 1), NameLenght - IO.Path.GetExtension(result(id - 1)).Length)
             If ext <> ".zalbetorM2" Then
                 AdressFichier = letitre & "\" & NomFichier & ".zalbetorM2"
             End If

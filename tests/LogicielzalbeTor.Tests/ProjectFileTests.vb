@@ -32,6 +32,11 @@ Public Class ProjectFileTests
         FileDialog(path, Sub() f.EnregistrersousToolStripMenuItem.PerformClick())
         Assert.True(IO.File.Exists(path), String.Join(", ", IO.Directory.GetFiles(IO.Path.GetTempPath(), "*.zalbetorM2")))
         Assert.Equal("Module 2_Objectif de conception", IO.File.ReadAllLines(path)(0))
+        ' A name typed with another extension (a Windows path, as the dialog gives it there) loses
+        ' only that extension to .zalbetorM2.
+        Dim typed = TempFile(".txt")
+        FileDialog(typed.Replace("/", "\"), Sub() f.EnregistrersousToolStripMenuItem.PerformClick())
+        Assert.True(IO.File.Exists(IO.Path.ChangeExtension(typed, ".zalbetorM2")))
 
         f.ReinitialiserFormulaire()
         Assert.Equal(-1, f.ComboBoxTypeRoute.SelectedIndex)
