@@ -155,36 +155,31 @@ Public Class CalculationTests
                     d.btnCalcul.PerformClick()
                     Assert.NotEqual(10000.0, CalculSetup.StrChaussee.ModuleE(1, 1, 0))
 
-                    ' Winter validated (every form confirmed again after a run), then the selector
-                    ' moved back to summer: winter is calculated, so the asphalt is frozen.
-                    FillInformation(d)
-                    d.btnLoad.PerformClick()
-                    renriLio.My.MyProject.Forms.frmLoad.btnValidate.PerformClick()
-                    d.btnPavement.PerformClick()
-                    st.btnValidate.PerformClick()
-                    d.btnConditions.PerformClick()
-                    c.cbSeason.SelectedIndex = 2
-                    For i = 0 To 2
-                        c.TabControl1.SelectedIndex = i
-                    Next
-                    c.btnValidate.PerformClick()
+                    ' Every form is confirmed again after a run, the conditions with season n.
+                    Dim validateSeason = Sub(n As Integer)
+                                             FillInformation(d)
+                                             d.btnLoad.PerformClick()
+                                             renriLio.My.MyProject.Forms.frmLoad.btnValidate.PerformClick()
+                                             d.btnPavement.PerformClick()
+                                             st.btnValidate.PerformClick()
+                                             d.btnConditions.PerformClick()
+                                             c.cbSeason.SelectedIndex = n
+                                             For i = 0 To 2
+                                                 c.TabControl1.SelectedIndex = i
+                                             Next
+                                             c.btnValidate.PerformClick()
+                                         End Sub
+
+                    ' Winter validated, then the selector moved back to summer: winter is calculated,
+                    ' so the asphalt is frozen.
+                    validateSeason(2)
                     Assert.Equal("Winter", d.txtSeason.Text)
                     c.cbSeason.SelectedIndex = 0
                     d.btnCalcul.PerformClick()
                     Assert.Equal(10000.0, CalculSetup.StrChaussee.ModuleE(1, 1, 0))
 
                     ' Early spring validated: the granular layer takes its early-spring factor.
-                    FillInformation(d)
-                    d.btnLoad.PerformClick()
-                    renriLio.My.MyProject.Forms.frmLoad.btnValidate.PerformClick()
-                    d.btnPavement.PerformClick()
-                    st.btnValidate.PerformClick()
-                    d.btnConditions.PerformClick()
-                    c.cbSeason.SelectedIndex = 3
-                    For i = 0 To 2
-                        c.TabControl1.SelectedIndex = i
-                    Next
-                    c.btnValidate.PerformClick()
+                    validateSeason(3)
                     d.btnCalcul.PerformClick()
                     Dim granular = CDbl(Ctl(st, "NumericUpDownNiveau3GranulaireTab2").Value)
                     Dim g = Array.IndexOf(CalculSetup.StrChaussee.MateriauCouche, "Granular material")
