@@ -587,20 +587,8 @@ Public Class FLoiEndommagement
         ' An empty coefficient (a law whose value is missing in the database) is refused here,
         ' because the conversions below would throw on it. Rutting is checked in both modes,
         ' fatigue only in paved mode, where its coefficients are read.
-        If TextBoxOrniereCR.Text = "" Or TextBoxOrniereKR1.Text = "" Or TextBoxOrniereKR2.Text = "" Then
-            With LabelWarning
-                If FHome.ChangeToFrancais.Checked = True Then
-                    .Text = " Veuillez vérifier que les paramètres des modèles sont corrects."
-                ElseIf FHome.ChangeToAnglais.Checked = True Then
-                    .Text = " Please check that the model settings are correct."
-                End If
-                .Visible = True
-                .ForeColor = Color.Red
-            End With
-            PresenceErreur = 1
-        End If
-        If (TextBoxFatigueC.Text = "" Or TextBoxFatigueKF1.Text = "" Or TextBoxFatigueKF2.Text = "" Or TextBoxFatigueKF3.Text = "") And ModuleZalreno.Unpaved = False Then
-
+        If TextBoxOrniereCR.Text = "" Or TextBoxOrniereKR1.Text = "" Or TextBoxOrniereKR2.Text = "" Or
+            ((TextBoxFatigueC.Text = "" Or TextBoxFatigueKF1.Text = "" Or TextBoxFatigueKF2.Text = "" Or TextBoxFatigueKF3.Text = "") And ModuleZalreno.Unpaved = False) Then
             With LabelWarning
                 If FHome.ChangeToFrancais.Checked = True Then
                     .Text = " Veuillez vérifier que les paramètres des modèles sont corrects."
